@@ -1,0 +1,161 @@
+Imports cspModCommon
+Imports MySql.Data.MySqlClient
+Public Class HkcdRepository
+    ''' <summary>
+    ''' Returns every link for the drug code ordered by kcd_seq. Returns an empty list when there
+    ''' are none.
+    ''' </summary>
+    Public Shared Function GetKcdData(code As String) As List(Of HkcdModel)
+        Dim strSql As String =
+            $"SELECT * FROM hkcd
+    WHERE kcd_code = '{MySqlHelper.EscapeString(code & "")}'
+    ORDER BY kcd_seq"
+
+        Using rd = MyReader(myCon, strSql, WSREC.DBDir)
+            Dim result As New List(Of HkcdModel)
+
+            While rd.Read
+                Dim hkcd As New HkcdModel(rd)
+                result.Add(hkcd)
+            End While
+
+            Return result
+
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Items in the Empty state are skipped. Every other item is written with REPLACE and logged as
+    ''' Update only when its state is Update, otherwise as Add.
+    ''' </summary>
+    Public Shared Sub SaveData(kcdSvList As List(Of HkcdSaveModel), code As String, userID As String)
+
+        For Each Item In kcdSvList
+            Dim hkcd As HkcdModel = Item.Hkcd
+
+            Dim state As UpdateState = Item.State
+
+            If state = UpdateState.Empty Then Continue For
+
+            Dim strSql As String =
+                $"REPLACE INTO hkcd( 
+    kcd_auto, kcd_code, kcd_skcode, kcd_kormyung, kcd_engmyung, kcd_seq,
+    kcd_etc1, kcd_etc2, kcd_etc3
+)
+VALUES ({hkcd.Auto}, '{MySqlHelper.EscapeString(code & "")}','{MySqlHelper.EscapeString(hkcd.SkCode & "")}', '{MySqlHelper.EscapeString(hkcd.Kormyung & "")}', '{MySqlHelper.EscapeString(hkcd.Engmyung & "")}', {hkcd.Seq}, 
+        '{MySqlHelper.EscapeString(hkcd.Etc1 & "")}', '{MySqlHelper.EscapeString(hkcd.Etc2 & "")}', '{MySqlHelper.EscapeString(hkcd.Etc2 & "")}'
+)"
+
+            My_EXECUTE(myCon, strSql, WSREC.DBDir)
+            SaveLog(If(state = UpdateState.Update, SaveLogKind.Update, SaveLogKind.Add), code, userID, hkcd)
+        Next
+
+    End Sub
+
+    Private Shared Function Exists(hkcd As HkcdModel, code As String) As Boolean
+        Dim strSql As String =
+            $"SELECT 1 FROM hkcd
+    WHERE kcd_code = '{MySqlHelper.EscapeString(code & "")}'
+    AND kcd_skcode = '{MySqlHelper.EscapeString(hkcd.SkCode & "")}'"
+
+        Return MyQueryOne(Of HkcdModel)(myCon, strSql, WSREC.DBDir) IsNot Nothing
+    End Function
+
+    ''' <summary>
+    ''' True when this drug code is already linked to this disease code.
+    ''' </summary>
+    Public Shared Function ChkExists(code As String, skcode As String) As Boolean
+        Dim strSql As String =
+            $"SELECT 1 From hkcd
+    WHERE kcd_code = '{MySqlHelper.EscapeString(code & "")}'
+    AND kcd_skcode = '{MySqlHelper.EscapeString(skcode & "")}'"
+
+        Using rd = MyReader(myCon, strSql, WSREC.DBDir)
+            If rd.Read Then
+                Return True
+            Else
+                Return False
+            End If
+
+        End Using
+
+    End Function
+
+    ''' <summary>
+    ''' Returns the number of links for the code, not a Boolean, and 0 when there are none.
+    ''' </summary>
+    Public Shared Function Exists(code As String) As Integer
+        Dim cnt As Integer = 0
+        Dim strSql As String =
+            $"SELECT count(1) From hkcd
+    WHERE kcd_code = '{MySqlHelper.EscapeString(code & "")}'"
+
+        Using rd = MyReader(myCon, strSql, WSREC.DBDir)
+            If rd.Read Then
+                cnt = Convert.ToInt32(rd(0))
+                Return cnt
+            Else
+                Return cnt
+            End If
+
+        End Using
+    End Function
+
+    Public Shared Function ChkAutoExists(kcd As HkcdModel) As Boolean
+        Dim strSql As String =
+        $"SELECT 1 FROM hkcd
+    WHERE kcd_auto = '{kcd.Auto}'
+     "
+
+        Using rd = MyReader(myCon, strSql, WSREC.DBDir)
+            If rd.Read Then
+                Return True
+            Else
+                Return False
+            End If
+
+        End Using
+    End Function
+    ''' <summary>
+    ''' Removes the single row with this kcd_auto. The log is written first, while the row still
+    ''' matches.
+    ''' </summary>
+    Public Shared Sub DeleteskCodeList(id As Integer, userId As String)
+        SaveLog(SaveLogKind.Delete, id, userId)
+        Dim strSql As String =
+            $"DELETE FROM hkcd WHERE kcd_auto = {id}"
+
+        My_EXECUTE(myCon, strSql, WSREC.DBDir)
+
+
+    End Sub
+
+    ''' <summary>
+    ''' The log entry is keyed by Auto, but the delete matches code and skcode, so every row with
+    ''' that pair is removed.
+    ''' </summary>
+    Public Shared Sub DeleteData(hkcd As HkcdModel, code As String, userID As String)
+        SaveLog(SaveLogKind.Delete, hkcd.Auto, userID)
+        Dim strSql As String =
+            $"DELETE From hkcd
+    WHERE kcd_code = '{MySqlHelper.EscapeString(code & "")}'
+    AND  kcd_skcode = '{MySqlHelper.EscapeString(hkcd.SkCode & "")}'"
+        My_EXECUTE(myCon, strSql, WSREC.DBDir)
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Each overload's condition string begins with AND and identifies rows by code plus skcode, or
+    ''' by kcd_auto.
+    ''' </summary>
+    Public Shared Sub SaveLog(kind As SaveLogKind, code As String, userId As String, kcd As HkcdModel)
+        CsLog.Save(WSREC.DBDir, "hkcd", kind, userId, $"AND kcd_code = '{MySqlHelper.EscapeString(code & "")}' AND kcd_skcode = '{MySqlHelper.EscapeString(kcd.SkCode & "")}'")
+    End Sub
+    Public Shared Sub SaveLog(kind As SaveLogKind, code As String, userId As String, skcode As String)
+        CsLog.Save(WSREC.DBDir, "hkcd", kind, userId, $"AND kcd_code = '{MySqlHelper.EscapeString(code & "")}' AND kcd_skcode = '{MySqlHelper.EscapeString(skcode & "")}'")
+    End Sub
+    Public Shared Sub SaveLog(kind As SaveLogKind, id As Integer, userId As String)
+        CsLog.Save(WSREC.DBDir, "hkcd", kind, userId, $"AND kcd_auto = {id}")
+    End Sub
+End Class

@@ -1,0 +1,16 @@
+Imports System.ComponentModel, System.Data.SqlClient, System.Windows.Forms
+
+''' <summary>
+''' Adds nothing to MedinfoImageModel; both constructors only forward to the base.
+''' </summary>
+Public Class HmedinfoImageModel
+  Inherits MedinfoImageModel
+
+  Public Sub New()
+    MyBase.New()
+  End Sub
+
+  Public Sub New(dr As IDataReader)
+    MyBase.New(dr)
+  End Sub
+End Class

@@ -1,0 +1,59 @@
+Partial Class frm약수가출력한방
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents UserResizeControl1 As UserResizeControl.UserResizeControl
+    Friend WithEvents GalleryContainer2 As DevComponents.DotNetBar.GalleryContainer
+    Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents pnlMenu As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents lblSize As System.Windows.Forms.Label
+    Friend WithEvents pnlTop As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents StackPanel2 As DevExpress.Utils.Layout.StackPanel
+    Friend WithEvents cmdExcel As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents cmdPrint As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdprintPreview As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdPrtSet As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents StackPanel1 As DevExpress.Utils.Layout.StackPanel
+    Friend WithEvents cmdExit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdCancel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdOk As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents sprYs As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprYs_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents StackPanel4 As DevExpress.Utils.Layout.StackPanel
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbGubun As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents StackPanel5 As DevExpress.Utils.Layout.StackPanel
+    Friend WithEvents optAll As System.Windows.Forms.RadioButton
+    Friend WithEvents optPart As System.Windows.Forms.RadioButton
+    Friend WithEvents StackPanel3 As DevExpress.Utils.Layout.StackPanel
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtiYmd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents optKibon1 As System.Windows.Forms.RadioButton
+    Friend WithEvents optKibon As System.Windows.Forms.RadioButton
+    Friend WithEvents optBigub As System.Windows.Forms.RadioButton
+    Friend WithEvents optChYmd As System.Windows.Forms.RadioButton
+    Friend WithEvents optYakga As System.Windows.Forms.RadioButton
+    Friend WithEvents optYcode As System.Windows.Forms.RadioButton
+    Friend WithEvents optHcode As System.Windows.Forms.RadioButton
+    Friend WithEvents optMyung As System.Windows.Forms.RadioButton
+    Friend WithEvents optCode As System.Windows.Forms.RadioButton
+    Friend WithEvents pnlSEcmb As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmbEnd As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbStart As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents pnlChYmd As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents dtiSymd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dtiEymd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents pnlAge As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents txtEage As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cmbEage As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents txtSage As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cmbSage As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents pnlSEtxt As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents txtStart As DevExpress.XtraEditors.TextEdit
+
+End Class

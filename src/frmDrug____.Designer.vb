@@ -1,0 +1,54 @@
+Partial Class frmDrug구입내역
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents PurchaseDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents pnlTop As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents StackPanel2 As DevExpress.Utils.Layout.StackPanel
+    Friend WithEvents cmdExcel As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents cmdPrint As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdPreview As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdPrtSet As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents StackPanel1 As DevExpress.Utils.Layout.StackPanel
+    Friend WithEvents cmdExit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdCancel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdDelete As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtChong As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cmdSiteAdd As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdDrugSearch As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmbSaup As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblGubun As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbQuarter As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtYoyangKiho As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtHospital As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbOperator As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkApply As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents sprDrugList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprDrugList_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+    Friend WithEvents sTabList As DevExpress.XtraBars.Navigation.TabPane
+    Friend WithEvents TabNavigationPage1 As DevExpress.XtraBars.Navigation.TabNavigationPage
+    Friend WithEvents sprList0 As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprList0_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents TabNavigationPage2 As DevExpress.XtraBars.Navigation.TabNavigationPage
+    Friend WithEvents sprList1 As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprList1_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents PanelControl4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents txtSeekCode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbSeek As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents popDeleteCode As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents cmdSprDrugListSearch As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmTongwon
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents Label1 As Label
+    Friend WithEvents PnlTitle As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents CmbSaup As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents dt_Ymd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents StackPanel1 As DevExpress.Utils.Layout.StackPanel
+    Friend WithEvents cmdSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdDelete As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdCancel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdExit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TxtDate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents OptJin As RadioButton
+    Friend WithEvents OptChung As RadioButton
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents OptYang As RadioButton
+    Friend WithEvents OptHan As RadioButton
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents OptSanJae As RadioButton
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtSaupMyung As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtSaup As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtSex As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtBirthday As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtSuname As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtChart As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dt_eYmd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dt_sYmd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents TabChungTong As TabControl
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents TxtJrChart As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents sprJr As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprJr_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents TabPage2 As TabPage
+    Friend WithEvents SprTr As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents SprTr_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents Splitter1 As Splitter
+    Friend WithEvents TxtJrSuname As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtJrYuhyung As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtEndymd As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtStartymd As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtTrSuname As DevExpress.XtraEditors.TextEdit
+End Class

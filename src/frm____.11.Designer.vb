@@ -1,0 +1,55 @@
+Partial Class frm병실등록
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents ContextMenuBar1 As DevComponents.DotNetBar.ContextMenuBar
+    Friend WithEvents sprHistory As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprHistory_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents ButtonItem1 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents pnlTop As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents StackPanel1 As DevExpress.Utils.Layout.StackPanel
+    Friend WithEvents cmdExit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdCancel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdDelete As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdBsbase As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents YmdDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents popSearch As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents cmdItSearch As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pnlLeft As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents sprList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprList_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents pnlBody1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+    Friend WithEvents txtBed As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtRoom As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblSymd As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblYsCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblYewe As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSex As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbGubun As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbYewe As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblWard As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SexCombo As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents EndDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dtiSymd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents cmbWard As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents chkDeferBed As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkCountInclude As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtBigo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBigo As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblEymd As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblGubun As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblRoom As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblBed As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblYsMyung As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblYsMyung2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Splitter2 As Splitter
+End Class

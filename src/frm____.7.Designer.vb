@@ -1,0 +1,52 @@
+Partial Class frm묶음등록
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents ContextMenuBar1 As DevComponents.DotNetBar.ContextMenuBar
+    Friend WithEvents cmdSprjkContextMenu As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 약수가삭제 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Node6 As DevComponents.AdvTree.Node
+    Friend WithEvents Node5 As DevComponents.AdvTree.Node
+    Friend WithEvents Node3 As DevComponents.AdvTree.Node
+    Friend WithEvents Node2 As DevComponents.AdvTree.Node
+    Friend WithEvents 약수가모두삭제 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 소아약수가로이동 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 소아약수가로모두이동 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents cmdSprskContextmenu As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 상병삭제 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents cmdsprJk1Contextmenu As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 소아약수가삭제 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 소아약수가모두삭제 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents cmdSprYrContextmenu As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 소아약수가추가 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents cmdSprMuContextmenu As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ItemSpreadC As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprJk1_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents BundleItemSheet As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprJk_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents DiagnosisSheet As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprSK_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents StackPanel1 As DevExpress.Utils.Layout.StackPanel
+    Friend WithEvents cmdExit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdCancel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdDelete As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdGroupbase As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents StackPanel2 As DevExpress.Utils.Layout.StackPanel
+    Friend WithEvents cmdPrint As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents SplitContainer1 As SplitContainer
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents StackPanel4 As DevExpress.Utils.Layout.StackPanel
+    Friend WithEvents chkPrint As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkMc As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkChongtoFix As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents StackPanel3 As DevExpress.Utils.Layout.StackPanel
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtiymd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbJinchal As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblBu As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DepartmentCombo As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents stab1 As DevExpress.XtraBars.Navigation.TabPane
+End Class

@@ -1,0 +1,55 @@
+Partial Class frm묶음등록한방
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents UserResizeControl1 As UserResizeControl.UserResizeControl
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents ContextMenuBar1 As DevComponents.DotNetBar.ContextMenuBar
+    Friend WithEvents cmdSprMuContextmenu As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents cmdSprskContextmenu As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 상병삭제 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents cmdSprjkContextMenu As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 약수가삭제 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 약수가모두삭제 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 소아약수가로이동 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 소아약수가로모두이동 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents cmdsprJk1Contextmenu As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 소아약수가삭제 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 소아약수가모두삭제 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents cmdSprYrContextmenu As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 소아약수가추가 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents cmdGroupbase As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdDelete As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdExit As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdSave As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PanelEx3 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents stab1 As DevComponents.DotNetBar.SuperTabControl
+    Friend WithEvents SuperTabControlPanel1 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Tv As System.Windows.Forms.TreeView
+    Friend WithEvents SuperTabItem1 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel2 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents YearSheet As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprYr_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonX14 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX13 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX12 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX11 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX10 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX9 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX8 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX15 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX16 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX17 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX18 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX19 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX20 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX21 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents txtYmyung As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents cmbYmyung As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents chkYwon As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents cmbYran As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cmbYmok As DevComponents.DotNetBar.Controls.ComboBoxEx
+End Class

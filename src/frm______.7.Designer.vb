@@ -1,0 +1,53 @@
+Partial Class frm묶음등록한방
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents cmbYhang As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents YearTreatmentCombo As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents SuperTabItem2 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel3 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SearchSpread As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprSr_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonX1 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX2 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX3 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX4 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX5 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX6 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX7 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX22 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX23 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX24 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX25 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX26 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX27 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX28 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents txtSmyung As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents cmbSmyung As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents chkSeng As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents optSjin As System.Windows.Forms.RadioButton
+    Friend WithEvents optSjun As System.Windows.Forms.RadioButton
+    Friend WithEvents SuperTabItem3 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents chkPrint As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents McCheckBox As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents BuComboBox As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents BuLabel As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbJinchal As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents DateInput As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Command1 As DevComponents.DotNetBar.Command
+    Friend WithEvents YsGroupPanel1 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents Jk1Spread As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprJk1_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents ExpandableSplitter5 As DevComponents.DotNetBar.ExpandableSplitter
+    Friend WithEvents sprJk_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents McGroupPanel As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbSgroup As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX10 As DevComponents.DotNetBar.LabelX
+End Class
