@@ -1,5 +1,5 @@
-Imports cspModels.Cs2002
-Imports cspModCommon.modCommon
+Imports pelnodexModels.Cs2002
+Imports pelnodexModCommon.modCommon
 
 Public Class BrRepository
   ''' <summary>

@@ -1,4 +1,4 @@
-Imports cspModCommon
+Imports pelnodexModCommon
 Imports DevExpress.XtraBars
 
 Public Class CommonYs

@@ -1,4 +1,4 @@
-Imports cspModCommon
+Imports pelnodexModCommon
 
 ''' <summary>
 ''' Controller for the referring-institution picker. It loads, validates, saves and deletes DpModel

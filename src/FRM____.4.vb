@@ -1,6 +1,6 @@
 Imports DevExpress.XtraBars.Navigation
 Imports DevExpress.XtraEditors
-Imports cspModCommon
+Imports pelnodexModCommon
 Imports MySql.Data.MySqlClient
 
 Partial Public Class frm묶음등록

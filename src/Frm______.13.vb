@@ -65,7 +65,7 @@ Public Class Frm병원관련등록
     End Sub
 
 
-    Private Sub dteYmd_Properties_EditValueChanged(sender As Object, e As EventArgs) Handles dteYmd.Properties.EditValueChanged
+    Private Sub dteYmd_Properties_EditValueChanged(sender As Object, e As EventArgs) Handles dteYmd.EditValueChanged
         If Not _isLoaded Then Exit Sub
     End Sub
     Private Sub cmbSaup_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSaup.SelectedIndexChanged

@@ -235,8 +235,8 @@ Partial Public Class frm분류코드등록
         CodeQuery("", False)
     End Sub
 
-    Private Sub chkT1_CheckedChanged(sender As Object, e As EventArgs) Handles chkT4.CheckedChanged,
-        chkT3.CheckedChanged, chkT2.CheckedChanged, chkT1.CheckedChanged
+    Private Sub chkT1_CheckedChanged(sender As Object, e As EventArgs) Handles TimeNightCheck.CheckedChanged,
+        TimeEveningCheck.CheckedChanged, TimeAfternoonCheck.CheckedChanged, TimeMorningCheck.CheckedChanged
         ' Check changes raised before FormLoadChk is set are ignored, so the time boxes keep their
         ' state while the form loads.
         If Not Me.FormLoadChk Then Return

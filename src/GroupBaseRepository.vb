@@ -1,5 +1,5 @@
 Imports MySql.Data.MySqlClient
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.modCommon
 
 Public Class GroupBaseRepository
 

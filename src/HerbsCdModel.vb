@@ -37,3 +37,9 @@ Public Class HerbsCdSavingModel
     Public Property ChangedHcls As List(Of HerbsCdlModel)
     Public Property RemovedHcls As List(Of HerbsCdlModel)
 End Class
+
+Public Class HerbsCdModel
+End Class
+
+Public Class HerbsCdlModel
+End Class

@@ -1,5 +1,5 @@
 Imports ConvenientLib.Common.Sqls
-Imports cspModCommon
+Imports pelnodexModCommon
 Imports MySql.Data.MySqlClient
 Public Class JkRepository
 

@@ -1,4 +1,4 @@
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.modCommon
 Imports MySql.Data.MySqlClient
 
 ''' <summary>

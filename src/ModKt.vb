@@ -1,10 +1,10 @@
 Imports System.Reflection
 Imports System.Runtime.InteropServices
 Imports briroLix.modStructure
-Imports cspModCommon
-Imports cspModels
-Imports cspModels.DatabaseModels.Kicho.Groupbases
-Imports cspRefInterface
+Imports pelnodexModCommon
+Imports pelnodexModels
+Imports pelnodexModels.DatabaseModels.Kicho.Groupbases
+Imports pelnodexRefInterface
 Imports DevComponents.DotNetBar.Controls
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Controls
@@ -490,7 +490,7 @@ Module ModKt
 
     Public Function LoginSeek(Gubun As String)
         Dim MyPath As String = ""
-        MyPath = Application.StartupPath & "\cspLogin.dll"
+        MyPath = Application.StartupPath & "\pelnodexLogin.dll"
         If System.IO.File.Exists(MyPath) = False Then
             Return Nothing
         Else
@@ -505,7 +505,7 @@ Module ModKt
 
     End Function
     Public Function DangaGaesan(Ymd As String, JumsuStr As String, Jumdanga As Double) As String
-        Dim ClsObject = DllReflection("cspCalculate.dll", "clsCalculate")
+        Dim ClsObject = DllReflection("pelnodexCalculate.dll", "clsCalculate")
         Dim Jumsu As Double
 
         Double.TryParse(JumsuStr, Jumsu)

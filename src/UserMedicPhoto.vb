@@ -1,7 +1,7 @@
 Imports System.Drawing.Imaging
 Imports System.IO
 Imports System.IO.Compression
-Imports cspCalculateStructure
+Imports pelnodexCalculateStructure
 Imports briroLix.modKicho
 Imports DevExpress.XtraEditors
 
@@ -19,7 +19,7 @@ Public Class UserMedicPhoto
 
     Public Property Photo As Byte()
         Get
-            Return cspModCommon.modCommon.CompressByte(cspModCommon.modCommon.Image2Byte(MedicPhoto.Image, Nothing))
+            Return pelnodexModCommon.modCommon.CompressByte(pelnodexModCommon.modCommon.Image2Byte(MedicPhoto.Image, Nothing))
         End Get
 
         Set(value As Byte())
@@ -27,7 +27,7 @@ Public Class UserMedicPhoto
             ' before the new one is set.
             If Not IsNothing(value) Then
                 Call Clear()
-                MedicPhoto.Image = cspModCommon.modCommon.ImgLoad(cspModCommon.modCommon.DecompressByte_FromByte(value))
+                MedicPhoto.Image = pelnodexModCommon.modCommon.ImgLoad(pelnodexModCommon.modCommon.DecompressByte_FromByte(value))
             End If
         End Set
     End Property

@@ -1,22 +1,22 @@
 Imports System.Text
-Imports cspJego.clsSlipInput
+Imports pelnodexJego.clsSlipInput
 Imports briroLix.CBSKDto
-Imports cspModCommon
-Imports cspModCommon.clsSk
-Imports cspModCommon.clsSpread
-Imports cspModCommon.modCommon
-Imports cspModels
-Imports cspVarSetup.clsVarSetup
+Imports pelnodexModCommon
+Imports pelnodexModCommon.clsSk
+Imports pelnodexModCommon.clsSpread
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModels
+Imports pelnodexVarSetup.clsVarSetup
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CellType
 Imports GrapeCity.Spreadsheet.Win
 Imports GrapeCity.Win.Spread.InputMan.CellType
 Imports MySql.Data.MySqlClient
-Imports cspModComSpread
-Imports cspModComSpread.modComSpread
+Imports pelnodexModComSpread
+Imports pelnodexModComSpread.modComSpread
 
 Public Class UserMedicSangbyeong
-    Friend _currentUser As cspVarSetup.clsVarSetup.userRecord
+    Friend _currentUser As pelnodexVarSetup.clsVarSetup.userRecord
     Public Public_Main As Object
     Public KeyEnter_SelectDown As Boolean = False
 
@@ -95,20 +95,20 @@ Public Class UserMedicSangbyeong
         _code = code
         Me.THanbang = han
         If Me.THanbang Then
-            _kcdManager.hKcds = cspModels.HkcdRepository.GetKcdData(code)
+            _kcdManager.hKcds = HkcdRepository.GetKcdData(code)
             HlistLoadByKcds(_kcdManager.hKcds)
             Return
         End If
 
 
-        _kcdManager.Kcds = cspModels.KcdRepository.GetKcdData(code)
+        _kcdManager.Kcds = KcdRepository.GetKcdData(code)
         ListLoadByKcds(_kcdManager.Kcds)
     End Sub
 
     Public Sub HlistLoad(code As String)
         If String.IsNullOrWhiteSpace(code) Then Return
         _code = code
-        _kcdManager.Kcds = cspModels.HkcdRepository.GetKcdData(code)
+        _kcdManager.Kcds = HkcdRepository.GetKcdData(code)
         Dim rCnt As Integer = -1
         Me.Sv.RowCount = _kcdManager.Kcds.Count + 100
         For Each item In _kcdManager.Kcds
@@ -219,7 +219,7 @@ Public Class UserMedicSangbyeong
     Public Sub SkNameComboSet(Code As String, Ymd As String, Row As Integer, Col As Integer)
         Dim Added_Str As String
         Dim pStr As SkNamesModel
-        Dim skNamesList = cspModCommon.SkNamesData.GetList("skn_code, skn_ymd, skn_kormyung, skn_engmyung",
+        Dim skNamesList = pelnodexModCommon.SkNamesData.GetList("skn_code, skn_ymd, skn_kormyung, skn_engmyung",
                            $"AND skn_code = '{MySqlHelper.EscapeString(Replace(Code, ".", ""))}' AND skn_ymd <= '{MySqlHelper.EscapeString(Ymd)}' ORDER BY skn_ymd DESC, skn_ilyun")
 
 
@@ -368,7 +368,7 @@ Public Class UserMedicSangbyeong
                     If code = "" AndAlso C = Sv.Columns("한글명칭").Index Then
 
                         Dim combo As GcComboBoxCellType
-                        Dim skNamesList = cspModCommon.SkNamesData.GetList_Search(Me.Ymd, kormyung, "skn_code, skn_kormyung, skn_engmyung")
+                        Dim skNamesList = pelnodexModCommon.SkNamesData.GetList_Search(Me.Ymd, kormyung, "skn_code, skn_kormyung, skn_engmyung")
 
 
                         If skNamesList.Count > 0 Then
@@ -406,7 +406,7 @@ Public Class UserMedicSangbyeong
 
     Private Sub 줄지우기_Click(sender As Object, e As EventArgs)
         If Sv.RowCount = 0 Then Exit Sub
-        Dim sList = cspModComSpread.modComSpread.GetSelectionRowList(Sv)
+        Dim sList = pelnodexModComSpread.modComSpread.GetSelectionRowList(Sv)
         ' Rows are removed from the bottom up so that each removal does not shift the indices
         ' still waiting to be removed.
         For Each v In sList.OrderByDescending(Of Integer)(Function(x) x)
@@ -558,7 +558,7 @@ Public Class UserMedicSangbyeong
                     .RemoveRows(Row, 1)
                     Exit Sub
                 End If
-                DllReflection("cspSeek.dll", "clsSeek").SkSearch(WSREC, myCon, If(hanbang, "H", "Y"), dto.Code, "", "완전코드", Me.Ymd)
+                DllReflection("pelnodexSeek.dll", "clsSeek").SkSearch(WSREC, myCon, If(hanbang, "H", "Y"), dto.Code, "", "완전코드", Me.Ymd)
 
 
                 ' An empty code after the search removes the row.
@@ -615,7 +615,7 @@ Public Class UserMedicSangbyeong
 
 
     Public Function skChangeSeek(skCode As String) As String
-        Return DllReflection("cspSeek.dll", "clsSeek").
+        Return DllReflection("pelnodexSeek.dll", "clsSeek").
                        skChangeCodeSeek(skCode, THanbang)
     End Function
 

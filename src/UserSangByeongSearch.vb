@@ -1,4 +1,4 @@
-Imports cspModCommon
+Imports pelnodexModCommon
 
 Public Class UserSangByeongSearch
     Public Sub New()
@@ -14,7 +14,7 @@ Public Class UserSangByeongSearch
     End Sub
 
 
-    Public Event CellDoubleClick(sk As cspModCommon.SkModel)
+    Public Event CellDoubleClick(sk As pelnodexModCommon.SkModel)
     Private ReadOnly Property Sv As FarPoint.Win.Spread.SheetView
         Get
             Return sprCBSk.ActiveSheet
@@ -66,7 +66,7 @@ Public Class UserSangByeongSearch
                 Dim row = .RowCount - 1
                 .RowCount += dt.Rows.Count
                 For Each dr As DataRow In dt.Rows
-                    Dim sk As New cspModCommon.SkModel
+                    Dim sk As New pelnodexModCommon.SkModel
                     sk.code = Trim(Replace(dr("sk_code"), ".", ""))
                     If sk.code = "" Then Continue For
                     sk.kormyung = Trim(dr("sk_kormyung") & "")
@@ -96,7 +96,7 @@ Public Class UserSangByeongSearch
         With sprCBSk.Sheets(0)
             If e.ColumnHeader Or .RowCount = 0 Then Return
             ' Only rows that carry a SkModel in their Tag raise the event.
-            If TypeOf .Cells(e.Row, 0).Tag Is cspModCommon.SkModel Then
+            If TypeOf .Cells(e.Row, 0).Tag Is pelnodexModCommon.SkModel Then
                 RaiseEvent CellDoubleClick(.Cells(e.Row, 0).Tag)
             End If
         End With

@@ -1,5 +1,5 @@
 Imports System.Windows.Forms
-Imports cspModels.Spreadsheets
+Imports pelnodexModels.Spreadsheets
 
 Public Class UserSugaClassBases
     Inherits DevExpress.XtraEditors.XtraUserControl

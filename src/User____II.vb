@@ -60,7 +60,7 @@ Public Class User병원정보II
         End If
         ' The Tag of column 0 holds the model placed there by Load. The active row decides which
         ' entry is reloaded.
-        Dim model = CType(Sv.Cells(Sv.ActiveRowIndex, 0).Tag, cspModCommon.FoodStaffModel)
+        Dim model = CType(Sv.Cells(Sv.ActiveRowIndex, 0).Tag, pelnodexModCommon.FoodStaffModel)
         Dim values As String() = GetWeekValue(model.value1)
         _view.Ymd = model.ymd
 
@@ -114,29 +114,29 @@ Public Class User병원정보II
         Sv.RowCount = 0
 
         If models.Count = 0 Then
-            cspModCommon.modCommon.Msg("병원정보II 관련정보가 없습니다.!! 입력해 주세요.!!", MessageBoxButtons.OK, 1, "")
+            pelnodexModCommon.modCommon.Msg("병원정보II 관련정보가 없습니다.!! 입력해 주세요.!!", MessageBoxButtons.OK, 1, "")
             Exit Sub
         End If
 
         Sv.RowCount = models.Count
         For i As Integer = 0 To models.Count - 1
             Dim nameOfNightTreat As String = Nothing
-            Dim model As cspModCommon.FoodStaffModel = models(i)
+            Dim model As pelnodexModCommon.FoodStaffModel = models(i)
             dictOfNightTreat.TryGetValue(model.yes, nameOfNightTreat)
 
             Dim values As String() = GetWeekValue(model.value1)
             Sv.Cells(i, 0).Tag = model
             ' An eight-digit ymd such as "20240101" is shown as "2024-01-01".
             Sv.Cells(i, 0).Value = Microsoft.VisualBasic.Format(Val(model.ymd), "0000-00-00")
-            cspModComSpread.modComSpread.CellX(Sv, i, "야간진료관리료").Value = model.yes & " " & nameOfNightTreat
-            cspModComSpread.modComSpread.CellX(Sv, i, "일요일").Value = values(0) = "1" '일요일
-            cspModComSpread.modComSpread.CellX(Sv, i, "월요일").Value = values(1) = "1" '월요일
-            cspModComSpread.modComSpread.CellX(Sv, i, "화요일").Value = values(2) = "1" '화요일
-            cspModComSpread.modComSpread.CellX(Sv, i, "수요일").Value = values(3) = "1" '수요일
-            cspModComSpread.modComSpread.CellX(Sv, i, "목요일").Value = values(4) = "1" '목요일
-            cspModComSpread.modComSpread.CellX(Sv, i, "금요일").Value = values(5) = "1" '금요일
-            cspModComSpread.modComSpread.CellX(Sv, i, "토요일").Value = values(6) = "1" '토요일
-            cspModComSpread.modComSpread.CellX(Sv, i, "개문시간").Value = cspModCommon.modCommon.sFormat(model.etc1, "00:00")
+            pelnodexModComSpread.modComSpread.CellX(Sv, i, "야간진료관리료").Value = model.yes & " " & nameOfNightTreat
+            pelnodexModComSpread.modComSpread.CellX(Sv, i, "일요일").Value = values(0) = "1" '일요일
+            pelnodexModComSpread.modComSpread.CellX(Sv, i, "월요일").Value = values(1) = "1" '월요일
+            pelnodexModComSpread.modComSpread.CellX(Sv, i, "화요일").Value = values(2) = "1" '화요일
+            pelnodexModComSpread.modComSpread.CellX(Sv, i, "수요일").Value = values(3) = "1" '수요일
+            pelnodexModComSpread.modComSpread.CellX(Sv, i, "목요일").Value = values(4) = "1" '목요일
+            pelnodexModComSpread.modComSpread.CellX(Sv, i, "금요일").Value = values(5) = "1" '금요일
+            pelnodexModComSpread.modComSpread.CellX(Sv, i, "토요일").Value = values(6) = "1" '토요일
+            pelnodexModComSpread.modComSpread.CellX(Sv, i, "개문시간").Value = pelnodexModCommon.modCommon.sFormat(model.etc1, "00:00")
         Next i
 
     End Sub
@@ -167,7 +167,7 @@ Public Class User병원정보II
 
         '야간진료관리료가 '해당없음'(0) 이외인 경우에는 지정 요일이 지정되어야 함.
         If (Microsoft.VisualBasic.Trim(model.yes) >= "1") And (Val(value1) = 0) Then
-            cspModCommon.modCommon.Msg("야간진료관리료 산정시에는 지정요일을 선택하여야 합니다.!!", MessageBoxButtons.OK, 1, "")
+            pelnodexModCommon.modCommon.Msg("야간진료관리료 산정시에는 지정요일을 선택하여야 합니다.!!", MessageBoxButtons.OK, 1, "")
             Save = False
             Exit Function
         Else

@@ -1,6 +1,6 @@
 Imports System.ComponentModel
-Imports cspModCommon.modCommon
-Imports cspVarSetup.clsVarSetup
+Imports pelnodexModCommon.modCommon
+Imports pelnodexVarSetup.clsVarSetup
 
 Public Class User비급여보고
 
@@ -14,7 +14,7 @@ Public Class User비급여보고
         Dim nhicSubject As String = ""
         Dim nhicGubun As String = ""
 
-        Dim objBojo As Object = DllReflection("cspBojo.dll", "clsBojo")
+        Dim objBojo As Object = DllReflection("pelnodexBojo.dll", "clsBojo")
         If Yangbang Then
             objBojo.nhicMatchCode(nhicCode, nhicName, nhicSubject, nhicGubun, BusrR, True)
         Else

@@ -1,5 +1,5 @@
-Imports cspModels
-Imports cspModCommon
+Imports pelnodexModels
+Imports pelnodexModCommon
 
 Public Class YsFormulaRepository
     ''' <summary>
@@ -56,7 +56,7 @@ ORDER BY yf_symd DESC LIMIT 1
         End If
     End Sub
 
-    Public Shared Sub Delete(index As String, ysCode As String, cUsrR As cspVarSetup.clsVarSetup.userRecord)
+    Public Shared Sub Delete(index As String, ysCode As String, cUsrR As pelnodexVarSetup.clsVarSetup.userRecord)
         ' Removes every period of this index and code, not just one row.
         CsLog.Save(modCommon.WSREC.DBDir, "ysformula", SaveLogKind.DELETE, cUsrR.ID, $"AND yf_index ='{index}' AND yf_yscode ='{ysCode}' ")
 

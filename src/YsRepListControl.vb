@@ -1,9 +1,9 @@
-Imports cspModComSpread.modComSpread
-Imports cspModCommon.modCommon
+Imports pelnodexModComSpread.modComSpread
+Imports pelnodexModCommon.modCommon
 Imports FarPoint.Win.Spread
 
 Public Class YsRepListControl
-    Dim _mUsrR As cspVarSetup.clsVarSetup.userRecord
+    Dim _mUsrR As pelnodexVarSetup.clsVarSetup.userRecord
     Private ReadOnly Property Sv As SheetView
         Get
             Return sprYs.Sheets(0)
@@ -61,7 +61,7 @@ Public Class YsRepListControl
         Next
     End Sub
 
-    Public Sub SetUsrR(mUsrR As cspVarSetup.clsVarSetup.userRecord)
+    Public Sub SetUsrR(mUsrR As pelnodexVarSetup.clsVarSetup.userRecord)
         _mUsrR = mUsrR
     End Sub
 
@@ -77,14 +77,14 @@ Public Class YsRepListControl
     End Sub
 
     Public Sub SaveExcel()
-        cspModComSpread.modComSpread.SaveExcel("대체코드 리스트", sprYs, True)
+        pelnodexModComSpread.modComSpread.SaveExcel("대체코드 리스트", sprYs, True)
     End Sub
 End Class
 
 
 Public Class FormUtils
 
-    Public Shared Sub Show약수가등록(mUsrR As cspVarSetup.clsVarSetup.userRecord, code As String)
+    Public Shared Sub Show약수가등록(mUsrR As pelnodexVarSetup.clsVarSetup.userRecord, code As String)
         Dim frm = New frm약수가등록() With {
             .cUsrR = mUsrR,
             .Text = $"약수가등록[{mUsrR.ID}]",

@@ -1,5 +1,5 @@
 Imports MySql.Data.MySqlClient
-Imports cspModCommon
+Imports pelnodexModCommon
 
 Public Class YsRepRepository
 

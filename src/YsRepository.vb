@@ -1,4 +1,4 @@
-Imports cspModCommon
+Imports pelnodexModCommon
 Imports MySql.Data.MySqlClient
 ''' <summary>
 ''' Instance methods log changes under the id given to the constructor. Shared methods write no log.

@@ -1,4 +1,4 @@
-Imports cspModCommon
+Imports pelnodexModCommon
 Public Class YsYsrepRepository
 
     ''' <summary>

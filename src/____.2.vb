@@ -2,20 +2,20 @@ Imports System
 Imports System.Data
 Imports System.Data.OleDb
 Imports System.Windows.Forms
-Imports cspControls.cControl
+Imports pelnodexControls.cControl
 Imports DevExpress.XtraEditors
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CellType
 Imports DevComponents.DotNetBar.Rendering
-Imports cspModels
-Imports cspModels.Interfaces
+Imports pelnodexModels
+Imports pelnodexModels.Interfaces
 Imports System.Linq
-Imports cspModels.Cs2002
-Imports cspModels.option
-Imports cspModCommon.modCommon
-Imports cspModComSpread.modComSpread
-Imports cspModKt.ModKt
-Imports cspJego
+Imports pelnodexModels.Cs2002
+Imports pelnodexModels.option
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModComSpread.modComSpread
+Imports briroLix.ModKt
+Imports pelnodexJego
 Imports DevExpressLib.ComboBoxEditL.Extensions
 
 Partial Public Class frm의사등록
@@ -92,7 +92,7 @@ Partial Public Class frm의사등록
                 txtEmail.Text = result.Email
                 ' The postal code is six characters split three and three, e.g. "123456" shows as
                 ' "123" and "456".
-                txtPost.Text = Left(result.Post, 3)
+                txtPost.Text = Strings.Left(result.Post, 3)
                 _txtPostSecond.Text = Mid(result.Post, 4, 3)
                 txtPostAddress.Text = result.Bunji
                 txtUniversity.Text = result.University
@@ -101,7 +101,7 @@ Partial Public Class frm의사등록
                 txtDrugenckey.Text = result.Drugenckey
                 txtEtc1.Text = result.Etc1
                 ' Etc2 is split into its first 6 characters and the next 7.
-                txtEtc2.Text = Left(result.Etc2, 6)
+                txtEtc2.Text = Strings.Left(result.Etc2, 6)
                 txtEtc2_1.Text = Mid(result.Etc2, 7, 7)
                 txtEtc4.Text = result.Etc4
                 txtEtc5.Text = result.Etc5
@@ -147,7 +147,7 @@ Partial Public Class frm의사등록
                 cmbBuBCode.SetValue(Bubcode)
 
                 ' The dialysis-only flag is read only when the Bubcode starts with "20".
-                If Left(Trim(Bubcode), 2) = "20" Then
+                If Strings.Left(Trim(Bubcode), 2) = "20" Then
                     If Trim(Etc14) = "1" Then
                         chkOnlyDialysis.Checked = True
                     End If
@@ -304,7 +304,7 @@ Partial Public Class frm의사등록
                 ' Enter loads a record only when some combo item starts with DoctorCode; otherwise
                 ' the whole editor is reset and the typed business and code are put back.
                 If cmbCode.Properties.Items.Cast(Of Object)().Where(Function(item)
-                                                                         Return Left(item.ToString(), 2) = DoctorCode
+                                                                         Return Strings.Left(item.ToString(), 2) = DoctorCode
                                                                      End Function).Count > 0 Then
                     cmbCodeValue()
                     Exit Sub
@@ -440,7 +440,7 @@ Partial Public Class frm의사등록
 
     Private Function Kwamok()
         Dim str As String
-        str = Left(cmbKwamok.EditValue, 2)
+        str = Strings.Left(cmbKwamok.EditValue, 2)
 
         Kwamok = str
     End Function
@@ -481,7 +481,7 @@ Partial Public Class frm의사등록
                     ' Enter on the date loads the record for that code and date, then reloads the
                     ' full history list.
                     With DoctorRec
-                        .Code = Left(cmbCode.EditValue, 2)
+                        .Code = Strings.Left(cmbCode.EditValue, 2)
                         If .Code <> "" Then
                             .Ymd = Replace(dtiYmd.DateTime, "-", "")
                             DcQuery(.Code, .Ymd)
@@ -517,7 +517,7 @@ Partial Public Class frm의사등록
         If SpDisplay = False Then
             With PtBank
                 .Post = RECODE
-                txtPost.Text = Left(.Post, 3)
+                txtPost.Text = Strings.Left(.Post, 3)
                 _txtPostSecond.Text = Mid(.Post, 4, 3)
 
                 If dt.Rows(0).IsNull("pt_myung") = False Then
@@ -664,7 +664,7 @@ Partial Public Class frm의사등록
     Private Sub cmbKwamok_TextChanged(sender As Object, e As EventArgs) Handles cmbKwamok.TextChanged
         ' Two-digit codes compare as strings in numeric order, e.g. "79" hides the chuna checkbox
         ' and "80" shows it.
-        If Left(cmbKwamok.EditValue, 2) >= "80" Then
+        If Strings.Left(cmbKwamok.EditValue, 2) >= "80" Then
             chkChuna.Visible = True
         Else
             chkChuna.Visible = False
@@ -674,7 +674,7 @@ Partial Public Class frm의사등록
 
 #End Region
 
-    Private Sub cmdJC_Click(sender As Object, e As EventArgs) Handles cmdJC.Click
+    Private Sub cmdJC_Click(sender As Object, e As EventArgs) Handles _cmdJikCall2.Click
 
         Dim clsKicho = New clsKicho()
 

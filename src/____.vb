@@ -5,7 +5,7 @@ Imports FarPoint.Win.Spread
 
 Partial Public Class frm묶음등록
     Inherits XtraForm
-    Implements cspModCommon.OrderLink.IOrderLink
+    Implements pelnodexModCommon.OrderLink.IOrderLink
 
     Private Shared Function EscapeSqlText(ByVal Txt As String) As String
         If Txt Is Nothing Then Return ""
@@ -29,15 +29,15 @@ Partial Public Class frm묶음등록
         Dim gupyeoRef As Boolean
 
         If txtCode.Text = "" Then
-            cspModCommon.modCommon.Msg("묶음코드를 입력하세요.!!!", MessageBoxButtons.OK, 1, "")
+            pelnodexModCommon.modCommon.Msg("묶음코드를 입력하세요.!!!", MessageBoxButtons.OK, 1, "")
             txtCode.Focus()
             Exit Sub
         ElseIf txtMyung.Text = "" Then
-            cspModCommon.modCommon.Msg("묶음명칭을 입력하세요.!!!", MessageBoxButtons.OK, 1, "")
+            pelnodexModCommon.modCommon.Msg("묶음명칭을 입력하세요.!!!", MessageBoxButtons.OK, 1, "")
             txtMyung.Focus()
             Exit Sub
         ElseIf Trim(JinChal) = "" Then
-            cspModCommon.modCommon.Msg("진료실코드를 선택하세요.", MessageBoxButtons.OK, 1, "")
+            pelnodexModCommon.modCommon.Msg("진료실코드를 선택하세요.", MessageBoxButtons.OK, 1, "")
             Exit Sub
         End If
 
@@ -50,11 +50,11 @@ Partial Public Class frm묶음등록
         mc.Myung = Trim(txtMyung.Text)
 
 
-        mc.Myung = cspModCommon.modCommon.GetStr(mc.Myung, 0) '입력시 문자 정리
+        mc.Myung = pelnodexModCommon.modCommon.GetStr(mc.Myung, 0) '입력시 문자 정리
         mc.Jungji = Replace(JungjiDateEdit.Text, "-", "")
 
         With mc
-            If cspModCommon.modCommon.AuthInsertUpdate(cUsrR, "묶음등록", "mc",
+            If pelnodexModCommon.modCommon.AuthInsertUpdate(cUsrR, "묶음등록", "mc",
                 New String() {"mc_code", "mc_jinchal"},
                 New String() {Code, JinChal}) = True Then
             Else
@@ -64,7 +64,7 @@ Partial Public Class frm묶음등록
 
         If Trim(mc.Jungji) <> "" Then
             If Len(mc.Jungji) <> 8 Then
-                cspModCommon.modCommon.Msg("중지일자를 확인하세요.!!!", MessageBoxButtons.OK, 1, "")
+                pelnodexModCommon.modCommon.Msg("중지일자를 확인하세요.!!!", MessageBoxButtons.OK, 1, "")
                 JungjiDateEdit.Focus()
                 Exit Sub
             End If
@@ -73,10 +73,10 @@ Partial Public Class frm묶음등록
         Sqlstring = " SELECT mc_code FROM mc "
         Sqlstring = Sqlstring & " WHERE mc_code = '" & EscapeSqlText(Code) & "'"
 
-        Aua = cspModCommon.modCommon.My_SELECT(cspModCommon.modCommon.myCon, Sqlstring, cspModCommon.modCommon.WSREC.DBDir)
+        Aua = pelnodexModCommon.modCommon.My_SELECT(pelnodexModCommon.modCommon.myCon, Sqlstring, pelnodexModCommon.modCommon.WSREC.DBDir)
 
         If Aua.Rows.Count > 0 Then
-            If cspModCommon.modCommon.Msg(Code & " 를 수정 하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = Windows.Forms.DialogResult.No Then
+            If pelnodexModCommon.modCommon.Msg(Code & " 를 수정 하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = Windows.Forms.DialogResult.No Then
                 txtCode.Focus()
                 Exit Sub
             Else
@@ -87,15 +87,15 @@ Partial Public Class frm묶음등록
         If Updt = False Then
             With mc
                 Dim yjCode As String = Code
-                yjCode = cspModCommon.modCommon.NumFormat(Code)
+                yjCode = pelnodexModCommon.modCommon.NumFormat(Code)
 
                 Sqlstring = " SELECT ys_code FROM yj "
                 Sqlstring &= " WHERE ys_code = '" & EscapeSqlText(yjCode) & "'"
 
-                Aua = cspModCommon.modCommon.My_SELECT(cspModCommon.modCommon.myCon, Sqlstring, cspModCommon.modCommon.WSREC.DBDir)
+                Aua = pelnodexModCommon.modCommon.My_SELECT(pelnodexModCommon.modCommon.myCon, Sqlstring, pelnodexModCommon.modCommon.WSREC.DBDir)
 
                 If Aua.Rows.Count > 0 Then
-                    cspModCommon.modCommon.Msg(Code & " 코드는 이미 약수가에 등록되있는 코드입니다. 다른 코드를 사용하세요.", MessageBoxButtons.OK, 1, "")
+                    pelnodexModCommon.modCommon.Msg(Code & " 코드는 이미 약수가에 등록되있는 코드입니다. 다른 코드를 사용하세요.", MessageBoxButtons.OK, 1, "")
                     txtCode.Text = ""
                     txtCode.Focus()
                     Exit Sub
@@ -104,10 +104,10 @@ Partial Public Class frm묶음등록
                 Sqlstring = " SELECT sk_code FROM sk "
                 Sqlstring = Sqlstring & " WHERE sk_code = '" & EscapeSqlText(Replace(Code, ".", "")) & "'"
 
-                Aua = cspModCommon.modCommon.My_SELECT(cspModCommon.modCommon.myCon, Sqlstring, cspModCommon.modCommon.WSREC.DBDir)
+                Aua = pelnodexModCommon.modCommon.My_SELECT(pelnodexModCommon.modCommon.myCon, Sqlstring, pelnodexModCommon.modCommon.WSREC.DBDir)
 
                 If Aua.Rows.Count > 0 Then
-                    cspModCommon.modCommon.Msg(Code & " 코드는 이미 상병에 등록되있는 코드입니다. 다른 코드를 사용하세요.", MessageBoxButtons.OK, 1, "")
+                    pelnodexModCommon.modCommon.Msg(Code & " 코드는 이미 상병에 등록되있는 코드입니다. 다른 코드를 사용하세요.", MessageBoxButtons.OK, 1, "")
                     txtCode.Text = ""
                     txtCode.Focus()
                     Exit Sub
@@ -120,7 +120,7 @@ Partial Public Class frm묶음등록
             Sqlstring &= " WHERE LEFT(kt_code, 2) = '19' "
             Sqlstring = Sqlstring & " AND MID(kt_code, 3, 2) = '" & EscapeSqlText(.HmCode) & "' "
 
-            Aua = cspModCommon.modCommon.My_SELECT(cspModCommon.modCommon.myCon, Sqlstring, cspModCommon.modCommon.WSREC.DBDir)
+            Aua = pelnodexModCommon.modCommon.My_SELECT(pelnodexModCommon.modCommon.myCon, Sqlstring, pelnodexModCommon.modCommon.WSREC.DBDir)
 
             If Aua.Rows.Count > 0 Then
                 DumpStr = Trim(Aua.Rows(0).Item("kt_kita") & "")
@@ -190,7 +190,7 @@ Partial Public Class frm묶음등록
                 Sqlstring &= " WHERE mc_code = '" & EscapeSqlText(Code) & "' "
                 Sqlstring &= " AND mc_jinchal = '" & EscapeSqlText(JinChal) & "' "
 
-                Aua = cspModCommon.modCommon.My_SELECT(cspModCommon.modCommon.myCon, Sqlstring, cspModCommon.modCommon.WSREC.DBDir)
+                Aua = pelnodexModCommon.modCommon.My_SELECT(pelnodexModCommon.modCommon.myCon, Sqlstring, pelnodexModCommon.modCommon.WSREC.DBDir)
 
                 If Aua.Rows.Count > 0 Then
                     UpdateSql = " UPDATE mc SET "
@@ -223,20 +223,20 @@ Partial Public Class frm묶음등록
                     UpdateSql &= " '" & EscapeSqlText(.MgroupName) & "', '" & EscapeSqlText(.Sgroup) & "', '" & EscapeSqlText(.SgroupName) & "', '" & EscapeSqlText(.Etc4) & "', '" & EscapeSqlText(.Etc5) & "', '', '', '', '', '' ) "
                 End If
 
-                cspModCommon.modCommon.My_EXECUTE(cspModCommon.modCommon.myCon, UpdateSql, cspModCommon.modCommon.WSREC.DBDir)
+                pelnodexModCommon.modCommon.My_EXECUTE(pelnodexModCommon.modCommon.myCon, UpdateSql, pelnodexModCommon.modCommon.WSREC.DBDir)
 
                 Sqlstring = " SELECT mce_code FROM mce "
                 Sqlstring = Sqlstring & " WHERE mce_code = '" & EscapeSqlText(Code) & "' "
                 Sqlstring &= " AND mce_index = 'A' "
                 Sqlstring &= " ORDER BY mce_dup ASC "
 
-                Aua = cspModCommon.modCommon.My_SELECT(cspModCommon.modCommon.myCon, Sqlstring, cspModCommon.modCommon.WSREC.DBDir)
+                Aua = pelnodexModCommon.modCommon.My_SELECT(pelnodexModCommon.modCommon.myCon, Sqlstring, pelnodexModCommon.modCommon.WSREC.DBDir)
 
                 If Aua.Rows.Count > 0 Then
                     UpdateSql = " DELETE FROM mce "
                     UpdateSql = UpdateSql & " WHERE mce_code= '" & EscapeSqlText(Code) & "' "
                     UpdateSql &= " AND mce_index= 'A' "
-                    cspModCommon.modCommon.My_EXECUTE(cspModCommon.modCommon.myCon, UpdateSql, cspModCommon.modCommon.WSREC.DBDir)
+                    pelnodexModCommon.modCommon.My_EXECUTE(pelnodexModCommon.modCommon.myCon, UpdateSql, pelnodexModCommon.modCommon.WSREC.DBDir)
                 End If
 
                 '//
@@ -255,8 +255,8 @@ Partial Public Class frm묶음등록
                         End If
 
                         mce.ysCode = Trim(.Cells(i, 0).Value & "")
-                        mce.Chamgo = cspModCommon.modCommon.GetStr(Trim(.Cells(i, 1).Value & ""), 0)
-                        If mce.ysCode <> "" And Trim(mce.Chamgo) <> "" Or UCase(cspModCommon.modCommon.WSREC.Setup60) = "J" And mce.ysCode = "" And Trim(mce.Chamgo) <> "" Then
+                        mce.Chamgo = pelnodexModCommon.modCommon.GetStr(Trim(.Cells(i, 1).Value & ""), 0)
+                        If mce.ysCode <> "" And Trim(mce.Chamgo) <> "" Or UCase(pelnodexModCommon.modCommon.WSREC.Setup60) = "J" And mce.ysCode = "" And Trim(mce.Chamgo) <> "" Then
                             If .Cells(i, 2).Text = "" Then
                                 mce.Gupyeo = " "
                             Else
@@ -272,7 +272,7 @@ Partial Public Class frm묶음등록
                             End If
 
                             If .Cells(i, 5).Text = "" And mce.ysCode <> "" Then ' 참고사항만 저장되는 재료일수 있으니 묶음코드만 기입할때는 참고사항만 등록가능이다
-                                cspModCommon.modCommon.Msg(mce.ysCode & " 의 일투를 입력하세요.!!!", MessageBoxButtons.OK, 1, "")
+                                pelnodexModCommon.modCommon.Msg(mce.ysCode & " 의 일투를 입력하세요.!!!", MessageBoxButtons.OK, 1, "")
                                 Exit Sub
                             End If
 
@@ -313,11 +313,11 @@ Partial Public Class frm묶음등록
                             End If
 
 
-                            Dim OneDoes As String = cspModCommon.modCommon.SqlStr(Trim(.Cells(i, .Columns("1회용량").Index).Value), 0)
-                            Dim interval As String = cspModCommon.modCommon.SqlStr(Trim(.Cells(i, .Columns("최소투여간격").Index).Value), 0)
-                            Dim maxhaesu As String = cspModCommon.modCommon.SqlStr(Trim(.Cells(i, .Columns("1일최대사용량").Index).Value), 0)
+                            Dim OneDoes As String = pelnodexModCommon.modCommon.SqlStr(Trim(.Cells(i, .Columns("1회용량").Index).Value), 0)
+                            Dim interval As String = pelnodexModCommon.modCommon.SqlStr(Trim(.Cells(i, .Columns("최소투여간격").Index).Value), 0)
+                            Dim maxhaesu As String = pelnodexModCommon.modCommon.SqlStr(Trim(.Cells(i, .Columns("1일최대사용량").Index).Value), 0)
 
-                            Dim ref1 As String = cspModCommon.modCommon.GetStr(.Cells(i, .Columns("참고사항").Index).Text, 0)
+                            Dim ref1 As String = pelnodexModCommon.modCommon.GetStr(.Cells(i, .Columns("참고사항").Index).Text, 0)
 
                             mce.Index = "A"
                             If mce.ysCode <> "" Then
@@ -333,7 +333,7 @@ Partial Public Class frm묶음등록
                             UpdateSql &= " '" & EscapeSqlText(Code) & "', '" & mce.Index & "', '" & EscapeSqlText(mce.ysCode) & "', " & mce.Dup & ", '" & EscapeSqlText(mce.Yewe) & "', '" & EscapeSqlText(mce.Gupyeo) & "', '" & EscapeSqlText(mce.ilto) & "', '" & EscapeSqlText(mce.chongto) & "', "
                             UpdateSql &= String.Format(" '{0}', '{1}', '{2}', '{3}', '{4}', '{5}', '{6}', '{7}', '{8}', '{9}', '{10}', ' ', ' ' ) ", EscapeSqlText(mce.Haesu), EscapeSqlText(mce.Yongbup), OneDoes, interval, maxhaesu, EscapeSqlText(cUsrR.ID), mce.Etc1, EscapeSqlText(mce.Etc2), EscapeSqlText(mce.Etc3), mce.Chamgo, EscapeSqlText(mce.Etc4))
 
-                            cspModCommon.modCommon.My_EXECUTE(cspModCommon.modCommon.myCon, UpdateSql, cspModCommon.modCommon.WSREC.DBDir)
+                            pelnodexModCommon.modCommon.My_EXECUTE(pelnodexModCommon.modCommon.myCon, UpdateSql, pelnodexModCommon.modCommon.WSREC.DBDir)
                         End If
                     Next i
                 End With
@@ -348,7 +348,7 @@ Partial Public Class frm묶음등록
                 UpdateSql = UpdateSql & " mc_grpcheck = '" & mc.grpCheck & "' "
                 UpdateSql = UpdateSql & " WHERE mc_code = '" & EscapeSqlText(Code) & "' "
 
-                cspModCommon.modCommon.My_EXECUTE(cspModCommon.modCommon.myCon, UpdateSql, cspModCommon.modCommon.WSREC.DBDir)
+                pelnodexModCommon.modCommon.My_EXECUTE(pelnodexModCommon.modCommon.myCon, UpdateSql, pelnodexModCommon.modCommon.WSREC.DBDir)
 
                 mce = Nothing
 
@@ -357,13 +357,13 @@ Partial Public Class frm묶음등록
                 Sqlstring &= " AND mce_index = 'C' "
                 Sqlstring &= " ORDER BY mce_dup ASC "
 
-                Aua = cspModCommon.modCommon.My_SELECT(cspModCommon.modCommon.myCon, Sqlstring, cspModCommon.modCommon.WSREC.DBDir)
+                Aua = pelnodexModCommon.modCommon.My_SELECT(pelnodexModCommon.modCommon.myCon, Sqlstring, pelnodexModCommon.modCommon.WSREC.DBDir)
 
                 If Aua.Rows.Count > 0 Then
                     UpdateSql = " DELETE FROM mce "
                     UpdateSql = UpdateSql & " WHERE mce_code= '" & EscapeSqlText(Code) & "' "
                     UpdateSql &= " AND mce_index= 'C' "
-                    cspModCommon.modCommon.My_EXECUTE(cspModCommon.modCommon.myCon, UpdateSql, cspModCommon.modCommon.WSREC.DBDir)
+                    pelnodexModCommon.modCommon.My_EXECUTE(pelnodexModCommon.modCommon.myCon, UpdateSql, pelnodexModCommon.modCommon.WSREC.DBDir)
                 End If
 
                 With ItemSpreadC.ActiveSheet
@@ -377,8 +377,8 @@ Partial Public Class frm묶음등록
                         End If
 
                         mce.ysCode = Trim(.Cells(i, 0).Value & "")
-                        mce.Chamgo = cspModCommon.modCommon.GetStr(Trim(.Cells(i, 1).Value & ""), 0)
-                        If mce.ysCode <> "" And Trim(mce.Chamgo) <> "" Or UCase(cspModCommon.modCommon.WSREC.Setup60) = "J" And mce.ysCode = "" And Trim(mce.Chamgo) <> "" Then
+                        mce.Chamgo = pelnodexModCommon.modCommon.GetStr(Trim(.Cells(i, 1).Value & ""), 0)
+                        If mce.ysCode <> "" And Trim(mce.Chamgo) <> "" Or UCase(pelnodexModCommon.modCommon.WSREC.Setup60) = "J" And mce.ysCode = "" And Trim(mce.Chamgo) <> "" Then
                             If .Cells(i, 2).Text = "" Then
                                 mce.Gupyeo = " "
                             Else
@@ -392,7 +392,7 @@ Partial Public Class frm묶음등록
                             End If
 
                             If .Cells(i, 5).Text = "" And mce.ysCode <> "" Then ' 참고사항만 저장되는 재료일수 있으니 묶음코드만 기입할때는 참고사항만 등록가능이다
-                                cspModCommon.modCommon.Msg(mce.ysCode & " 의 일투를 입력하세요.!!!", MessageBoxButtons.OK, 1, "")
+                                pelnodexModCommon.modCommon.Msg(mce.ysCode & " 의 일투를 입력하세요.!!!", MessageBoxButtons.OK, 1, "")
                                 Exit Sub
                             End If
 
@@ -447,7 +447,7 @@ Partial Public Class frm묶음등록
                             UpdateSql &= " '" & EscapeSqlText(Code) & "', '" & mce.Index & "', '" & EscapeSqlText(mce.ysCode) & "', " & mce.Dup & ", '" & EscapeSqlText(mce.Yewe) & "', '" & EscapeSqlText(mce.Gupyeo) & "', '" & EscapeSqlText(mce.ilto) & "', '" & EscapeSqlText(mce.chongto) & "', "
                             UpdateSql &= " '" & EscapeSqlText(mce.Haesu) & "', '" & EscapeSqlText(mce.Yongbup) & "', '" & EscapeSqlText(cUsrR.ID) & "' , '" & mce.Etc1 & "', '" & EscapeSqlText(mce.Etc2) & "', '" & EscapeSqlText(mce.Etc3) & "', '" & mce.Chamgo & "', '" & EscapeSqlText(mce.Etc4) & "', ' ', ' ' )"
 
-                            cspModCommon.modCommon.My_EXECUTE(cspModCommon.modCommon.myCon, UpdateSql, cspModCommon.modCommon.WSREC.DBDir)
+                            pelnodexModCommon.modCommon.My_EXECUTE(pelnodexModCommon.modCommon.myCon, UpdateSql, pelnodexModCommon.modCommon.WSREC.DBDir)
                         End If
                     Next i
                 End With
@@ -457,7 +457,7 @@ Partial Public Class frm묶음등록
                 UpdateSql = " DELETE FROM mce "
                 UpdateSql = UpdateSql & " WHERE mce_code = '" & EscapeSqlText(Code) & "' "
                 UpdateSql &= " AND mce_index = 'B' "
-                cspModCommon.modCommon.My_EXECUTE(cspModCommon.modCommon.myCon, UpdateSql, cspModCommon.modCommon.WSREC.DBDir)
+                pelnodexModCommon.modCommon.My_EXECUTE(pelnodexModCommon.modCommon.myCon, UpdateSql, pelnodexModCommon.modCommon.WSREC.DBDir)
 
                 With DiagnosisSheet.ActiveSheet
                     For i = 0 To .GetLastNonEmptyRow(NonEmptyItemFlag.Data)
@@ -478,16 +478,16 @@ Partial Public Class frm묶음등록
                             UpdateSql &= " VALUES ( "
                             UpdateSql &= " '" & EscapeSqlText(Code) & "', '" & mce.Index & "', '" & EscapeSqlText(mce.ysCode) & "', " & mce.Dup & ", '" & EscapeSqlText(mce.Yewe) & "', '', '', '', '', '', '" & EscapeSqlText(cUsrR.ID) & "', '', '', '', '', '', '', '' ) "
 
-                            cspModCommon.modCommon.My_EXECUTE(cspModCommon.modCommon.myCon, UpdateSql, cspModCommon.modCommon.WSREC.DBDir)
+                            pelnodexModCommon.modCommon.My_EXECUTE(pelnodexModCommon.modCommon.myCon, UpdateSql, pelnodexModCommon.modCommon.WSREC.DBDir)
                         End If
                     Next i
                 End With
 
-                If UCase(cspModCommon.modCommon.WSREC.Setup60) = "J" Then
+                If UCase(pelnodexModCommon.modCommon.WSREC.Setup60) = "J" Then
                     UpdateSql = " DELETE FROM mcc "
                     UpdateSql = UpdateSql & " WHERE cc_mccode= '" & EscapeSqlText(Code) & "' "
 
-                    cspModCommon.modCommon.My_EXECUTE(cspModCommon.modCommon.myCon, UpdateSql, cspModCommon.modCommon.WSREC.DBDir)
+                    pelnodexModCommon.modCommon.My_EXECUTE(pelnodexModCommon.modCommon.myCon, UpdateSql, pelnodexModCommon.modCommon.WSREC.DBDir)
                 Else
                     'cmm 처방저장
                     CCSave()
@@ -495,7 +495,7 @@ Partial Public Class frm묶음등록
 
 
             Catch ex As Exception
-                cspModCommon.modCommon.ErrLog2("저장 관련 - " & ex.Message, True)
+                pelnodexModCommon.modCommon.ErrLog2("저장 관련 - " & ex.Message, True)
             End Try
         End With
 
@@ -506,7 +506,7 @@ Partial Public Class frm묶음등록
         Init()
 
         DiagnosisSheet.ActiveSheet.SetActiveCell(0, 0)
-        If UCase(cspModCommon.modCommon.WSREC.Local) = "M" Or UCase(cspModCommon.modCommon.WSREC.Setup120) = "Y" Then DiagnosisSheet.Focus()
+        If UCase(pelnodexModCommon.modCommon.WSREC.Local) = "M" Or UCase(pelnodexModCommon.modCommon.WSREC.Setup120) = "Y" Then DiagnosisSheet.Focus()
 
         BundleItemSheet.ActiveSheet.SetActiveCell(0, 0)
         BundleItemSheet.Focus()

@@ -1,13 +1,13 @@
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.modCommon
 Imports FarPoint.Win.Spread
 Imports MySql.Data.MySqlClient
 Imports DevExpress.XtraEditors
 Imports DevExpressLib.ComboBoxEditL.Extensions
-Imports cspModels.ModelsTable
-Imports cspModels.cConstants.CodeBulyu
+Imports pelnodexModels.ModelsTable
+Imports pelnodexModels.cConstants.CodeBulyu
 Imports System.Drawing.Printing
 Imports DevExpress.Export
-Imports cspModels
+Imports pelnodexModels
 
 Partial Public Class frm약수가출력
     Inherits DevExpress.XtraEditors.XtraForm
@@ -400,12 +400,12 @@ Partial Public Class frm약수가출력
         ElseIf Gubun = "항코드기준" Then
             ' Only the leading two characters of the combo value are the code used for the range.
             ' The rest is display text.
-            StartCode = Left(cmbStart.GetValue, 2)
-            EndCode = Left(cmbEnd.GetValue, 2)
+            StartCode = Strings.Left(cmbStart.GetValue, 2)
+            EndCode = Strings.Left(cmbEnd.GetValue, 2)
         ElseIf Gubun = "약가구분기준" Then
             ' For price type, the code is the single leading character.
-            StartCode = Left(cmbStart.GetValue, 1)
-            EndCode = Left(cmbEnd.GetValue, 1)
+            StartCode = Strings.Left(cmbStart.GetValue, 1)
+            EndCode = Strings.Left(cmbEnd.GetValue, 1)
         ElseIf Gubun = "병원기본데이터" Then
             ' Only Local "M" with CityYn False uses the 93 block. Every other case uses the 92
             ' block. Each block is a fixed range of 1000 codes.

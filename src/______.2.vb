@@ -1,11 +1,11 @@
 Imports System.Windows.Forms
-Imports cspJego.JegoMain
+Imports pelnodexJego.JegoMain
 Imports briroLix.clsQuery
-Imports cspModComSpread.modComSpread
-Imports cspModCommon
-Imports cspModCommon.modCommon
-Imports cspModels
-Imports cspVarSetup.clsVarSetup
+Imports pelnodexModComSpread.modComSpread
+Imports pelnodexModCommon
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModels
+Imports pelnodexVarSetup.clsVarSetup
 Imports DevComponents.DotNetBar
 Imports DevExpress.Utils
 Imports DevExpress.XtraEditors
@@ -41,7 +41,7 @@ Partial Public Class frm의뢰기관등록
     Friend WithEvents chkJumin As DevExpress.XtraEditors.CheckEdit
 
     Private _isLoaded As Boolean
-    Friend cUsrR As cspVarSetup.clsVarSetup.userRecord
+    Friend cUsrR As pelnodexVarSetup.clsVarSetup.userRecord
     Friend LogAuto As Integer
     Friend sGubun As String
 
@@ -54,7 +54,7 @@ Partial Public Class frm의뢰기관등록
 
     Private Sub frm의뢰기관등록_FormClosed(sender As Object, e As FormClosedEventArgs)
         ' Logs the logout using the LogAuto key of this screen's session.
-        cspModCommon.modCommon.LoginLogInsert_Out(LogAuto, cUsrR, "의뢰기관등록")
+        pelnodexModCommon.modCommon.LoginLogInsert_Out(LogAuto, cUsrR, "의뢰기관등록")
     End Sub
 
     Private Sub frm의뢰기관등록_Load(sender As Object, e As EventArgs)

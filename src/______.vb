@@ -1,31 +1,31 @@
-Imports cspControls
-Imports cspCalculateStructure
-Imports cspModels.DataAccess.Kee_hjyb
-Imports cspModels.DataAccess.Kee_hysjengkum
-Imports cspModels.DataAccess.Kee_inshju
-Imports cspModels.DataAccess.Kee_hys
-Imports cspModels.DataAccess.Kee_hyul
-Imports cspModels.DataAccess.Kee_htgum
-Imports cspModels.DataAccess.Kee_hmgum
-Imports cspModels.DataAccess.Kee_hmgumdetail
-Imports cspModels.DataAccess.Kee_hsjins
-Imports cspModels.DataAccess.Kee_hsjdrx
-Imports cspModels.DataAccess.Kee_hmmicode
-Imports cspModels.DataAccess.Kee_hjjabang
-Imports cspModels.DataAccess.Kee_hamx01
-Imports cspModels.DataAccess.Kee_huyphesk
-Imports cspModels.DataAccess.Kee_hbudig
-Imports cspModels.DataAccess.Kee_pagene
-Imports cspModels.DataAccess.Kee_hallergy
-Imports cspModels.DataAccess.Kee_hruno
-Imports cspModels.DataAccess.Kee_hruyg
-Imports cspModels.DataAccess.Kee_hruyb
-Imports cspModels.DataAccess.Kee_hruys
-Imports cspModels.DataAccess.Kee_hayak
+Imports pelnodexControls
+Imports pelnodexCalculateStructure
+Imports pelnodexModels.DataAccess.Kee_hjyb
+Imports pelnodexModels.DataAccess.Kee_hysjengkum
+Imports pelnodexModels.DataAccess.Kee_inshju
+Imports pelnodexModels.DataAccess.Kee_hys
+Imports pelnodexModels.DataAccess.Kee_hyul
+Imports pelnodexModels.DataAccess.Kee_htgum
+Imports pelnodexModels.DataAccess.Kee_hmgum
+Imports pelnodexModels.DataAccess.Kee_hmgumdetail
+Imports pelnodexModels.DataAccess.Kee_hsjins
+Imports pelnodexModels.DataAccess.Kee_hsjdrx
+Imports pelnodexModels.DataAccess.Kee_hmmicode
+Imports pelnodexModels.DataAccess.Kee_hjjabang
+Imports pelnodexModels.DataAccess.Kee_hamx01
+Imports pelnodexModels.DataAccess.Kee_huyphesk
+Imports pelnodexModels.DataAccess.Kee_hbudig
+Imports pelnodexModels.DataAccess.Kee_pagene
+Imports pelnodexModels.DataAccess.Kee_hallergy
+Imports pelnodexModels.DataAccess.Kee_hruno
+Imports pelnodexModels.DataAccess.Kee_hruyg
+Imports pelnodexModels.DataAccess.Kee_hruyb
+Imports pelnodexModels.DataAccess.Kee_hruys
+Imports pelnodexModels.DataAccess.Kee_hayak
 Imports DevComponents.Editors
-Imports cspModCommon.modCommon
-Imports cspModCommon.OrderLink
-Imports cspModCommon.DataModLink
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModCommon.OrderLink
+Imports pelnodexModCommon.DataModLink
 Imports FarPoint.Excel
 Partial Public Class frm묶음등록한방
     Inherits DevComponents.DotNetBar.OfficeForm
@@ -269,7 +269,7 @@ Partial Public Class frm묶음등록한방
     ''' <summary>
     ''' Grid keys shared by Jk1Spread and sprJk.
     ''' </summary>
-    Private Sub sprJkCommon_DialogKey(sender As Object, e As FarPoint.Win.Spread.DialogKeyEventArgs) Handles Jk1Spread.DialogKey, sprJk.DialogKey
+    Private Sub sprJkCommon_DialogKey(sender As Object, e As FarPoint.Win.Spread.DialogKeyEventArgs) Handles Jk1Spread.DialogKey, JkSpread.DialogKey
 
         Dim JobCode As String = ""
         Dim Spr As FarPoint.Win.Spread.FpSpread

@@ -1,5 +1,5 @@
-Imports cspModCommon.modCommon
-Imports cspVarSetup.clsVarSetup
+Imports pelnodexModCommon.modCommon
+Imports pelnodexVarSetup.clsVarSetup
 
 Public Class 병원관련등록Controller
     Dim _view As I병원관련등록

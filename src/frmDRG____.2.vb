@@ -1,4 +1,4 @@
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.modCommon
 
 Partial Public Class frmDRG코드등록
     Inherits DevExpress.XtraBars.FluentDesignSystem.FluentDesignForm

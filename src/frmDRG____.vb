@@ -3,5 +3,5 @@ Partial Public Class frmDRG코드등록
     ''' <summary>
     ''' Friend, so other code in this assembly can assign it.
     ''' </summary>
-    Friend cUsrR As cspVarSetup.clsVarSetup.userRecord
+    Friend cUsrR As pelnodexVarSetup.clsVarSetup.userRecord
 End Class

@@ -3,18 +3,18 @@ Option Explicit On
 Option Strict Off
 #End Region
 
-Imports cspCalculateStructure.modStructure
+Imports pelnodexCalculateStructure.modStructure
 Imports System.Drawing.Printing
 Imports DevExpress.XtraEditors.Controls
 Imports FarPoint.Win
 Imports FarPoint.Win.Spread
-Imports cspModels.modSET_YAKGA
-Imports cspModels
+Imports pelnodexModels.modSET_YAKGA
+Imports pelnodexModels
 Imports briroLix.Module1
-Imports cspControls.cComboBox
-Imports cspModCommon
-Imports cspVarSetup.clsVarSetup
-Imports cspModComSpread
+Imports pelnodexControls.cComboBox
+Imports pelnodexModCommon
+Imports pelnodexVarSetup.clsVarSetup
+Imports pelnodexModComSpread
 
 
 Partial Public Class frm약수가업데이트
@@ -157,11 +157,6 @@ Partial Public Class frm약수가업데이트
     Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
         Me.Close()
     End Sub
-    Private Function SqlText(ByVal value As String) As String
-        ' Backslashes are doubled because MySQL treats them as escapes in string literals;
-        ' otherwise a trailing backslash would swallow the closing quote.
-        Return Replace(Replace(value, "\", "\\"), "'", "''")
-    End Function
     Private Function jkReadFromCode(ByRef jkR As JkRecord, ByVal YsCode As String, ByVal Ym As String) As Boolean
         Dim sSQL As String
         Dim mytable As DataTable
@@ -235,10 +230,10 @@ Partial Public Class frm약수가업데이트
 
         ' The first three characters of JaboPer are read as a percent, so "100" keeps Danga
         ' unchanged and "150" turns 1000 into 1500; a non-numeric prefix makes CDbl throw.
-        yaR.jbDanga = yaR.Danga * (CDbl(Left(modCommon.WSREC.JaboPer, 3)) / 100)
+        yaR.jbDanga = yaR.Danga * (CDbl(Strings.Left(modCommon.WSREC.JaboPer, 3)) / 100)
         ' The site name is appended in parentheses, so a blank Site leaves "()" on the name.
         yaR.Myung = yaR.Myung & "(" & Trim(yaR.Site) & ")"
-        If Left(yaR.Junmun, 2) = "전문" Then yaR.Junmun = "1" Else yaR.Junmun = ""
+        If Strings.Left(yaR.Junmun, 2) = "전문" Then yaR.Junmun = "1" Else yaR.Junmun = ""
         If Trim(yaR.Daeche) = "대체조제가능" Then yaR.Daeche = "1" Else yaR.Daeche = ""
         ' Only the first two characters of Yewe1 are kept, and they are cleared if not numeric.
         yaR.Yewe = Mid(yaR.Yewe1, 1, 2)
@@ -248,7 +243,7 @@ Partial Public Class frm약수가업데이트
         ' siteCode is taken from the first four characters of Code only when a Site is present,
         ' and is dropped if not numeric.
         If Trim(yaR.Site) <> "" Then
-            yaR.siteCode = Left(yaR.Code, 4)
+            yaR.siteCode = Strings.Left(yaR.Code, 4)
         End If
         If IsNumeric(yaR.siteCode) = False Then yaR.siteCode = ""
         ' A "미생산" item still fills yaR, but the function returns False for it.

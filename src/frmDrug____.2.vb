@@ -1,5 +1,5 @@
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 Imports DevExpressLib.ComboBoxEditL.Extensions
 
 Partial Public Class frmDrug구입내역

@@ -1,7 +1,7 @@
 Imports FarPoint.Win.Spread.CellType
 Imports FarPoint.Win.Spread
-Imports cspModels.HiraDrugInfoModule
-Imports cspModCommon
+Imports pelnodexModels.HiraDrugInfoModule
+Imports pelnodexModCommon
 Imports DevExpressLib.ComboBoxEditL.Extensions
 Imports MySql.Data.MySqlClient
 

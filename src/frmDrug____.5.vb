@@ -1,8 +1,8 @@
-Imports cspCalculateStructure
-Imports cspControls
-Imports cspModCommon
-Imports cspModComSpread
-Imports cspModels
+Imports pelnodexCalculateStructure
+Imports pelnodexControls
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
+Imports pelnodexModels
 Imports DevExpress.Utils
 Imports DevExpressLib
 Imports DevExpressLib.ComboBoxEditL.Extensions
@@ -10,8 +10,8 @@ Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CellType
 Imports GrapeCity.Win.PluginInputMan
 Imports GrapeCity.Win.Spread.InputMan.CellType
-Imports cspRefInterface
-Imports cspVarSetup
+Imports pelnodexRefInterface
+Imports pelnodexVarSetup
 
 Partial Public Class frmDrug구입내역
     Inherits DevExpress.XtraEditors.XtraForm
@@ -424,7 +424,7 @@ goon:
                 Eymd = "1231"
         End Select
 
-        Dim txtYear As String = Left(cmbQuarter.EditValue, 4)
+        Dim txtYear As String = Strings.Left(cmbQuarter.EditValue, 4)
         ' The year plus MMDD forms 8 digits, and the "0000-00-00" format turns them into
         ' yyyy-MM-dd, so the year plus "0701" ends in "-07-01".
         Symd = Format(Val(txtYear & Symd), "0000-00-00")
@@ -484,7 +484,7 @@ goon:
         Dim txtQuarter As String = RTrim(cmbQuarter.EditValue)
         Dim txtYmd As String = Format(PurchaseDatePicker.Value, "yyyy-MM-dd")
         ' Only the first 20 characters of the operator entry are printed.
-        Dim txtOperator As String = Trim(Left(cmbOperator.EditValue, 20))
+        Dim txtOperator As String = Trim(Strings.Left(cmbOperator.EditValue, 20))
 
         txtTitle = "의약품 구입내역"
         txtTopMargin = "사업자 : " & txtSaup & Space(10) & "분기 : " & txtQuarter & Space(10) & "작성일자 : " & txtYmd & Space(10) & "담당자 : " & txtOperator
@@ -514,7 +514,7 @@ goon:
         ElseIf Tbl = cmdExcel.Name Then
             Dim Spart As String = Trim(cmbSaup.GetValue)
             Dim Q As String = RTrim(cmbQuarter.EditValue)
-            Dim operName As String = Trim(Left(cmbOperator.EditValue, 20))
+            Dim operName As String = Trim(Strings.Left(cmbOperator.EditValue, 20))
 
             ' The Excel title is built from the business, the quarter and the operator.
             Dim txtReportHead As String = Spart & "," & Q & ", 담당자-" & operName

@@ -1,7 +1,7 @@
-Imports cspCalculateStructure.CmdComment.CmdCodeStructure
-Imports cspModComSpread.modComSpread
-Imports cspModCommon
-Imports cspVarSetup
+Imports pelnodexCalculateStructure.CmdComment.CmdCodeStructure
+Imports pelnodexModComSpread.modComSpread
+Imports pelnodexModCommon
+Imports pelnodexVarSetup
 Imports DevExpressLib.ComboBoxEditL.Extensions
 
 Partial Public Class frmDrug구입내역

@@ -1,6 +1,6 @@
-Imports cspModCommon
-Imports cspModComSpread
-Imports cspVarSetup
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
+Imports pelnodexVarSetup
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Controls
 Imports MySql.Data.MySqlClient

@@ -1,9 +1,9 @@
-Imports cspCalculateStructure.clsStruct
-Imports cspCalculateStructure.clsGenID
-Imports cspCalculateStructure.clsCalculate
+Imports pelnodexCalculateStructure.clsStruct
+Imports pelnodexCalculateStructure.clsGenID
+Imports pelnodexCalculateStructure.clsCalculate
 Imports System.Data.OleDb
-Imports cspModComSpread.modComSpread
-Imports cspModCommon
+Imports pelnodexModComSpread.modComSpread
+Imports pelnodexModCommon
 
 Partial Public Class frmEMREmployee
 	Inherits DevExpress.XtraEditors.XtraForm
@@ -52,6 +52,9 @@ Partial Public Class frmEMREmployee
 		Dim point1 As Point
 		Dim point2 As Point
 	End Structure
+
+	Dim img As Bit
+	Friend cUsrR As pelnodexVarSetup.clsVarSetup.userRecord
 
 
 	Private Sub txtSeek_Enter(sender As Object, e As EventArgs) Handles txtSeek.Enter

@@ -2,10 +2,10 @@ Imports FarPoint.Win
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CellType
 Imports System.Drawing
-Imports cspModels.[Interface]
-Imports cspModels.Entity
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModels.[Interface]
+Imports pelnodexModels.Entity
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 Imports briroLix.frmJinCdetail
 
 Partial Public Class frmJinryoClose

@@ -1,5 +1,5 @@
 Imports FarPoint.Win.Spread
-Imports cspModComSpread
+Imports pelnodexModComSpread
 
 Partial Public Class frmJinryoClose
     Inherits DevExpress.XtraEditors.XtraForm

@@ -1,9 +1,9 @@
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.Model
 Imports MySql.Data.MySqlClient
-Imports cspModCommon
-Imports cspModCommon.modCommon
-Imports cspModComSpread.modComSpread
+Imports pelnodexModCommon
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModComSpread.modComSpread
 
 Partial Public Class frmJinryoClose
     Inherits DevExpress.XtraEditors.XtraForm

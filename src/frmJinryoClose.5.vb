@@ -1,6 +1,6 @@
-Imports cspCalculateStructure.JTCalculateStructure
-Imports cspControls
-Imports cspModCommon.modCommon
+Imports pelnodexCalculateStructure.JTCalculateStructure
+Imports pelnodexControls
+Imports pelnodexModCommon.modCommon
 Imports DevExpress.XtraEditors
 
 Partial Public Class frmJinryoClose
@@ -27,7 +27,7 @@ Partial Public Class frmJinryoClose
             Temp = Split(.Cells(.ActiveRowIndex, .ActiveColumnIndex).Value, "/")
             If Temp(0) <> "" Then
                 If Temp(0) = "월" Or Temp(0) = "화" Or Temp(0) = "수" Or Temp(0) = "목" Or Temp(0) = "금" Or Temp(0) = "토" Or Temp(0) = "일" Then
-                    If Msg(Left(Trim(CalendarLabel.Text), 4) & "년 " & Mid(Trim(CalendarLabel.Text), 7, 2) & "월의 " & Temp(0) & "요일 기록을 전부 삭제하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = System.Windows.Forms.DialogResult.Yes Then
+                    If Msg(Strings.Left(Trim(CalendarLabel.Text), 4) & "년 " & Mid(Trim(CalendarLabel.Text), 7, 2) & "월의 " & Temp(0) & "요일 기록을 전부 삭제하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = System.Windows.Forms.DialogResult.Yes Then
 
                         ' The row just below the header is the day-number row of the first week.
                         Temp1 = Split(.Cells(.ActiveRowIndex + 1, .ActiveColumnIndex).Value, "/")
@@ -56,7 +56,7 @@ Partial Public Class frmJinryoClose
                             End If
                             ' The key is yyyyMM from the label (characters 1-4 and 7-8) plus the
                             ' day padded to two digits, so day 3 becomes yyyyMM03.
-                            sSQL = String.Format(" DELETE FROM jinryoclose WHERE jc_ymd = '{0}' ", Left(Trim(CalendarLabel.Text), 4) & Mid(Trim(CalendarLabel.Text), 7, 2) & IIf(Trim(Len(tmpDay(i))) = 1, "0" & tmpDay(i), tmpDay(i)))
+                            sSQL = String.Format(" DELETE FROM jinryoclose WHERE jc_ymd = '{0}' ", Strings.Left(Trim(CalendarLabel.Text), 4) & Mid(Trim(CalendarLabel.Text), 7, 2) & IIf(Trim(Len(tmpDay(i))) = 1, "0" & tmpDay(i), tmpDay(i)))
                             My_EXECUTE(myCon, sSQL, WSREC.DBDir)
                         Next
                     Else
@@ -68,9 +68,9 @@ Partial Public Class frmJinryoClose
                 ElseIf IsNumeric(Temp(0)) And (.ActiveRowIndex = 1 Or .ActiveRowIndex = 7 _
                     Or .ActiveRowIndex = 13 Or .ActiveRowIndex = 19 Or .ActiveRowIndex = 25 _
                     Or .ActiveRowIndex = 31) AndAlso .Cells(.ActiveRowIndex + 1, .ActiveColumnIndex).Value <> "" Then
-                    If Msg(Left(Trim(CalendarLabel.Text), 4) & "년 " & Mid(Trim(CalendarLabel.Text), 7, 2) & "월 " & Temp(0) & "일 기록을 전부 삭제하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = System.Windows.Forms.DialogResult.Yes Then
+                    If Msg(Strings.Left(Trim(CalendarLabel.Text), 4) & "년 " & Mid(Trim(CalendarLabel.Text), 7, 2) & "월 " & Temp(0) & "일 기록을 전부 삭제하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = System.Windows.Forms.DialogResult.Yes Then
                         sSQL = String.Format(" DELETE FROM jinryoclose WHERE jc_ymd = '{0}'",
-                                Left(Trim(CalendarLabel.Text), 4) & Mid(Trim(CalendarLabel.Text), 7, 2) & IIf(Trim(Len(Temp(0))) = 1, "0" & Temp(0), Temp(0)))
+                                Strings.Left(Trim(CalendarLabel.Text), 4) & Mid(Trim(CalendarLabel.Text), 7, 2) & IIf(Trim(Len(Temp(0))) = 1, "0" & Temp(0), Temp(0)))
                         My_EXECUTE(myCon, sSQL, WSREC.DBDir)
                         Msg("삭제되었습니다.", MessageBoxButtons.OK, 1, "")
                         Reset()
@@ -94,15 +94,15 @@ Partial Public Class frmJinryoClose
                     ElseIf (.ActiveRowIndex >= 31) And (.ActiveRowIndex <= 36) Then
                         iTmpColIndex = 31
                     End If
-                    sSelDate = Left(Trim(CalendarLabel.Text), 4) & Mid(Trim(CalendarLabel.Text), 7, 2) & IIf(Len(Trim(.Cells(iTmpColIndex, .ActiveColumnIndex).Value)) = 1, "0" & .Cells(iTmpColIndex, .ActiveColumnIndex).Value, .Cells(iTmpColIndex, .ActiveColumnIndex).Value)
+                    sSelDate = Strings.Left(Trim(CalendarLabel.Text), 4) & Mid(Trim(CalendarLabel.Text), 7, 2) & IIf(Len(Trim(.Cells(iTmpColIndex, .ActiveColumnIndex).Value)) = 1, "0" & .Cells(iTmpColIndex, .ActiveColumnIndex).Value, .Cells(iTmpColIndex, .ActiveColumnIndex).Value)
                     sSelName = Temp(0)
                     ' If no doctor matches, the code is Nothing and SqlText turns it into an empty
                     ' string.
                     sSelCode = jinCodeSeek(sSelName, sSelDate)
                     ' A numeric value here is not a doctor name, so nothing is deleted.
                     If IsNumeric(sSelName) = False Then
-                        If Msg(Left(sSelDate, 4) & "년 " & Mid(sSelDate, 5, 2) & "월 " & Mid(sSelDate, 7, 2) & "일의 " & sSelName & "님의 휴진기록을 삭제하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = System.Windows.Forms.DialogResult.Yes Then
-                            sSQL = String.Format(" DELETE FROM jinryoclose WHERE jc_code = '{0}' AND jc_ymd = '{1}' ", SqlText(sSelCode), SqlText(Left(sSelDate, 8)))
+                        If Msg(Strings.Left(sSelDate, 4) & "년 " & Mid(sSelDate, 5, 2) & "월 " & Mid(sSelDate, 7, 2) & "일의 " & sSelName & "님의 휴진기록을 삭제하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = System.Windows.Forms.DialogResult.Yes Then
+                            sSQL = String.Format(" DELETE FROM jinryoclose WHERE jc_code = '{0}' AND jc_ymd = '{1}' ", SqlText(sSelCode), SqlText(Strings.Left(sSelDate, 8)))
                             My_EXECUTE(myCon, sSQL, WSREC.DBDir)
                             Msg("삭제되었습니다.", MessageBoxButtons.OK, 1, "")
                             Reset()
@@ -135,13 +135,6 @@ Partial Public Class frmJinryoClose
         End If
     End Function
 
-    ''' <summary>
-    ''' Escapes the value for use inside a quoted MySQL string literal.
-    ''' </summary>
-    Private Shared Function SqlText(ByVal value As String) As String
-        If value Is Nothing Then Return ""
-        Return MySql.Data.MySqlClient.MySqlHelper.EscapeString(value)
-    End Function
 
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
         Me.Dispose()

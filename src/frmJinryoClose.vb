@@ -39,13 +39,13 @@ Partial Public Class frmJinryoClose
     Public Sub New()
         InitializeComponent()
 
-        cspModComSpread.modComSpread.SpreadSetCursor(Me)
+        pelnodexModComSpread.modComSpread.SpreadSetCursor(Me)
 
     End Sub
 
     Private Sub ControlsLoad()
         Dim SqlQuery As String = " SELECT * FROM jcbasictime WHERE jbt_usetime = 'Y' "
-        Dim myDt As DataTable = cspModCommon.modCommon.My_SELECT(cspModCommon.modCommon.myCon, SqlQuery, cspModCommon.modCommon.WSREC.DBDir)
+        Dim myDt As DataTable = pelnodexModCommon.modCommon.My_SELECT(pelnodexModCommon.modCommon.myCon, SqlQuery, pelnodexModCommon.modCommon.WSREC.DBDir)
 
         ' Only the first row with jbt_usetime = 'Y' is shown. If no row matches, the four time
         ' boxes keep their designer values.
@@ -59,7 +59,7 @@ Partial Public Class frmJinryoClose
 
 #Region " Holidays_Variables_Declaration "
 
-    Friend UserRecord As cspVarSetup.clsVarSetup.userRecord           '// 사용자 변수
+    Friend UserRecord As pelnodexVarSetup.clsVarSetup.userRecord           '// 사용자 변수
 
     Private FormLoadChk As Boolean = False
 
@@ -106,7 +106,7 @@ Partial Public Class frmJinryoClose
         ' The first four characters of khd_ymd are taken as the year.
         getCntSql = String.Format(" SELECT * FROM kholidays WHERE substring(khd_ymd, 1, 4) = '{0}' ", BaseYear)
 
-        getCount = cspModCommon.modCommon.My_SELECT(cspModCommon.modCommon.myCon, getCntSql, cspModCommon.modCommon.WSREC.DBDir).Rows.Count
+        getCount = pelnodexModCommon.modCommon.My_SELECT(pelnodexModCommon.modCommon.myCon, getCntSql, pelnodexModCommon.modCommon.WSREC.DBDir).Rows.Count
         ' The import runs only when the current year has no rows in kholidays. Next year is
         ' fetched in the same run, so it is not refreshed on its own later.
         If getCount = 0 Then
@@ -126,11 +126,11 @@ Partial Public Class frmJinryoClose
     ''' </summary>
     Private Sub FTPDownLoad(Filename As String)
         '// HolidayAuth.ini base db folder
-        If System.IO.File.Exists(cspModCommon.modCommon.BasePath & "\" & Filename) = False Then
-            My.Computer.Network.DownloadFile("ftp://203.0.113.10/cpm/HolidayAuth1.ini", cspModCommon.modCommon.BasePath & "\" & Filename, "ftpuser", "FTP_PASSWORD")
+        If System.IO.File.Exists(pelnodexModCommon.modCommon.BasePath & "\" & Filename) = False Then
+            My.Computer.Network.DownloadFile("ftp://203.0.113.10/cpm/HolidayAuth1.ini", pelnodexModCommon.modCommon.BasePath & "\" & Filename, "ftpuser", "FTP_PASSWORD")
         Else
-            System.IO.File.Delete(cspModCommon.modCommon.BasePath & "\" & Filename)
-            My.Computer.Network.DownloadFile("ftp://203.0.113.10/cpm/HolidayAuth1.ini", cspModCommon.modCommon.BasePath & "\" & Filename, "ftpuser", "FTP_PASSWORD")
+            System.IO.File.Delete(pelnodexModCommon.modCommon.BasePath & "\" & Filename)
+            My.Computer.Network.DownloadFile("ftp://203.0.113.10/cpm/HolidayAuth1.ini", pelnodexModCommon.modCommon.BasePath & "\" & Filename, "ftpuser", "FTP_PASSWORD")
         End If
     End Sub
     Private Sub HolidayAuthGet(SetupFile As String, ByRef HUrl As String, ByRef Hkey As String)
@@ -142,9 +142,9 @@ Partial Public Class frmJinryoClose
             HKeyno = Format(ii, "00")
 
             If ii = 1 Then
-                HUrl = cspModCommon.modCommon.IniFile_Read(SetupFile, "auth", HKeyno)
+                HUrl = pelnodexModCommon.modCommon.IniFile_Read(SetupFile, "auth", HKeyno)
             Else
-                Hkey = cspModCommon.modCommon.IniFile_Read(SetupFile, "auth", HKeyno)
+                Hkey = pelnodexModCommon.modCommon.IniFile_Read(SetupFile, "auth", HKeyno)
             End If
         Next
 
@@ -196,7 +196,7 @@ Partial Public Class frmJinryoClose
                     ItemNode = DocumentXml.DocumentElement.ChildNodes.Item(1).ChildNodes.Item(0).ChildNodes.Count
                 Catch ex As Exception
                     ItemNode = 0
-                    cspModCommon.modCommon.Msg(ex.Message, MessageBoxButtons.OK, 1, "")
+                    pelnodexModCommon.modCommon.Msg(ex.Message, MessageBoxButtons.OK, 1, "")
                     ' Leaving here also skips next year's request, so a failed parse for this year
                     ' means neither year is filled in.
                     Exit Sub
@@ -223,7 +223,7 @@ Partial Public Class frmJinryoClose
                          khd_ymd, khd_name, khd_gubun, khd_etc1, khd_etc2, khd_etc3) VALUES (
                          '{0}', '{1}', '{2}', '', '', '' ) ", MySql.Data.MySqlClient.MySqlHelper.EscapeString(DayIndex(Index)), MySql.Data.MySqlClient.MySqlHelper.EscapeString(DateName(Index)), MySql.Data.MySqlClient.MySqlHelper.EscapeString(DateKind(Index)))
 
-                    Call cspModCommon.modCommon.My_EXECUTE(cspModCommon.modCommon.myCon, sSql, cspModCommon.modCommon.WSREC.DBDir)
+                    Call pelnodexModCommon.modCommon.My_EXECUTE(pelnodexModCommon.modCommon.myCon, sSql, pelnodexModCommon.modCommon.WSREC.DBDir)
                 Next
 
                 Response.Close()

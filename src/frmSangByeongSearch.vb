@@ -1,7 +1,7 @@
-Imports cspModCommon
-Imports cspModCommon.modCommon
-Imports cspModComSpread.modComSpread
-Imports cspVarSetup
+Imports pelnodexModCommon
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModComSpread.modComSpread
+Imports pelnodexVarSetup
 Imports FarPoint.Win.Spread
 
 Public Class frmSangByeongSearch
@@ -48,7 +48,7 @@ Public Class frmSangByeongSearch
         Me.ShowDialog()
     End Sub
 
-    Private Sub UserSangByeongSearch1_CellDoubleClick(sk As cspModCommon.SkModel) Handles UserSangByeongSearch1.CellDoubleClick
+    Private Sub UserSangByeongSearch1_CellDoubleClick(sk As pelnodexModCommon.SkModel) Handles UserSangByeongSearch1.CellDoubleClick
         Dim nRow As Integer = ActiveSheet.RowCount
         For lngCount = 0 To ActiveSheet.RowCount - 1
             ' Grid codes are shown with a dot, so it is removed before comparing. A match adds
@@ -258,7 +258,7 @@ Public Class frmSangByeongSearch
                 dto.Code = ""
                 Exit Sub
             Else
-                DllReflection("cspSeek.dll", "clsSeek").SkSearch(WSREC, myCon, If(h, "H", "Y"), dto.Code, "", "완전코드", Ymd)
+                DllReflection("pelnodexSeek.dll", "clsSeek").SkSearch(WSREC, myCon, If(h, "H", "Y"), dto.Code, "", "완전코드", Ymd)
                 dto.Code = Replace(dto.Code, ".", "")
                 If Len(dto.Code) > 3 Then dto.Code = Strings.Left(dto.Code, 3) & "." & Mid(dto.Code, 4)
 
@@ -289,7 +289,7 @@ Public Class frmSangByeongSearch
     End Sub
 
     Function skChangeSeek(skCode As String) As String
-        Return DllReflection("cspSeek.dll", "clsSeek").skChangeCodeSeek(skCode, _hanbang)
+        Return DllReflection("pelnodexSeek.dll", "clsSeek").skChangeCodeSeek(skCode, _hanbang)
     End Function
 
     Private Sub btn위로이동_Click(sender As Object, e As EventArgs) Handles btn위로이동.Click
@@ -353,7 +353,7 @@ Public Class frmSangByeongSearch
 
     Private Sub txtCode_Leave(sender As Object, e As EventArgs) Handles txtCode.Leave
         Dim txt = DirectCast(sender, DevExpress.XtraEditors.TextEdit)
-        txt.Text = cspModCommon.modCommon.NumFormat(txt.Text)
+        txt.Text = pelnodexModCommon.modCommon.NumFormat(txt.Text)
     End Sub
 
     Private Sub txtCode_Click(sender As Object, e As EventArgs) Handles txtCode.Click

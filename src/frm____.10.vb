@@ -1,13 +1,13 @@
 Imports FarPoint.Win.Spread.CellType
-Imports cspModCommon.modCommon
-Imports cspModCommon.MccData
-Imports cspModCommon.JkData
-Imports cspModCommon.YsData
-Imports cspModCommon.SkData
-Imports cspModCommon.BrData
-Imports cspModCommon.MceData
-Imports cspControls.Hoestudy
-Imports cspControls.ResisterClass
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModCommon.MccData
+Imports pelnodexModCommon.JkData
+Imports pelnodexModCommon.YsData
+Imports pelnodexModCommon.SkData
+Imports pelnodexModCommon.BrData
+Imports pelnodexModCommon.MceData
+Imports pelnodexControls.Hoestudy
+Imports pelnodexControls.ResisterClass
 Imports ConvenientLib.Math
 
 Imports FarPoint.Win.Spread
@@ -15,7 +15,7 @@ Imports DevExpressLib
 
 Imports DevExpressLib.ComboBoxEditL
 Imports DevExpressLib.ComboBoxEditL.Extensions
-Imports cspModCommon
+Imports pelnodexModCommon
 
 Partial Public Class frm묶음출력
     Inherits DevExpress.XtraEditors.XtraForm
@@ -44,7 +44,7 @@ Partial Public Class frm묶음출력
         Dim gigan_1 As String = ""    '기간-1   칼럼 1
         Dim gigan_2 As String = ""
         ' Late-bound, so JumsuDangGaesan is resolved only at run time.
-        Dim obj As Object = DllReflection("cspCalculate.dll", "clsCalculate")
+        Dim obj As Object = DllReflection("pelnodexCalculate.dll", "clsCalculate")
 
         ' "yyyy-MM-dd" text becomes "yyyyMMdd". This is the base date for stop codes and point
         ' conversion.

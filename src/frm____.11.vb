@@ -3,14 +3,14 @@ Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CellType
 Imports FarPoint.Win
 Imports GrapeCity.Win.CalendarControl
-Imports cspModCommon
-Imports cspModComSpread
-Imports cspModels
-Imports cspModels.XDoctor
-Imports cspModels.XTab
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
+Imports pelnodexModels
+Imports pelnodexModels.XDoctor
+Imports pelnodexModels.XTab
 Imports DevExpressLib.ComboBoxEditL
 Imports DevExpressLib.ComboBoxEditL.Extensions
-Imports cspCalculateStructure
+Imports pelnodexCalculateStructure
 
 Partial Public Class frm묶음출력
     Inherits DevExpress.XtraEditors.XtraForm

@@ -1,12 +1,12 @@
-Imports cspCalculateStructure
-Imports cspControls
-Imports cspModels.Extensions
-Imports cspModels.Models
-Imports cspModels.Repositories
-Imports cspModels.Services
-Imports cspVarSetup.clsVarSetup
-Imports cspModCommon.modCommon
-Imports cspModComSpread.modComSpread
+Imports pelnodexCalculateStructure
+Imports pelnodexControls
+Imports pelnodexModels.Extensions
+Imports pelnodexModels.Models
+Imports pelnodexModels.Repositories
+Imports pelnodexModels.Services
+Imports pelnodexVarSetup.clsVarSetup
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModComSpread.modComSpread
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpressLib
@@ -243,8 +243,8 @@ Partial Public Class frm병실등록
 
         '------------------------------------------------------------------------------------
         '변수정리
-        If (Left(cmbWard.GetValue(), 3) = "") Or
-                (IsNumeric(Left(cmbWard.GetValue(), 3)) = False) Then
+        If (Strings.Left(cmbWard.GetValue(), 3) = "") Or
+                (IsNumeric(Strings.Left(cmbWard.GetValue(), 3)) = False) Then
             Call Msg("병동을 등록하세요.!!",
                      MessageBoxButtons.OK, 1, "")
             cmbWard.Focus()
@@ -267,7 +267,7 @@ Partial Public Class frm병실등록
         End If
 
         ' The ward code is padded to three digits, so "5" becomes "005".
-        BsR.Dong = Format(Val(Left(cmbWard.GetValue(), 3)), "000")
+        BsR.Dong = Format(Val(Strings.Left(cmbWard.GetValue(), 3)), "000")
 
         '------------------------------------------------------------------------------------
         '등록여부 체크
@@ -297,7 +297,7 @@ Partial Public Class frm병실등록
             Exit Sub
         End If
 
-        BsR.Sex = Left(SexCombo.GetValue(), 1)
+        BsR.Sex = Strings.Left(SexCombo.GetValue(), 1)
 
         ' A blank or unknown sex code is stored as 0.
         If (Val(BsR.Sex) < 1) Or
@@ -313,7 +313,7 @@ Partial Public Class frm병실등록
 
         ' The first two characters, trimmed and upper-cased, are the code. "10 10인실" gives "10",
         ' "S  특실" gives "S" and "0  일반병실" gives "0".
-        BsR.Gubun = UCase(Trim(Left(cmbGubun.GetValue(), 2)))
+        BsR.Gubun = UCase(Trim(Strings.Left(cmbGubun.GetValue(), 2)))
 
         '병실 구분
         Select Case UCase(BsR.Gubun)
@@ -322,7 +322,7 @@ Partial Public Class frm병실등록
                 BsR.Gubun = "0"
         End Select
 
-        BsR.Yewe = Left(cmbYewe.GetValue(), 1)
+        BsR.Yewe = Strings.Left(cmbYewe.GetValue(), 1)
 
         ' Only 1 to 6 are kept; the first character of any other value maps to 0.
         If (Val(BsR.Yewe) < 1) Or
@@ -433,8 +433,8 @@ Partial Public Class frm병실등록
 
         '------------------------------------------------------------------------------------
         '변수정리
-        If (Left(cmbWard.GetValue(), 3) = "") Or
-                (IsNumeric(Left(cmbWard.GetValue(), 3)) = False) Then
+        If (Strings.Left(cmbWard.GetValue(), 3) = "") Or
+                (IsNumeric(Strings.Left(cmbWard.GetValue(), 3)) = False) Then
             MessageBox.Show("병동을 등록하세요.!!", "가나다시스템(주)",
                             MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
@@ -446,7 +446,7 @@ Partial Public Class frm병실등록
             Exit Sub
         End If
 
-        BsR.Dong = Format(Val(Left(cmbWard.GetValue(), 3)), "000")
+        BsR.Dong = Format(Val(Strings.Left(cmbWard.GetValue(), 3)), "000")
 
         BsR.Sil = Format(Val(txtRoom.Text), "0000")
 

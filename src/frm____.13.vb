@@ -1,4 +1,4 @@
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.modCommon
 Imports DevExpressLib.ComboBoxEditL.Extensions
 Imports FarPoint.Win.Spread
 

@@ -1,10 +1,10 @@
 Imports System.Drawing.Drawing2D
 Imports System.IO
-Imports cspModCommon
-Imports cspModComSpread
-Imports cspModels
-Imports cspModels.Cs2002
-Imports cspVarSetup
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
+Imports pelnodexModels
+Imports pelnodexModels.Cs2002
+Imports pelnodexVarSetup
 Imports DevComponents.DotNetBar
 Imports DevExpress.XtraEditors
 Imports DevExpressLib.ComboBoxEditL.Extensions
@@ -99,7 +99,7 @@ Partial Public Class frm의사등록
 
     End Sub
 
-    Private Function GetDoctorModels(doc As cspModels.Cs2002.Doctor) As cspModels.Cs2002.Doctor
+    Private Function GetDoctorModels(doc As pelnodexModels.Cs2002.Doctor) As pelnodexModels.Cs2002.Doctor
         Dim sToday As String = Format(Date.Now, "yyyyMMdd")
         Dim sQry As String
 
@@ -112,20 +112,20 @@ Partial Public Class frm의사등록
                 "ORDER BY doctor_code ASC, doctor_ymd LIMIT 1"
 
         ' The @Code and @Ymd parameters are taken from doc.
-        Return DpQueryFirst(Of cspModels.Cs2002.Doctor)(myCon, sQry, doc, "cs2002")
+        Return DpQueryFirst(Of pelnodexModels.Cs2002.Doctor)(myCon, sQry, doc, "cs2002")
     End Function
 
-    Private Function GetDoctor() As cspModels.Cs2002.Doctor
-        Dim doc As New cspModels.Cs2002.Doctor
+    Private Function GetDoctor() As pelnodexModels.Cs2002.Doctor
+        Dim doc As New pelnodexModels.Cs2002.Doctor
         ' Combo items read "code name", so the first two characters are the code.
-        doc.Code = Left(RTrim(cmbCode.EditValue), 2)              '보건기관코드 2
+        doc.Code = Strings.Left(RTrim(cmbCode.EditValue), 2)              '보건기관코드 2
         doc.Ymd = Replace(dtiYmd.Text, "-", "")                   '변경일자
-        doc.Saup = Left(RTrim(cmbSaup.EditValue), 2)              '사업자 2
+        doc.Saup = Strings.Left(RTrim(cmbSaup.EditValue), 2)              '사업자 2
         doc.Jungji = Trim(Replace(dtiJungji.Text, "-", ""))       '정지일자
         doc.Myung = Trim(txtMyung.Text)                           '사용명칭
         doc.Name = Trim(txtName.Text)                             '의료인성명
         doc.Meonheo = Trim(txtMeonheo.Text)                       '면허번호
-        doc.Kwamok = Left(RTrim(cmbKwamok.EditValue), 2)          '진료과목
+        doc.Kwamok = Strings.Left(RTrim(cmbKwamok.EditValue), 2)          '진료과목
         doc.Jong = Trim(txtJong.Text)                             '전문과목
         doc.Jinryogye = Val(txtJinryogye.Text).ToString           '진료개시일
         ' Blank, non-numeric, zero or negative input falls back to "1", e.g. "abc" gives Val 0,
@@ -155,10 +155,10 @@ Partial Public Class frm의사등록
         doc.Etc4 = Trim(txtEtc4.Text)                             '주민번호
         doc.Etc5 = Trim(txtEtc5.Text)                             '전공의
         doc.Etc6 = ""
-        doc.Kind = Left(cmbKind.GetValue, 1)                      '의사종류
-        doc.Skwamok = Left(cmbSkwamok.EditValue, 2)               '건강보험진료과목
+        doc.Kind = Strings.Left(cmbKind.GetValue, 1)                      '의사종류
+        doc.Skwamok = Strings.Left(cmbSkwamok.EditValue, 2)               '건강보험진료과목
         doc.Etc7 = ""
-        doc.Etc8 = Left(cmbType.EditValue, 1)                     '1:기관, 2:의사
+        doc.Etc8 = Strings.Left(cmbType.EditValue, 1)                     '1:기관, 2:의사
         ' Only 1 or 2 are kept; anything else, including blank, is stored as "0".
         If Val(doc.Etc8) < 1 Or Val(doc.Etc8) > 2 Then doc.Etc8 = "0"
         doc.Etc9 = "0"                                           '치과겸 한방유무   
@@ -221,7 +221,7 @@ Partial Public Class frm의사등록
         Return doc
     End Function
 
-    Private Function Vaildate(doctor As cspModels.Cs2002.Doctor) As Boolean
+    Private Function Vaildate(doctor As pelnodexModels.Cs2002.Doctor) As Boolean
         ' Checks run in order. The first failure shows a message, focuses its control where one is
         ' named, and returns False.
         If Val(doctor.Saup) < 1 Then
@@ -247,7 +247,7 @@ Partial Public Class frm의사등록
             ' A later-dated record for the same code must start after this record's stop date.
             ' Jungji is trimmed to "" rather than Nothing when blank, so an open-ended record
             ' passes this check.
-            Dim query As cspModels.Cs2002.Doctor = GetDoctorModels(doctor)
+            Dim query As pelnodexModels.Cs2002.Doctor = GetDoctorModels(doctor)
             If query IsNot Nothing Then
                 If Not (String.IsNullOrWhiteSpace(query?.Ymd)) Then
                     If (Not doctor.Jungji Is Nothing AndAlso query.Ymd <= doctor.Jungji) Then
@@ -262,7 +262,7 @@ Partial Public Class frm의사등록
     End Function
 
     Private Sub DC_Save()
-        Dim doc As cspModels.Cs2002.Doctor = GetDoctor()
+        Dim doc As pelnodexModels.Cs2002.Doctor = GetDoctor()
         If Vaildate(doc) Then
 
             ' The insert-or-update right is checked against the row keyed by code and date.
@@ -308,7 +308,7 @@ Partial Public Class frm의사등록
         If Not AuthChk(_currentUser, "처방전내용등록", "d", True) Then Exit Sub
 
         ' The code is padded to two digits, e.g. "5" becomes "05".
-        doc.Code = Format(Val(Left(cmbCode.EditValue, 2)), "00")
+        doc.Code = Format(Val(Strings.Left(cmbCode.EditValue, 2)), "00")
         doc.Ymd = Replace(dtiYmd.DateTime, "-", "")
 
         ' The form is cleared after the prompt whether the user answers Yes or No, and whether or

@@ -1,8 +1,8 @@
 Imports briroLix.modStructure
-Imports cspModCommon
-Imports cspModCommon.modCommon
-Imports cspVarSetup.clsVarSetup
-Imports cspModComSpread.modComSpread
+Imports pelnodexModCommon
+Imports pelnodexModCommon.modCommon
+Imports pelnodexVarSetup.clsVarSetup
+Imports pelnodexModComSpread.modComSpread
 Imports FarPoint.Win.Spread
 Imports briroLix.ModKt
 Imports DevExpressLib.ComboBoxEditL.Extensions

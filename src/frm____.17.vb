@@ -127,12 +127,12 @@ Partial Public Class frm증상등록
         StationNameSeek = tmpModel.stationname
     End Function
 
-    Private Sub sprJo_CellDoubleClick(ByVal sender As System.Object, ByVal e As CellClickEventArgs) Handles sprJo0.CellDoubleClick, sprJo1.CellDoubleClick
+    Private Sub sprJo_CellDoubleClick(ByVal sender As System.Object, ByVal e As CellClickEventArgs) Handles GeneralSpread.CellDoubleClick, DetailSpread.CellDoubleClick
         If e.ColumnHeader = True Then Exit Sub
         SprEvent()
     End Sub
 
-    Private Sub sprJo_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles sprJo0.KeyDown, sprJo1.KeyDown
+    Private Sub sprJo_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GeneralSpread.KeyDown, DetailSpread.KeyDown
         If e.KeyCode = Windows.Forms.Keys.Enter Then
             SprEvent()
         End If

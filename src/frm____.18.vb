@@ -527,7 +527,7 @@ Partial Public Class frm증상등록
 
     End Sub
 
-    Private Sub sprJo_CellClick(sender As Object, e As CellClickEventArgs) Handles sprJo0.CellClick, DetailSpread.CellClick
+    Private Sub sprJo_CellClick(sender As Object, e As CellClickEventArgs) Handles GeneralSpread.CellClick, DetailSpread.CellClick
         If e.ColumnHeader And e.Button = MouseButtons.Left Then
             modComSpread.SpreadSort(sender, e)
         End If

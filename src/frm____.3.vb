@@ -141,7 +141,7 @@ Partial Public Class frm묶음등록
                                     ' the third character, e.g. A001 becomes A00.1. Codes of three
                                     ' characters or fewer are unchanged.
                                     If Len(mceUnit.ysCode) > 3 Then _
-                                        mceUnit.ysCode = Left(mceUnit.ysCode, 3) & "." & Mid(mceUnit.ysCode, 4)
+                                        mceUnit.ysCode = Strings.Left(mceUnit.ysCode, 3) & "." & Mid(mceUnit.ysCode, 4)
 
                                     .Cells(parenRow, 0).Value = mceUnit.ysCode
                                     .Cells(parenRow, 2).Value = Trim(cDT_Sk.Rows(0)("sk_kormyung") & "") : parenRow += 1
@@ -226,7 +226,7 @@ Partial Public Class frm묶음등록
             .RowCount = 0 : .RowCount = sDT.Rows.Count
             For Each sRow As DataRow In sDT.Rows
                 skUnit.Code = Replace(Trim(sRow("sk_code") & ""), ".", "")
-                If Len(skUnit.Code) > 3 Then skUnit.Code = Left(skUnit.Code, 3) & "." & Mid(skUnit.Code, 4)
+                If Len(skUnit.Code) > 3 Then skUnit.Code = Strings.Left(skUnit.Code, 3) & "." & Mid(skUnit.Code, 4)
                 ' Only the previous row's code is compared. A code is skipped as a repeat only
                 ' when it comes straight after the same code.
                 If Trim(skCode) <> Trim(skUnit.Code) Then

@@ -1,4 +1,4 @@
-Imports cspModCommon
+Imports pelnodexModCommon
 
 Partial Public Class frm묶음등록
     Inherits DevExpress.XtraEditors.XtraForm

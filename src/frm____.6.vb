@@ -206,7 +206,7 @@ Partial Public Class frm묶음등록
                         Code = Replace(Code, ".", "")
                         ' Re-inserts the dot after the third character, so "J0390" becomes
                         ' "J03.90". Codes of three characters or fewer stay without a dot.
-                        If Len(Code) > 3 Then Code = Left(Code, 3) + "." + Mid(Code, 4)
+                        If Len(Code) > 3 Then Code = Strings.Left(Code, 3) + "." + Mid(Code, 4)
 
                         .Cells(inRow, 0).Value = Code
                         .Cells(inRow, 1).Value = Trim(dt.Rows(0).Item("sk_kormyung") & "")
@@ -232,7 +232,7 @@ Partial Public Class frm묶음등록
         ' Matches kt rows prefixed "19" whose last two characters equal the first two characters
         ' of the combo text.
         sqlString += " WHERE LEFT(kt_code, 2) = '19' "
-        sqlString += " AND RIGHT(kt_code,2) = '" & MySqlHelper.EscapeString(Left(DepartmentCombo.Text, 2) & "") & "' "
+        sqlString += " AND RIGHT(kt_code,2) = '" & MySqlHelper.EscapeString(Strings.Left(DepartmentCombo.Text, 2) & "") & "' "
 
         Dim dt As DataTable
         dt = My_SELECT(myCon, sqlString, WSREC.DBDir)
@@ -244,8 +244,8 @@ Partial Public Class frm묶음등록
 
         ' Uses "1" for combo codes 05 or 09, or when kt_kita is "05". Every other case, including
         ' no kt match, uses "2".
-        If Left(DepartmentCombo.Text, 2) = "05" Or
-           Left(DepartmentCombo.Text, 2) = "09" Or
+        If Strings.Left(DepartmentCombo.Text, 2) = "05" Or
+           Strings.Left(DepartmentCombo.Text, 2) = "09" Or
            Kita = "05" Then
             Call Nawa("1")
         Else

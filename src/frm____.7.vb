@@ -1,5 +1,5 @@
-Imports cspModCommon.modCommon
-Imports cspModCommon.ClickColor
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModCommon.ClickColor
 Imports DevExpress.XtraEditors
 Imports System.Windows
 Imports VB = Microsoft.VisualBasic
@@ -7,7 +7,7 @@ Imports VB = Microsoft.VisualBasic
 
 Partial Public Class frm묶음등록
     Inherits DevExpress.XtraEditors.XtraForm
-    Implements cspModCommon.OrderLink.IOrderLink
+    Implements pelnodexModCommon.OrderLink.IOrderLink
 
 #Region "##sprJkCommonClickEvent - 진료과별 약수가스프레드 셀클릭이벤트 처리"
     ''' <summary>
@@ -15,7 +15,7 @@ Partial Public Class frm묶음등록
     ''' to the clicked sheet and, for columns 3 and 9, replaces the cell with a BrSearch result.
     ''' </summary>
     Private Sub sprJkCommonClickEvent(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs, ContextMenuBtn As Object)
-        Dim clsSeek As Object = DllReflection("cspSeek.dll", "clsSeek")
+        Dim clsSeek As Object = DllReflection("pelnodexSeek.dll", "clsSeek")
         Dim YsCode As String
         Dim YsPart As String = ""
         Dim YakSpec As String
@@ -442,7 +442,7 @@ Partial Public Class frm묶음등록
             ' ToosukOrder.
             Dim prevColor As Color = activeSheet.Cells(rowIndex, columnIndex).BackColor
             activeSheet.Cells(rowIndex, columnIndex).Value = valueToSet
-            activeSheet.Cells(rowIndex, colorColumnIndex).BackColor = If(isEmpty, prevColor, cspModCommon.ClickColor.ToosukOrder)
+            activeSheet.Cells(rowIndex, colorColumnIndex).BackColor = If(isEmpty, prevColor, pelnodexModCommon.ClickColor.ToosukOrder)
         End If
     End Sub
 

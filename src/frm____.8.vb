@@ -1,12 +1,13 @@
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 Imports MySql.Data.MySqlClient
 
 Partial Public Class frm묶음등록
     Inherits DevExpress.XtraEditors.XtraForm
-    Implements cspModCommon.OrderLink.IOrderLink
+    Implements pelnodexModCommon.OrderLink.IOrderLink
 
-    Friend cUsrR As cspVarSetup.clsVarSetup.userRecord
+    Friend cUsrR As pelnodexVarSetup.clsVarSetup.userRecord
+    Friend LogAuto As Integer
 
     Public Delegate Sub sprJkCodeDel(ByVal sprJkCommon As FarPoint.Win.Spread.FpSpread)
 
@@ -86,7 +87,7 @@ Partial Public Class frm묶음등록
         End If
     End Sub
 
-    Private Sub sprSr_CellClick(ByVal sender As Object, ByVal e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprSr.CellClick
+    Private Sub sprSr_CellClick(ByVal sender As Object, ByVal e As FarPoint.Win.Spread.CellClickEventArgs) Handles SearchResultSheet.CellClick
 
         ' Right-clicking a column header switches the search kind to match that column.
         If e.Button = Windows.Forms.MouseButtons.Right And e.ColumnHeader = True Then
@@ -111,7 +112,7 @@ Partial Public Class frm묶음등록
 
     Private Sub lblYewe1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblBu.MouseClick, lblPacs.MouseClick
         Dim cKicho As New clsKicho
-        Dim usrR As New cspVarSetup.clsVarSetup.userRecord
+        Dim usrR As New pelnodexVarSetup.clsVarSetup.userRecord
 
         usrR.ID = cUsrR.ID
         ' Opening misc-code registration needs rights on that screen, not on this one.
@@ -130,7 +131,7 @@ Partial Public Class frm묶음등록
 
     Private Sub cmdPrint_Click(sender As System.Object, e As System.EventArgs) Handles cmdPrint.Click
 
-        Dim usrR As New cspVarSetup.clsVarSetup.userRecord
+        Dim usrR As New pelnodexVarSetup.clsVarSetup.userRecord
 
         usrR.ID = cUsrR.ID
         If authReadFromID(usrR, "묶음등록", True) = False Then Exit Sub
@@ -158,7 +159,7 @@ Partial Public Class frm묶음등록
         txtSubMyung.Text = ""
     End Sub
 
-    Public Sub OrderLink(jy As cspCalculateStructure.clsCalculateStructure.jyRecord, hanbang As Boolean) Implements cspModCommon.OrderLink.IOrderLink.OrderLink
+    Public Sub OrderLink(jy As pelnodexCalculateStructure.clsCalculateStructure.jyRecord, hanbang As Boolean) Implements pelnodexModCommon.OrderLink.IOrderLink.OrderLink
         ' Items ordered with hanbang set are not added to this grid.
         If hanbang = False Then
             With BundleItemSheet.Sheets(0)
@@ -182,7 +183,7 @@ Partial Public Class frm묶음등록
         End If
     End Sub
 
-    Private Sub dtiJungji_Properties_ButtonClick(sender As System.Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles dtiJungji.ButtonClick, dtiymd.ButtonClick
+    Private Sub dtiJungji_Properties_ButtonClick(sender As System.Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles JungjiDateEdit.ButtonClick, dtiymd.ButtonClick
 
         Dim dt As DevExpress.XtraEditors.DateEdit = CType(sender, DevExpress.XtraEditors.DateEdit)
         Dim caption As String = e.Button.Caption

@@ -16,13 +16,6 @@ Partial Public Class frm약수가출력
         YsRepListControl1.LoadList()
     End Sub
 
-    ''' <summary>
-    ''' Escapes a value for use inside a single-quoted SQL literal; Nothing becomes an empty string.
-    ''' </summary>
-    Private Function SqlText(value As String) As String
-        If value Is Nothing Then Return ""
-        Return MySqlHelper.EscapeString(value)
-    End Function
 #End Region
 
 #Region "약품속성 중 체크된 하위항목 가저오기"

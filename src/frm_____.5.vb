@@ -1,8 +1,8 @@
-Imports cspControls
+Imports pelnodexControls
 Imports briroLix.ModKT
-Imports cspModels
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModels
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 Imports DevExpress.XtraEditors
 Imports DevExpressLib
 Imports DevExpressLib.ComboBoxEditL.Extensions
@@ -174,7 +174,7 @@ Partial Public Class frm약수가출력
     End Sub
 
     Private Sub SearchJogun()
-        Dim ckSeek As Object = DllReflection("cspSeek.dll", "clsSeek")
+        Dim ckSeek As Object = DllReflection("pelnodexSeek.dll", "clsSeek")
 
         Dim iKosi As Integer
 

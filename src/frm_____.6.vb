@@ -1,7 +1,7 @@
 Imports DevExpress.XtraEditors
 Imports DevExpressLib.ComboBoxEditL.Extensions
 Imports MySql.Data.MySqlClient
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.modCommon
 
 Partial Public Class frm약수가출력
     Inherits XtraForm

@@ -32,6 +32,7 @@ Partial Public Class frm의사등록
     ''' Passed to the close log, so set it before the form is closed.
     ''' </summary>
     Public _currentUser As New pelnodexVarSetup.clsVarSetup.userRecord
+    Friend LogAuto As Integer
 
     Private ReadOnly Property DoctorCode As String
         Get

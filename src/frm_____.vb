@@ -1,6 +1,6 @@
-Imports cspModels
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModels
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 
 Partial Public Class frm약수가출력
     Inherits DevExpress.XtraEditors.XtraForm
@@ -69,7 +69,7 @@ Partial Public Class frm약수가출력
     ''' <summary>
     ''' Declared Friend, so other code in the same assembly can set it before the form uses it.
     ''' </summary>
-    Friend cUsrR As cspVarSetup.clsVarSetup.userRecord
+    Friend cUsrR As pelnodexVarSetup.clsVarSetup.userRecord
 
     Public Sub New()
         InitializeComponent()

@@ -1,5 +1,5 @@
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 Imports DevExpressLib.ComboBoxEditL.Extensions
 Imports MySql.Data.MySqlClient
 
@@ -8,7 +8,8 @@ Partial Public Class frm묶음출력한방
 
     Dim FormLoadchk As Boolean
     Dim SearchCancel As Boolean
-    Friend _currentUser As cspVarSetup.clsVarSetup.userRecord
+    Friend _currentUser As pelnodexVarSetup.clsVarSetup.userRecord
+    Friend LogAuto As Integer
 
     Friend WithEvents _sprMc1 As FarPoint.Win.Spread.FpSpread
     Friend WithEvents _sprMc As FarPoint.Win.Spread.FpSpread

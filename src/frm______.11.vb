@@ -1,4 +1,4 @@
-Imports cspModCommon
+Imports pelnodexModCommon
 Imports DevExpressLib.ComboBoxEditL.Extensions
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CellType
@@ -44,7 +44,7 @@ Partial Public Class frm묶음출력한방
         Dim notjumsu As String = ""
         Dim AddDate As String = ""
 
-        Dim sw As Object = modCommon.DllReflection("cspCalculate.dll", "clsCalculate")
+        Dim sw As Object = modCommon.DllReflection("pelnodexCalculate.dll", "clsCalculate")
         ProgressBar.Visible = True
         strKijunymd = Replace(_dtiYmd.Text, "-", "")
         Dim sngdanga2006 As Single = baseDangaSeek(strKijunymd, True)

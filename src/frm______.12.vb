@@ -1,7 +1,7 @@
 Imports DevExpress.XtraBars.Alerter
-Imports cspVarSetup
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexVarSetup
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 Imports DevExpressLib.ComboBoxEditL.Extensions
 
 Partial Public Class frm묶음출력한방
@@ -57,7 +57,7 @@ Partial Public Class frm묶음출력한방
     End Sub
 
     Private Sub cmdStartEnd_Click(sender As Object, e As System.EventArgs)
-        Dim 처방Code As Object = DllReflection("cspSeek.dll", "clsSeek")
+        Dim 처방Code As Object = DllReflection("pelnodexSeek.dll", "clsSeek")
 
         Dim SeekStr As String = ""
         Dim SeekType As Integer
@@ -186,7 +186,7 @@ Partial Public Class frm묶음출력한방
             PrintArr(19) = SetsprMcWidth("금액")
         End If
 
-        modComSpread.PrtWidth(tmpSpread, True)
+        modComSpread.PrtWidth(tmpSpread) = True
         For i As Integer = 0 To UBound(PrintArr)
             tmpSpread.ActiveSheet.SetColumnWidth(i, PrintArr(i))
         Next

@@ -1,6 +1,6 @@
 Imports briroLix.ModKt
-Imports cspModCommon
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon
+Imports pelnodexModCommon.modCommon
 Imports DevExpressLib.MessageBoxL
 Imports DevExpressLib
 Imports DevExpressLib.ComboBoxEditL.Extensions
@@ -159,7 +159,7 @@ Partial Public Class frm분류코드등록
             ' class "ABC". Category 01 is read from the suga class repository, not from the branch
             ' table.
             Dim sClass As String = Mid(brCode, 3)
-            Dim sugaClassBase As cspModels.Cs2002.SugaClassBases = SugaClassBasesRepository.FindBySClass(sClass)
+            Dim sugaClassBase As pelnodexModels.Cs2002.SugaClassBases = SugaClassBasesRepository.FindBySClass(sClass)
 
             If IsNothing(sugaClassBase) Then
                 ' False tells the caller that no class with this code exists.
@@ -198,7 +198,7 @@ Partial Public Class frm분류코드등록
             brDataQuery = True
             brCode = Trim(ds.Rows(0)("br_code") & "")
             ' The category is taken from the stored code, not from BrGubun.
-            br.Gubun = Left(brCode, 2)
+            br.Gubun = Strings.Left(brCode, 2)
             br.Myung = Trim(ds.Rows(0)("br_myung") & "")
             br.toGubun = Trim(ds.Rows(0)("br_username") & "")     'toGubun
             br.mCode = Trim(ds.Rows(0)("br_mcode") & "")           'mCode
@@ -227,7 +227,7 @@ Partial Public Class frm분류코드등록
                     ' Etc2 packs two numbers: the first character is Seq and characters 2-3 are
                     ' Per. For example "312" gives Seq "3" and Per "12". A non-numeric part
                     ' becomes 0.
-                    br.Seq = Left(br.Etc2, 1)
+                    br.Seq = Strings.Left(br.Etc2, 1)
                     If (IsNumeric(br.Seq) = False) Then br.Seq = 0
 
                     br.Per = Mid(br.Etc2, 2, 2)
@@ -292,7 +292,7 @@ Partial Public Class frm분류코드등록
 
                     ' Toyak holds one flag character per slot, T1 to T4, in that order. "1" means
                     ' checked, so "1010" checks morning and evening.
-                    br.toM = Left(br.Toyak, 1)
+                    br.toM = Strings.Left(br.Toyak, 1)
                     br.toA = Mid(br.Toyak, 2, 1)
                     br.toE = Mid(br.Toyak, 3, 1)
                     br.toN = Mid(br.Toyak, 4, 1)
@@ -351,7 +351,7 @@ Partial Public Class frm분류코드등록
                         KtCombo.Text = "2  식    후"
                     End If
 
-                    br.toM = Left(br.Toyak, 1)
+                    br.toM = Strings.Left(br.Toyak, 1)
                     br.toA = Mid(br.Toyak, 2, 1)
                     br.toE = Mid(br.Toyak, 3, 1)
                     br.toN = Mid(br.Toyak, 4, 1)
@@ -382,7 +382,7 @@ Partial Public Class frm분류코드등록
 
                 Case "14"
                     If Trim(cmbMcode.Text) = "" Then Exit Function
-                    Call mCodeQuery(Left(cmbMcode.Text, 2))
+                    Call mCodeQuery(Strings.Left(cmbMcode.Text, 2))
 
                 Case "54"
                     txtEngName.Text = br.Etc1
@@ -496,7 +496,7 @@ Partial Public Class frm분류코드등록
         With BranchSpread.ActiveSheet
             ' The key is the first 2 characters of the category combo plus column 0 of the active
             ' row. For example, "06" and "12" give "0612".
-            br.Code = Left(cmbGubun.Text, 2) & .Cells(.ActiveRowIndex, 0).Value
+            br.Code = Strings.Left(cmbGubun.Text, 2) & .Cells(.ActiveRowIndex, 0).Value
         End With
 
         brDataQuery(br.Code)

@@ -48,7 +48,7 @@ Partial Public Class frm의뢰기관등록
 
         ' Only the first character of the combo value counts, so "5xx" gives 5, and an empty value
         ' gives 0.
-        Dim strGrade1 As Integer = Val(Left(cmbQuality1.GetValue(), 1))
+        Dim strGrade1 As Integer = Val(Strings.Left(cmbQuality1.GetValue(), 1))
         ' The string comparison works because yyyyMMdd is fixed-width: "20231231" < "20240101".
         ' From that date grade 1 may be 1–6, before it 1–4; anything else is stored as 0.
         If Trim(strYmd) >= "20240101" Then
@@ -109,7 +109,7 @@ Partial Public Class frm의뢰기관등록
             Dim strYmd As String = Replace(.Cells(.ActiveRowIndex, 0).Value, "-", "")
             If IsDate(.Cells(.ActiveRowIndex, 0).Value) = False Then Exit Sub
             dtiYmd.DateTime = CDate(.Cells(.ActiveRowIndex, 0).Value)
-            strGrade1 = Left(.Cells(.ActiveRowIndex, 1).Value, 1)
+            strGrade1 = Strings.Left(.Cells(.ActiveRowIndex, 1).Value, 1)
             If Trim(strYmd) >= "20240101" Then
                 If Val(strGrade1) < 1 Or Val(strGrade1) > 6 Then
                     strGrade1 = 0

@@ -2,7 +2,7 @@ Partial Public Class frm묶음등록한방
 
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    Implements cspModCommon.OrderLink.IOrderLink
+    Implements pelnodexModCommon.OrderLink.IOrderLink
 
 #Region "Component Designer"
     <System.Diagnostics.DebuggerStepThrough()>

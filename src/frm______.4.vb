@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-Imports cspModCommon
-Imports cspModels
+Imports pelnodexModCommon
+Imports pelnodexModels
 Imports DevComponents.DotNetBar
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.Model

@@ -4,15 +4,15 @@ Imports FarPoint.Win.Spread
 Imports briroLix.ModuleKicho
 Imports briroLix.ModuleBas
 Imports briroLix.DataGridViewForm
-Imports cspModCommon.modCommon
-Imports cspModCommon.CommanModule
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModCommon.CommanModule
 Imports briroLix.ModuleSprScar
-Imports cspModCommon.OrderLink
+Imports pelnodexModCommon.OrderLink
 Imports briroLix.modSprCommon
 
 Partial Public Class frm묶음등록한방
     Inherits DevComponents.DotNetBar.OfficeForm
-    Implements cspModCommon.OrderLink.IOrderLink
+    Implements pelnodexModCommon.OrderLink.IOrderLink
 
     ''' <summary>
     ''' Fills the active grid row from the medicine code typed in column 0. A bundle code must be
@@ -292,7 +292,7 @@ Partial Public Class frm묶음등록한방
         sheet = Nothing
     End Sub
 
-    Private Sub cmbYjin_SelectedIndexChanged(sender As Object, e As EventArgs) Handles chkYwon.CheckedChanged, cmbYran.SelectedIndexChanged, cmbYmok.SelectedIndexChanged, cmbYhang.SelectedIndexChanged, cmbYjin.SelectedIndexChanged
+    Private Sub cmbYjin_SelectedIndexChanged(sender As Object, e As EventArgs) Handles chkYwon.CheckedChanged, cmbYran.SelectedIndexChanged, cmbYmok.SelectedIndexChanged, cmbYhang.SelectedIndexChanged, YearTreatmentCombo.SelectedIndexChanged
         ' Ignored until the form has finished loading and while a tab click is changing controls.
         If FormLoadChk = False Then
             Exit Sub

@@ -1,13 +1,13 @@
 Imports DevComponents.DotNetBar
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.Model
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.modCommon
 Imports briroLix.ModKt
-Imports cspModComSpread.modComSpread
-Imports cspModels.clsTables
-Imports cspVarSetup.clsVarSetup
-Imports cspRefInterface
-Imports cspModCommon.OrderLink
+Imports pelnodexModComSpread.modComSpread
+Imports pelnodexModels.clsTables
+Imports pelnodexVarSetup.clsVarSetup
+Imports pelnodexRefInterface
+Imports pelnodexModCommon.OrderLink
 
 Partial Public Class frm묶음등록한방
     Inherits DevComponents.DotNetBar.OfficeForm
@@ -40,23 +40,23 @@ Partial Public Class frm묶음등록한방
             SqlStr += " AND ys_wechk = '1' "
         End If
         '진찰분류
-        If YearTreatmentCombo.Text <> "" And Left(YearTreatmentCombo.Text, 2) <> "00" Then
-            SqlStr += " AND ys_jinchal = '" & Left(YearTreatmentCombo.Text, 2) & "'"
+        If YearTreatmentCombo.Text <> "" And Strings.Left(YearTreatmentCombo.Text, 2) <> "00" Then
+            SqlStr += " AND ys_jinchal = '" & Strings.Left(YearTreatmentCombo.Text, 2) & "'"
         End If
         '항목분류
-        If cmbYhang.Text <> "" And Left(cmbYhang.Text, 2) <> "00" Then
-            SqlStr += " AND ys_hcode = '" & Left(cmbYhang.Text, 2) & "'"
+        If cmbYhang.Text <> "" And Strings.Left(cmbYhang.Text, 2) <> "00" Then
+            SqlStr += " AND ys_hcode = '" & Strings.Left(cmbYhang.Text, 2) & "'"
         End If
         '목분류
         If Trim(cmbYmok.Text) <> "" Then
-            SqlStr += " AND ys_mcode = '" & Left(cmbYmok.Text, 2) & "'"
+            SqlStr += " AND ys_mcode = '" & Strings.Left(cmbYmok.Text, 2) & "'"
         End If
         '보구분류
         If cmbYran.Text <> "" Then
-            Bogu = Left(cmbYran.Text, 1)
+            Bogu = Strings.Left(cmbYran.Text, 1)
             ' Only these leading characters add a filter. Any other value lists every category.
             If Bogu = "1" OrElse Bogu = "3" OrElse Bogu = "4" OrElse Bogu = "5" OrElse Bogu = "6" Then
-                SqlStr += " AND jk_bogu = '" & Left(cmbYran.Text, 1) & "'"
+                SqlStr += " AND jk_bogu = '" & Strings.Left(cmbYran.Text, 1) & "'"
             End If
         End If
         '명칭 Between 
@@ -72,11 +72,11 @@ Partial Public Class frm묶음등록한방
         If Code <> "" Then
             ' The combo's leading code picks the search: 03 is the prescription code, 02 is the
             ' item code, and anything else is a name-contains match.
-            If Left(cmbYmyung.Text, 2) = "03" Then      '주병명
+            If Strings.Left(cmbYmyung.Text, 2) = "03" Then      '주병명
                 '2011-09-07
                 SqlStr += " AND jk_ycode >= '" & EscapeSqlText(Code) & "'"
                 SqlStr += " ORDER BY jk_ycode"
-            ElseIf Left(cmbYmyung.Text, 2) = "02" Then     '코드
+            ElseIf Strings.Left(cmbYmyung.Text, 2) = "02" Then     '코드
                 SqlStr += " AND ys_code   >= '" & EscapeSqlText(Code) & "'"
                 SqlStr += " ORDER BY ys_code"
             Else
@@ -234,7 +234,7 @@ Partial Public Class frm묶음등록한방
             sk.Code = Replace(Trim(DtRow("sk_code") & ""), ".", "")
             If Len(sk.Code) > 3 Then
                 ' A dot is put back after the third character, so J0390 is shown as J03.90.
-                sk.Code = Left(sk.Code, 3) & "." & Mid(sk.Code, 4)
+                sk.Code = Strings.Left(sk.Code, 3) & "." & Mid(sk.Code, 4)
             End If
             '똑같은 코드는 여러번 하지 않는다.
             If Trim(ckCode) <> Trim(sk.Code) Then

@@ -4,15 +4,15 @@ Imports FarPoint.Win.Spread
 Imports FarPoint.Win
 
 Imports ktfunction
-Imports cspModCommon.modCommon
-Imports cspModComSpread.modComSpread
-Imports cspModCommon
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModComSpread.modComSpread
+Imports pelnodexModCommon
 
-Imports cspModels
+Imports pelnodexModels
 
 Partial Public Class frm묶음등록한방
     Inherits DevComponents.DotNetBar.OfficeForm
-    Implements cspModCommon.OrderLink.IOrderLink
+    Implements pelnodexModCommon.OrderLink.IOrderLink
 
     Public Sub ChimsulSet(ByVal sprObj As FpSpread, ByVal Row As Long, ByVal Col As Integer)
         Dim cb As New ComboBoxCellType
@@ -346,7 +346,7 @@ Partial Public Class frm묶음등록한방
                                 ' characters or fewer are shown without a dot.
                                 YsCode = Replace(YsCode, ".", "")
                                 If Len(YsCode) > 3 Then
-                                    YsCode = Left(YsCode, 3) & "." & Mid(YsCode, 4)
+                                    YsCode = Strings.Left(YsCode, 3) & "." & Mid(YsCode, 4)
                                 End If
 
                                 .Cells(Row, 0).Value = Trim(YsCode)

@@ -538,7 +538,7 @@ Partial Public Class frm묶음등록한방
     End Sub
 
 
-    Private Sub sprSr_CellClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprSr.CellClick
+    Private Sub sprSr_CellClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles SearchSpread.CellClick
 
         If e.Button = MouseButtons.Right Then
 
@@ -559,7 +559,7 @@ Partial Public Class frm묶음등록한방
         End If
     End Sub
 
-    Private Sub lbl_MouseEnter(sender As Object, e As EventArgs) Handles lblBu.MouseEnter
+    Private Sub lbl_MouseEnter(sender As Object, e As EventArgs) Handles BuLabel.MouseEnter
 
         ' RGB returns an OLE colour value, which is why FromOle is used to convert it.
         sender.BackColor = ColorTranslator.FromOle(RGB(255, 192, 192))

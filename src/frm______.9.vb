@@ -1,8 +1,8 @@
-Imports cspCalculateStructure.clsCalculateStructure
-Imports cspModels.FormTypes
-Imports cspModCommon
-Imports cspModCommon.OrderLink
-Imports cspModComSpread
+Imports pelnodexCalculateStructure.clsCalculateStructure
+Imports pelnodexModels.FormTypes
+Imports pelnodexModCommon
+Imports pelnodexModCommon.OrderLink
+Imports pelnodexModComSpread
 
 Imports FarPoint.Excel
 Imports FarPoint.Win.Spread.CellType
@@ -10,7 +10,7 @@ Imports FarPoint.Win.Spread
 
 Partial Public Class frm묶음등록한방
     Inherits DevComponents.DotNetBar.OfficeForm
-    Implements cspModCommon.OrderLink.IOrderLink
+    Implements pelnodexModCommon.OrderLink.IOrderLink
 
     Public Delegate Sub sprJkCodeDel(sprJkCommon As FpSpread)
 
@@ -28,7 +28,7 @@ Partial Public Class frm묶음등록한방
 
     Private Sub lblYewe1_MouseClick(sender As Object, e As MouseEventArgs) Handles BuLabel.MouseClick
         Dim clsK As New clsKicho
-        Dim uR = New cspVarSetup.clsVarSetup.userRecord
+        Dim uR = New pelnodexVarSetup.clsVarSetup.userRecord
 
         uR.ID = UserRecord.ID
         If authReadFromID(uR, "기타코드등록", True) = True Then
@@ -46,7 +46,7 @@ Partial Public Class frm묶음등록한방
 #Region "Button"
 #Region "출력"
     Private Sub cmdPrint_Click(sender As Object, e As EventArgs) Handles cmdPrint.Click
-        Dim uR As New cspVarSetup.clsVarSetup.userRecord
+        Dim uR As New pelnodexVarSetup.clsVarSetup.userRecord
         Dim f As Form
 
         uR.ID = UserRecord.ID

@@ -1,6 +1,428 @@
 Partial Class frm묶음등록한방
     Inherits DevComponents.DotNetBar.OfficeForm
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.UserResizeControl1 = New UserResizeControl.UserResizeControl()
+        Me.PanelEx1 = New DevComponents.DotNetBar.PanelEx()
+        Me.ContextMenuBar1 = New DevComponents.DotNetBar.ContextMenuBar()
+        Me.cmdSprMuContextmenu = New DevComponents.DotNetBar.ButtonItem()
+        Me.cmdSprskContextmenu = New DevComponents.DotNetBar.ButtonItem()
+        Me.상병삭제 = New DevComponents.DotNetBar.ButtonItem()
+        Me.cmdSprjkContextMenu = New DevComponents.DotNetBar.ButtonItem()
+        Me.약수가삭제 = New DevComponents.DotNetBar.ButtonItem()
+        Me.약수가모두삭제 = New DevComponents.DotNetBar.ButtonItem()
+        Me.소아약수가로이동 = New DevComponents.DotNetBar.ButtonItem()
+        Me.소아약수가로모두이동 = New DevComponents.DotNetBar.ButtonItem()
+        Me.cmdsprJk1Contextmenu = New DevComponents.DotNetBar.ButtonItem()
+        Me.소아약수가삭제 = New DevComponents.DotNetBar.ButtonItem()
+        Me.소아약수가모두삭제 = New DevComponents.DotNetBar.ButtonItem()
+        Me.cmdSprYrContextmenu = New DevComponents.DotNetBar.ButtonItem()
+        Me.소아약수가추가 = New DevComponents.DotNetBar.ButtonItem()
+        Me.cmdGroupbase = New DevComponents.DotNetBar.ButtonX()
+        Me.cmdDelete = New DevComponents.DotNetBar.ButtonX()
+        Me.cmdExit = New DevComponents.DotNetBar.ButtonX()
+        Me.cmdSave = New DevComponents.DotNetBar.ButtonX()
+        Me.cmdCancel = New DevComponents.DotNetBar.ButtonX()
+        Me.PanelEx3 = New DevComponents.DotNetBar.PanelEx()
+        Me.stab1 = New DevComponents.DotNetBar.SuperTabControl()
+        Me.SuperTabControlPanel1 = New DevComponents.DotNetBar.SuperTabControlPanel()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.Tv = New System.Windows.Forms.TreeView()
+        Me.SuperTabItem1 = New DevComponents.DotNetBar.SuperTabItem()
+        Me.SuperTabControlPanel2 = New DevComponents.DotNetBar.SuperTabControlPanel()
+        Me.YearSheet = New FarPoint.Win.Spread.FpSpread()
+        Me.sprYr_Sheet1 = New FarPoint.Win.Spread.SheetView()
+        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.ButtonX14 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX13 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX12 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX11 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX10 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX9 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX8 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX15 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX16 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX17 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX18 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX19 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX20 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX21 = New DevComponents.DotNetBar.ButtonX()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.txtYmyung = New DevComponents.DotNetBar.Controls.TextBoxX()
+        Me.cmbYmyung = New DevComponents.DotNetBar.Controls.ComboBoxEx()
+        Me.chkYwon = New DevComponents.DotNetBar.Controls.CheckBoxX()
+        Me.cmbYran = New DevComponents.DotNetBar.Controls.ComboBoxEx()
+        Me.cmbYmok = New DevComponents.DotNetBar.Controls.ComboBoxEx()
+        Me.cmbYhang = New DevComponents.DotNetBar.Controls.ComboBoxEx()
+        Me.YearTreatmentCombo = New DevComponents.DotNetBar.Controls.ComboBoxEx()
+        Me.SuperTabItem2 = New DevComponents.DotNetBar.SuperTabItem()
+        Me.SuperTabControlPanel3 = New DevComponents.DotNetBar.SuperTabControlPanel()
+        Me.SearchSpread = New FarPoint.Win.Spread.FpSpread()
+        Me.sprSr_Sheet1 = New FarPoint.Win.Spread.SheetView()
+        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.ButtonX1 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX2 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX3 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX4 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX5 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX6 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX7 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX22 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX23 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX24 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX25 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX26 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX27 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX28 = New DevComponents.DotNetBar.ButtonX()
+        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.txtSmyung = New DevComponents.DotNetBar.Controls.TextBoxX()
+        Me.cmbSmyung = New DevComponents.DotNetBar.Controls.ComboBoxEx()
+        Me.chkSeng = New DevComponents.DotNetBar.Controls.CheckBoxX()
+        Me.optSjin = New System.Windows.Forms.RadioButton()
+        Me.optSjun = New System.Windows.Forms.RadioButton()
+        Me.SuperTabItem3 = New DevComponents.DotNetBar.SuperTabItem()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.chkPrint = New DevComponents.DotNetBar.Controls.CheckBoxX()
+        Me.McCheckBox = New DevComponents.DotNetBar.Controls.CheckBoxX()
+        Me.BuComboBox = New DevComponents.DotNetBar.Controls.ComboBoxEx()
+        Me.BuLabel = New DevComponents.DotNetBar.LabelX()
+        Me.LabelX3 = New DevComponents.DotNetBar.LabelX()
+        Me.cmbJinchal = New DevComponents.DotNetBar.Controls.ComboBoxEx()
+        Me.DateInput = New DevComponents.Editors.DateTimeAdv.DateTimeInput()
+        Me.LabelX1 = New DevComponents.DotNetBar.LabelX()
+        Me.Command1 = New DevComponents.DotNetBar.Command()
+        Me.YsGroupPanel1 = New DevComponents.DotNetBar.Controls.GroupPanel()
+        Me.Jk1Spread = New FarPoint.Win.Spread.FpSpread()
+        Me.sprJk1_Sheet1 = New FarPoint.Win.Spread.SheetView()
+        Me.ExpandableSplitter5 = New DevComponents.DotNetBar.ExpandableSplitter()
+        Me.sprJk_Sheet1 = New FarPoint.Win.Spread.SheetView()
+        Me.McGroupPanel = New DevComponents.DotNetBar.Controls.GroupPanel()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.LabelX4 = New DevComponents.DotNetBar.LabelX()
+        Me.cmbSgroup = New DevComponents.DotNetBar.Controls.ComboBoxEx()
+        Me.LabelX5 = New DevComponents.DotNetBar.LabelX()
+        Me.LabelX10 = New DevComponents.DotNetBar.LabelX()
+        Me.groupTree = New System.Windows.Forms.TreeView()
+        Me.LabelX6 = New DevComponents.DotNetBar.LabelX()
+        Me.cmbMgroup = New DevComponents.DotNetBar.Controls.ComboBoxEx()
+        Me.LabelX9 = New DevComponents.DotNetBar.LabelX()
+        Me.LabelX7 = New DevComponents.DotNetBar.LabelX()
+        Me.cmbLgroup = New DevComponents.DotNetBar.Controls.ComboBoxEx()
+        Me.dtiJungji = New DevComponents.Editors.DateTimeAdv.DateTimeInput()
+        Me.ExpandableSplitter2 = New DevComponents.DotNetBar.ExpandableSplitter()
+        Me.sprMd = New FarPoint.Win.Spread.FpSpread()
+        Me.sprMd_Sheet1 = New FarPoint.Win.Spread.SheetView()
+        Me.ExpandableSplitter1 = New DevComponents.DotNetBar.ExpandableSplitter()
+        Me.MuSheet = New FarPoint.Win.Spread.FpSpread()
+        Me.sprMu_Sheet1 = New FarPoint.Win.Spread.SheetView()
+        Me.cmbMmyung = New DevComponents.DotNetBar.Controls.ComboBoxEx()
+        Me.txtMmyung = New DevComponents.DotNetBar.Controls.TextBoxX()
+        Me.cmdPrint = New DevComponents.DotNetBar.ButtonX()
+        Me.txtSubMyung = New DevComponents.DotNetBar.Controls.TextBoxX()
+        Me.btnSearchGubun = New DevComponents.DotNetBar.ButtonX()
+        Me.chkChongtoFix = New DevComponents.DotNetBar.Controls.CheckBoxX()
+        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.mcJinList = New userMcJinList()
+        Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
+        Me.SearchButton1 = New SearchButton()
+        Me.StackPanel1 = New DevExpress.Utils.Layout.StackPanel()
+        Me.txtMyung = New System.Windows.Forms.TextBox()
+        Me.LabelX8 = New DevComponents.DotNetBar.LabelX()
+        Me.cmbGrpCheck = New DevComponents.DotNetBar.Controls.ComboBoxEx()
+        Me.ExpandableSplitter3 = New DevComponents.DotNetBar.ExpandableSplitter()
+        Me.SkGroupPanel = New DevComponents.DotNetBar.Controls.GroupPanel()
+        Me.SkSpread = New FarPoint.Win.Spread.FpSpread()
+        Me.sprSK_Sheet1 = New FarPoint.Win.Spread.SheetView()
+        Me.ExpandableSplitter4 = New DevComponents.DotNetBar.ExpandableSplitter()
+        Me.YsGroupPanel = New DevComponents.DotNetBar.Controls.GroupPanel()
+        Me.JkSpread = New FarPoint.Win.Spread.FpSpread()
+        Me.txtCode = New DevComponents.DotNetBar.Controls.TextBoxX()
+        Me.PanelEx1.SuspendLayout()
+        CType(Me.ContextMenuBar1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelEx3.SuspendLayout()
+        CType(Me.stab1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.stab1.SuspendLayout()
+        Me.SuperTabControlPanel1.SuspendLayout()
+        CType(Me.sprMd, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.sprMd_Sheet1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel2.SuspendLayout()
+        CType(Me.MuSheet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.sprMu_Sheet1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl1.SuspendLayout()
+        CType(Me.StackPanel1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.StackPanel1.SuspendLayout()
+        Me.SuperTabControlPanel3.SuspendLayout()
+        CType(Me.SearchSpread, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.sprSr_Sheet1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel7.SuspendLayout()
+        Me.Panel6.SuspendLayout()
+        Me.SuperTabControlPanel2.SuspendLayout()
+        CType(Me.YearSheet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.sprYr_Sheet1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel5.SuspendLayout()
+        Me.Panel4.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        CType(Me.DateInput, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.McGroupPanel.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        CType(Me.dtiJungji, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SkGroupPanel.SuspendLayout()
+        CType(Me.SkSpread, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.sprSK_Sheet1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.YsGroupPanel.SuspendLayout()
+        CType(Me.JkSpread, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.sprJk_Sheet1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.YsGroupPanel1.SuspendLayout()
+        CType(Me.Jk1Spread, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.sprJk1_Sheet1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel9.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'UserResizeControl1
+        '
+        Me.UserResizeControl1._Combobox_DropDownWidth = False
+        Me.UserResizeControl1._MaxLength_Replace_ToByte = False
+        Me.UserResizeControl1._SelectAllOption = False
+        Me.UserResizeControl1._Spread_DropDownWidth = False
+        Me.UserResizeControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.UserResizeControl1.Enabled = False
+        Me.UserResizeControl1.Location = New System.Drawing.Point(0, 0)
+        Me.UserResizeControl1.Name = "UserResizeControl1"
+        Me.UserResizeControl1.Parent_Form = Me
+        Me.UserResizeControl1.Size = New System.Drawing.Size(1266, 908)
+        Me.UserResizeControl1.TabIndex = 0
+        Me.UserResizeControl1.TabStop = False
+        Me.UserResizeControl1.TopLevelSize = New System.Drawing.Size(1266, 908)
+        Me.UserResizeControl1.UseCtrlResize = True
+        '
+        'PanelEx1
+        '
+        Me.PanelEx1.Controls.Add(Me.ContextMenuBar1)
+        Me.PanelEx1.Controls.Add(Me.cmdPrint)
+        Me.PanelEx1.Controls.Add(Me.cmdGroupbase)
+        Me.PanelEx1.Controls.Add(Me.cmdSave)
+        Me.PanelEx1.Controls.Add(Me.cmdDelete)
+        Me.PanelEx1.Controls.Add(Me.cmdCancel)
+        Me.PanelEx1.Controls.Add(Me.cmdExit)
+        Me.PanelEx1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PanelEx1.Location = New System.Drawing.Point(0, 0)
+        Me.PanelEx1.Name = "PanelEx1"
+        Me.PanelEx1.Size = New System.Drawing.Size(1266, 40)
+        Me.PanelEx1.TabIndex = 1
+        '
+        'ContextMenuBar1
+        '
+        Me.ContextMenuBar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.cmdSprMuContextmenu, Me.cmdSprskContextmenu, Me.cmdSprjkContextMenu, Me.cmdsprJk1Contextmenu, Me.cmdSprYrContextmenu})
+        Me.ContextMenuBar1.Location = New System.Drawing.Point(90, 8)
+        Me.ContextMenuBar1.Name = "ContextMenuBar1"
+        Me.ContextMenuBar1.Size = New System.Drawing.Size(549, 27)
+        Me.ContextMenuBar1.TabIndex = 302
+        Me.ContextMenuBar1.TabStop = False
+        '
+        'cmdSprMuContextmenu
+        '
+        Me.cmdSprMuContextmenu.AutoExpandOnClick = True
+        Me.cmdSprMuContextmenu.Name = "cmdSprMuContextmenu"
+        Me.cmdSprMuContextmenu.Text = "묶음정보 메뉴"
+        '
+        'cmdSprskContextmenu
+        '
+        Me.cmdSprskContextmenu.AutoExpandOnClick = True
+        Me.cmdSprskContextmenu.Name = "cmdSprskContextmenu"
+        Me.cmdSprskContextmenu.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.상병삭제})
+        Me.cmdSprskContextmenu.Text = "상병내역 메뉴"
+        '
+        '상병삭제
+        '
+        Me.상병삭제.Name = "상병삭제"
+        Me.상병삭제.Text = "상병삭제"
+        '
+        'cmdSprjkContextMenu
+        '
+        Me.cmdSprjkContextMenu.AutoExpandOnClick = True
+        Me.cmdSprjkContextMenu.Name = "cmdSprjkContextMenu"
+        Me.cmdSprjkContextMenu.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.약수가삭제, Me.약수가모두삭제, Me.소아약수가로이동, Me.소아약수가로모두이동})
+        Me.cmdSprjkContextMenu.Text = "성인약수가 메뉴"
+        '
+        '약수가삭제
+        '
+        Me.약수가삭제.Name = "약수가삭제"
+        Me.약수가삭제.Text = "약수가 삭제"
+        '
+        '약수가모두삭제
+        '
+        Me.약수가모두삭제.Name = "약수가모두삭제"
+        Me.약수가모두삭제.Text = "약수가모두삭제"
+        '
+        '소아약수가로이동
+        '
+        Me.소아약수가로이동.Name = "소아약수가로이동"
+        Me.소아약수가로이동.Text = "소아약수가로이동"
+        '
+        '소아약수가로모두이동
+        '
+        Me.소아약수가로모두이동.Name = "소아약수가로모두이동"
+        Me.소아약수가로모두이동.Text = "소아약수가로모두이동"
+        '
+        'cmdsprJk1Contextmenu
+        '
+        Me.cmdsprJk1Contextmenu.AutoExpandOnClick = True
+        Me.cmdsprJk1Contextmenu.Name = "cmdsprJk1Contextmenu"
+        Me.cmdsprJk1Contextmenu.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.소아약수가삭제, Me.소아약수가모두삭제})
+        Me.cmdsprJk1Contextmenu.Text = "소아약수가 메뉴"
+        '
+        '소아약수가삭제
+        '
+        Me.소아약수가삭제.Name = "소아약수가삭제"
+        Me.소아약수가삭제.Text = "소아약수가삭제"
+        '
+        '소아약수가모두삭제
+        '
+        Me.소아약수가모두삭제.Name = "소아약수가모두삭제"
+        Me.소아약수가모두삭제.Text = "소아약수가모두삭제"
+        '
+        'cmdSprYrContextmenu
+        '
+        Me.cmdSprYrContextmenu.AutoExpandOnClick = True
+        Me.cmdSprYrContextmenu.Name = "cmdSprYrContextmenu"
+        Me.cmdSprYrContextmenu.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.소아약수가추가})
+        Me.cmdSprYrContextmenu.Text = "약수가정보 메뉴"
+        '
+        '소아약수가추가
+        '
+        Me.소아약수가추가.Name = "소아약수가추가"
+        Me.소아약수가추가.Text = "소아약수가추가"
+        '
+        'cmdPrint
+        '
+        Me.cmdPrint.Location = New System.Drawing.Point(5, 5)
+        Me.cmdPrint.Name = "cmdPrint"
+        Me.cmdPrint.Size = New System.Drawing.Size(75, 30)
+        Me.cmdPrint.TabIndex = 2
+        Me.cmdPrint.Text = "출력"
+        '
+        'cmdGroupbase
+        '
+        Me.cmdGroupbase.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.cmdGroupbase.Location = New System.Drawing.Point(862, 5)
+        Me.cmdGroupbase.Name = "cmdGroupbase"
+        Me.cmdGroupbase.Size = New System.Drawing.Size(86, 30)
+        Me.cmdGroupbase.TabIndex = 3
+        Me.cmdGroupbase.Text = "기초등록&B"
+        '
+        'cmdSave
+        '
+        Me.cmdSave.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.cmdSave.Location = New System.Drawing.Point(950, 5)
+        Me.cmdSave.Name = "cmdSave"
+        Me.cmdSave.Size = New System.Drawing.Size(75, 30)
+        Me.cmdSave.TabIndex = 4
+        Me.cmdSave.Text = "저장&S"
+        '
+        'cmdDelete
+        '
+        Me.cmdDelete.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.cmdDelete.Location = New System.Drawing.Point(1027, 5)
+        Me.cmdDelete.Name = "cmdDelete"
+        Me.cmdDelete.Size = New System.Drawing.Size(75, 30)
+        Me.cmdDelete.TabIndex = 5
+        Me.cmdDelete.Text = "삭제&D"
+        '
+        'cmdCancel
+        '
+        Me.cmdCancel.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.cmdCancel.Location = New System.Drawing.Point(1104, 5)
+        Me.cmdCancel.Name = "cmdCancel"
+        Me.cmdCancel.Size = New System.Drawing.Size(75, 30)
+        Me.cmdCancel.TabIndex = 6
+        Me.cmdCancel.Text = "취소&C"
+        '
+        'cmdExit
+        '
+        Me.cmdExit.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.cmdExit.Location = New System.Drawing.Point(1181, 5)
+        Me.cmdExit.Name = "cmdExit"
+        Me.cmdExit.Size = New System.Drawing.Size(75, 30)
+        Me.cmdExit.TabIndex = 7
+        Me.cmdExit.Text = "종료&X"
+        '
+        'PanelEx3
+        '
+        Me.PanelEx3.Controls.Add(Me.stab1)
+        Me.PanelEx3.Controls.Add(Me.Panel1)
+        Me.PanelEx3.Dock = System.Windows.Forms.DockStyle.Left
+        Me.PanelEx3.Location = New System.Drawing.Point(0, 40)
+        Me.PanelEx3.Name = "PanelEx3"
+        Me.PanelEx3.Size = New System.Drawing.Size(478, 868)
+        Me.PanelEx3.TabIndex = 310
+        '
+        'stab1
+        '
+        Me.stab1.Controls.Add(Me.SuperTabControlPanel1)
+        Me.stab1.Controls.Add(Me.SuperTabControlPanel2)
+        Me.stab1.Controls.Add(Me.SuperTabControlPanel3)
+        Me.stab1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.stab1.Location = New System.Drawing.Point(0, 66)
+        Me.stab1.Name = "stab1"
+        Me.stab1.SelectedTabIndex = 0
+        Me.stab1.Size = New System.Drawing.Size(478, 802)
+        Me.stab1.TabIndex = 1
+        Me.stab1.Tabs.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.SuperTabItem1, Me.SuperTabItem2, Me.SuperTabItem3})
+        '
+        'SuperTabControlPanel1
+        '
+        Me.SuperTabControlPanel1.Controls.Add(Me.sprMd)
+        Me.SuperTabControlPanel1.Controls.Add(Me.ExpandableSplitter1)
+        Me.SuperTabControlPanel1.Controls.Add(Me.Panel2)
+        Me.SuperTabControlPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SuperTabControlPanel1.Location = New System.Drawing.Point(0, 27)
+        Me.SuperTabControlPanel1.Name = "SuperTabControlPanel1"
+        Me.SuperTabControlPanel1.Size = New System.Drawing.Size(478, 775)
+        Me.SuperTabControlPanel1.TabIndex = 1
+        Me.SuperTabControlPanel1.TabItem = Me.SuperTabItem1
+        '
+        'sprMd
+        '
+        Me.sprMd.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.sprMd.Location = New System.Drawing.Point(0, 315)
+        Me.sprMd.Name = "sprMd"
+        Me.sprMd.Sheets.AddRange(New FarPoint.Win.Spread.SheetView() {Me.sprMd_Sheet1})
+        Me.sprMd.Size = New System.Drawing.Size(478, 460)
+        Me.sprMd.TabIndex = 3
+        '
+        'sprMd_Sheet1
+        '
+        Me.sprMd_Sheet1.Reset()
+        Me.sprMd_Sheet1.SheetName = "Sheet1"
+        Me.sprMd_Sheet1.ColumnCount = 15
+        Me.sprMd_Sheet1.RowCount = 500
+        Me.sprMd_Sheet1.Columns.Get(0).Label = "코드"
+        Me.sprMd_Sheet1.Columns.Get(1).Label = "전산코드"
+        Me.sprMd_Sheet1.Columns.Get(2).Label = "명칭"
+        Me.sprMd_Sheet1.Columns.Get(3).Label = "항"
+        Me.sprMd_Sheet1.Columns.Get(4).Label = "목"
+        Me.sprMd_Sheet1.Columns.Get(5).Label = "단가"
+        Me.sprMd_Sheet1.Columns.Get(6).Label = "퇴장"
+        Me.sprMd_Sheet1.Columns.Get(7).Label = "예"
+        Me.sprMd_Sheet1.Columns.Get(8).Label = "가"
+        Me.sprMd_Sheet1.Columns.Get(9).Label = "적용일"
+        Me.sprMd_Sheet1.Columns.Get(10).Label = "중지일"
+        Me.sprMd_Sheet1.Columns.Get(11).Label = "수"
+        Me.sprMd_Sheet1.Columns.Get(12).Label = "원"
+        Me.sprMd_Sheet1.Columns.Get(13).Label = "UserName"
+        Me.sprMd_Sheet1.Columns.Get(14).Label = "Gu"
+        Me.sprMd_Sheet1.Columns.Get(2).Width = 200.0!
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+        InitializeComponentPart5()
+        InitializeComponentPart6()
+        InitializeComponentPart7()
+    End Sub
+
     '참고: 다음 프로시저는 Windows Form 디자이너에 필요합니다.
     '수정하려면 Windows Form 디자이너를 사용하십시오.  
     '코드 편집기를 사용하여 수정하지 마십시오.

@@ -1,5 +1,5 @@
-Imports cspCalculateStructure.Models
-Imports cspControls.extensions
+Imports pelnodexCalculateStructure.Models
+Imports pelnodexControls.extensions
 Imports DevComponents.DotNetBar
 Imports AutoItX3Lib
 Imports ConvenientLib
@@ -15,7 +15,7 @@ Imports DevExpress.Utils.Layout
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class frm묶음등록한방
     Inherits DevComponents.DotNetBar.OfficeForm
-    Implements cspModCommon.OrderLink.IOrderLink
+    Implements pelnodexModCommon.OrderLink.IOrderLink
 
     'Form은 Dispose를 재정의하여 구성 요소 목록을 정리합니다.
     <System.Diagnostics.DebuggerNonUserCode()>
@@ -73,7 +73,7 @@ Partial Public Class frm묶음등록한방
     ''' Declared Friend rather than Private, so any code in the same assembly can read or replace it
     ''' directly. Until assigned, it holds the default value of its type.
     ''' </summary>
-    Friend UserRecord As cspVarSetup.clsVarSetup.userRecord
+    Friend UserRecord As pelnodexVarSetup.clsVarSetup.userRecord
     ''' <summary>
     ''' Friend like UserRecord, and it starts at 0 until assigned.
     ''' </summary>

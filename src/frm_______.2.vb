@@ -1,9 +1,9 @@
-Imports cspModCommon.modCommon
-Imports cspModComSpread.modComSpread
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModComSpread.modComSpread
 Imports FarPoint.Win
 Imports briroLix.Module1
-Imports cspModels
-Imports cspJego
+Imports pelnodexModels
+Imports pelnodexJego
 
 Partial Public Class frm약수가업데이트
     Inherits DevExpress.XtraEditors.XtraForm
@@ -66,12 +66,6 @@ Partial Public Class frm약수가업데이트
             dTable = Nothing
             Exit Function
         End If
-    End Function
-    Private Shared Function SqlText(value As String) As String
-        ' Nothing becomes an empty literal. Other text is escaped so it can sit inside single
-        ' quotes.
-        If value Is Nothing Then Return ""
-        Return MySql.Data.MySqlClient.MySqlHelper.EscapeString(value)
     End Function
     ''' <summary>
     ''' convGubun 1 accepts only a new price below the current one, 2 only one above it, and any

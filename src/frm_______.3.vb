@@ -339,13 +339,5 @@ NextItem:
         Return True        
     End Function
 
-    ''' <summary>
-    ''' Nothing becomes an empty string. Other values are escaped for use inside single-quoted MySQL
-    ''' literals.
-    ''' </summary>
-    Private Function SqlText(ByVal value As String) As String
-        If value Is Nothing Then Return ""
-        Return MySql.Data.MySqlClient.MySqlHelper.EscapeString(value)
-    End Function
     
 End Class

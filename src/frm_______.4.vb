@@ -17,7 +17,7 @@ Partial Public Class frm약수가업데이트
         hjkReadFromDr.yCode = Trim(dR.Item("jk_ycode") & "")
         ' A leading "000" is stripped by taking the next five characters. For example, "00012345"
         ' becomes "12345", and anything after the eighth character is dropped.
-        If Left(hjkReadFromDr.yCode, 3) = "000" Then hjkReadFromDr.yCode = Mid(hjkReadFromDr.yCode, 4, 5)
+        If Strings.Left(hjkReadFromDr.yCode, 3) = "000" Then hjkReadFromDr.yCode = Mid(hjkReadFromDr.yCode, 4, 5)
 
         hjkReadFromDr.korMyung = Trim(dR.Item("jk_kormyung") & "")
         hjkReadFromDr.korMyung = GetStr(hjkReadFromDr.korMyung, 0)

@@ -1,18 +1,18 @@
-Imports cspModCommon.modCommon
-Imports cspModels.modelYakstore
-Imports cspModels.modelHystory
-Imports cspModels.modelHanjul
-Imports cspModels.IModel.iModel
-Imports cspModels
-Imports cspModels.TModel
-Imports cspModels.modelYangupdabs
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModels.modelYakstore
+Imports pelnodexModels.modelHystory
+Imports pelnodexModels.modelHanjul
+Imports pelnodexModels.IModel.iModel
+Imports pelnodexModels
+Imports pelnodexModels.TModel
+Imports pelnodexModels.modelYangupdabs
 Imports System.Runtime.InteropServices
-Imports cspControls.ControlEx
+Imports pelnodexControls.ControlEx
 Imports DevExpress.XtraEditors
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 Imports DevExpress.XtraEditors.Repository
-Imports cspCalculateStructure.modeling.대가.입력_수정
+Imports pelnodexCalculateStructure.modeling.대가.입력_수정
 
 
 Partial Public Class frm약수가업데이트

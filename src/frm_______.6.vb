@@ -36,7 +36,8 @@ Partial Public Class frm약수가출력한방
     Friend WithEvents bar As DevExpress.XtraEditors.ProgressBarControl
 
     Dim SearchCancel As Boolean = False
-    Dim cUsrR As pelnodexVarSetup.clsVarSetup.userRecord = Nothing
+    Friend cUsrR As pelnodexVarSetup.clsVarSetup.userRecord = Nothing
+    Friend LogAuto As Integer
 
     Public Sub New()
         InitializeComponent()
@@ -246,11 +247,11 @@ Partial Public Class frm약수가출력한방
                 ' Start captures the first row's prefix. Because the query sorts ascending, both
                 ' combos default to the lowest code.
                 If Start = "" Then
-                    Start = Left(myDr("kt_code"), 2)
+                    Start = Strings.Left(myDr("kt_code"), 2)
                 End If
-                Last = Left(myDr("kt_code"), 2) + "  " + Trim(myDr("kt_myung"))
-                cmbStart.AddItem(Left(myDr("kt_code"), 2), Last)
-                cmbEnd.AddItem(Left(myDr("kt_code"), 2), Last)
+                Last = Strings.Left(myDr("kt_code"), 2) + "  " + Trim(myDr("kt_myung"))
+                cmbStart.AddItem(Strings.Left(myDr("kt_code"), 2), Last)
+                cmbEnd.AddItem(Strings.Left(myDr("kt_code"), 2), Last)
             Next
             myDt = Nothing
 
@@ -306,12 +307,12 @@ Partial Public Class frm약수가출력한방
         ElseIf Gubun = "항코드기준" Then
             ' The combo keys are 2 characters for item codes and 1 character for drug price types.
             ' Left trims the key to that length.
-            StartCode = Left(cmbStart.GetValue(), 2)
-            EndCode = Left(cmbEnd.GetValue(), 2)
+            StartCode = Strings.Left(cmbStart.GetValue(), 2)
+            EndCode = Strings.Left(cmbEnd.GetValue(), 2)
 
         ElseIf Gubun = "약가구분기준" Then
-            StartCode = Left(cmbStart.GetValue(), 1)
-            EndCode = Left(cmbEnd.GetValue(), 1)
+            StartCode = Strings.Left(cmbStart.GetValue(), 1)
+            EndCode = Strings.Left(cmbEnd.GetValue(), 1)
 
         ElseIf Gubun = "병원기본데이터" Then
             ' HanLocalYn chooses which of the two fixed code ranges counts as hospital base data.

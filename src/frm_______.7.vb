@@ -132,7 +132,7 @@ Partial Public Class frm약수가출력한방
     ''' Builds the code list for the chosen range, then reads each code's current price and
     ''' surcharges into the grid with group headings.
     ''' </summary>
-    Private Sub CmdOk_Click() Handles cmdOk.Click
+    Private Sub CmdOk_Click()
         Dim myYmd As String
         Dim StartCode As String = ""
         Dim EndCode As String = ""
@@ -168,8 +168,8 @@ Partial Public Class frm약수가출력한방
         GubunCodeQuery(Gubun, StartCode, EndCode)
 
         ' Both combos carry a two-character code prefix. "00" means no filter at 350 and 356.
-        Yakgu = Left(cmbYak.GetValue, 2)
-        Yakgucode = Left(cmbGubun.GetValue, 2)
+        Yakgu = Strings.Left(cmbYak.GetValue, 2)
+        Yakgucode = Strings.Left(cmbGubun.GetValue, 2)
 
         ' "1" keeps codes with no stop date or a stop date after myYmd. "2" keeps codes with a
         ' non-empty stop date on or before myYmd.
@@ -438,8 +438,8 @@ Partial Public Class frm약수가출력한방
                             .Cells(idx, 3).Value = YsRdb.Sutakgu
                             ' The grid shows hmCode split into its first two and last two
                             ' characters, for example "0312" gives "03" and "12".
-                            .Cells(idx, 4).Value = Left(YsRdb.hmCode, 2)
-                            .Cells(idx, 5).Value = Right(YsRdb.hmCode, 2)
+                            .Cells(idx, 4).Value = Strings.Left(YsRdb.hmCode, 2)
+                            .Cells(idx, 5).Value = Strings.Right(YsRdb.hmCode, 2)
                             .Cells(idx, 6).Value = YsRdb.Yakgu
                             .Cells(idx, 7).Value = JkRdb2.Ymd
 

@@ -1,9 +1,9 @@
 Imports System.Data.Odbc
 Imports MySql.Data.MySqlClient
-Imports cspModCommon.modCommon
-Imports cspModels
-Imports cspModels.modStructure
-Imports cspVarSetup
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModels
+Imports pelnodexModels.modStructure
+Imports pelnodexVarSetup
 Imports DevExpress.XtraEditors
 Imports GrapeCity.Spreadsheet
 
@@ -106,7 +106,7 @@ Partial Public Class frm약수가업데이트
             Exit Sub
         End If
 
-        If OptDB(0).Checked = True Then
+        If OptServer(0).Checked = True Then
             If ServerConnect(SvCon, "3306", "") <> "Y" Then Exit Sub
             tServer = 1
         Else

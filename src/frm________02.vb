@@ -64,7 +64,7 @@ Partial Public Class frm약수가업데이트
                 If yakgaReadFromCode(wYak, nJK.yCode, nJK.Ymd, Eym, True) = True Then
                     ysUpdateInsert(tYS, wYak)
 
-                    If Left(nJK.Ymd, 6) < Trim(Sym) Then
+                    If Strings.Left(nJK.Ymd, 6) < Trim(Sym) Then
                         GoTo 처리완료
                     End If
 
@@ -190,7 +190,7 @@ Partial Public Class frm약수가업데이트
                     End If
 
                     If CDbl(nJK.ilDanga) < CDbl(nJK.BoDanga) Then
-                        nJK.ilDanga = nJK.BoDanga * (Left(WSREC.IlbanPer, 3) / 100)
+                        nJK.ilDanga = nJK.BoDanga * (Strings.Left(WSREC.IlbanPer, 3) / 100)
                     End If
 
                     nJK.jbDanga = wYak.jbDanga
@@ -275,7 +275,7 @@ Partial Public Class frm약수가업데이트
     Private Sub ysUpdateInsert(ysR As YsRecord, yaR As YakgaRecord)
 
         If Trim(yaR.Bohun) = "1" Then '불혼수가면
-            ysR.Etc3 = Left(ysR.Etc3, 2) & yaR.Bohun & Mid(ysR.Etc3, 4)
+            ysR.Etc3 = Strings.Left(ysR.Etc3, 2) & yaR.Bohun & Mid(ysR.Etc3, 4)
         End If
 
         Dim ysM As New YsRepository(CurrentUser.ID, "C")
@@ -336,7 +336,7 @@ Partial Public Class frm약수가업데이트
         sheetObj.Cells(wRow, 20).Value = ysR.Sungbun
         sheetObj.Cells(wRow, 21).Value = ysR.Yakgu
 
-        sheetObj.Cells(wRow, 22).Value = Left(ysR.hmCode, 2)
+        sheetObj.Cells(wRow, 22).Value = Strings.Left(ysR.hmCode, 2)
         sheetObj.Cells(wRow, 23).Value = Mid(ysR.hmCode, 3, 2)
 
         If tInserted Then
@@ -386,9 +386,6 @@ Partial Public Class frm약수가업데이트
         End Try
     End Sub
 
-    Private Function SqlText(value As String) As String
-        Return MySqlHelper.EscapeString(If(value, ""))
-    End Function
 
     Private Sub ServerSend(svCon As OdbcConnection, Sym As String, Eym As String, convGubun As Integer, ysAdd As Boolean, tServer As String)
         Dim wSql As String

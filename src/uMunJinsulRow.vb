@@ -10,26 +10,6 @@ Imports MySql.Data.MySqlClient
 Partial Public Class frm병실등록
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Structure bsRecord
-        Dim Dong As String
-        Dim Sil As String
-        Dim Bed As Integer
-        Dim Symd As String
-        Dim Eymd As String
-        Dim Sex As String
-        Dim Chamgo As String
-        Dim Username As String
-        Dim Gubun As String
-        Dim Yewe As String
-        Dim ysCode As String
-
-        Dim Type As String
-        Dim Etc1 As String
-        Dim Etc2 As String
-
-        Dim Etc3 As String
-    End Structure
-
     ''' <summary>
     ''' Loads the active history row into the edit controls; each blank required field stops the
     ''' load with the controls left as Init(True) set them.
@@ -67,13 +47,13 @@ Partial Public Class frm병실등록
             '종료일자
             cBed.Eymd = Replace(CStr(.Cells(.ActiveRowIndex, ColumnIndexOf("종료일자")).Value), "-", "")
             '성별
-            cBed.Sex = Left(CStr(.Cells(.ActiveRowIndex, ColumnIndexOf("성별")).Value), 1)
+            cBed.Sex = Strings.Left(CStr(.Cells(.ActiveRowIndex, ColumnIndexOf("성별")).Value), 1)
             If 1 <= Val(cBed.Sex) > 2 Then
                 cBed.Sex = 0
             End If
 
             '병실구분
-            cBed.Gubun = UCase(Trim(Left(CStr(.Cells(.ActiveRowIndex, ColumnIndexOf("병실구분")).Value), 2)))
+            cBed.Gubun = UCase(Trim(Strings.Left(CStr(.Cells(.ActiveRowIndex, ColumnIndexOf("병실구분")).Value), 2)))
             ' Only 1 to 14, S and E are kept; anything else falls back to "0", e.g. "3 " trimmed
             ' to "3" is kept.
             Select Case UCase(cBed.Gubun)
@@ -100,7 +80,7 @@ Partial Public Class frm병실등록
 
             cBed.Etc3 = If(CBool(.Cells(.ActiveRowIndex, ColumnIndexOf("적용유예")).Value), "1", "0")
 
-            cBed.Yewe = Left(CStr(.Cells(.ActiveRowIndex, ColumnIndexOf("예외구분")).Value), 1)
+            cBed.Yewe = Strings.Left(CStr(.Cells(.ActiveRowIndex, ColumnIndexOf("예외구분")).Value), 1)
             If 1 <= Val(cBed.Yewe) > 5 Then
                 cBed.Yewe = 0
             End If
@@ -250,7 +230,7 @@ Partial Public Class frm병실등록
 
     Private Sub cmbYewe_SelectedValueChanged(sender As Object, e As EventArgs) Handles cmbYewe.SelectedValueChanged
         ' Only the first character is compared, matching the "2" rule used when a row is loaded.
-        Dim nSelect = Trim(Left(cmbYewe.GetValue(), 1))
+        Dim nSelect = Trim(Strings.Left(cmbYewe.GetValue(), 1))
         If nSelect = "2" Then
             chkCountInclude.Visible = True
         Else

@@ -1,9 +1,9 @@
 Imports briroLix.FoodStaffRepository
 Imports DevExpressLib.ComboBoxEditL.Extensions
-Imports cspModCommon.FoodStaffModel
-Imports cspModComSpread
-Imports cspModCommon
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.FoodStaffModel
+Imports pelnodexModComSpread
+Imports pelnodexModCommon
+Imports pelnodexModCommon.modCommon
 Imports FarPoint.Win.Spread
 
 Public Class user직영

@@ -1,6 +1,6 @@
-Imports cspModCommon
-Imports cspModCommon.modCommon
-Imports cspModComSpread.modComSpread
+Imports pelnodexModCommon
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModComSpread.modComSpread
 
 Public Class user조리사
     Implements IFoodStaff

@@ -1,8 +1,8 @@
-Imports cspCalculateStructure
-Imports cspModCommon
-Imports cspModComSpread
-Imports cspRefInterface
-Imports cspVarSetup
+Imports pelnodexCalculateStructure
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
+Imports pelnodexRefInterface
+Imports pelnodexVarSetup
 Imports FarPoint.Win.Spread
 
 Public Class user영양사

@@ -1,8 +1,8 @@
 Imports System.Windows.Forms
-Imports cspModCommon
-Imports cspModCommon.modCommon
-Imports cspModels
-Imports cspModComSpread
+Imports pelnodexModCommon
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModels
+Imports pelnodexModComSpread
 Imports DevExpressLib.ComboBoxEditL.Extensions
 
 Public Class user방사선실

@@ -197,7 +197,7 @@ Public Class user중환자실
             End If
             ' Each combo item's text begins with its code. The blank item, or any other first
             ' character, is saved as "".
-            data.etc1 = Left(cmbICUDoctor.Text, 1)
+            data.etc1 = Strings.Left(cmbICUDoctor.Text, 1)
             Select Case UCase(data.etc1)
                 Case "1", "2", "3", "4"
                     '계속 처리

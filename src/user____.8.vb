@@ -223,7 +223,7 @@ Public Class user간호등급
                 ' Only the first character of the combo text is stored, so each item must start
                 ' with its one-digit code, e.g. "3 15%이상~20%미만" gives "3". Empty text or any code
                 ' outside 1 to 5 is saved as "0".
-                foodStaff.etc2 = Left(cmbNightOnlyNurse.Text, 1)
+                foodStaff.etc2 = Strings.Left(cmbNightOnlyNurse.Text, 1)
                 If Val(foodStaff.etc2) < 1 Or Val(foodStaff.etc2) > 5 Then
                     foodStaff.etc2 = "0"
                 End If
@@ -318,7 +318,7 @@ Public Class user간호등급
                 End If
 
                 If UCase(WKSREC(foodStaff.saup).kSetup10) = "M" And foodStaff.ymd >= "20191001" Then
-                    foodStaff.etc2 = Left(cmbNightOnlyNurse.Text, 1)
+                    foodStaff.etc2 = Strings.Left(cmbNightOnlyNurse.Text, 1)
                     If Val(foodStaff.etc2) < 1 Or Val(foodStaff.etc2) > 5 Then
                         foodStaff.etc2 = "0"
                     End If

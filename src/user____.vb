@@ -2,8 +2,8 @@ Imports DevExpress.Utils
 Imports DevExpress.XtraEditors
 Imports FarPoint.Win.Spread
 Imports System.ComponentModel
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 Imports DevExpressLib.ComboBoxEditL.Extensions
 
 Public Class user병원정보

@@ -1,0 +1,1 @@
+CREATE TABLE IF NOT EXISTS bsbase (bsb_index CHAR(1) NOT NULL DEFAULT '', bsb_station VARCHAR(10) NOT NULL DEFAULT '', bsb_stationname VARCHAR(100) NOT NULL DEFAULT '', PRIMARY KEY (bsb_index, bsb_station));

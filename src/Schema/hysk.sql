@@ -1,0 +1,1 @@
+CREATE TABLE IF NOT EXISTS hysk (hy_code VARCHAR(20) NOT NULL DEFAULT '', hy_index CHAR(1) NOT NULL DEFAULT '', hy_seq INT NOT NULL DEFAULT 0, hy_skcode VARCHAR(10) NOT NULL DEFAULT '', PRIMARY KEY (hy_code, hy_index, hy_seq));

@@ -1,0 +1,1 @@
+CREATE TABLE IF NOT EXISTS hyslog (log_auto INT NOT NULL AUTO_INCREMENT, log_gubun CHAR(1) NOT NULL DEFAULT '', log_user VARCHAR(30) NOT NULL DEFAULT '', log_date CHAR(14) NOT NULL DEFAULT '', ys_code VARCHAR(10) NOT NULL DEFAULT '', log_data TEXT, PRIMARY KEY (log_auto), KEY (ys_code));

@@ -1,0 +1,1 @@
+CREATE TABLE IF NOT EXISTS jumdanga (jd_saup VARCHAR(2) NOT NULL DEFAULT '', jd_hanbang CHAR(1) NOT NULL DEFAULT '0', jd_kind VARCHAR(2) NOT NULL DEFAULT '', jd_ymd VARCHAR(8) NOT NULL DEFAULT '', jd_danga DOUBLE NOT NULL DEFAULT 0, PRIMARY KEY (jd_saup, jd_hanbang, jd_kind, jd_ymd));

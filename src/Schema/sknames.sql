@@ -1,0 +1,1 @@
+CREATE TABLE IF NOT EXISTS sknames (skn_code VARCHAR(10) NOT NULL, skn_ymd CHAR(8) NOT NULL DEFAULT '', skn_ilyun INT NOT NULL DEFAULT 0, skn_kormyung VARCHAR(200) NOT NULL DEFAULT '', skn_engmyung VARCHAR(300) NOT NULL DEFAULT '', PRIMARY KEY (skn_code, skn_ymd, skn_ilyun));

@@ -1,0 +1,1 @@
+CREATE TABLE IF NOT EXISTS usrauth (ua_id VARCHAR(20) NOT NULL, ua_prog VARCHAR(50) NOT NULL, ua_auth VARCHAR(10) NOT NULL DEFAULT '', PRIMARY KEY (ua_id, ua_prog));

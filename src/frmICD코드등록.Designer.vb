@@ -1,0 +1,11 @@
+Partial Class frmICD코드등록
+    Inherits frmCodeBase
+
+    Friend WithEvents txtCode As New TextBox With {.Name = "txtCode", .Width = 90}
+    Friend WithEvents txtMyung As New TextBox With {.Name = "txtMyung", .Width = 360}
+
+    Private Sub InitializeComponent()
+        Name = "frmICD코드등록"
+        Text = "ICD코드등록"
+    End Sub
+End Class

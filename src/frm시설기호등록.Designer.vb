@@ -1,0 +1,11 @@
+Partial Class frm시설기호등록
+    Inherits frmCodeBase
+
+    Friend WithEvents txtCode As New TextBox With {.Name = "txtCode", .Width = 90}
+    Friend WithEvents txtMyung As New TextBox With {.Name = "txtMyung", .Width = 360}
+
+    Private Sub InitializeComponent()
+        Name = "frm시설기호등록"
+        Text = "시설기호등록"
+    End Sub
+End Class

@@ -1,0 +1,33 @@
+Imports MySql.Data.MySqlClient
+Imports pelnodexVarSetup.clsVarSetup
+
+''' <summary>
+''' The host's start: reads briroLix.ini, opens modCommon.myCon, loads WSREC/WKSREC from the setup table and the user
+''' named by /user:ID on the command line or by [User] ID in the ini.
+''' </summary>
+Public Module modStart
+    Public LoginUser As userRecord
+
+    Public Function StartUp(args As IEnumerable(Of String)) As Boolean
+        Dim db = SetupValue("Database", "Name", "cs2002")
+        myCon = New MySqlConnection($"Server={SetupValue("Database", "Host", "127.0.0.1")};Port={SetupValue("Database", "Port", "3306")};" &
+                                    $"Uid={SetupValue("Database", "User", "briro")};Pwd={SetupValue("Database", "Password", "")};" &
+                                    "CharSet=utf8mb4;Allow User Variables=true;Convert Zero Datetime=true")
+        myCon.Open()
+        For Each t In {"usr", "usrauth", "setup"}
+            TableCreate(myCon, "", db, t)
+        Next
+        TableCreate(myCon, "", SetupValue("Database", "Log", "cs2002log"), "loginlog")
+        SetupLoad(myCon, db)
+
+        Dim id = args.Where(Function(a) a.StartsWith("/user:", StringComparison.OrdinalIgnoreCase)).Select(Function(a) a.Substring(6)).FirstOrDefault()
+        If id Is Nothing Then id = SetupValue("User", "ID", "")
+        If DpQueryFirst(Of Long)(myCon, "SELECT COUNT(*) FROM usr WHERE us_id = @id", New With {id}, db) = 0 Then
+            Msg($"[{id}] 등록되지 않은 사용자입니다.")
+            Return False
+        End If
+        LoginUser = New userRecord With {.ID = id, .aDelete = If(DpQueryFirst(Of String)(myCon, "SELECT us_admin FROM usr WHERE us_id = @id", New With {id}, db) = "Y", "1", "")}
+        USERNAME = userNameSeek(id)
+        Return True
+    End Function
+End Module

@@ -1,0 +1,65 @@
+' Stand-in for DevComponents.Editors (DateTimeInput and its settings) and DevComponents.AdvTree.Node.
+Imports System.ComponentModel
+Imports DevComponents.DotNetBar
+
+Namespace DevComponents.Editors
+    Public Enum eHorizontalAlignment
+        Left
+        Center
+    End Enum
+
+    Public Class InputButtonSettings
+        Public Property Shortcut As eShortcut
+        Public Property Symbol As String = ""
+        Public Property Visible As Boolean
+    End Class
+End Namespace
+
+Namespace DevComponents.Editors.DateTimeAdv
+    Public Class MonthCalendarItem
+        Public ReadOnly Property BackgroundStyle As New ElementStyle
+        Public ReadOnly Property CommandsBackgroundStyle As New ElementStyle
+        Public ReadOnly Property NavigationBackgroundStyle As New ElementStyle
+        Public Property CalendarDimensions As Size = New Size(1, 1)
+        Public Property ClearButtonVisible As Boolean
+        Public Property TodayButtonVisible As Boolean
+        Public Property DisplayMonth As Date
+    End Class
+
+    ' A date box (yyyy-MM-dd) with a drop-down calendar.
+    Public Class DateTimeInput
+        Inherits DateTimePicker
+        Implements ISupportInitialize
+        Public ReadOnly Property BackgroundStyle As New ElementStyle
+        Public ReadOnly Property ButtonDropDown As New InputButtonSettings
+        Public ReadOnly Property MonthCalendar As New MonthCalendarItem
+        Public Property AutoAdvance As Boolean
+        Public Property AutoOverwrite As Boolean
+        Public Property InputHorizontalAlignment As eHorizontalAlignment
+        Public Property IsPopupCalendarOpen As Boolean
+        Public Property Style As eDotNetBarStyle
+
+        Public Sub New()
+            Format = DateTimePickerFormat.Custom
+            CustomFormat = "yyyy-MM-dd"
+        End Sub
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+End Namespace
+
+Namespace DevComponents.AdvTree
+    Public Class Node
+        Inherits TreeNode
+        Public Property Expanded As Boolean
+            Get
+                Return IsExpanded
+            End Get
+            Set(value As Boolean)
+                If value Then Expand() Else Collapse()
+            End Set
+        End Property
+    End Class
+End Namespace

@@ -1,0 +1,7 @@
+Imports Xunit
+Public Class SmokeTests
+    <Fact>
+    Public Sub Runs()
+        Assert.True(True)
+    End Sub
+End Class
