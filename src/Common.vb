@@ -24,6 +24,7 @@ Public Enum GuYuhyung
     보험
     자보
     산재
+    의료보호
 End Enum
 
 ''' <summary>
@@ -33,7 +34,11 @@ Public Enum UpdateState
     NoChanged
     Create
     Update
+    Empty
 End Enum
+
+''' <summary>A text conversion handed to a caller.</summary>
+Public Delegate Function TextFunc(Of T, TResult)(Txt As T) As TResult
 
 Public Enum EDICombo
     구분

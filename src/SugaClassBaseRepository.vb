@@ -50,4 +50,23 @@ Public Class SugaClassBaseRepository
 
     End Function
 
+    Public Shared Function Find(gubun As String, lclass As String) As List(Of pelnodexModels.Cs2002.SugaClassBases)
+        Return DpQuery(Of pelnodexModels.Cs2002.SugaClassBases)(myCon,
+            "SELECT * FROM sugaclassbases WHERE scb_gubun = @gubun AND scb_lclass = @lclass ORDER BY scb_sclass", New With {gubun, lclass}, WSREC.DBDir)
+    End Function
+
+    Public Shared Function FindBySClass(sClass As String) As pelnodexModels.Cs2002.SugaClassBases
+        Return DpQueryFirst(Of pelnodexModels.Cs2002.SugaClassBases)(myCon,
+            "SELECT * FROM sugaclassbases WHERE scb_gubun = '2' AND scb_sclass = @sClass", New With {sClass}, WSREC.DBDir)
+    End Function
+
+    Public Shared Sub Save(m As pelnodexModels.Cs2002.SugaClassBases)
+        DpExecute(myCon, "REPLACE INTO sugaclassbases (scb_gubun, scb_lclass, scb_lclassname, scb_mclass, scb_mclassname, scb_sclass, scb_sclassname) " &
+            "VALUES (@Gubun, @LClass, @LClassName, IFNULL(@MClass, ''), IFNULL(@MClassName, ''), @SClass, @SClassName)", m, WSREC.DBDir)
+    End Sub
+
+    Public Shared Sub Delete(sClass As String)
+        DpExecute(myCon, "DELETE FROM sugaclassbases WHERE scb_gubun = '2' AND scb_sclass = @sClass", New With {sClass}, WSREC.DBDir)
+    End Sub
+
 End Class

@@ -7,6 +7,7 @@ Partial Public Class frmTongwon
     Inherits DevExpress.XtraEditors.XtraForm
 
     Friend WithEvents TxtTrChart As DevExpress.XtraEditors.TextEdit
+    Dim MsgChk As Boolean
 
     Private Sub frmChungTong_Load(sender As Object, e As EventArgs)
         TableCreate(myCon, "", WSREC.DBDir, "tr")

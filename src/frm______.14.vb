@@ -218,7 +218,7 @@ Partial Public Class frm분류코드등록
         Dim sheet As FarPoint.Win.Spread.SheetView = BranchSpread.ActiveSheet
         With sheet
             Dim idx As Integer = -1
-            Dim r = SugaClassBasesRepository.Find("2", "00")
+            Dim r = SugaClassBaseRepository.Find("2", "00")
 
             If r.Count <= 0 Then
                 Return False

@@ -165,7 +165,7 @@ Partial Public Class frm분류코드등록
                         Exit Sub
                     End If
 
-                    SugaClassBasesRepository.Save(New pelnodexModels.Cs2002.SugaClassBases With {
+                    SugaClassBaseRepository.Save(New pelnodexModels.Cs2002.SugaClassBases With {
                             .SClass = sCode,
                             .SClassName = SqlStr(Trim(txtMyung.Text), 0),
                             .Gubun = "2",
@@ -357,7 +357,7 @@ Partial Public Class frm분류코드등록
                 If BranchTable = "hbr" Then Exit Select
 
                 brR.Code = Trim(txtCode.Text)
-                SugaClassBasesRepository.Delete(brR.Code)
+                SugaClassBaseRepository.Delete(brR.Code)
 
                 init(True)
                 Call CodeQuery("")

@@ -159,7 +159,7 @@ Partial Public Class frm분류코드등록
             ' class "ABC". Category 01 is read from the suga class repository, not from the branch
             ' table.
             Dim sClass As String = Mid(brCode, 3)
-            Dim sugaClassBase As pelnodexModels.Cs2002.SugaClassBases = SugaClassBasesRepository.FindBySClass(sClass)
+            Dim sugaClassBase As pelnodexModels.Cs2002.SugaClassBases = SugaClassBaseRepository.FindBySClass(sClass)
 
             If IsNothing(sugaClassBase) Then
                 ' False tells the caller that no class with this code exists.

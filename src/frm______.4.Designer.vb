@@ -1,7 +1,7 @@
 Partial Class frm묶음등록한방
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    Friend WithEvents txtMyung As System.Windows.Forms.TextBox
+    Friend WithEvents txtMyung As DevComponents.DotNetBar.Controls.TextBoxX
     Friend WithEvents LabelX8 As DevComponents.DotNetBar.LabelX
     Friend WithEvents cmbGrpCheck As DevComponents.DotNetBar.Controls.ComboBoxEx
     Public WithEvents ExpandableSplitter3 As DevComponents.DotNetBar.ExpandableSplitter

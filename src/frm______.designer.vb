@@ -128,7 +128,7 @@ Partial Class frm묶음등록한방
         Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
         Me.SearchButton1 = New SearchButton()
         Me.StackPanel1 = New DevExpress.Utils.Layout.StackPanel()
-        Me.txtMyung = New System.Windows.Forms.TextBox()
+        Me.txtMyung = New DevComponents.DotNetBar.Controls.TextBoxX()
         Me.LabelX8 = New DevComponents.DotNetBar.LabelX()
         Me.cmbGrpCheck = New DevComponents.DotNetBar.Controls.ComboBoxEx()
         Me.ExpandableSplitter3 = New DevComponents.DotNetBar.ExpandableSplitter()
@@ -183,10 +183,6 @@ Partial Class frm묶음등록한방
         '
         'UserResizeControl1
         '
-        Me.UserResizeControl1._Combobox_DropDownWidth = False
-        Me.UserResizeControl1._MaxLength_Replace_ToByte = False
-        Me.UserResizeControl1._SelectAllOption = False
-        Me.UserResizeControl1._Spread_DropDownWidth = False
         Me.UserResizeControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.UserResizeControl1.Enabled = False
         Me.UserResizeControl1.Location = New System.Drawing.Point(0, 0)
@@ -195,8 +191,6 @@ Partial Class frm묶음등록한방
         Me.UserResizeControl1.Size = New System.Drawing.Size(1266, 908)
         Me.UserResizeControl1.TabIndex = 0
         Me.UserResizeControl1.TabStop = False
-        Me.UserResizeControl1.TopLevelSize = New System.Drawing.Size(1266, 908)
-        Me.UserResizeControl1.UseCtrlResize = True
         '
         'PanelEx1
         '

@@ -25,7 +25,7 @@ Public Class user직영
         ' "해당없음".
         Dim gubuns = New String() {"0", "1", "2"}
 
-        For Each gubun In gubuns
+        For Each gubun As String In gubuns
             cmbJikYoung.AddItem(gubun, $"{gubun} {GetJikyoungGubunString(gubun)}")
         Next
         cmbJikYoung.SelectedIndex = 0

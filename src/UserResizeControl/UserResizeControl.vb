@@ -7,6 +7,8 @@ Namespace Global.UserResizeControl
         Public Property _MaxLength_Replace_ToByte As Boolean
         Public Property _SelectAllOption As Boolean
         Public Property _Spread_DropDownWidth As Boolean
+        Public Property UseCtrlResize As Boolean
+        Public Property TopLevelSize As Size
         Private WithEvents Host As Form
         Private HostSize As Size
 
@@ -21,7 +23,7 @@ Namespace Global.UserResizeControl
         End Property
 
         Private Sub Host_Resize(sender As Object, e As EventArgs) Handles Host.Resize
-            If Not Enabled OrElse HostSize.Width = 0 OrElse HostSize.Height = 0 OrElse Host.WindowState = FormWindowState.Minimized Then Return
+            If Not UseCtrlResize OrElse HostSize.Width = 0 OrElse HostSize.Height = 0 OrElse Host.WindowState = FormWindowState.Minimized Then Return
             Dim sx = Host.ClientSize.Width / HostSize.Width, sy = Host.ClientSize.Height / HostSize.Height
             For Each c As Control In Host.Controls
                 If c IsNot Me AndAlso c.Dock = DockStyle.None Then c.Scale(New SizeF(CSng(sx), CSng(sy)))

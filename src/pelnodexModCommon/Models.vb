@@ -185,6 +185,11 @@ Namespace Global.pelnodexModCommon
     Public Class KtModel
         Public Property code As String
         Public Property myung As String
+        Public Sub New()
+        End Sub
+        Public Sub New(r As DataRow)
+            code = r("kt_code") & "" : myung = r("kt_myung") & ""
+        End Sub
     End Class
     Public Class BsBaseModel
         Public Property station As String

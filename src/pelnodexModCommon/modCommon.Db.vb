@@ -223,22 +223,27 @@ Namespace Global.pelnodexModCommon
                 If saup = 0 Then
                     SetRecordField(WSREC, r(1) & "", r(2) & "")
                 ElseIf saup <= WKSREC.GetUpperBound(0) Then
-                    Dim k As Object = WKSREC(saup)
-                    SetRecordField(k, r(1) & "", r(2) & "")
-                    WKSREC(saup) = CType(k, KwaSuRec)
+                    WKSREC(saup) = CType(SetRecordField(WKSREC(saup), r(1) & "", r(2) & ""), KwaSuRec)
                 End If
             Next
         End Sub
 
-        Private Sub SetRecordField(o As Object, name As String, value As String)
+        Private Function SetRecordField(o As Object, name As String, value As String) As Object
             Dim f = o.GetType().GetField(name, BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase)
-            If f IsNot Nothing Then f.SetValue(o, ConvertTo(value, f.FieldType))
-        End Sub
+            If f Is Nothing Then Return o
+            If TypeOf o Is ValueType Then
+                Dim v As ValueType = CType(o, ValueType)  ' set on this box: an Object argument would hand over a copy
+                f.SetValue(v, ConvertTo(value, f.FieldType))
+                Return v
+            End If
+            f.SetValue(o, ConvertTo(value, f.FieldType))
+            Return o
+        End Function
 
         ''' <summary>Creates db.table from Schema\&lt;table&gt;.sql beside the exe (or Schema\&lt;kind&gt;.&lt;table&gt;.sql, or the file
         ''' of the table name without its trailing digits, e.g. jr202401 -> jr.sql), creating the database first.</summary>
         Public Function TableCreate(con As MySqlConnection, kind As String, db As String, table As String) As Boolean
-            Dim dir = Path.Combine(Application.StartupPath, "Schema")
+            Dim dir = Path.Combine(BasePath, "Schema")
             Dim baseName = table.TrimEnd("0123456789".ToCharArray())
             Dim file = {kind & "." & table, table, kind & "." & baseName, baseName}.Select(Function(n) Path.Combine(dir, n & ".sql")).FirstOrDefault(Function(f) IO.File.Exists(f))
             If file Is Nothing Then
@@ -287,7 +292,7 @@ Namespace Global.pelnodexModCommon
         ''' <summary>Folder of the program and its setting files.</summary>
         Public ReadOnly Property BasePath As String
             Get
-                Return Application.StartupPath
+                Return Path.GetDirectoryName(GetType(modCommon).Assembly.Location)
             End Get
         End Property
 
@@ -309,7 +314,7 @@ Namespace Global.pelnodexModCommon
 
         ''' <summary>A value of briroLix.ini beside the exe, or def.</summary>
         Public Function SetupValue(section As String, key As String, def As String) As String
-            Dim v = IniFile_Read(Path.Combine(Application.StartupPath, "briroLix.ini"), section, key)
+            Dim v = IniFile_Read(Path.Combine(BasePath, "briroLix.ini"), section, key)
             Return If(v = "", def, v)
         End Function
     End Module

@@ -1,5 +1,4 @@
 ' Maker's common library: sheet search, diagnosis duplicates, the multi-column combo cell and record readers.
-Imports System.Reflection
 Imports FarPoint.Win.Spread
 Imports GrapeCity.Win.Spread.InputMan.CellType
 
@@ -27,57 +26,6 @@ Namespace Global.pelnodexModCommon
             Msg($"'{t}' 을(를) 찾을 수 없습니다.", MessageBoxButtons.OK, 1, "")
         End Sub
 
-        ''' <summary>Fills a record of modStructure from a row: each field takes the column named prefix_field.</summary>
-        Private Function RecordRead(Of T As Structure)(row As DataRow) As T
-            Dim o As Object = New T
-            RecordClearBoxed(o)
-            For Each col As DataColumn In row.Table.Columns
-                Dim n = col.ColumnName
-                Dim f = If(n.Contains("_"), n.Substring(n.IndexOf("_"c) + 1), n).ToLower()
-                f = If(f = "kormyung", "myung", If(f = "engmyung", "cmyung", f))
-                Dim fi = GetType(T).GetField(f, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.IgnoreCase)
-                If fi Is Nothing OrElse IsDBNull(row(col)) Then Continue For
-                fi.SetValue(o, ConvertTo(row(col), fi.FieldType))
-            Next
-            Return CType(o, T)
-        End Function
-
-        Private Sub RecordClearBoxed(o As Object)
-            For Each fi In o.GetType().GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
-                If fi.FieldType Is GetType(String) Then fi.SetValue(o, "")
-            Next
-        End Sub
-
-        Private Sub RecordClear(Of T As Structure)(ByRef r As T)
-            Dim o As Object = New T
-            RecordClearBoxed(o)
-            r = CType(o, T)
-        End Sub
-
-        Friend Function ysRead(row As DataRow) As briroLix.modStructure.YsRecord
-            Return RecordRead(Of briroLix.modStructure.YsRecord)(row)
-        End Function
-        Friend Sub ysRecordClear(ByRef r As briroLix.modStructure.YsRecord)
-            RecordClear(r)
-        End Sub
-        Friend Function JkRead(row As DataRow) As briroLix.modStructure.JkRecord
-            Return RecordRead(Of briroLix.modStructure.JkRecord)(row)
-        End Function
-        Friend Sub jkRecordClear(ByRef r As briroLix.modStructure.JkRecord)
-            RecordClear(r)
-        End Sub
-        Friend Function YakgaRead(row As DataRow) As briroLix.modStructure.YakgaRecord
-            Return RecordRead(Of briroLix.modStructure.YakgaRecord)(row)
-        End Function
-        Friend Sub yakgaRecordClear(ByRef r As briroLix.modStructure.YakgaRecord)
-            RecordClear(r)
-        End Sub
-        Friend Function JaeryoRead(row As DataRow) As briroLix.modStructure.JaeryoRecord
-            Return RecordRead(Of briroLix.modStructure.JaeryoRecord)(row)
-        End Function
-        Friend Sub JaeryoRecordClear(ByRef r As briroLix.modStructure.JaeryoRecord)
-            RecordClear(r)
-        End Sub
     End Module
 
     Public Class clsSk
@@ -108,7 +56,7 @@ Namespace Global.pelnodexModCommon
             End Sub
 
             Public Sub ItemsAdd(values As Object(), Optional image As Object = Nothing, Optional tag As Object = Nothing)
-                gcComboCellType.Items.Add(New ListItem(values))
+                gcComboCellType.Items.Add(New ListItemInfo(values))
             End Sub
 
             Public Shared Function GetGcComboBoxEditingControl(e As EditorNotifyEventArgs) As GcComboBoxEditingControl

@@ -20,7 +20,7 @@ Namespace Global.pelnodexModCommon
         ''' <summary>Appends a line to Log\err_yyyyMMdd.txt beside the exe.</summary>
         Public Sub ErrLog2(text As String, Optional withTime As Boolean = True)
             Try
-                Dim dir = Path.Combine(Application.StartupPath, "Log")
+                Dim dir = Path.Combine(BasePath, "Log")
                 Directory.CreateDirectory(dir)
                 File.AppendAllText(Path.Combine(dir, $"err_{Now:yyyyMMdd}.txt"), If(withTime, $"{Now:HH:mm:ss} ", "") & text & vbCrLf)
             Catch

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress.Utils / .LookAndFeel / .Data.Mask (appearance, layout panels, flyout, svg image) used by the screens.
+' Stand-in for DevExpress.Utils / .LookAndFeel / .Data.Mask (appearance, image options, flyout panel, svg image) used by the screens.
 Imports System.ComponentModel
 Imports System.IO
 

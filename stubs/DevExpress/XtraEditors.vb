@@ -122,7 +122,7 @@ Namespace DevExpress.XtraEditors
                 Return _props
             End Get
         End Property
-        Public Overridable Property EditValue As Object
+        Public Property EditValue As Object
             Get
                 Return Text
             End Get
@@ -130,11 +130,7 @@ Namespace DevExpress.XtraEditors
                 Text = If(value Is Nothing, "", CStr(value))
             End Set
         End Property
-        Protected Sub RaiseEditValueChanged()
-            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-            _props.RaiseEditValueChanged(Me)
-        End Sub
-        Protected Overridable Sub ApplyProperties() Implements IPropertiesOwner.ApplyProperties
+        Private Sub ApplyProperties() Implements IPropertiesOwner.ApplyProperties
             _props.Appearance.ApplyTo(Me)
             EditHelper.ApplyBack(Me, _props)
             AutoSize = _props.AutoHeight AndAlso Not Multiline
@@ -143,7 +139,8 @@ Namespace DevExpress.XtraEditors
         End Sub
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
-            RaiseEditValueChanged()
+            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+            _props.RaiseEditValueChanged(Me)
         End Sub
         Protected Overrides Sub OnEnter(e As EventArgs)
             EditHelper.Enter(Me, _props)
@@ -549,8 +546,21 @@ Namespace DevExpress.XtraEditors
             Set(value As LabelAutoSizeMode)
                 _sizeMode = value
                 AutoSize = value = LabelAutoSizeMode.Default OrElse value = LabelAutoSizeMode.Horizontal
+                FitHeight()
             End Set
         End Property
+        ''' Vertical mode: the width stays, the height follows the wrapped text.
+        Private Sub FitHeight()
+            If _sizeMode = LabelAutoSizeMode.Vertical Then Height = GetPreferredSize(New Size(Width, 0)).Height
+        End Sub
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            FitHeight()
+        End Sub
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            FitHeight()
+        End Sub
         Public Property ImageAlignToText As ImageAlignToText
             Get
                 Return _imgAlign
@@ -680,7 +690,7 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    ''' Group box; the caption can be hidden.
+    ''' Group box whose caption is drawn in its own font and can be hidden.
     Public Class GroupControl
         Inherits GroupBox
         Implements ISupportInitialize
@@ -692,17 +702,15 @@ Namespace DevExpress.XtraEditors
         Public Property CaptionLocation As Locations
         Public Sub New()
             AddHandler Appearance.Changed, Sub() Appearance.ApplyTo(Me)
-            AddHandler AppearanceCaption.Changed, Sub()
-                                                      If AppearanceCaption.Font IsNot Nothing Then Font = AppearanceCaption.Font
-                                                  End Sub
+            AddHandler AppearanceCaption.Changed, Sub() Invalidate()
+            AddHandler CaptionImageOptions.Changed, Sub() Invalidate()
         End Sub
         Public Shadows Property Text As String
             Get
                 Return _caption
             End Get
             Set(value As String)
-                _caption = value
-                MyBase.Text = If(_show, value, "")
+                _caption = value : Invalidate()
             End Set
         End Property
         Public Property ShowCaption As Boolean
@@ -710,10 +718,22 @@ Namespace DevExpress.XtraEditors
                 Return _show
             End Get
             Set(value As Boolean)
-                _show = value
-                MyBase.Text = If(value, _caption, "")
+                _show = value : Invalidate()
             End Set
         End Property
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If Not _show OrElse _caption = "" Then Return
+            Dim f = If(AppearanceCaption.Font, Font)
+            Dim img = CaptionImageOptions.GetImage()
+            Dim x = 6
+            Dim sz = TextRenderer.MeasureText(_caption, f)
+            Using b As New SolidBrush(BackColor)
+                e.Graphics.FillRectangle(b, x, 0, sz.Width + If(img Is Nothing, 0, img.Width + 2), Math.Max(sz.Height, If(img Is Nothing, 0, img.Height)))
+            End Using
+            If img IsNot Nothing Then e.Graphics.DrawImage(img, x, 0, img.Width, img.Height) : x += img.Width + 2
+            TextRenderer.DrawText(e.Graphics, _caption, f, New Point(x, 0), If(AppearanceCaption.Options.UseForeColor, AppearanceCaption.ForeColor, ForeColor))
+        End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit

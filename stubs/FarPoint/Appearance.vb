@@ -8,12 +8,14 @@ Namespace FarPoint.Win
         Off
     End Enum
     Public Enum HorizontalAlignment
+        [Default]
         Left
         Right
         Center
         General
     End Enum
     Public Enum VerticalAlignment
+        [Default]
         Top
         Bottom
         Center
@@ -36,6 +38,8 @@ Namespace FarPoint.Win
         FalsePressed
         TruePressed
         IndeterminatePressed
+        FalseDisabled
+        TrueDisabled
     End Enum
     Public Enum RenderStyle
         Normal
@@ -46,6 +50,33 @@ Namespace FarPoint.Win
         Public Property Image As Image
         Public Sub New(img As Image, style As RenderStyle, back As Color, indent As Integer, h As HorizontalAlignment, v As VerticalAlignment)
             Image = img
+        End Sub
+    End Class
+
+    Public Enum ComplexBorderSideStyle
+        None
+        ThinLine
+        MediumLine
+        ThickLine
+    End Enum
+
+    Public Class ComplexBorderSide
+        Public ReadOnly Property Color As Color
+        Public ReadOnly Property Width As Integer
+        Public Sub New(color As Color, width As Integer)
+            Me.Color = color
+            Me.Width = width
+        End Sub
+        Public Sub New(style As ComplexBorderSideStyle, color As Color)
+            Me.New(color, CInt(style))
+        End Sub
+    End Class
+
+    ' Lines drawn on the chosen edges of a cell; Nothing leaves an edge plain.
+    Public Class ComplexBorder
+        Public ReadOnly Left, Top, Right, Bottom As ComplexBorderSide
+        Public Sub New(left As ComplexBorderSide, top As ComplexBorderSide, right As ComplexBorderSide, bottom As ComplexBorderSide)
+            Me.Left = left : Me.Top = top : Me.Right = right : Me.Bottom = bottom
         End Sub
     End Class
 
@@ -203,6 +234,10 @@ Namespace FarPoint.Win.Spread
     End Class
 
     Public Class EnhancedFocusIndicatorRenderer
+        Public Property Thickness As Integer
+        Public Sub New(Optional thickness As Integer = 1)
+            Me.Thickness = thickness
+        End Sub
     End Class
 
     Public Class DefaultSelectionRenderer
@@ -231,7 +266,7 @@ Namespace FarPoint.Win.Spread
 End Namespace
 
 Namespace FarPoint.Win.Spread.CellType
-    Public Class HeaderRenderer
+    Public Class ColumnHeaderRenderer
         Public Property Name As String
         Public Property BackColor As Color
         Public Property BackColor2 As Color
@@ -250,40 +285,31 @@ Namespace FarPoint.Win.Spread.CellType
         Public Property SelectedActiveBackgroundColor As Color
         Public Property SelectedGridLineColor As Color
     End Class
-    Public Class ColumnHeaderRenderer
-        Inherits HeaderRenderer
-    End Class
-    Public Class RowHeaderRenderer
-        Inherits HeaderRenderer
-    End Class
-    Public Class CornerRenderer
-        Inherits HeaderRenderer
-    End Class
     Public Class EnhancedColumnHeaderRenderer
         Inherits ColumnHeaderRenderer
     End Class
     Public Class EnhancedRowHeaderRenderer
-        Inherits RowHeaderRenderer
+        Inherits ColumnHeaderRenderer
     End Class
     Public Class EnhancedCornerRenderer
-        Inherits CornerRenderer
+        Inherits ColumnHeaderRenderer
     End Class
     Public Class FlatColumnHeaderRenderer
         Inherits ColumnHeaderRenderer
     End Class
     Public Class FlatRowHeaderRenderer
-        Inherits RowHeaderRenderer
+        Inherits ColumnHeaderRenderer
     End Class
     Public Class FlatCornerHeaderRenderer
-        Inherits CornerRenderer
+        Inherits ColumnHeaderRenderer
     End Class
     Public Class FlatCornerFooterRenderer
-        Inherits CornerRenderer
+        Inherits ColumnHeaderRenderer
     End Class
     Public Class FlatColumnFooterRenderer
         Inherits ColumnHeaderRenderer
     End Class
     Public Class FlatFilterBarHeaderRenderer
-        Inherits HeaderRenderer
+        Inherits ColumnHeaderRenderer
     End Class
 End Namespace

@@ -56,6 +56,7 @@ Namespace FarPoint.Win.Spread.CellType
         Public Property Multiline As Boolean
         Public Property WordWrap As Boolean
         Public Property [ReadOnly] As Boolean
+        Public Property ScrollBars As ScrollBars
     End Class
 
     Public Class NumberCellType
@@ -94,18 +95,10 @@ Namespace FarPoint.Win.Spread.CellType
 
     Public Class CheckBoxCellType
         Inherits BaseCellType
-        Private ReadOnly pics As New Dictionary(Of FarPoint.Win.CheckBoxPictureIndex, Image)
         Public Property Caption As String
         Public Property TextAlign As FarPoint.Win.ButtonTextAlign
         Public Property BackgroundImage As FarPoint.Win.Picture
-        Public Property Picture(i As FarPoint.Win.CheckBoxPictureIndex) As Image
-            Get
-                Return If(pics.ContainsKey(i), pics(i), Nothing)
-            End Get
-            Set(v As Image)
-                pics(i) = v
-            End Set
-        End Property
+        Public ReadOnly Property Picture As New CheckBoxPictures
         Friend Overrides Function ToText(v As Object) As String
             If v Is Nothing OrElse IsDBNull(v) OrElse Convert.ToString(v) = "" Then Return ""
             Return CStr(Checked(v))
@@ -118,6 +111,49 @@ Namespace FarPoint.Win.Spread.CellType
             Dim s = Convert.ToString(v)
             Return If(Boolean.TryParse(s, Nothing), CBool(s), Val(s) <> 0)
         End Function
+    End Class
+
+    ' Images a check box cell draws for its states.
+    Public Class CheckBoxPictures
+        Private ReadOnly d As New Dictionary(Of FarPoint.Win.CheckBoxPictureIndex, Image)
+        Default Public Property Item(i As FarPoint.Win.CheckBoxPictureIndex) As Image
+            Get
+                Return If(d.ContainsKey(i), d(i), Nothing)
+            End Get
+            Set(v As Image)
+                d(i) = v
+            End Set
+        End Property
+        Public WriteOnly Property [True] As Image
+            Set(v As Image)
+                d(FarPoint.Win.CheckBoxPictureIndex.True) = v
+            End Set
+        End Property
+        Public WriteOnly Property [False] As Image
+            Set(v As Image)
+                d(FarPoint.Win.CheckBoxPictureIndex.False) = v
+            End Set
+        End Property
+        Public WriteOnly Property TruePressed As Image
+            Set(v As Image)
+                d(FarPoint.Win.CheckBoxPictureIndex.TruePressed) = v
+            End Set
+        End Property
+        Public WriteOnly Property FalsePressed As Image
+            Set(v As Image)
+                d(FarPoint.Win.CheckBoxPictureIndex.FalsePressed) = v
+            End Set
+        End Property
+        Public WriteOnly Property TrueDisabled As Image
+            Set(v As Image)
+                d(FarPoint.Win.CheckBoxPictureIndex.TrueDisabled) = v
+            End Set
+        End Property
+        Public WriteOnly Property FalseDisabled As Image
+            Set(v As Image)
+                d(FarPoint.Win.CheckBoxPictureIndex.FalseDisabled) = v
+            End Set
+        End Property
     End Class
 
     Public Class ButtonCellType

@@ -1,5 +1,6 @@
 ' Stand-in for the FarPoint Spread control: a sheet view shown in a DataGridView, raising the spread's events from user input.
 Imports System.Collections.ObjectModel
+Imports System.ComponentModel
 Imports FarPoint.Win.Spread.CellType
 Imports FarPoint.Win.Spread.Model
 
@@ -79,9 +80,14 @@ Namespace FarPoint.Win.Spread
             Me.Column = column
         End Sub
     End Class
+    ' A block of rows dragged by the row header to ToRow; unless cancelled the rows move there.
     Public Class DragDropBlockEventArgs
         Inherits EventArgs
+        Public ReadOnly Row, Column, RowCount, ColumnCount, ToRow, ToColumn As Integer
         Public Property Cancel As Boolean
+        Public Sub New(row As Integer, column As Integer, rowCount As Integer, columnCount As Integer, toRow As Integer, toColumn As Integer)
+            Me.Row = row : Me.Column = column : Me.RowCount = rowCount : Me.ColumnCount = columnCount : Me.ToRow = toRow : Me.ToColumn = toColumn
+        End Sub
     End Class
 
     Public Class SheetViewCollection
@@ -109,6 +115,7 @@ Namespace FarPoint.Win.Spread
 
     Public Class FpSpread
         Inherits UserControl
+        Implements ISupportInitialize
         Friend ReadOnly G As Grid
         Private act As Integer
         Public ReadOnly Property Sheets As SheetViewCollection
@@ -124,6 +131,9 @@ Namespace FarPoint.Win.Spread
         Public Property TabStripPolicy As TabStripPolicy
         Public ReadOnly Property TabStrip As New TabStrip
         Public Property RetainSelectionBlock As Boolean
+        Public Property AllowDragDrop As Boolean
+        Public Property AllowCellOverflow As Boolean
+        Public Property TabStripInsertTab As Boolean
 
         Public Event CellClick As EventHandler(Of CellClickEventArgs)
         Public Event CellDoubleClick As EventHandler(Of CellClickEventArgs)
@@ -150,6 +160,11 @@ Namespace FarPoint.Win.Spread
             Controls.Add(G)
         End Sub
 
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+
         Friend Sub Raise(name As String, e As EventArgs)
             Select Case name
                 Case "CellClick" : RaiseEvent CellClick(Me, e)
@@ -169,6 +184,7 @@ Namespace FarPoint.Win.Spread
                 Case "LeftChange" : RaiseEvent LeftChange(Me, e)
                 Case "ColumnWidthChanged" : RaiseEvent ColumnWidthChanged(Me, e)
                 Case "SelectionChanged" : RaiseEvent SelectionChanged(Me, e)
+                Case "DragDropBlock" : RaiseEvent DragDropBlock(Me, e)
                 Case "KeyDown" : OnKeyDown(e)
                 Case "KeyPress" : OnKeyPress(e)
                 Case "KeyUp" : OnKeyUp(e)
@@ -228,6 +244,9 @@ Namespace FarPoint.Win.Spread
             Catch ex As InvalidOperationException
             End Try
         End Sub
+        Public Sub SetViewportTopRow(rowViewport As Integer, columnViewport As Integer, row As Integer)
+            SetViewportTopRow(rowViewport, row)
+        End Sub
         Public Sub SetViewportLeftColumn(viewport As Integer, column As Integer)
             G.SyncIfPending()
             Try
@@ -254,12 +273,17 @@ Namespace FarPoint.Win.Spread
             G.Focus()
             G.BeginEdit(selectAll)
         End Sub
+        ' Ends editing and keeps what was typed or picked.
+        Public Sub StopCellEditing()
+            G.EndEdit()
+            G.EndEditor()
+        End Sub
         Public Property EditMode As Boolean
             Get
-                Return G.IsCurrentCellInEditMode OrElse G.ComboEditor IsNot Nothing
+                Return G.IsCurrentCellInEditMode OrElse G.Editor IsNot Nothing
             End Get
             Set(v As Boolean)
-                If v Then StartCellEditing(Nothing, True) Else G.EndEdit()
+                If v Then StartCellEditing(Nothing, True) Else StopCellEditing()
             End Set
         End Property
     End Class

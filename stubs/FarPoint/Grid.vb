@@ -8,7 +8,8 @@ Namespace FarPoint.Win.Spread
         Private ReadOnly Sp As FpSpread
         Private pending, syncing, changed As Boolean
         Private lastTop, lastLeft As Integer
-        Friend ComboEditor As ComboBox
+        Friend Editor As Control
+        Private dragFrom As Integer = -1
 
         Friend Sub New(sp As FpSpread)
             Me.Sp = sp
@@ -64,6 +65,7 @@ Namespace FarPoint.Win.Spread
 
         Private Sub Sync()
             Dim s = Me.Sh
+            If BindingContext Is Nothing Then Return ' (created here: Mono moves the current cell when it first is)
             If s Is Nothing Then
                 ColumnCount = 0
                 Return
@@ -77,6 +79,7 @@ Namespace FarPoint.Win.Spread
             For c = 0 To ColumnCount - 1
                 Dim col = s.ColsL(c), gc = Columns(c)
                 gc.SortMode = DataGridViewColumnSortMode.NotSortable
+                gc.MinimumWidth = 2
                 gc.Visible = col.Visible AndAlso col.Width > 0
                 gc.Width = Math.Max(2, CInt(col.Width))
                 Dim t = String.Join(vbLf, Enumerable.Range(0, h.RowCount).Select(Function(r) h.Cells(r, c).Text).Where(Function(x) x <> ""))
@@ -86,7 +89,7 @@ Namespace FarPoint.Win.Spread
             If ColumnHeadersVisible Then ColumnHeadersHeight = Math.Max(4, CInt(Enumerable.Range(0, h.RowCount).Sum(Function(r) h.Rows(r).Height)))
             RowHeadersVisible = s.RowHeader.Visible AndAlso s.RowHeader.ColumnCount > 0
             If RowHeadersVisible Then RowHeadersWidth = Math.Max(4, CInt(s.RowHeader.ColsL.Sum(Function(x) If(x.Visible, x.Width, 0))))
-            RowTemplate.Height = Math.Max(2, CInt(s.Rows.Default.Height))
+            RowTemplate.Height = Math.Max(3, CInt(s.Rows.Default.Height))
             If ColumnCount > 0 AndAlso RowCount <> s.RowCount Then
                 CurrentCell = Nothing
                 RowCount = s.RowCount
@@ -98,7 +101,7 @@ Namespace FarPoint.Win.Spread
                     If CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = r Then CurrentCell = Nothing
                     Rows(r).Visible = vis
                 End If
-                If row.HeightSet AndAlso vis AndAlso Rows(r).Height <> Math.Max(2, CInt(row.Height)) Then Rows(r).Height = Math.Max(2, CInt(row.Height))
+                If row.HeightSet AndAlso vis AndAlso Rows(r).Height <> Math.Max(3, CInt(row.Height)) Then Rows(r).Height = Math.Max(3, CInt(row.Height))
             Next
             Dim full = s.SelectionUnit = SelectionUnit.Row OrElse s.OperationMode >= OperationMode.RowMode
             SelectionMode = If(full, DataGridViewSelectionMode.FullRowSelect, DataGridViewSelectionMode.CellSelect)
@@ -183,32 +186,70 @@ Namespace FarPoint.Win.Spread
             If Sh Is Nothing OrElse e.RowIndex < 0 Then Return
             If e.ColumnIndex < 0 Then
                 Dim t = If(Sh.RowHeader.ColumnCount > 0, Sh.RowHeader.Cells(e.RowIndex, 0).Text, "")
-                If t = "" Then t = If(Sh.RowsL(e.RowIndex).Label, CStr(e.RowIndex + 1))
+                If t = "" AndAlso e.RowIndex < Sh.RowCount Then t = Sh.RowsL(e.RowIndex).Label
+                If String.IsNullOrEmpty(t) Then t = CStr(e.RowIndex + 1)
                 e.Paint(e.ClipBounds, DataGridViewPaintParts.All And Not DataGridViewPaintParts.ContentForeground)
                 TextRenderer.DrawText(e.Graphics, t, e.CellStyle.Font, e.CellBounds, e.CellStyle.ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
                 e.Handled = True
                 Return
             End If
-            Dim ct = TypeAt(e.RowIndex, e.ColumnIndex)
-            If Not (TypeOf ct Is CheckBoxCellType OrElse TypeOf ct Is ButtonCellType) Then Return
-            e.Paint(e.ClipBounds, DataGridViewPaintParts.Background Or DataGridViewPaintParts.Border Or DataGridViewPaintParts.SelectionBackground)
-            Dim b = e.CellBounds
-            If TypeOf ct Is ButtonCellType Then
-                Dim r = Rectangle.Inflate(b, -1, -1)
-                ControlPaint.DrawButton(e.Graphics, r, ButtonState.Normal)
-                TextRenderer.DrawText(e.Graphics, DirectCast(ct, ButtonCellType).Text, e.CellStyle.Font, r, SystemColors.ControlText, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+            ' A cell under a span (AddSpanCell) shows its part of the span's first cell.
+            Dim r = e.RowIndex, c = e.ColumnIndex, a = SpanStart(r, c), n = Sh.Cells(r, a).ColumnSpan
+            Dim ct = TypeAt(r, a), cell = Sh.Cells(r, a)
+            Dim bd = TryCast(Sh.Cells(r, c).Border, FarPoint.Win.ComplexBorder)
+            Dim special = TypeOf ct Is CheckBoxCellType OrElse TypeOf ct Is ButtonCellType
+            If n = 1 AndAlso bd Is Nothing AndAlso Not special Then Return
+            Dim g = e.Graphics, b = e.CellBounds
+            g.SetClip(e.CellBounds)
+            If n > 1 Then
+                For k = a To Math.Min(a + n, ColumnCount) - 1
+                    If Not Columns(k).Visible Then Continue For
+                    If k < c Then b.X -= Columns(k).Width
+                    If k <> c Then b.Width += Columns(k).Width
+                Next
+                Using br As New SolidBrush(If(cell.BackColor.IsEmpty, DefaultCellStyle.BackColor, cell.BackColor)), pen As New Pen(GridColor)
+                    g.FillRectangle(br, b)
+                    g.DrawLine(pen, b.Left, b.Bottom - 1, b.Right - 1, b.Bottom - 1)
+                    g.DrawLine(pen, b.Right - 1, b.Top, b.Right - 1, b.Bottom - 1)
+                End Using
+                Dim h = cell.HorizontalAlignment
+                If Not special Then TextRenderer.DrawText(g, cell.Text, If(cell.Font, Font), Rectangle.Inflate(b, -2, 0), If(cell.ForeColor.IsEmpty, ForeColor, cell.ForeColor),
+                    TextFormatFlags.VerticalCenter Or If(h = CellHorizontalAlignment.Center, TextFormatFlags.HorizontalCenter, If(h = CellHorizontalAlignment.Right, TextFormatFlags.Right, TextFormatFlags.Left)))
             Else
-                Dim chk = CheckBoxCellType.Checked(Sh.Cells(e.RowIndex, e.ColumnIndex).Value)
+                e.Paint(e.ClipBounds, If(special, DataGridViewPaintParts.Background Or DataGridViewPaintParts.Border Or DataGridViewPaintParts.SelectionBackground, DataGridViewPaintParts.All))
+            End If
+            If TypeOf ct Is ButtonCellType Then
+                Dim rb = Rectangle.Inflate(b, -1, -1)
+                ControlPaint.DrawButton(g, rb, ButtonState.Normal)
+                TextRenderer.DrawText(g, DirectCast(ct, ButtonCellType).Text, e.CellStyle.Font, rb, SystemColors.ControlText, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+            ElseIf special Then
+                Dim chk = CheckBoxCellType.Checked(cell.Value)
                 Dim cap = DirectCast(ct, CheckBoxCellType).Caption
                 Dim x = If(String.IsNullOrEmpty(cap), b.X + (b.Width - 13) \ 2, b.X + 3)
                 Dim pic = DirectCast(ct, CheckBoxCellType).Picture(If(chk, FarPoint.Win.CheckBoxPictureIndex.True, FarPoint.Win.CheckBoxPictureIndex.False))
                 If pic IsNot Nothing Then
-                    e.Graphics.DrawImage(pic, x, b.Y + (b.Height - pic.Height) \ 2)
+                    g.DrawImage(pic, x, b.Y + (b.Height - pic.Height) \ 2)
                 Else
-                    ControlPaint.DrawCheckBox(e.Graphics, x, b.Y + (b.Height - 13) \ 2, 13, 13, If(chk, ButtonState.Checked, ButtonState.Normal))
+                    ControlPaint.DrawCheckBox(g, x, b.Y + (b.Height - 13) \ 2, 13, 13, If(chk, ButtonState.Checked, ButtonState.Normal))
                 End If
-                If Not String.IsNullOrEmpty(cap) Then TextRenderer.DrawText(e.Graphics, cap, e.CellStyle.Font, New Rectangle(x + 16, b.Y, b.Width - 19, b.Height), e.CellStyle.ForeColor, TextFormatFlags.VerticalCenter)
+                If Not String.IsNullOrEmpty(cap) Then TextRenderer.DrawText(g, cap, e.CellStyle.Font, New Rectangle(x + 16, b.Y, b.Width - 19, b.Height), e.CellStyle.ForeColor, TextFormatFlags.VerticalCenter)
             End If
+            If bd IsNot Nothing Then
+                Dim rc = e.CellBounds
+                rc.Width -= 1
+                rc.Height -= 1
+                Dim side = Sub(sd As FarPoint.Win.ComplexBorderSide, x1 As Integer, y1 As Integer, x2 As Integer, y2 As Integer)
+                               If sd Is Nothing OrElse sd.Width <= 0 Then Return
+                               Using pen As New Pen(sd.Color, sd.Width)
+                                   g.DrawLine(pen, x1, y1, x2, y2)
+                               End Using
+                           End Sub
+                side(bd.Left, rc.Left, rc.Top, rc.Left, rc.Bottom)
+                side(bd.Top, rc.Left, rc.Top, rc.Right, rc.Top)
+                side(bd.Right, rc.Right, rc.Top, rc.Right, rc.Bottom)
+                side(bd.Bottom, rc.Left, rc.Bottom, rc.Right, rc.Bottom)
+            End If
+            g.ResetClip()
             e.Handled = True
         End Sub
 
@@ -219,10 +260,10 @@ Namespace FarPoint.Win.Spread
                 e.Cancel = True
                 Return
             End If
-            Dim ed = TryCast(ct.GetEditorControl(), ComboBox)
+            Dim ed = ct.GetEditorControl()
             If ed IsNot Nothing Then
                 e.Cancel = True
-                BeginInvoke(New MethodInvoker(Sub() EditCombo(r, c, ed)))
+                BeginInvoke(New MethodInvoker(Sub() EditWith(r, c, ed)))
                 Return
             End If
             MyBase.OnCellBeginEdit(e)
@@ -273,65 +314,101 @@ Namespace FarPoint.Win.Spread
             e.ThrowException = False
         End Sub
 
-        ' A combo cell is edited by a ComboBox laid over it; closing the list raises ComboCloseUp.
-        Private Sub EditCombo(r As Integer, c As Integer, cb As ComboBox)
-            EndCombo()
+        ' A cell type with its own editor (combo lists) is edited by that control laid over the cell;
+        ' closing a combo's list raises ComboCloseUp.
+        Private Sub EditWith(r As Integer, c As Integer, ed As Control)
+            EndEditor()
             If r >= RowCount OrElse c >= ColumnCount Then Return
-            ComboEditor = cb
+            Editor = ed
             Dim cell = Sh.Cells(r, c), old = cell.Text
-            cb.Bounds = GetCellDisplayRectangle(c, r, False)
-            cb.Font = Font
-            Controls.Add(cb)
-            If cb.DropDownStyle = ComboBoxStyle.DropDownList Then cb.SelectedIndex = cb.FindStringExact(old) Else cb.Text = old
+            Dim cb = TryCast(ed, ComboBox), list = cb IsNot Nothing AndAlso cb.DropDownStyle = ComboBoxStyle.DropDownList
+            ed.Bounds = GetCellDisplayRectangle(c, r, False)
+            ed.Font = Font
+            Controls.Add(ed)
+            If list Then cb.SelectedIndex = cb.FindStringExact(old) Else ed.Text = old
             Dim commit = Sub()
-                             If cb.Text <> cell.Text AndAlso (cb.SelectedIndex >= 0 OrElse cb.DropDownStyle <> ComboBoxStyle.DropDownList) Then cell.Text = cb.Text
+                             If ed.Text <> cell.Text AndAlso Not (list AndAlso cb.SelectedIndex < 0) Then cell.Text = ed.Text
                          End Sub
-            AddHandler cb.DropDown, Sub() Sp.Raise("ComboDropDown", New EditorNotifyEventArgs(r, c, cb))
-            AddHandler cb.SelectionChangeCommitted, Sub() commit()
-            AddHandler cb.DropDownClosed, Sub()
-                                              commit()
-                                              Sp.Raise("ComboCloseUp", New EditorNotifyEventArgs(r, c, cb))
-                                              If cb.DropDownStyle = ComboBoxStyle.DropDownList AndAlso ComboEditor Is cb Then BeginInvoke(New MethodInvoker(AddressOf EndCombo))
-                                          End Sub
-            AddHandler cb.KeyDown, Sub(o, k)
-                                       If k.KeyCode = Keys.Escape Then cb.Text = old
-                                       If k.KeyCode = Keys.Enter OrElse k.KeyCode = Keys.Escape Then EndCombo() : k.Handled = True
+            If cb IsNot Nothing Then
+                AddHandler cb.DropDown, Sub() Sp.Raise("ComboDropDown", New EditorNotifyEventArgs(r, c, cb))
+                AddHandler cb.SelectionChangeCommitted, Sub() commit()
+                AddHandler cb.DropDownClosed, Sub()
+                                                  commit()
+                                                  Sp.Raise("ComboCloseUp", New EditorNotifyEventArgs(r, c, cb))
+                                                  If list AndAlso Editor Is cb Then BeginInvoke(New MethodInvoker(AddressOf EndEditor))
+                                              End Sub
+            End If
+            AddHandler ed.TextChanged, Sub() Sp.Raise("EditChange", New EditorNotifyEventArgs(r, c, ed))
+            AddHandler ed.KeyDown, Sub(o, k)
+                                       If k.KeyCode = Keys.Escape Then ed.Text = old
+                                       If k.KeyCode = Keys.Enter OrElse k.KeyCode = Keys.Escape Then
+                                           EndEditor()
+                                           k.Handled = True
+                                       End If
                                    End Sub
-            AddHandler cb.Leave, Sub() If ComboEditor Is cb Then BeginInvoke(New MethodInvoker(AddressOf EndCombo))
-            cb.Tag = Sub()
+            AddHandler ed.Leave, Sub() If Editor Is ed Then BeginInvoke(New MethodInvoker(AddressOf EndEditor))
+            ed.Tag = Sub()
                          commit()
                          Sp.Raise("EditModeOff", EventArgs.Empty)
                          If cell.Text <> old Then Sp.Raise("Change", New ChangeEventArgs(r, c))
                      End Sub
             Sp.Raise("EditModeOn", EventArgs.Empty)
-            cb.Focus()
-            cb.DroppedDown = True
+            ed.Focus()
+            If cb IsNot Nothing Then cb.DroppedDown = True
         End Sub
-        Private Sub EndCombo()
-            Dim cb = ComboEditor
-            If cb Is Nothing Then Return
-            ComboEditor = Nothing
-            Dim done As Action = cb.Tag
-            Controls.Remove(cb)
+        Friend Sub EndEditor()
+            Dim ed = Editor
+            If ed Is Nothing Then Return
+            Editor = Nothing
+            Dim done As Action = ed.Tag
+            Controls.Remove(ed)
             Focus()
             done()
-            cb.Dispose()
+            ed.Dispose()
         End Sub
 
         ' ---- mouse
         Protected Overrides Sub OnCellMouseDown(e As DataGridViewCellMouseEventArgs)
             If Sh Is Nothing Then Return
-            EndCombo()
+            EndEditor()
+            dragFrom = If(Sp.AllowDragDrop AndAlso e.ColumnIndex < 0 AndAlso e.RowIndex >= 0, e.RowIndex, -1)
             Dim a As New CellClickEventArgs(e.RowIndex, e.ColumnIndex, e.X, e.Y, e.Button, e.RowIndex < 0, e.ColumnIndex < 0)
             Sp.Raise("CellClick", a)
             If Not a.Cancel Then MyBase.OnCellMouseDown(e)
+        End Sub
+        ' Rows dragged by their header to another row raise DragDropBlock and, unless cancelled, move there.
+        Protected Overrides Sub OnCellMouseUp(e As DataGridViewCellMouseEventArgs)
+            MyBase.OnCellMouseUp(e)
+            Dim f = dragFrom
+            dragFrom = -1
+            If f < 0 OrElse e.RowIndex < 0 OrElse e.RowIndex = f OrElse Sh Is Nothing Then Return
+            Dim blk = If(Sh.Sel.FirstOrDefault(Function(x) x.Row >= 0 AndAlso x.Contains(f, 0)), New CellRange(f, -1, 1, -1))
+            If e.RowIndex >= blk.Row AndAlso e.RowIndex < blk.Row + blk.RowCount Then Return
+            Dim a As New DragDropBlockEventArgs(blk.Row, -1, blk.RowCount, -1, e.RowIndex, Math.Max(e.ColumnIndex, 0))
+            Sp.Raise("DragDropBlock", a)
+            If a.Cancel Then Return
+            Dim rows = Sh.RowsL.GetRange(blk.Row, blk.RowCount)
+            Sh.RowsL.RemoveRange(blk.Row, blk.RowCount)
+            Dim t = Math.Min(If(e.RowIndex > blk.Row, e.RowIndex - blk.RowCount + 1, e.RowIndex), Sh.RowsL.Count)
+            Sh.RowsL.InsertRange(t, rows)
+            Sh.ClearSelection()
+            Sh.SetActiveCell(t, 0)
+            Invalidate()
         End Sub
         Protected Overrides Sub OnCellMouseClick(e As DataGridViewCellMouseEventArgs)
             MyBase.OnCellMouseClick(e)
             If e.Button = MouseButtons.Left AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then Press(e.RowIndex, e.ColumnIndex)
         End Sub
+        ' The first column of the span that covers cell (r, c), else c.
+        Private Function SpanStart(r As Integer, c As Integer) As Integer
+            For k = c To 0 Step -1
+                If k + Sh.Cells(r, k).ColumnSpan > c AndAlso Sh.Cells(r, k).ColumnSpan > 1 Then Return k
+            Next
+            Return c
+        End Function
         ' A check box toggles and a button reports itself.
         Private Sub Press(r As Integer, c As Integer)
+            c = SpanStart(r, c)
             Dim ct = TypeAt(r, c)
             If Not (TypeOf ct Is CheckBoxCellType OrElse TypeOf ct Is ButtonCellType) OrElse Not Editable(r, c) Then Return
             If TypeOf ct Is CheckBoxCellType Then
@@ -395,7 +472,7 @@ Namespace FarPoint.Win.Spread
         End Sub
         Protected Overrides Sub OnColumnWidthChanged(e As DataGridViewColumnEventArgs)
             MyBase.OnColumnWidthChanged(e)
-            If syncing OrElse Sh Is Nothing Then Return
+            If syncing OrElse Sh Is Nothing OrElse e.Column.Index >= Sh.ColumnCount Then Return
             syncing = True
             Try
                 Sh.ColsL(e.Column.Index).Width = e.Column.Width

@@ -36,8 +36,10 @@ Namespace FarPoint.Win.Spread.Model
 End Namespace
 
 Namespace FarPoint.Win.Spread
-    ' Style values a cell takes from itself, else its row, else its column, else the area's default style.
+    ' Style values a cell takes from itself, else its row, else its column, else the area's default style
+    ' (header cells skip the sheet's rows and columns).
     Public Class StyleInfo
+        Inherits GrapeCity.Spreadsheet.Win.BaseStyleInfo
         Friend P As New Dictionary(Of String, Object)
         Friend Overridable Function GetP(n As String) As Object
             Dim v As Object = Nothing
@@ -54,7 +56,7 @@ Namespace FarPoint.Win.Spread
         Protected Sub S(v As Object, <CallerMemberName> Optional n As String = Nothing)
             SetP(n, v)
         End Sub
-        Public Property BackColor As Color
+        Public Overrides Property BackColor As Color
             Get
                 Return G(Of Color)()
             End Get
@@ -62,7 +64,7 @@ Namespace FarPoint.Win.Spread
                 S(If(v.IsEmpty, Nothing, CObj(v)))
             End Set
         End Property
-        Public Property ForeColor As Color
+        Public Overrides Property ForeColor As Color
             Get
                 Return G(Of Color)()
             End Get
@@ -78,7 +80,7 @@ Namespace FarPoint.Win.Spread
                 S(v)
             End Set
         End Property
-        Public Property Locked As Boolean
+        Public Overrides Property Locked As Boolean
             Get
                 Return G(Of Boolean)()
             End Get
@@ -118,10 +120,17 @@ Namespace FarPoint.Win.Spread
                 S(v)
             End Set
         End Property
+        Public Property Border As Object
+            Get
+                Return G(Of Object)()
+            End Get
+            Set(v As Object)
+                S(v)
+            End Set
+        End Property
         Public Property Renderer As Object
         Public Property VisualStyles As FarPoint.Win.VisualStyles
         Public Property Parent As String
-        Public Property Border As Object
         Public Property NoteStyle As NoteStyle
         Public Property TabStop As Boolean = True
     End Class
@@ -143,8 +152,8 @@ Namespace FarPoint.Win.Spread
         End Sub
         Friend Overrides Function GetP(n As String) As Object
             Dim v = A.Own(R, C, n)
-            If v Is Nothing AndAlso R >= 0 AndAlso R < A.RowsL.Count Then v = A.RowsL(R).GetP(n)
-            If v Is Nothing AndAlso C >= 0 AndAlso C < A.ColsL.Count Then v = A.ColsL(C).GetP(n)
+            If v Is Nothing AndAlso A.OwnRows AndAlso R >= 0 AndAlso R < A.RowsL.Count Then v = A.RowsL(R).GetP(n)
+            If v Is Nothing AndAlso A.OwnCols AndAlso C >= 0 AndAlso C < A.ColsL.Count Then v = A.ColsL(C).GetP(n)
             Return If(v, A.DefaultStyle.GetP(n))
         End Function
         Friend Overrides Sub SetP(n As String, v As Object)
@@ -335,7 +344,26 @@ Namespace FarPoint.Win.Spread
         End Function
     End Class
 
+    ' Rows(i, j) and Columns(i, j): a block of rows or columns shown or hidden at once.
+    Public Class Block
+        Private ReadOnly L As IEnumerable(Of Object)
+        Friend Sub New(l As IEnumerable(Of Object))
+            Me.L = l
+        End Sub
+        Public Property Visible As Boolean
+            Get
+                Return L.All(Function(x) x.Visible)
+            End Get
+            Set(v As Boolean)
+                For Each x In L
+                    x.Visible = v
+                Next
+            End Set
+        End Property
+    End Class
+
     Public Class Rows
+        Implements IEnumerable(Of Row)
         Private ReadOnly A As Area
         Public ReadOnly Property [Default] As Row
         Friend Sub New(a As Area)
@@ -347,8 +375,19 @@ Namespace FarPoint.Win.Spread
                 Return A.RowsL(i)
             End Get
         End Property
+        Default Public ReadOnly Property Item(i As Integer, i2 As Integer) As Block
+            Get
+                Return New Block(A.RowsL.GetRange(i, i2 - i + 1))
+            End Get
+        End Property
         Public Function [Get](i As Integer) As Row
             Return A.RowsL(i)
+        End Function
+        Public Function GetEnumerator() As IEnumerator(Of Row) Implements IEnumerable(Of Row).GetEnumerator
+            Return A.RowsL.GetEnumerator
+        End Function
+        Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return GetEnumerator()
         End Function
         Public ReadOnly Property Count As Integer
             Get
@@ -358,6 +397,7 @@ Namespace FarPoint.Win.Spread
     End Class
 
     Public Class Columns
+        Implements IEnumerable(Of Column)
         Private ReadOnly A As Area
         Public ReadOnly Property [Default] As Column
         Friend Sub New(a As Area)
@@ -375,8 +415,19 @@ Namespace FarPoint.Win.Spread
                 Return A.ColsL.FirstOrDefault(Function(c) c.Label = label)
             End Get
         End Property
+        Default Public ReadOnly Property Item(i As Integer, i2 As Integer) As Block
+            Get
+                Return New Block(A.ColsL.GetRange(i, i2 - i + 1))
+            End Get
+        End Property
         Public Function [Get](i As Integer) As Column
             Return A.ColsL(i)
+        End Function
+        Public Function GetEnumerator() As IEnumerator(Of Column) Implements IEnumerable(Of Column).GetEnumerator
+            Return A.ColsL.GetEnumerator
+        End Function
+        Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return GetEnumerator()
         End Function
         Public ReadOnly Property Count As Integer
             Get
@@ -390,6 +441,7 @@ Namespace FarPoint.Win.Spread
         Friend ReadOnly RowsL As List(Of Row), ColsL As List(Of Column)
         Friend ReadOnly Sv As SheetView
         Private ReadOnly ro, co As Area
+        Friend ReadOnly OwnRows, OwnCols As Boolean
         Friend Shared ReadOnly General As New GeneralCellType
         Public ReadOnly Property Cells As Cells
         Public ReadOnly Property Rows As Rows
@@ -400,6 +452,8 @@ Namespace FarPoint.Win.Spread
             Me.Sv = If(sv, TryCast(Me, SheetView))
             ro = If(rowsFrom, Me)
             co = If(colsFrom, Me)
+            OwnRows = rowsFrom Is Nothing
+            OwnCols = colsFrom Is Nothing
             RowsL = If(rowsFrom Is Nothing, New List(Of Row), rowsFrom.RowsL)
             ColsL = If(colsFrom Is Nothing, New List(Of Column), colsFrom.ColsL)
             Cells = New Cells(Me)
@@ -591,6 +645,10 @@ Namespace FarPoint.Win.Spread
         Public Sub SetTag(r As Integer, c As Integer, v As Object)
             Cells(r, c).Tag = v
         End Sub
+        ' The column whose Tag equals tag (parent is not used); Nothing when none.
+        Public Function GetColumnFromTag(parent As Column, tag As Object) As Column
+            Return ColsL.FirstOrDefault(Function(c) Equals(c.Tag, tag))
+        End Function
         Public Sub SetColumnWidth(c As Integer, w As Single)
             Columns(c).Width = w
         End Sub
@@ -641,7 +699,7 @@ Namespace FarPoint.Win.Spread
             Return Math.Max(h, 1)
         End Function
 
-        ' Sorts whole rows (with their styles and tags) by one column; numbers compare as numbers.
+        ' Sorts whole rows (with their styles and tags) by one column; numbers compare as numbers, blanks go last.
         Public Sub SortRows(column As Integer, ascending As Boolean, showIndicator As Boolean)
             Dim col = ColsL(column)
             Dim key = Function(x As Row)
@@ -650,13 +708,14 @@ Namespace FarPoint.Win.Spread
                           Return v
                       End Function
             Dim cmp = Comparer(Of Object).Create(Function(a, b)
-                                                     If a Is Nothing OrElse b Is Nothing Then Return If(a Is Nothing, If(b Is Nothing, 0, -1), 1)
                                                      If IsNumeric(a) AndAlso IsNumeric(b) Then Return CDbl(a).CompareTo(CDbl(b))
                                                      Return String.Compare(Convert.ToString(a), Convert.ToString(b), StringComparison.CurrentCulture)
                                                  End Function)
-            Dim sorted = If(ascending, RowsL.OrderBy(key, cmp), RowsL.OrderByDescending(key, cmp)).ToList
+            Dim sorted = RowsL.OrderBy(Function(x) Convert.ToString(key(x)) = "")
+            sorted = If(ascending, sorted.ThenBy(key, cmp), sorted.ThenByDescending(key, cmp))
+            Dim l = sorted.ToList
             RowsL.Clear()
-            RowsL.AddRange(sorted)
+            RowsL.AddRange(l)
             Touch(True)
         End Sub
 

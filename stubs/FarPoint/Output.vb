@@ -67,8 +67,24 @@ Namespace FarPoint.Win.Spread
         Public Sub PrintSheet(s As SheetView)
             Dim pi = s.PrintInfo, pos = 0, page = 0
             Dim rows = Enumerable.Range(0, s.RowCount).Where(Function(r) s.Rows(r).Visible).ToList
+            Dim name = If(pi.JobName, s.SheetName)
+            If PrinterSettings.InstalledPrinters.Count = 0 Then
+                Dim w = 827, h = 1169, m = pi.Margin, more = True
+                If pi.Orientation = PrintOrientation.Landscape Then w = 1169 : h = 827
+                Directory.CreateDirectory(PrintFolder)
+                Dim stem = Path.Combine(PrintFolder, Regex.Replace(name, "[\\/:*?""<>|]", "_") & "_" & Now.ToString("yyyyMMddHHmmssfff"))
+                Do While more
+                    page += 1
+                    Using bmp As New Bitmap(w, h), g = Graphics.FromImage(bmp)
+                        g.Clear(Color.White)
+                        more = DrawPage(s, g, Rectangle.FromLTRB(m.Left, m.Top, w - m.Right, h - m.Bottom), rows, pos, page)
+                        bmp.Save(stem & "_" & page & ".png", Imaging.ImageFormat.Png)
+                    End Using
+                Loop
+                Return
+            End If
             Using doc As New PrintDocument
-                doc.DocumentName = If(pi.JobName, s.SheetName)
+                doc.DocumentName = name
                 If Not String.IsNullOrEmpty(pi.Printer) Then doc.PrinterSettings.PrinterName = pi.Printer
                 doc.DefaultPageSettings.Landscape = pi.Orientation = PrintOrientation.Landscape
                 doc.DefaultPageSettings.Margins = New Margins(pi.Margin.Left, pi.Margin.Right, pi.Margin.Top, pi.Margin.Bottom)
@@ -80,21 +96,7 @@ Namespace FarPoint.Win.Spread
                                               page += 1
                                               e.HasMorePages = DrawPage(s, e.Graphics, e.MarginBounds, rows, pos, page)
                                           End Sub
-                If PrinterSettings.InstalledPrinters.Count = 0 OrElse Not doc.PrinterSettings.IsValid Then
-                    Dim w = 827, h = 1169
-                    If doc.DefaultPageSettings.Landscape Then w = 1169 : h = 827
-                    Dim m = pi.Margin, more = True
-                    Directory.CreateDirectory(PrintFolder)
-                    Dim stem = Path.Combine(PrintFolder, Regex.Replace(doc.DocumentName, "[\\/:*?""<>|]", "_") & "_" & Now.ToString("yyyyMMddHHmmssfff"))
-                    Do While more
-                        page += 1
-                        Using bmp As New Bitmap(w, h), g = Graphics.FromImage(bmp)
-                            g.Clear(Color.White)
-                            more = DrawPage(s, g, Rectangle.FromLTRB(m.Left, m.Top, w - m.Right, h - m.Bottom), rows, pos, page)
-                            bmp.Save(stem & "_" & page & ".png", Imaging.ImageFormat.Png)
-                        End Using
-                    Loop
-                ElseIf pi.Preview Then
+                If pi.Preview Then
                     Using d As New PrintPreviewDialog With {.Document = doc}
                         d.ShowDialog()
                     End Using
@@ -131,13 +133,17 @@ Namespace FarPoint.Win.Spread
                            TextRenderer.DrawText(g, t, If(f, fnt), Rectangle.Inflate(rc, -2, 0), If(pi.ShowColor AndAlso Not fore.IsEmpty, fore, Color.Black), fl)
                        End Sub
             Dim row = Sub(h As Integer, get1 As Func(Of Integer, Cell), hdr As Boolean)
-                          Dim x = 0
+                          Dim x = 0, skip = -1
                           For Each c In cols
-                              Dim w = CInt(s.Columns(c).Width)
+                              If c <= skip Then Continue For
+                              Dim ce = get1(c), t = ce.Text, w = CInt(s.Columns(c).Width)
+                              If ce.ColumnSpan > 1 Then
+                                  skip = c + ce.ColumnSpan - 1
+                                  w = CInt(cols.Where(Function(k) k >= c AndAlso k <= skip).Sum(Function(k) s.Columns(k).Width))
+                              End If
                               If x + w > aw AndAlso x > 0 Then Exit For
-                              Dim ce = get1(c), t = ce.Text
-                              If TypeOf ce.CellType Is CheckBoxCellType Then t = If(CheckBoxCellType.Checked(ce.Value), "☑", "☐")
-                              cell(New Rectangle(x, y, w, h), t, If(hdr AndAlso ce.BackColor.IsEmpty, Color.Gainsboro, ce.BackColor), ce.ForeColor, ce.Font, If(TypeOf ce.CellType Is CheckBoxCellType, CellHorizontalAlignment.Center, ce.HorizontalAlignment))
+                              If TypeOf ce.CellType Is CheckBoxCellType Then t = If(CheckBoxCellType.Checked(ce.Value), "☑ ", "☐ ") & DirectCast(ce.CellType, CheckBoxCellType).Caption
+                              cell(New Rectangle(x, y, w, h), t, If(hdr AndAlso ce.BackColor.IsEmpty, Color.Gainsboro, ce.BackColor), ce.ForeColor, ce.Font, If(TypeOf ce.CellType Is CheckBoxCellType, CellHorizontalAlignment.Left, ce.HorizontalAlignment))
                               x += w
                           Next
                           y += h

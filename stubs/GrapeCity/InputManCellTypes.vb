@@ -11,26 +11,15 @@ Namespace GrapeCity.Win.Spread.InputMan.CellType
         End Sub
     End Class
 
-    ' Text cell whose editor runs its shortcut keys ("ShortcutClear" empties the text).
+    ' Text cell (edited as a FarPoint text cell); ShortcutKeys keeps the editor's key bindings.
     Public Class GcTextBoxCellType
-        Inherits BaseCellType
+        Inherits TextCellType
         Public Property BackgroundImage As FarPoint.Win.Picture
         Public Property ClearCollection As Boolean
-        Public Property Multiline As Boolean
         Public ReadOnly Property ShortcutKeys As New List(Of ShortcutDictionaryEntry)
-
-        Public Overrides Function GetEditorControl() As Control
-            Dim tb As New TextBox With {.Multiline = Multiline, .WordWrap = Multiline}
-            AddHandler tb.KeyDown, Sub(s, e)
-                                       For Each sc In ShortcutKeys
-                                           If sc.Key = e.KeyData AndAlso sc.Action = "ShortcutClear" Then
-                                               tb.Clear()
-                                               e.Handled = True
-                                           End If
-                                       Next
-                                   End Sub
-            Return tb
-        End Function
+        Public Sub New()
+            MaxLength = 32767
+        End Sub
     End Class
 
     Public Class ListColumnInfo
@@ -42,23 +31,42 @@ Namespace GrapeCity.Win.Spread.InputMan.CellType
         End Sub
     End Class
 
-    Public Class SubItem
+    Public Class SubItemInfo
         Public Property Value As Object
         Public Sub New(value As Object)
             Me.Value = value
         End Sub
     End Class
 
-    Public Class ListItem
-        Public ReadOnly Property SubItems As New List(Of SubItem)
+    Public Class ListItemInfo
+        Friend Owner As GcComboBoxCellType
+        Public ReadOnly Property SubItems As New List(Of SubItemInfo)
         Public Sub New(ParamArray values As Object())
             For Each v In values
-                SubItems.Add(New SubItem(v))
+                SubItems.Add(New SubItemInfo(v))
             Next
         End Sub
+        ' The shown text: sub item TextSubItemIndex of the cell type holding the item.
+        Public ReadOnly Property Text As String
+            Get
+                Return Convert.ToString(ValueAt(If(Owner Is Nothing, 0, Owner.TextSubItemIndex)))
+            End Get
+        End Property
         Friend Function ValueAt(i As Integer) As Object
             Return If(i >= 0 AndAlso i < SubItems.Count, SubItems(i).Value, Nothing)
         End Function
+    End Class
+
+    Public Class ListItemInfoCollection
+        Inherits System.Collections.ObjectModel.Collection(Of ListItemInfo)
+        Private ReadOnly _owner As GcComboBoxCellType
+        Friend Sub New(owner As GcComboBoxCellType)
+            _owner = owner
+        End Sub
+        Protected Overrides Sub InsertItem(index As Integer, item As ListItemInfo)
+            item.Owner = _owner
+            MyBase.InsertItem(index, item)
+        End Sub
     End Class
 
     ' Multi-column drop-down list cell: each item shows its sub items in the list columns; the cell
@@ -66,11 +74,15 @@ Namespace GrapeCity.Win.Spread.InputMan.CellType
     Public Class GcComboBoxCellType
         Inherits BaseCellType
         Public ReadOnly Property ListColumns As New List(Of ListColumnInfo)
-        Public ReadOnly Property Items As New List(Of ListItem)
+        Public ReadOnly Property Items As ListItemInfoCollection
         Public Property TextSubItemIndex As Integer
         Public Property ValueSubItemIndex As Integer
         Public Property DropDownWidth As Integer
         Public Property DropDownHeight As Integer
+
+        Public Sub New()
+            Items = New ListItemInfoCollection(Me)
+        End Sub
 
         Public Overrides Function GetEditorControl() As Control
             Return New GcComboBoxEditingControl(Me)
@@ -82,10 +94,9 @@ Namespace GrapeCity.Win.Spread.InputMan.CellType
         Private ReadOnly _type As GcComboBoxCellType
 
         Private Class Entry
-            Public Item As ListItem
-            Public Text As String
+            Public Item As ListItemInfo
             Public Overrides Function ToString() As String
-                Return Text
+                Return Item.Text
             End Function
         End Class
 
@@ -94,7 +105,7 @@ Namespace GrapeCity.Win.Spread.InputMan.CellType
             DropDownStyle = ComboBoxStyle.DropDownList
             DrawMode = DrawMode.OwnerDrawFixed
             For Each it In cellType.Items
-                Items.Add(New Entry With {.Item = it, .Text = Convert.ToString(it.ValueAt(cellType.TextSubItemIndex))})
+                Items.Add(New Entry With {.Item = it})
             Next
             Dim w = If(cellType.DropDownWidth > 0, cellType.DropDownWidth, cellType.ListColumns.Sum(Function(c) c.Width))
             If w > 0 Then DropDownWidth = w
@@ -104,7 +115,7 @@ Namespace GrapeCity.Win.Spread.InputMan.CellType
             End If
         End Sub
 
-        Private ReadOnly Property Selected As ListItem
+        Private ReadOnly Property Selected As ListItemInfo
             Get
                 Return TryCast(SelectedItem, Entry)?.Item
             End Get
@@ -121,7 +132,7 @@ Namespace GrapeCity.Win.Spread.InputMan.CellType
 
         Public Shadows ReadOnly Property SelectedText As String
             Get
-                Return If(Selected Is Nothing, "", Convert.ToString(Selected.ValueAt(_type.TextSubItemIndex)))
+                Return If(Selected Is Nothing, "", Selected.Text)
             End Get
         End Property
 
@@ -131,7 +142,7 @@ Namespace GrapeCity.Win.Spread.InputMan.CellType
                 Dim en = DirectCast(Items(e.Index), Entry)
                 Dim flags = TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPrefix Or TextFormatFlags.EndEllipsis
                 If _type.ListColumns.Count = 0 OrElse (e.State And DrawItemState.ComboBoxEdit) <> 0 Then
-                    TextRenderer.DrawText(e.Graphics, en.Text, e.Font, e.Bounds, e.ForeColor, flags)
+                    TextRenderer.DrawText(e.Graphics, en.Item.Text, e.Font, e.Bounds, e.ForeColor, flags)
                 Else
                     Dim x = e.Bounds.X
                     For i = 0 To _type.ListColumns.Count - 1
