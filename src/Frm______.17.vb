@@ -250,7 +250,7 @@ Partial Public Class frm분류코드등록
         Else
             mtxt.Enabled = False
             ' Unticking also clears the time, so no hidden value stays behind.
-            mtxt.Text = Nothing
+            mtxt.Text = ""
         End If
     End Sub
 

@@ -2,42 +2,66 @@ Imports pelnodexModCommon.modCommon
 
 ''' <summary>Table upkeep run once by modMainUpdate.mainUpdate after a program update.</summary>
 Public Class TableInsert
+    ''' <summary>Creates each table from its schema file; a table made by an older version gets the columns it lacks.</summary>
     Private Shared Sub Make(ParamArray tables() As String)
+        Const tmp = "tableinsert_tmp"
+        Dim db = WSREC.DBDir
         For Each t In tables
-            TableCreate(myCon, "", WSREC.DBDir, t)
+            If Not TableExist(myCon, "", db, t) Then
+                TableCreate(myCon, "", db, t)
+            ElseIf TableCreate(myCon, "", tmp, t) Then
+                Dim have = DpQuery(Of String)(myCon, "SELECT column_name FROM information_schema.columns WHERE table_schema = @db AND table_name = @t", New With {db, t}, "")
+                For Each line In My_SELECT(myCon, $"SHOW CREATE TABLE `{tmp}`.`{t}`", "").Rows(0)(1).ToString().Split(ChrW(10))
+                    Dim m = Text.RegularExpressions.Regex.Match(line.Trim().TrimEnd(","c), "^`(\w+)` .*")
+                    If m.Success AndAlso Not have.Contains(m.Groups(1).Value, StringComparer.OrdinalIgnoreCase) Then My_EXECUTE(myCon, $"ALTER TABLE `{db}`.`{t}` ADD COLUMN {m.Value}", "")
+                Next
+                My_EXECUTE(myCon, $"DROP DATABASE `{tmp}`", "")
+            End If
         Next
     End Sub
 
+    ''' <summary>The general table, and its h-table when the clinic keeps traditional medicine.</summary>
+    Private Shared Sub MakeH(ParamArray tables() As String)
+        Make(tables)
+        If WSREC.HanbangYn Then Make(tables.Select(Function(t) "h" & t).ToArray())
+    End Sub
+
+    ' The holiday rows come from the holiday service (frmJinryoClose's import); here only the table.
     Sub GongHyuInserts()
         Make("kholidays")
     End Sub
 
+    ' The kt rows are written by mainUpdate's ktTableInsert calls; here only the tables.
     Sub KtReplace()
-        Make("kt")
-        If WSREC.HanbangYn Then Make("hkt")
+        MakeH("kt")
     End Sub
 
     Sub BaseJk()
-        Make("jk", "yj")
+        MakeH("ys", "jk", "yj")
     End Sub
 
     Sub VCodeInSkReplace()
-        Make("sk")
+        MakeH("sk")
     End Sub
 
     Sub BrInsert()
-        Make("br")
-        If WSREC.HanbangYn Then Make("hbr")
+        MakeH("br")
     End Sub
 
     Sub LabSiteInsert()
-        Make("labsite")
+        Make("dp", "labsite")
     End Sub
 
-    ' No table of this library belongs to these steps; they have nothing to do here.
+    ''' <summary>Adds a setup row (saup 00) for each field of the setup record that has none, with the field's default.</summary>
     Sub SetupUpdate()
+        Make("setup")
+        Dim d As New SuRec
+        For Each f In GetType(SuRec).GetFields()
+            If f.Name <> "DBDir" Then PX("INSERT IGNORE INTO setup (st_saup, st_code, st_value) VALUES ('00', @p0, @p1)", f.Name, f.GetValue(d) & "")
+        Next
     End Sub
 
+    ' No table of this library belongs to these steps (no suclient, IR or program table is used by the code).
     Sub SuclientUpdate()
     End Sub
 

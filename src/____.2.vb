@@ -615,7 +615,7 @@ Partial Public Class frm의사등록
         SprEvent()
     End Sub
 
-    Private Sub SprDC_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub SprDC_KeyDown(sender As Object, e As KeyEventArgs) Handles SprDC.KeyDown
         If e.KeyCode = Keys.Enter Then SprEvent()
     End Sub
     Private Sub Print(Optional ByVal Preview As Boolean = False, Optional ByVal ShowPrtDialog As Boolean = False)

@@ -52,12 +52,12 @@ Partial Public Class frm의뢰기관등록
         End Get
     End Property
 
-    Private Sub frm의뢰기관등록_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub frm의뢰기관등록_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' Logs the logout using the LogAuto key of this screen's session.
         pelnodexModCommon.modCommon.LoginLogInsert_Out(LogAuto, cUsrR, "의뢰기관등록")
     End Sub
 
-    Private Sub frm의뢰기관등록_Load(sender As Object, e As EventArgs)
+    Private Sub frm의뢰기관등록_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The dp table is ensured before the permission check, so it exists even when the user is
         ' then refused and the form is disposed.
         Call TableCreate(myCon, "", WSREC.DBDir, "dp")

@@ -1091,6 +1091,8 @@ Public Class clsKicho
         '--------------------------
         If FormActing("frmGradeCalculate", True) Then Exit Sub
 
+        TableCreate(myCon, "", WSREC.DBDir, "ich")
+
         Dim f As New frmGradeCalculate
 
         If Trim(tusrR.ID) <> "" Then
@@ -1127,6 +1129,9 @@ Public Class clsKicho
         ' if both return False.
         If FormActing("Frm병원관련등록", True) Then Exit Sub
         If FormActing("Frm병원관련등록", False) Then Exit Sub
+
+        TableCreate(myCon, "", WSREC.DBDir, "doctor") '테이블
+        TableCreate(myCon, "", WSREC.DBDir, "foodstaff")
 
         Dim f As New Frm병원관련등록
         Dim c As New 병원관련등록Controller(f, mUsrR)

@@ -9,9 +9,9 @@ Public Class frmEMRBatchCc
         InitializeComponent()
     End Sub
 
-    ''' <summary>Lists the section's phrases common to all or kept for tJinchal; False when there is none.</summary>
+    ''' <summary>Lists the section's phrases common to all rooms ('' or 00) or kept for tJinchal; False when there is none.</summary>
     Friend Function ConferCCLoad(gbSection As String, tJinchal As String) As Boolean
-        Dim c As New MySqlCommand("SELECT cc_code, cc_myung FROM " & KichoTb("cc") & " WHERE cc_gubun=@g AND (cc_jinchal='' OR cc_jinchal=@j) ORDER BY cc_code")
+        Dim c As New MySqlCommand("SELECT cc_code, cc_myung FROM " & KichoTb("cc") & " WHERE cc_gubun=@g AND cc_jinchal IN ('', '00', @j) ORDER BY cc_code")
         c.Parameters.AddWithValue("@g", gbSection & "")
         c.Parameters.AddWithValue("@j", tJinchal & "")
         Dim t = KichoRows(c)

@@ -367,11 +367,11 @@ Partial Public Class frmEMREmployee
         imageClear()
     End Sub
 
-    Private Sub frmEMREmployee_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub frmEMREmployee_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Me.Close()
     End Sub
 
-    Private Sub frmEMREmployee_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub frmEMREmployee_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             ' Enter and Down move to the next control, and Up moves to the previous one.
             Case Keys.Return, Keys.Down

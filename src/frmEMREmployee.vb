@@ -49,12 +49,12 @@ Partial Public Class frmEMREmployee
         End Get
     End Property
 
-    Private Sub frmEMREmployee_Load(sender As Object, e As EventArgs)
+    Private Sub frmEMREmployee_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call SetTextBoxesInFormToSelectAll(Me)
         Call imageClear()
     End Sub
 
-    Private Sub frmEMREmployee_Shown(sender As Object, e As EventArgs)
+    Private Sub frmEMREmployee_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         txtCode.Focus()
     End Sub
 

@@ -420,7 +420,7 @@ Partial Public Class frm묶음출력
         bar.Position = CurPos
     End Sub
 
-    Private Sub cmdShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdShow.Click
         ' Cleared before each search, so an earlier cancel does not stop the new one.
         SearchCancel = False
         ShowMc()
@@ -429,7 +429,7 @@ Partial Public Class frm묶음출력
     ''' Also called from the search loops when a cancel is noticed, which hides the bar and clears
     ''' the period fields.
     ''' </summary>
-    Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         SearchCancel = True
         bar.Position = 0
         bar.Visible = False

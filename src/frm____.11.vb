@@ -23,7 +23,7 @@ Partial Public Class frm묶음출력
     Friend WithEvents cmdPrtSet As DevExpress.XtraEditors.DropDownButton
     Friend WithEvents optAllPrint As RadioButton
 
-    Private Sub sprMc_CellDoubleClick(sender As Object, e As CellClickEventArgs) Handles sprMc.CellDoubleClick
+    Private Sub sprMc_CellDoubleClick(sender As Object, e As CellClickEventArgs) Handles sprMc.CellDoubleClick, sprMc1.CellDoubleClick
         Dim BunCode As String
         '** 공백 더블클릭시 미실행
         If CType(CType(sender, FarPoint.Win.Spread.FpSpread).ActiveSheet, FarPoint.Win.Spread.SheetView).GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data) < 0 Then Exit Sub
@@ -58,7 +58,7 @@ Partial Public Class frm묶음출력
         End With
     End Sub
 
-    Private Sub cmdExit_Click(sender As Object, e As EventArgs)
+    Private Sub cmdExit_Click(sender As Object, e As EventArgs) Handles cmdExit.Click
         '** 창종료
         Me.Close()
         '*** 종료후에 조회 실행되는 것을 막는다.
@@ -115,7 +115,7 @@ Partial Public Class frm묶음출력
         SetsprMcWidth = CStr(sprMc.Sheets(0).Columns(ColName).Width)
     End Function
 
-    Private Sub cmdPrint_Click(sender As Object, e As EventArgs)
+    Private Sub cmdPrint_Click(sender As Object, e As EventArgs) Handles cmdPrint.Click, cmdPreview.Click, cmdPrtSet.Click, cmdExcel.Click
 
         If AuthChk(cUsrR, "묶음출력", "d", True) = False Then
             Exit Sub
@@ -139,7 +139,7 @@ Partial Public Class frm묶음출력
 
     End Sub
 
-    Private Sub optAllPrint_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub optAllPrint_CheckedChanged(sender As Object, e As EventArgs) Handles optAllPrint.CheckedChanged, optTitlePrint.CheckedChanged
 
         ' Events raised while the form is still loading are ignored.
         If FormLoadchk = False Then Exit Sub
@@ -174,7 +174,7 @@ Partial Public Class frm묶음출력
         Return DoctorData.GetModel("doctor_myung", DoctorData.GetWhereSql_InDoctor(ymd, jinchal)).myung
     End Function
 
-    Private Sub dtiYmd_Properties_ButtonClick(sender As Object, e As ButtonPressedEventArgs)
+    Private Sub dtiYmd_Properties_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles dtiYmd.ButtonClick
         Dim bName As String = e.Button.Caption
         If bName = "Today" Then
             dtiYmd.DateTime = DateTime.Now

@@ -23,14 +23,14 @@ Partial Public Class frm병실등록
     Friend WithEvents cmbType As DevExpress.XtraEditors.ComboBoxEdit
     Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
 
-    Private Sub frm병실등록_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frm병실등록_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Call LoginLogInsert_Out(LogAuto, cUsrR, "병실등록")
     End Sub
 
     ''' <summary>
     ''' Enter is turned into Tab so the focus moves to the next field.
     ''' </summary>
-    Private Sub frm병실등록_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub frm병실등록_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         '	엔터처리
         If e.KeyCode = System.Windows.Forms.Keys.Enter Then
             SendKeys.Send("{tab}")
@@ -43,7 +43,7 @@ Partial Public Class frm병실등록
     Friend cUsrR As userRecord
     Friend LogAuto As Integer
     '------------------------------------------------------------------------------------
-    Private Sub frm병실등록_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frm병실등록_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
         Dim X As Integer
 

@@ -434,25 +434,25 @@ Partial Public Class frm증상등록
 
 
             For i = .ActiveRowIndex + 1 To .GetLastNonEmptyRow(NonEmptyItemFlag.Data)
-                If Not IsNumeric(.Cells(i, .ActiveColumnIndex + 16).Value) Then Exit For
+                If Not IsNumeric(.Cells(i, .ActiveColumnIndex + 17).Value) Then Exit For
                 ' Any nonzero Gubun is True here. This pass changes only rows that store this
                 ' header as their parent and that are unmarked, marked 0, or marked by this
                 ' header.
                 If Gubun Then '소분류 // 숨김
-                    If CInt(.Cells(i, .ActiveColumnIndex + 16).Value) = .ActiveRowIndex Then
-                        If Val(.Cells(i, 20).Value) = 0 Or Val(.Cells(i, 20).Value) = .ActiveRowIndex Then
+                    If CInt(.Cells(i, .ActiveColumnIndex + 17).Value) = .ActiveRowIndex Then
+                        If Val(.Cells(i, 21).Value) = 0 Or Val(.Cells(i, 21).Value) = .ActiveRowIndex Then
                             .Rows(i).Visible = nVisible
 
                         End If
                     End If
                 Else
                     If nVisible = False Then
-                        If Trim(.Cells(i, 20).Value) = "" Or Val(.Cells(i, 20).Value) < .ActiveRowIndex Then
-                            .Cells(i, 20).Value = .ActiveRowIndex
+                        If Trim(.Cells(i, 21).Value) = "" Or Val(.Cells(i, 21).Value) < .ActiveRowIndex Then
+                            .Cells(i, 21).Value = .ActiveRowIndex
                         End If
                     Else
-                        If .ActiveRowIndex = Val(.Cells(i, 20).Value) Then
-                            .Cells(i, 20).Value = ""
+                        If .ActiveRowIndex = Val(.Cells(i, 21).Value) Then
+                            .Cells(i, 21).Value = ""
                         End If
 
                     End If
@@ -549,7 +549,7 @@ Partial Public Class frm증상등록
         With f
             .cUsrR = CurrentUser
             .GbSection = Strings.Left(cmbGbSection.GetValue, 2)
-            .GbSectionName = Trim(Mid(cmbGbSection.GetValue, 3))
+            .GbSectionName = Trim(Mid(cmbGbSection.Text, 3))
             .firstSetting()
             .ProMyung = "증상등록"
             .ShowDialog()

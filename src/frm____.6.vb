@@ -339,8 +339,13 @@ Partial Public Class frm묶음등록
         End If
     End Function
 
-    Private Sub sprSK_CellClick(sender As Object, e As CellClickEventArgs)
-
+    Private Sub sprSK_CellClick(sender As Object, e As CellClickEventArgs) Handles DiagnosisSheet.CellClick
+        If e.Button = MouseButtons.Right And e.ColumnHeader = False Then
+            SetActiveCell_Rclick(sender, e)
+            ContextMenuBar1.SetContextMenuEx(DiagnosisSheet, cmdSprskContextmenu)
+        Else
+            ContextMenuBar1.SetContextMenuEx(DiagnosisSheet, Nothing)
+        End If
     End Sub
 
     Private Sub 상병삭제_Click(sender As Object, e As EventArgs) Handles 상병삭제.Click

@@ -34,16 +34,16 @@ Partial Public Class frm묶음출력
     Friend cUsrR As pelnodexVarSetup.clsVarSetup.userRecord
     Friend LogAuto As Integer
 
-    Private Sub frm묶음출력_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub frm묶음출력_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Call LoginLogInsert_Out(LogAuto, cUsrR, "묶음출력")
 
     End Sub
 
-    Private Sub frm묶음출력_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub frm묶음출력_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         SearchCancel = True
     End Sub
 
-    Private Sub frm묶음출력_Load(sender As Object, e As EventArgs)
+    Private Sub frm묶음출력_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         If AuthChk(cUsrR, "묶음출력", "s", True) = False Then
             Me.Dispose()
@@ -192,7 +192,7 @@ Partial Public Class frm묶음출력
         End Select
     End Sub
 
-    Private Sub frm묶음출력_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub frm묶음출력_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
 
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{tab}")
@@ -200,7 +200,7 @@ Partial Public Class frm묶음출력
 
     End Sub
 
-    Private Sub cmdStartEnd_Click(sender As Object, e As EventArgs)
+    Private Sub cmdStartEnd_Click(sender As Object, e As EventArgs) Handles cmdStart.Click, cmdEnd.Click
 
         Dim objTest As Object, StartCode As String = "", JinChal As String
         Dim Buttonlook As Integer
@@ -250,7 +250,7 @@ Partial Public Class frm묶음출력
         End Select
     End Sub
 
-    Private Sub optCode_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub optCode_CheckedChanged(sender As Object, e As EventArgs) Handles optCode.CheckedChanged
         ' A change of option sets the same flag as closing the form.
         SearchCancel = True
     End Sub
@@ -260,7 +260,7 @@ Partial Public Class frm묶음출력
     ''' large group, and the small group also needs a middle group. Jungji passes the level 0, 1 or
     ''' 2.
     ''' </summary>
-    Private Sub cmbGroup_Enter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub cmbGroup_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles cmbLgroup.Enter, cmbMgroup.Enter, cmbSgroup.Enter
         Dim Hcode As String, LCode As String = "", MCode As String = "", Jungji As Integer = 0
         Dim cmbTarget As DevExpress.XtraEditors.ComboBoxEdit = CType(sender, DevExpress.XtraEditors.ComboBoxEdit)
 

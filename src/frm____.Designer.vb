@@ -232,7 +232,7 @@ Partial Class frm묶음등록
         Me.sprJk1_Sheet1.SheetName = "Sheet1"
         '  Formulas and custom names must be loaded with R1C1 reference style
         Me.sprJk1_Sheet1.ReferenceStyle = FarPoint.Win.Spread.Model.ReferenceStyle.R1C1
-        Me.sprJk1_Sheet1.ColumnCount = 19
+        Me.sprJk1_Sheet1.ColumnCount = 22
         Me.sprJk1_Sheet1.RowHeader.ColumnCount = 0
         Me.sprJk1_Sheet1.ActiveSkin = FarPoint.Win.Spread.DefaultSkins.Default
         Me.sprJk1_Sheet1.ColumnFooter.Columns.Default.VisualStyles = FarPoint.Win.VisualStyles.Off
@@ -375,6 +375,9 @@ Partial Class frm묶음등록
         Me.sprJk1_Sheet1.Columns.Get(18).Label = "jGubun"
         Me.sprJk1_Sheet1.Columns.Get(18).Locked = True
         Me.sprJk1_Sheet1.Columns.Get(18).Tag = "jGubun"
+        Me.sprJk1_Sheet1.Columns.Get(19).Label = "분류"
+        Me.sprJk1_Sheet1.Columns.Get(20).Label = "분류명"
+        Me.sprJk1_Sheet1.Columns.Get(21).Label = "검사약자"
         Me.sprJk1_Sheet1.Columns.Get(18).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
         Me.sprJk1_Sheet1.DefaultStyle.BackColor = System.Drawing.Color.Empty
         Me.sprJk1_Sheet1.DefaultStyle.ForeColor = System.Drawing.Color.Empty

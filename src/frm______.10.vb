@@ -32,7 +32,7 @@ Partial Public Class frm묶음출력한방
     ''' FormLoadchk is set only at the very end, so the option handlers ignore events raised during
     ''' setup.
     ''' </summary>
-    Private Sub frm묶음출력_Load(sender As Object, e As EventArgs)
+    Private Sub frm묶음출력_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If AuthChk(_currentUser, "한방묶음출력", "s", True) = False Then
             Me.Dispose()
             Return
@@ -160,11 +160,11 @@ Partial Public Class frm묶음출력한방
         End If
     End Sub
 
-    Private Sub optCode_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub optCode_CheckedChanged(sender As Object, e As EventArgs) Handles optCode.CheckedChanged
         SearchCancel = True
     End Sub
 
-    Private Sub cmbGroup_Enter(sender As Object, e As EventArgs)
+    Private Sub cmbGroup_Enter(sender As Object, e As EventArgs) Handles cmbLgroup.Enter, cmbMgroup.Enter, cmbSgroup.Enter
         Dim myBuCode As String
         Dim myLGubun As String = ""
         Dim mMGubun As String = ""

@@ -18,7 +18,7 @@ Partial Public Class frm묶음출력한방
     ''' Opens the double-clicked bundle code in the bundle editing form. The full list accepts only
     ''' column 0, and the title list only columns 0, 2 and 4.
     ''' </summary>
-    Private Sub sprMc_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs)
+    Private Sub sprMc_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles _sprMc.CellDoubleClick, _sprMc1.CellDoubleClick
         Dim CodeStr As String
         Dim ActSht = sender.ActiveSheet
 
@@ -56,7 +56,7 @@ Partial Public Class frm묶음출력한방
         ActSht = Nothing
     End Sub
 
-    Private Sub cmdStartEnd_Click(sender As Object, e As System.EventArgs)
+    Private Sub cmdStartEnd_Click(sender As Object, e As System.EventArgs) Handles cmdStart.Click, cmdEnd.Click
         Dim 처방Code As Object = DllReflection("pelnodexSeek.dll", "clsSeek")
 
         Dim SeekStr As String = ""
@@ -80,7 +80,7 @@ Partial Public Class frm묶음출력한방
         End If
     End Sub
 
-    Private Sub cmdCancel_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cmdCancel_Click(sender As System.Object, e As System.EventArgs) Handles cmdCancel.Click
         ' CmdShow_Click clears this flag before searching, so setting it here marks the current
         ' search as cancelled.
         SearchCancel = True
@@ -97,16 +97,16 @@ Partial Public Class frm묶음출력한방
         _sprMc1.ActiveSheet.RowCount = 30000
     End Sub
 
-    Private Sub cmdExit_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cmdExit_Click(sender As System.Object, e As System.EventArgs) Handles cmdExit.Click
         Me.Close()
     End Sub
 
-    Private Sub CmdShow_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub CmdShow_Click(sender As System.Object, e As System.EventArgs) Handles cmdShow.Click
         SearchCancel = False
         CmdShow_Click()
     End Sub
 
-    Private Sub optAllPrint_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub optAllPrint_CheckedChanged(sender As Object, e As EventArgs) Handles optAllPrint.CheckedChanged, optTitlePrint.CheckedChanged
         ' CheckedChanged fires for the button losing the check as well, so only the newly checked
         ' one runs. Nothing happens while FormLoadchk is still False.
         If FormLoadchk = False OrElse sender.Checked = False Then Exit Sub
@@ -199,7 +199,7 @@ Partial Public Class frm묶음출력한방
         Return _sprMc.Sheets(0).Columns(ColName).Width
     End Function
 
-    Private Sub cmdPrint_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cmdPrint_Click(sender As System.Object, e As System.EventArgs) Handles cmdPrint.Click, cmdPreview.Click, cmdPrtSet.Click, cmdExcel.Click
         ' Every output, including the Excel export, is blocked without the "p" right on this
         ' screen.
         If AuthChk(_currentUser, "한방묶음출력", "p", True) = False Then Exit Sub
@@ -227,7 +227,7 @@ Partial Public Class frm묶음출력한방
         End Select
     End Sub
 
-    Private Sub dtiYmd_Properties_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
+    Private Sub dtiYmd_Properties_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles _dtiYmd.ButtonClick
         Dim btnCaption As String = e.Button.Caption
         ' Only the button captioned "Today" is handled here.
         If btnCaption = "Today" Then

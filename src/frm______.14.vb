@@ -134,7 +134,7 @@ Partial Public Class frm분류코드등록
     End Sub
 
 
-    Private Sub Splitter1_SplitterMoved(sender As Object, e As SplitterEventArgs)
+    Private Sub Splitter1_SplitterMoved(sender As Object, e As SplitterEventArgs) Handles Splitter1.SplitterMoved
         Splitter1.Focus()
     End Sub
 

@@ -415,10 +415,10 @@ Partial Public Class frm분류코드등록
         TimeAfternoonCheck.Checked = False
         TimeEveningCheck.Checked = False
         TimeNightCheck.Checked = False
-        TypeMaskBox1.Text = Nothing
-        TypeMaskBox2.Text = Nothing
-        TypeMaskBox3.Text = Nothing
-        TypeMaskBox4.Text = Nothing
+        TypeMaskBox1.Text = ""
+        TypeMaskBox2.Text = ""
+        TypeMaskBox3.Text = ""
+        TypeMaskBox4.Text = ""
         chkCBAuto.Checked = False
         txtFormat.Text = ""
         txtNeyong.Text = ""

@@ -179,7 +179,7 @@ Partial Public Class frm묶음등록한방
         If SearchName = "" Then SearchName = hyulNameSeek(Hyul)
     End Sub
 
-    Private Sub cmdCancel_Click(sender As Object, e As EventArgs)
+    Private Sub cmdCancel_Click(sender As Object, e As EventArgs) Handles cmdCancel.Click
         Init()
         MuLoad(JinChal, "00", "", "", "")
         txtCode.Focus()

@@ -26,6 +26,11 @@ Partial Class frm약수가등록
     Friend WithEvents cmdSave As Button
     Friend WithEvents cmdDelete As Button
     Friend WithEvents cmdExit As Button
+    Friend WithEvents tabPanels As TabControl
+    Friend WithEvents UserMedicInfo1 As UserMedicInfo
+    Friend WithEvents UserMedicMngRegister1 As UserMedicMngRegister
+    Friend WithEvents UserSugaClassBases1 As UserSugaClassBases
+    Friend WithEvents User비급여보고1 As User비급여보고
 
     Private Sub InitializeComponent()
         txtSearch = New TextBox With {.Width = 200}
@@ -55,13 +60,21 @@ Partial Class frm약수가등록
             fields.Controls.Add(New Label With {.Text = p.Item1, .AutoSize = True, .Margin = New Padding(3, 6, 3, 0)})
             fields.Controls.Add(p.Item2)
         Next
-        Dim right As New Panel With {.Dock = DockStyle.Right, .Width = 460}
-        right.Controls.Add(grdJk)
-        right.Controls.Add(fields)
+        UserMedicInfo1 = New UserMedicInfo With {.Dock = DockStyle.Fill}
+        UserMedicMngRegister1 = New UserMedicMngRegister With {.Dock = DockStyle.Fill}
+        UserSugaClassBases1 = New UserSugaClassBases With {.Dock = DockStyle.Top}
+        User비급여보고1 = New User비급여보고 With {.Dock = DockStyle.Top}
+        tabPanels = New TabControl With {.Dock = DockStyle.Right, .Width = 740}
+        For Each p In {("약가", New Control() {grdJk, fields}), ("약품정보", New Control() {UserMedicInfo1}), ("관리등록", New Control() {UserMedicMngRegister1}),
+                       ("분류/비급여", New Control() {User비급여보고1, UserSugaClassBases1})}
+            Dim pg As New TabPage(p.Item1)
+            pg.Controls.AddRange(p.Item2)
+            tabPanels.TabPages.Add(pg)
+        Next
 
-        ClientSize = New Size(1000, 600)
+        ClientSize = New Size(1180, 760)
         Controls.Add(grdList)
-        Controls.Add(right)
+        Controls.Add(tabPanels)
         Controls.Add(top)
         KeyPreview = True
         Name = "frm약수가등록"

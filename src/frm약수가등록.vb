@@ -14,6 +14,7 @@ Public Class frm약수가등록
     Private _ymds As New List(Of String)
 
     Public Sub New()
+        For Each t In {"br", "hbr", "sugaclassbases"} : TableCreate(myCon, "", WSREC.DBDir, t) : Next
         InitializeComponent()
     End Sub
 
@@ -69,6 +70,7 @@ Public Class frm약수가등록
         _set = True
         Text = SetFormText(ProgNm, cUsrR.ID)
         txtCode.MaxLength = 8 : txtHmcode.MaxLength = 4 : txtJungji.MaxLength = 8
+        PanelsSetting()
     End Sub
 
     Private Sub Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -109,6 +111,7 @@ WHERE y.ys_code LIKE @p0 OR j.jk_ycode LIKE @p0 OR j.jk_kormyung LIKE @p0 ORDER 
         txtCode.Text = code
         grdJk.Rows.Clear()
         _ymds.Clear()
+        PanelsClear()
     End Sub
 
     Private Sub CodeLoad(code As String)
@@ -121,6 +124,7 @@ WHERE y.ys_code LIKE @p0 OR j.jk_ycode LIKE @p0 OR j.jk_kormyung LIKE @p0 ORDER 
                 txtDanwi.Text = Trim(!ys_danwi & "") : txtSungbun.Text = Trim(!ys_sungbun & "") : txtJungji.Text = Trim(!ys_jungji & "")
             End With
         End If
+        PanelsLoad(code, y)
         For Each r As DataRow In PQ($"SELECT * FROM {Tb(Han, "jk")} WHERE jk_code = @p0 ORDER BY jk_ymd DESC", code).Rows
             txtYcode.Text = If(txtYcode.Text = "", Trim(r!jk_ycode & ""), txtYcode.Text)
             txtMyung.Text = If(txtMyung.Text = "", Trim(r!jk_kormyung & ""), txtMyung.Text)
@@ -164,9 +168,13 @@ WHERE y.ys_code LIKE @p0 OR j.jk_ycode LIKE @p0 OR j.jk_kormyung LIKE @p0 ORDER 
 
         Dim before = ysDataToString(code, Han)
         If before <> "" AndAlso Not YsLogExists(code, Han) Then YsLogSave("A", uid, code, Han)
-        PX($"INSERT INTO {ys} (ys_code, ys_hmcode, ys_bunryu, ys_yakgu, ys_danwi, ys_sungbun, ys_jungji, ys_username) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)
-ON DUPLICATE KEY UPDATE ys_hmcode = @p1, ys_bunryu = @p2, ys_yakgu = @p3, ys_danwi = @p4, ys_sungbun = @p5, ys_jungji = @p6, ys_username = @p7",
-           code, Trim(txtHmcode.Text), Trim(txtBunryu.Text), Trim(txtYakgu.Text), Trim(txtDanwi.Text), Trim(txtSungbun.Text), Trim(txtJungji.Text), uid)
+        Dim sc = UserSugaClassBases1.Save(), bg As Bigeubyeo = User비급여보고1.BigeubyeoSave()
+        PX($"INSERT INTO {ys} (ys_code, ys_hmcode, ys_bunryu, ys_yakgu, ys_danwi, ys_sungbun, ys_jungji, ys_username, ys_class, ys_lclass, ys_mclass, ys_sclass, ys_etc23, ys_etc24, ys_etc25)
+VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14)
+ON DUPLICATE KEY UPDATE ys_hmcode = @p1, ys_bunryu = @p2, ys_yakgu = @p3, ys_danwi = @p4, ys_sungbun = @p5, ys_jungji = @p6, ys_username = @p7,
+ys_class = @p8, ys_lclass = @p9, ys_mclass = @p10, ys_sclass = @p11, ys_etc23 = @p12, ys_etc24 = @p13, ys_etc25 = @p14",
+           code, Trim(txtHmcode.Text), Trim(txtBunryu.Text), Trim(txtYakgu.Text), Trim(txtDanwi.Text), Trim(txtSungbun.Text), Trim(txtJungji.Text), uid,
+           Trim(sc.YsClass & ""), sc.Lclass & "", sc.Mclass & "", Trim(sc.Sclass & ""), bg.exGubun, bg.nhicCode, bg.nhicSubject & bg.nhicGubun & bg.nhicName)
         If before = "" Then
             YsLogSave("A", uid, code, Han)
         ElseIf before <> ysDataToString(code, Han) Then
@@ -192,6 +200,7 @@ ON DUPLICATE KEY UPDATE ys_hmcode = @p1, ys_bunryu = @p2, ys_yakgu = @p3, ys_dan
             End If
         Next
         YjRefresh(code)
+        PanelsSave(code, uid)
         Msg("저장되었습니다.")
         If OrderLoadChk Then Close() : Exit Sub
         ListLoad()
@@ -221,6 +230,7 @@ WHERE y.ys_code = @p0 ORDER BY j.jk_ymd DESC LIMIT 1", code)
             PX($"DELETE FROM {Tb(Han, t)} WHERE ys_code = @p0", code)
         Next
         PX($"DELETE FROM {Tb(Han, "jk")} WHERE jk_code = @p0", code)
+        PanelsDelete(code, cUsrR.ID)
         Clear()
         ListLoad()
     End Sub

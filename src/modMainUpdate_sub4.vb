@@ -112,7 +112,7 @@ DROP TABLE IF EXISTS {schema}.jyreduce "
                 SQL = $" UPDATE {preJk} SET 
                 jk_bodanga = '{newDanga}', 
                 jk_jbdanga = '{newDanga}', 
-                jk_bodanga = '{newDanga}', 
+                jk_ildanga = '{newDanga}', 
                 jk_addpct = '0' 
                 WHERE jk_code = '{jkCode}'
                 AND jk_ymd = '{jkYmd}' "

@@ -14,11 +14,13 @@ Public Module modStart
                                     $"Uid={SetupValue("Database", "User", "briro")};Pwd={SetupValue("Database", "Password", "")};" &
                                     "CharSet=utf8mb4;Allow User Variables=true;Convert Zero Datetime=true")
         myCon.Open()
-        For Each t In {"usr", "usrauth", "setup"}
+        For Each t In {"usr", "usrauth", "setup", "baselist"}
             TableCreate(myCon, "", db, t)
         Next
         TableCreate(myCon, "", SetupValue("Database", "Log", "cs2002log"), "loginlog")
         SetupLoad(myCon, db)
+        Dim printFolder = SetupValue("Print", "Folder", "")
+        If printFolder <> "" Then FarPoint.Win.Spread.FpSpread.PrintFolder = printFolder
 
         Dim id = args.Where(Function(a) a.StartsWith("/user:", StringComparison.OrdinalIgnoreCase)).Select(Function(a) a.Substring(6)).FirstOrDefault()
         If id Is Nothing Then id = SetupValue("User", "ID", "")

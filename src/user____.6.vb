@@ -87,7 +87,8 @@ Public Class user중환자실
     Public Sub Delete() Implements IFoodStaff.Delete
         Dim data As pelnodexModCommon.FoodStaffModel = _view.GetDefaultFoodStaffModel
 
-        FoodStaffRepository.Delete(_view.MUsrR, data.saup, data.ymd, data.gubun)
+        ' From 20240101 Save keys the entry by the ward type (H, O, P).
+        FoodStaffRepository.Delete(_view.MUsrR, data.saup, data.ymd, If(Trim(data.ymd) >= "20240101", cmbICU.GetValue, data.gubun))
     End Sub
 
     Public Sub SetControlProperties() Implements IFoodStaff.SetControlProperties

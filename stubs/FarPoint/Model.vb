@@ -409,10 +409,10 @@ Namespace FarPoint.Win.Spread
                 Return A.ColsL(i)
             End Get
         End Property
-        ' A column found by its label (header text).
+        ' A column found by its label (header text), else by its tag.
         Default Public ReadOnly Property Item(label As String) As Column
             Get
-                Return A.ColsL.FirstOrDefault(Function(c) c.Label = label)
+                Return If(A.ColsL.FirstOrDefault(Function(c) c.Label = label), A.ColsL.FirstOrDefault(Function(c) Equals(c.Tag, label)))
             End Get
         End Property
         Default Public ReadOnly Property Item(i As Integer, i2 As Integer) As Block
@@ -566,7 +566,7 @@ Namespace FarPoint.Win.Spread
             ColumnHeader.RowCount = 1
             RowHeader.ColumnCount = 1
             RowCount = 3
-            ColumnCount = 3
+            ColumnCount = 26
             DefaultStyle = New NamedStyle
             Sel.Clear()
             ar = 0

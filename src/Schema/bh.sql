@@ -1,0 +1,1 @@
+CREATE TABLE IF NOT EXISTS bh (bh_chart VARCHAR(20) NOT NULL DEFAULT '', bh_yuhyung VARCHAR(20) NOT NULL DEFAULT '', bh_chymd CHAR(8) NOT NULL DEFAULT '', bh_saupkiho VARCHAR(100) NOT NULL DEFAULT '', PRIMARY KEY (bh_chart, bh_yuhyung, bh_chymd));

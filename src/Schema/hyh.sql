@@ -1,0 +1,1 @@
+CREATE TABLE IF NOT EXISTS hyh (yh_code VARCHAR(20) NOT NULL DEFAULT '', yh_gubun VARCHAR(20) NOT NULL DEFAULT '', yh_hcode VARCHAR(20) NOT NULL DEFAULT '', yh_hmyung VARCHAR(255) NOT NULL DEFAULT '', PRIMARY KEY (yh_code, yh_gubun, yh_hcode));

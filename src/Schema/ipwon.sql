@@ -1,0 +1,1 @@
+CREATE TABLE IF NOT EXISTS ipwon (ip_chart VARCHAR(20) NOT NULL DEFAULT '', ip_iymd CHAR(8) NOT NULL DEFAULT '', ip_tymd VARCHAR(8) NOT NULL DEFAULT '', ip_suname VARCHAR(100) NOT NULL DEFAULT '', ip_dong VARCHAR(20) NOT NULL DEFAULT '', ip_sil VARCHAR(20) NOT NULL DEFAULT '', ip_bed VARCHAR(10) NOT NULL DEFAULT '', PRIMARY KEY (ip_chart, ip_iymd), KEY (ip_dong, ip_sil));

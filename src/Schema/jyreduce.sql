@@ -1,0 +1,1 @@
+CREATE TABLE IF NOT EXISTS jyreduce (jy_chartno VARCHAR(20) NOT NULL DEFAULT '', jy_ymd CHAR(8) NOT NULL DEFAULT '', jy_code VARCHAR(20) NOT NULL DEFAULT '', jy_amt INT NOT NULL DEFAULT 0, PRIMARY KEY (jy_chartno, jy_ymd, jy_code));

@@ -1,0 +1,1 @@
+CREATE TABLE IF NOT EXISTS labbase (lb_index VARCHAR(20) NOT NULL DEFAULT '', lb_code VARCHAR(20) NOT NULL DEFAULT '', lb_myung VARCHAR(255) NOT NULL DEFAULT '', PRIMARY KEY (lb_index, lb_code));

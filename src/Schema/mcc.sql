@@ -1,0 +1,1 @@
+CREATE TABLE IF NOT EXISTS mcc (cc_mccode VARCHAR(20) NOT NULL DEFAULT '', cc_gubun VARCHAR(20) NOT NULL DEFAULT '', cc_dup INT NOT NULL DEFAULT 0, cc_myung VARCHAR(2000) NOT NULL DEFAULT '', PRIMARY KEY (cc_mccode, cc_gubun, cc_dup));

@@ -1,0 +1,1 @@
+CREATE TABLE IF NOT EXISTS tbjbd43 (dur_cd_a VARCHAR(20) NOT NULL DEFAULT '', dur_cd_b VARCHAR(20) NOT NULL DEFAULT '', adpt_fr_dt CHAR(8) NOT NULL DEFAULT '', adpt_to_dt CHAR(8) NOT NULL DEFAULT '', adpt_type VARCHAR(20) NOT NULL DEFAULT '', PRIMARY KEY (dur_cd_a, dur_cd_b, adpt_fr_dt));

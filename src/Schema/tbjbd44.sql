@@ -1,0 +1,1 @@
+CREATE TABLE IF NOT EXISTS tbjbd44 (gnl_nm_cd VARCHAR(20) NOT NULL DEFAULT '', adpt_fr_dt CHAR(8) NOT NULL DEFAULT '', adpt_to_dt CHAR(8) NOT NULL DEFAULT '', age VARCHAR(20) NOT NULL DEFAULT '', age_unit VARCHAR(20) NOT NULL DEFAULT '', adpt_type VARCHAR(20) NOT NULL DEFAULT '', PRIMARY KEY (gnl_nm_cd, adpt_fr_dt));

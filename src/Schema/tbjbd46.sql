@@ -1,0 +1,1 @@
+CREATE TABLE IF NOT EXISTS tbjbd46 (dur_cd_a VARCHAR(20) NOT NULL DEFAULT '', dur_cd_b VARCHAR(20) NOT NULL DEFAULT '', medc_cd VARCHAR(20) NOT NULL DEFAULT '', PRIMARY KEY (dur_cd_a, dur_cd_b, medc_cd));

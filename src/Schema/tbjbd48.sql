@@ -1,0 +1,1 @@
+CREATE TABLE IF NOT EXISTS tbjbd48 (medc_inf_type VARCHAR(20) NOT NULL DEFAULT '', medc_cd VARCHAR(20) NOT NULL DEFAULT '', adpt_fr_dt CHAR(8) NOT NULL DEFAULT '', adpt_to_dt CHAR(8) NOT NULL DEFAULT '', adpt_type VARCHAR(20) NOT NULL DEFAULT '', PRIMARY KEY (medc_inf_type, medc_cd, adpt_fr_dt));

@@ -1,0 +1,1 @@
+CREATE TABLE IF NOT EXISTS tbjbd52 (low_iqty_medc_cd VARCHAR(20) NOT NULL DEFAULT '', adpt_stat_type VARCHAR(20) NOT NULL DEFAULT '', adpt_fr_dt CHAR(8) NOT NULL DEFAULT '', adpt_to_dt CHAR(8) NOT NULL DEFAULT '', unit VARCHAR(20) NOT NULL DEFAULT '', pre_medc_cd VARCHAR(20) NOT NULL DEFAULT '', PRIMARY KEY (low_iqty_medc_cd, adpt_stat_type, adpt_fr_dt));

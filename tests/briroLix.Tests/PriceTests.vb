@@ -1,0 +1,81 @@
+Imports DevExpressLib.ComboBoxEditL.Extensions
+
+<Collection("db")>
+Public Class PriceTests
+    Private Shared Function C(f As Control, n As String) As Object
+        Return f.Controls.Find(n, True).First()
+    End Function
+
+    Private Shared Function Has(spr As Object, code As String) As Boolean
+        Dim sv = spr.ActiveSheet
+        For r = 0 To Math.Min(sv.RowCount, 5000) - 1
+            For k = 0 To sv.ColumnCount - 1
+                If Trim(sv.Cells(r, k).Value & "") = code Then Return True
+            Next
+        Next
+        Return False
+    End Function
+
+    Private Shared Sub Seed(h As String)
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ko-KR")
+        Start()
+        For Each t In {"ys", "jk", "yj", "doctor", "ysquery", "sitelist", "kt", "br", "dp", "sung", "ysrep", "gm", "tbjbd43", "tbjbd44", "tbjbd46", "tbjbd47", "tbjbd48", "tbjbd52"}
+            TableCreate(myCon, "", WSREC.DBDir, h & t)
+        Next
+        For Each t In {"ys", "yj"}
+            Exec($"DELETE FROM {h}{t} WHERE ys_code LIKE 'I4%' OR ys_code LIKE 'ZZZ9_404'")
+        Next
+        Exec($"DELETE FROM {h}jk WHERE jk_code LIKE 'I4%' OR jk_code LIKE 'ZZZ9_404'")
+        For Each y In {"I4A01", "I4A02", "ZZZ92404", "ZZZ90404", "ZZZ91404"}
+            Dim s = If(y = "I4A02", "I4S02", "I4S01")
+            Exec($"INSERT INTO {h}ys (ys_code, ys_yakgu, ys_hmcode, ys_bunryu, ys_gmcode, ys_sungbun, ys_sutakgu, ys_etc3) VALUES ('{y}', '3', '0301', 'I41', 'I4G', '{s}', 'I4', '001')")
+            Exec($"INSERT INTO {h}yj (ys_code, jk_ycode, ys_hcode, jk_kormyung, jk_ymd, jk_bogu, ys_etc1) VALUES ('{y}', 'I4Y{Right(y, 2)}', '03', 'I4약{y}', '20200101', '0', '1')")
+            Exec($"INSERT INTO {h}jk (jk_code, jk_ymd, jk_ycode, jk_kormyung, jk_bodanga, jk_dur, jk_age, jk_agedanwi) VALUES ('{y}', '20200101', 'I4Y{Right(y, 2)}', 'I4약{y}', '1000', 'Y', '12', '3')")
+        Next
+        Exec("REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_myung) VALUES ('I4', '20000101', '아이사')")
+        Exec("INSERT IGNORE INTO kt (kt_code, kt_myung) VALUES ('0300', '주사')")
+        Exec("REPLACE INTO br (br_code, br_myung) VALUES ('01I41', '아이분류')")
+        Exec("REPLACE INTO dp (dp_gubun, dp_code, dp_myung) VALUES ('01', 'I4', '아이검사')")
+        Exec("REPLACE INTO sung (sung_code, sung_myung) VALUES ('I4S01', '아이성분')")
+        Exec("REPLACE INTO sitelist (sl_gubun, sl_code, sl_site) VALUES ('0', 'I4G', '아이제약')")
+        Exec("REPLACE INTO ysrep (yr_code, yr_ymd, yr_rcode, yr_name, yr_rname) VALUES ('I4A01', '20200101', 'I4A02', '구약', '새약')")
+        Exec("REPLACE INTO tbjbd43 VALUES ('I4S01', 'I4S02', '20200101', '99991231', '0')")
+        Exec("REPLACE INTO tbjbd44 VALUES ('I4S01', '20200101', '99991231', '12', '3', '0')")
+        Exec("REPLACE INTO tbjbd48 VALUES ('A', 'I4Y01', '20200101', '99991231', '0')")
+        Exec("REPLACE INTO tbjbd52 VALUES ('I4Y01', 'A', '20200101', '99991231', 'T', 'I4Y02')")
+    End Sub
+
+    <Fact>
+    Public Sub YsPrintListsTheDrugUnderEverySearchOption()
+        Seed("")
+        Dim f = OpenFromMenu("YsPrint", "frm약수가출력")
+        Dim bad As New List(Of String)
+        For Each o In {"optCode|I4A|I4Z", "optMyung|I4|I4힣", "optHcode|03", "optYcode|I4Y|I4Z", "optBr|I41|I41", "optYakga|3", "optChYmd",
+                       "optCompany|I4G|I4G", "optWitak", "optBigub", "optSungbun|I4S01|I4S01", "optH", "optDur|sprDur", "optBesu|sprBe",
+                       "optAge|sprAge", "optAnjun|sprAnjun", "optKibon1|ZZZ92404", "optYakGuk|ZZZ90404", "optKibon2|ZZZ91404", "rbYsRep|sprYs"}
+            Dim p = o.Split("|"c)
+            C(f, p(0)).Checked = True
+            Dim spr As Object = C(f, "sprYs")
+            Dim code = "I4A01"
+            If p.Length = 3 Then
+                C(f, "txtStart").Text = p(1) : C(f, "txtEnd").Text = p(2)
+            ElseIf p(0) = "optHcode" OrElse p(0) = "optYakga" Then
+                ComboBoxEditExtensions.SetValue(C(f, "cmbStart"), p(1)) : ComboBoxEditExtensions.SetValue(C(f, "cmbEnd"), p(1))
+            ElseIf p(0) = "optChYmd" Then
+                C(f, "dtiSymd").DateTime = #2020-01-01# : C(f, "dtiEymd").DateTime = #2020-01-01#
+            ElseIf p(0) = "optH" Then
+                C(f, "chkHyang").Checked = True
+            ElseIf p(0) = "rbYsRep" Then
+                spr = C(C(f, "YsRepListControl1"), "sprYs")
+            ElseIf p.Length = 2 AndAlso p(1).StartsWith("spr") Then
+                spr = C(f, p(1))
+            ElseIf p.Length = 2 Then
+                code = p(1)
+            End If
+            C(f, "cmdOk").PerformClick()
+            If Not Has(spr, code) Then bad.Add(p(0))
+        Next
+        f.Close()
+        Assert.Empty(bad)
+    End Sub
+End Class
