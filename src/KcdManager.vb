@@ -1,6 +1,6 @@
 Public Class KcdManager
-    Public Property Kcds As IEnumerable(Of KcdModel)
-    Public Property hKcds As List(Of HkcdModel)
+    Public Property Kcds As IEnumerable(Of KcdModel) = New List(Of KcdModel)
+    Public Property hKcds As New List(Of HkcdModel)
 
     Private _delAutos As New List(Of Integer)
 

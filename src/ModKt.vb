@@ -355,7 +355,7 @@ Module ModKt
 
         SafeDelete = False
 
-        SQL = Replace(UCase(D_Str), "DELETE", "SELECT * ")
+        SQL = Replace(D_Str, "DELETE", "SELECT * ", , , CompareMethod.Text)
         ReDr = modCommon.My_SELECT(modCommon.myCon, SQL, modCommon.WSREC.DBDir)
 
         If ReDr.Rows.Count = 0 Then

@@ -4,7 +4,7 @@ Imports System.Reflection
 Friend Module Module1
     ''' <summary>Fills a record of modStructure from a row: each field takes the column named prefix_field.</summary>
     Private Function RecordRead(Of T As Structure)(row As DataRow) As T
-        Dim o As Object = New T
+        Dim o As ValueType = New T
         RecordClearBoxed(o)
         For Each col As DataColumn In row.Table.Columns
             Dim n = col.ColumnName
@@ -17,14 +17,14 @@ Friend Module Module1
         Return CType(o, T)
     End Function
 
-    Private Sub RecordClearBoxed(o As Object)
+    Private Sub RecordClearBoxed(o As ValueType)
         For Each fi In o.GetType().GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
             If fi.FieldType Is GetType(String) Then fi.SetValue(o, "")
         Next
     End Sub
 
     Private Sub RecordClear(Of T As Structure)(ByRef r As T)
-        Dim o As Object = New T
+        Dim o As ValueType = New T
         RecordClearBoxed(o)
         r = CType(o, T)
     End Sub

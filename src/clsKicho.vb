@@ -464,7 +464,7 @@ Public Class clsKicho
 
     Sub JinryoCloseLoad(ByVal Wsurec As SuRec, ByVal myCon As MySqlConnection, ByVal tUsrR As userRecord)
 
-        Dim f As New frmJinryoClose
+        Dim f As New frmJinryoClose With {.UserRecord = tUsrR}
 
         ' Only this method checks TableExist before TableCreate, so a table is created only when
         ' it is reported missing. Here myCon is this method's own parameter. In the other methods
@@ -583,6 +583,9 @@ Public Class clsKicho
 
         TableCreate(myCon, "", WSREC.DBDir, "cc") '테이블
         TableCreate(myCon, "", WSREC.DBDir, "groupbase") '테이블
+        For Each t In {"doctor", "kt", "labbase", "bsbase"} '진료실, 지원실, 예약구분, 병동
+            TableCreate(myCon, "", WSREC.DBDir, t)
+        Next
 
         If Trim(tUsrR.ID) <> "" Then
             f.CurrentUser = tUsrR
@@ -676,9 +679,12 @@ Public Class clsKicho
         If UCase(YHgubun) = "H" Then '한방
             f.BranchTable = "hbr" '테이블
             TableCreate(myCon, "", WSREC.DBDir, "hbr") '테이블
+            TableCreate(myCon, "", WSREC.DBDir, "hkt") '분류 구분
         Else
             f.BranchTable = "br" '테이블
             TableCreate(myCon, "", WSREC.DBDir, "br") '테이블
+            TableCreate(myCon, "", WSREC.DBDir, "kt") '분류 구분, 과목
+            TableCreate(myCon, "", WSREC.DBDir, "sugaclassbases") '01 약품성분별
         End If
 
         f.Location = New Point(75, 135)

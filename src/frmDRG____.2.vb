@@ -39,6 +39,7 @@ Partial Public Class frmDRG코드등록
         dtpYmd.EditValue = Now
         ' The grid opens with 100 empty rows for entry.
         ActiveDrgSheet.RowCount = 100
+        cmdSdr.Visible = True
     End Sub
 
     Private Sub frmDRG코드등록_Load(sender As Object, e As EventArgs) Handles Me.Load

@@ -69,6 +69,7 @@ Partial Public Class frmDrug구입내역
         ' Both tables are created before anything reads them.
         TableCreate(myCon, "", WSREC.DBDir, "drugin")
         TableCreate(myCon, "", WSREC.DBDir, "druginlist")
+        TableCreate(myCon, "", WSREC.DBDir, "gm")
 
         AlterTable()
 

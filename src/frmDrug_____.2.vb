@@ -65,7 +65,7 @@ Partial Public Class frmDrug거래처등록
         End Select
     End Sub
 
-    Private Sub frmDrugSite_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub frmDrugSite_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Enter
                 ' Enter normally moves to the next field. In the memo it is left alone so it can
@@ -133,8 +133,8 @@ Partial Public Class frmDrug거래처등록
             .Damdang = GetStr(Trim(txtDamdang.Text), 0)
             ' The date text is taken as the editor shows it, with dashes removed. A cleared editor
             ' gives an empty string.
-            .StartDate = Replace(OpenDate.Text, "-", "")
-            .Lymd = Replace(dtiLymd.Text, "-", "")
+            .StartDate = Trim(Replace(OpenDate.Text, "-", ""))
+            .Lymd = Trim(Replace(dtiLymd.Text, "-", ""))
             .addName = GetStr(Trim(txtAddname.Text), 0)
             .Bigo = GetStr(Trim(txtBigo.Text), 0)
 

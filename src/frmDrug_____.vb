@@ -30,7 +30,7 @@ Partial Public Class frmDrug거래처등록
 
     Friend _currentUser As clsVarSetup.userRecord
 
-    Private Sub frmDrugSite_Load(sender As Object, e As EventArgs)
+    Private Sub frmDrugSite_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' If the permission check fails, the form is disposed before any setup or database query
         ' runs.
         If AuthChk(_currentUser, "거래처등록", "s", True) = False Then
@@ -55,8 +55,9 @@ Partial Public Class frmDrug거래처등록
 
     End Sub
 
-    Private Sub frmDrugSite_FormClosed(sender As Object, e As FormClosedEventArgs)
-        Me.Dispose()
+    Private Sub frmDrugSite_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        ' Mono's modal loop still reads a dialog after this, so only a modeless one disposes itself.
+        If Not Modal Then Me.Dispose()
     End Sub
 
     Private Sub ClearInputs()

@@ -10,13 +10,13 @@ Partial Class frmGradeCalculate
     Friend WithEvents grdResult As DataGridView
 
     Private Sub InitializeComponent()
-        cmbSaup = New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .Width = 70}
-        numYear = New NumericUpDown With {.Minimum = 2000, .Maximum = 2999, .Width = 60}
-        cmbQuarter = New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .Width = 50}
+        cmbSaup = New ComboBox With {.Name = "cmbSaup", .DropDownStyle = ComboBoxStyle.DropDownList, .Width = 70}
+        numYear = New NumericUpDown With {.Name = "numYear", .Minimum = 2000, .Maximum = 2999, .Width = 60}
+        cmbQuarter = New ComboBox With {.Name = "cmbQuarter", .DropDownStyle = ComboBoxStyle.DropDownList, .Width = 50}
         cmbQuarter.Items.AddRange(New Object() {"1", "2", "3", "4"})
-        cmdCalc = New Button With {.Text = "계산"}
-        cmdExit = New Button With {.Text = "닫기"}
-        grdResult = New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .RowHeadersVisible = False,
+        cmdCalc = New Button With {.Name = "cmdCalc", .Text = "계산"}
+        cmdExit = New Button With {.Name = "cmdExit", .Text = "닫기"}
+        grdResult = New DataGridView With {.Name = "grdResult", .Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .RowHeadersVisible = False,
             .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill}
         grdResult.Columns.Add("month", "구분")
         grdResult.Columns.Add("term", "기간")

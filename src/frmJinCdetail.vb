@@ -1,5 +1,5 @@
 ''' <summary>
-''' The closures chosen for one day on the calendar: shows each entry of jcData ("  "-separated:
+''' The closures of one day on the calendar: its stored rows and each new entry of jcData ("  "-separated:
 ''' 0 date, 1 code, 2 room name, 3 doctor, 4 type, 5 reason, 6 background, 7 text colour, 8 closing
 ''' time), lets the reason (and in kiosk mode the closing time) be edited and saves them to jinryoclose.
 ''' </summary>
@@ -21,9 +21,11 @@ Public Class frmJinCdetail
     Private Sub frmJinCdetail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         lblYmd.Text = " " & Format(Val(jcYmd), "0000-00-00")
         grdDetail.Columns(3).Visible = kioskbool
-        For Each s In If(jcData, New String() {})
+        Dim all = PQ("SELECT jc_ymd, jc_code, jc_myung, jc_doctorname, jc_timegubun, jc_sayu, jc_colorbg, jc_colortxt, jc_pmtimeend FROM jinryoclose WHERE jc_ymd = @p0 ORDER BY jc_code", jcYmd).
+            Rows.Cast(Of DataRow).Select(Function(r) String.Join("  ", r.ItemArray)).Concat(If(jcData, New String() {}))
+        For Each s In all
             Dim f = Split(s & "", "  ")
-            If f.Length < 8 Then Continue For
+            If f.Length < 8 OrElse _rows.Any(Function(x) x(1) = f(1)) Then Continue For
             If f.Length < 9 Then ReDim Preserve f(8) : f(8) = PMend
             _rows.Add(f)
             grdDetail.Rows.Add(f(3), f(4), f(5), f(8))

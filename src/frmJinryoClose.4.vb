@@ -415,7 +415,7 @@ Partial Public Class frmJinryoClose
 
         End If
     End Sub
-    Private Sub btnHolReset_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnHolReset_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnHolReset.Click
         Dim Yn As DialogResult = Msg("달력의 공휴일이 맞지 않습니까?", MessageBoxButtons.YesNo, 1, "")
         If Yn = Windows.Forms.DialogResult.Yes Then
             HolidaySet()

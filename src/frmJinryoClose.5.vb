@@ -140,19 +140,19 @@ Partial Public Class frmJinryoClose
         Me.Dispose()
     End Sub
 
-    Private Sub txtAMjStart_Leave(sender As Object, e As EventArgs)
+    Private Sub txtAMjStart_Leave(sender As Object, e As EventArgs) Handles txtAMjStart.Leave
         '19.1028.001 기본진료 시간 설정에 앞자리 0 포함하기 추가
         txtAMjStart.Text = Format(Val(txtAMjStart.Text), "0000")
     End Sub
-    Private Sub txtAMjEnd_Leave(sender As Object, e As EventArgs)
+    Private Sub txtAMjEnd_Leave(sender As Object, e As EventArgs) Handles txtAMjEnd.Leave
         '19.1028.001 기본진료 시간 설정에 앞자리 0 포함하기 추가
         txtAMjEnd.Text = Format(Val(txtAMjEnd.Text), "0000")
     End Sub
-    Private Sub txtPMjStart_Leave(sender As Object, e As EventArgs)
+    Private Sub txtPMjStart_Leave(sender As Object, e As EventArgs) Handles txtPMjStart.Leave
         '19.1028.001 기본진료 시간 설정에 앞자리 0 포함하기 추가
         txtPMjStart.Text = Format(Val(txtPMjStart.Text), "0000")
     End Sub
-    Private Sub txtPMjEnd_Leave(sender As Object, e As EventArgs)
+    Private Sub txtPMjEnd_Leave(sender As Object, e As EventArgs) Handles txtPMjEnd.Leave
         '19.1028.001 기본진료 시간 설정에 앞자리 0 포함하기 추가
         txtPMjEnd.Text = Format(Val(txtPMjEnd.Text), "0000")
     End Sub
@@ -187,7 +187,7 @@ Partial Public Class frmJinryoClose
         Msg("기본진료시간이 저장되었습니다.", MessageBoxButtons.OK, 1, "")
     End Sub
 
-    Private Sub txtAMjStart_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtAMjStart_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtAMjStart.KeyPress
         ' Characters between "/" and ":" are the digits 0-9, so only digits and backspace are
         ' accepted.
         If Not ((e.KeyChar > "/" And e.KeyChar < ":") Or e.KeyChar = vbBack) Then

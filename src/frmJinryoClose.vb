@@ -112,8 +112,9 @@ Partial Public Class frmJinryoClose
         If getCount = 0 Then
             Dim Filename As String = "HolidayAuth1.ini"
             Call FTPDownLoad(Filename)
-            Dim SetupFile As String = Application.StartupPath & "\HolidayAuth1.ini"
+            Dim SetupFile As String = pelnodexModCommon.modCommon.BasePath & "\HolidayAuth1.ini"
             Call HolidayAuthGet(SetupFile, HUrl, Hkey)
+            Call HolidayStandIn()
             Call ReadGong()
         End If
     End Sub
@@ -127,10 +128,10 @@ Partial Public Class frmJinryoClose
     Private Sub FTPDownLoad(Filename As String)
         '// HolidayAuth.ini base db folder
         If System.IO.File.Exists(pelnodexModCommon.modCommon.BasePath & "\" & Filename) = False Then
-            My.Computer.Network.DownloadFile("ftp://203.0.113.10/cpm/HolidayAuth1.ini", pelnodexModCommon.modCommon.BasePath & "\" & Filename, "ftpuser", "FTP_PASSWORD")
+            My.Computer.Network.DownloadFile(HolidayAuthUrl(), pelnodexModCommon.modCommon.BasePath & "\" & Filename, "ftpuser", "FTP_PASSWORD")
         Else
             System.IO.File.Delete(pelnodexModCommon.modCommon.BasePath & "\" & Filename)
-            My.Computer.Network.DownloadFile("ftp://203.0.113.10/cpm/HolidayAuth1.ini", pelnodexModCommon.modCommon.BasePath & "\" & Filename, "ftpuser", "FTP_PASSWORD")
+            My.Computer.Network.DownloadFile(HolidayAuthUrl(), pelnodexModCommon.modCommon.BasePath & "\" & Filename, "ftpuser", "FTP_PASSWORD")
         End If
     End Sub
     Private Sub HolidayAuthGet(SetupFile As String, ByRef HUrl As String, ByRef Hkey As String)

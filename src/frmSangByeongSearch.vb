@@ -40,6 +40,7 @@ Public Class frmSangByeongSearch
     Public Sub Initialize(cUsrR As clsVarSetup.userRecord, hanbang As Boolean, kcdList As List(Of KcdModel), callback As Action(Of List(Of KcdModel), IEnumerable(Of Integer)), code As String)
         _cUsrR = cUsrR
         _hanbang = hanbang
+        UserSangByeongSearch1.THanbang = hanbang : If hanbang Then UserSangByeongSearch1.ListLoad(0)
         _callback = callback
         _code = Trim(code)
         txtCode.Text = Trim(code)

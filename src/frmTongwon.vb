@@ -9,7 +9,7 @@ Partial Public Class frmTongwon
     Friend WithEvents TxtTrChart As DevExpress.XtraEditors.TextEdit
     Dim MsgChk As Boolean
 
-    Private Sub frmChungTong_Load(sender As Object, e As EventArgs)
+    Private Sub frmChungTong_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         TableCreate(myCon, "", WSREC.DBDir, "tr")
         MsgChk = False
         FirstSetting()
@@ -73,6 +73,7 @@ Partial Public Class frmTongwon
             CmbSaup.SelectedIndex = 0
             CmbSaup.Enabled = False
         End If
+        If CmbSaup.SelectedIndex < 0 Then CmbSaup.SelectedIndex = 0
 
         Tr.Yuhyung = "08"
 
@@ -366,7 +367,7 @@ Partial Public Class frmTongwon
                 Sql = Sql & vbCrLf & " ORDER BY tr_suname ASC, tr_chart ASC "
 
             Case "시작일자"
-                Sql = Sql & vbCrLf & " AND tr_startymd >= '" & sCode & "%' "
+                Sql = Sql & vbCrLf & " AND tr_startymd >= '" & sCode & "' "
                 Sql = Sql & vbCrLf & " ORDER BY tr_startymd ASC, tr_suname ASC, tr_chart ASC "
 
             Case "종료일자"

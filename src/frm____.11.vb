@@ -51,6 +51,7 @@ Partial Public Class frm묶음출력
         '** 값이 있는 경우에만 수정화면 로딩
         e.Cancel = True
         With New frm묶음등록
+            .cUsrR = cUsrR
             .Show()
             .Ohno(BunCode, "")
             .txtCode.Text = BunCode

@@ -88,7 +88,6 @@ Partial Public Class frm증상등록
         GeneralSpread.Tag = "-a"
         TableCreate(myCon, "", WSREC.DBDir, "cc")
         TableCreate(myCon, "", WSREC.DBDir, "groupbase")
-        TableCreate(myCon, "", WSREC.DBDir, "doctor")
 
         ' Tables are ensured before the permission check. Exit Sub stops the rest of Load from
         ' touching the disposed form.

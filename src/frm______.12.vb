@@ -46,6 +46,7 @@ Partial Public Class frm묶음출력한방
         e.Cancel = True
 
         With New frm묶음등록한방
+            .UserRecord = _currentUser
             .Location = New Point(0, 0)
             .StartPosition = FormStartPosition.Manual
             .Show()

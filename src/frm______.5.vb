@@ -150,9 +150,9 @@ Partial Public Class frm묶음등록한방
             If Not IsDBNull(recRow("ys_hmcode")) Then
                 ' Only the first two characters of ys_hmcode are kept. "03" fills the basic items
                 ' and "04" fills the acupuncture columns and points.
-                .Cells(.ActiveRowIndex, 13).Value = Microsoft.VisualBasic.Left(recRow("ys_hmcode"), 2)
-                If Trim(.Cells(.ActiveRowIndex, 13).Value) <> "" Then  '항목이 있으면
-                    HmCode2 = Trim(.Cells(.ActiveRowIndex, 13).Value)
+                .Cells(.ActiveRowIndex, 17).Value = Microsoft.VisualBasic.Left(recRow("ys_hmcode"), 2)
+                If Trim(.Cells(.ActiveRowIndex, 17).Value) <> "" Then  '항목이 있으면
+                    HmCode2 = Trim(.Cells(.ActiveRowIndex, 17).Value)
                     If HmCode2 = "03" Then      '인후두안과
                         BasisSet(SprJkCommon, .ActiveRowIndex, 2)    '기초항목자동거입
                     ElseIf HmCode2 = "04" Then   '침술

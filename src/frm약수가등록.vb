@@ -14,7 +14,7 @@ Public Class frm약수가등록
     Private _ymds As New List(Of String)
 
     Public Sub New()
-        For Each t In {"br", "hbr", "sugaclassbases"} : TableCreate(myCon, "", WSREC.DBDir, t) : Next
+        For Each t In {"br", "hbr", "sugaclassbases", "sknames"} : TableCreate(myCon, "", WSREC.DBDir, t) : Next
         InitializeComponent()
     End Sub
 

@@ -4,5 +4,5 @@ set -e
 cd "$(dirname "$0")/.."
 dotnet build tests/briroLix.Tests -nologo -v q
 export MONO_IOMAP=all
-xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe \
+timeout 2400 xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe \
   tests/briroLix.Tests/bin/Debug/net48/briroLix.Tests.dll -noshadow -parallel none

@@ -92,11 +92,11 @@ Namespace Global.pelnodexModCommon
             Dim items As IList = ComboItems(cmb)
             If items Is Nothing Then Return
             For Each it In items
-                If (it & "") = t Then Return
+                If $"{it}" = t Then Return
             Next
             If t <> "" Then
                 For Each it In items
-                    If (it & "").StartsWith(t, StringComparison.OrdinalIgnoreCase) Then cmb.Text = it & "" : Return
+                    If $"{it}".StartsWith(t, StringComparison.OrdinalIgnoreCase) Then cmb.Text = $"{it}" : Return
                 Next
             End If
             If def <> "" Then cmb.Text = def

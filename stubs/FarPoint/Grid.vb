@@ -90,9 +90,10 @@ Namespace FarPoint.Win.Spread
             RowHeadersVisible = s.RowHeader.Visible AndAlso s.RowHeader.ColumnCount > 0
             If RowHeadersVisible Then RowHeadersWidth = Math.Max(4, CInt(s.RowHeader.ColsL.Sum(Function(x) If(x.Visible, x.Width, 0))))
             RowTemplate.Height = Math.Max(3, CInt(s.Rows.Default.Height))
-            If ColumnCount > 0 AndAlso RowCount <> s.RowCount Then
+            Dim n = Math.Min(s.RowCount, s.GetLastNonEmptyRow(NonEmptyItemFlag.Data) + 1001) ' (big preset sheets show their filled part and 1000 rows)
+            If ColumnCount > 0 AndAlso RowCount <> n Then
                 CurrentCell = Nothing
-                RowCount = s.RowCount
+                RowCount = n
             End If
             For r = 0 To RowCount - 1
                 Dim row = s.RowsL(r)

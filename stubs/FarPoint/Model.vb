@@ -479,9 +479,7 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
         Public Sub AddRows(r As Integer, n As Integer)
-            For i = 1 To n
-                RowsL.Insert(r, New Row(ro))
-            Next
+            RowsL.InsertRange(r, Enumerable.Range(0, Math.Max(n, 0)).Select(Function(i) New Row(ro)).ToArray())
             Touch(True)
         End Sub
         Public Sub RemoveRows(r As Integer, n As Integer)

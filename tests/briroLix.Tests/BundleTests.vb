@@ -32,12 +32,14 @@ Public Class BundleTests
     ''' <summary>Drug I3D1 (score 1000, converted), diagnosis I3S1, bundle I3B1 (rooms 00 and 01) of department 93 with both.</summary>
     Private Shared Sub Seed(Optional h As String = "")
         Start()
+        For Each o In Application.OpenForms.Cast(Of Form).ToList() : o.Close() : Next
         For Each t In {"mc", "mce", "mcc", "yj", "jk", "ys", "sk", "kt", "groupbase", "doctor", "jumdanga"}
             TableCreate(myCon, "", WSREC.DBDir, If(t.Length > 4, "", h) & t)
         Next
         Exec($"DELETE FROM {h}mc WHERE mc_code LIKE 'I3%'")
         Exec($"DELETE FROM {h}mce WHERE mce_code LIKE 'I3%'")
         Exec($"DELETE FROM groupbase WHERE gb_group LIKE 'I3%'")
+        Exec($"DELETE FROM {h}kt WHERE kt_code = '1994'")
         Exec($"REPLACE INTO {h}kt (kt_code, kt_myung) VALUES ('1993', 'I3과')")
         Exec($"REPLACE INTO {h}yj (ys_code, jk_ycode, jk_kormyung, jk_ymd, jk_bogu, jk_bodanga, ys_yakgu) VALUES ('I3D1', 'I3Y1', '아이삼정', '20000101', '0', '1000', '1')")
         Exec($"REPLACE INTO {h}jk (jk_code, jk_ymd, jk_ycode, jk_kormyung, jk_bodanga, jk_bogu) VALUES ('I3D1', '20000101', 'I3Y1', '아이삼정', '1000', '0')")
@@ -60,12 +62,12 @@ Public Class BundleTests
         C(f, "txtYmyung").Text = "아이삼"
         Run(f, "txtYmyung_KeyDown", C(f, "txtYmyung"), New KeyEventArgs(Keys.Enter))
         Assert.Equal("I3D1", Cell(C(f, "CandidateSheet"), 0, 0))
+        C(f, "CandidateSheet").ActiveSheet.SetActiveCell(0, 0)
         Run(f, "sprYr_CellDoubleClick", C(f, "CandidateSheet"), New CellClickEventArgs(0, 0, 0, 0, MouseButtons.Left, False, False))
         C(f, "BundleItemSheet").ActiveSheet.Cells(0, 5).Value = "2"
         C(f, "cmdSave").PerformClick()
         Assert.Equal("새묶음", Value("SELECT mc_myung FROM mc WHERE mc_code = 'I3B2'"))
         Assert.Equal("93", Value("SELECT mc_hmcode FROM mc WHERE mc_code = 'I3B2'"))
-        Assert.Equal("", String.Join("|", Said) & "#" & Cell(C(f, "BundleItemSheet"), 0, 0) & "#" & Cell(C(f, "BundleItemSheet"), 0, 1) & "#" & Cell(C(f, "BundleItemSheet"), 0, 5))
         Assert.Equal("I3D1", Value("SELECT mce_yscode FROM mce WHERE mce_code = 'I3B2' AND mce_index = 'A'"))
         f.Close()
     End Sub
@@ -87,6 +89,123 @@ Public Class BundleTests
         Assert.Equal("0", Value("SELECT COUNT(*) FROM mc WHERE mc_code = 'I3B1'"))
         Assert.Equal("0", Value("SELECT COUNT(*) FROM mce WHERE mce_code = 'I3B1'"))
         Assert.Equal("", C(f, "txtCode").Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub GroupAddedFromTheBundleScreenFillsTheGroupCombo()
+        Seed()
+        Dim f As Form = OpenFromMenu("OpenBundleRegistration", "frm묶음등록")
+        C(f, "DepartmentCombo").Text = "93 I3과"
+        WhenShown("frm묶음그룹등록", Sub(d)
+                                      C(d, "txtCode").Text = "I3G1"
+                                      C(d, "txtMyung").Text = "아이삼그룹"
+                                      C(d, "cmdSave").PerformClick()
+                                  End Sub)
+        C(f, "cmdGroupbase").PerformClick()
+        Assert.Equal("아이삼그룹", Value("SELECT gb_groupname FROM groupbase WHERE gb_section = '00' AND gb_gubun = '93' AND gb_index = '0' AND gb_group = 'I3G1'"))
+        Run(f, "cmbGroup_Enter", C(f, "cmbLgroup"), EventArgs.Empty)
+        Assert.StartsWith("I3G1", C(f, "cmbLgroup").Properties.Items(0).ToString())
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DepartmentLabelOpensMiscCodesAndTheNewDepartmentIsOffered()
+        Seed()
+        Dim f As Form = OpenFromMenu("OpenBundleRegistration", "frm묶음등록")
+        WhenShown("frm기타코드등록", Sub(d)
+                                     C(d, "txtCode").Text = "94"
+                                     C(d, "txtMyung").Text = "I3새과"
+                                     C(d, "cmdSave").PerformClick()
+                                 End Sub)
+        Run(f, "lblYewe1_MouseClick", C(f, "lblBu"), New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Assert.Equal("I3새과", Value("SELECT kt_myung FROM kt WHERE kt_code = '1994'"))
+        Assert.Contains("94 I3새과", CType(C(f, "DepartmentCombo").Properties.Items, IEnumerable).Cast(Of Object).Select(Function(x) x.ToString()))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RoomListRemovesOneRoomOfTheBundle()
+        Seed()
+        Dim f As Object = OpenFromMenu("OpenBundleRegistration", "frm묶음등록")
+        f.Ohno("I3B1", "")
+        Dim l = C(f, "mcJinList"), s As FpSpread = C(l, "spr")
+        Assert.Equal("01", Cell(s, 1, 0))
+        Run(l, "spr_ButtonClicked", s, New EditorNotifyEventArgs(1, 3, Nothing))
+        Assert.Equal("00", Value("SELECT GROUP_CONCAT(mc_jinchal) FROM mc WHERE mc_code = 'I3B1'"))
+        Assert.Equal(1, s.ActiveSheet.RowCount)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HerbalBundleTakesItemsOfAShownBundleIsSavedAndDeleted()
+        Seed("h")
+        Dim f As Form = OpenFromMenu("OpenHanbangBundleRegistration", "frm묶음등록한방")
+        Dim mu As FpSpread = C(f, "MuSheet"), md As FpSpread = C(f, "sprMd")
+        C(f, "txtCode").Text = "I3B3"
+        Run(f, "txtCode_KeyDown", C(f, "txtCode"), New KeyEventArgs(Keys.Enter))
+        Dim r = Enumerable.Range(0, mu.ActiveSheet.RowCount).First(Function(i) Cell(mu, i, 0) = "I3B1")
+        Run(f, "sprMu_CellClick", mu, New CellClickEventArgs(r, 0, 0, 0, MouseButtons.Left, False, False))
+        C(f, "BuComboBox").Text = "93 I3과"
+        C(f, "txtMyung").Text = "새한방"
+        For Each code In {"I3D1", "I3S.1"}
+            md.ActiveSheet.SetActiveCell(Enumerable.Range(0, 10).First(Function(i) Cell(md, i, 0) = code), 0)
+            Run(f, "sprMd_CellDoubleClick", md, New CellClickEventArgs(0, 0, 0, 0, MouseButtons.Left, False, False))
+        Next
+        Assert.Equal("아이삼정", Cell(C(f, "JkSpread"), 0, 1))
+        C(f, "cmdSave").PerformClick()
+        Assert.Equal("93", Value("SELECT mc_hmcode FROM hmc WHERE mc_code = 'I3B3'"))
+        Assert.Equal("A:I3D1,B:I3S.1", Value("SELECT GROUP_CONCAT(mce_index, ':', mce_yscode ORDER BY mce_index) FROM hmce WHERE mce_code = 'I3B3'"))
+        C(f, "txtCode").Text = "I3B3"
+        C(f, "cmdDelete").PerformClick()
+        Assert.Equal("0", Value("SELECT COUNT(*) FROM hmce WHERE mce_code = 'I3B3'"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PrintScreenListsPickedBundleWithAmountsPrintsAndOpensIt()
+        Seed()
+        Exec("DELETE FROM mc WHERE mc_code = 'I3B1' AND mc_jinchal = '01'")
+        FpSpread.PrintFolder = IO.Path.Combine(IO.Path.GetTempPath(), "i3print")
+        If IO.Directory.Exists(FpSpread.PrintFolder) Then IO.Directory.Delete(FpSpread.PrintFolder, True)
+        Dim f As Form = OpenFromMenu("McPrint", "frm묶음출력")
+        WhenShown("SeekDialog", Sub(d)
+                                    d.Controls.OfType(Of TextBox).First().Text = "I3B1"
+                                    Run(d, "Fill")
+                                    Dim gr = d.Controls.OfType(Of DataGridView).First()
+                                    gr.CurrentCell = gr.Rows(0).Cells(0)
+                                    Run(d, "Pick")
+                                End Sub)
+        C(f, "cmdStart").PerformClick()
+        Assert.Equal("I3B1", C(f, "txtStart").Text)
+        C(f, "txtEnd").Text = "I3B1"
+        C(f, "cmdShow").PerformClick()
+        Dim s As FpSpread = C(f, "sprMc")
+        Assert.Equal("I3B1", Cell(s, 0, 0))
+        Assert.Equal("I3D1", Cell(s, 0, 4))
+        Dim p = CDbl(Cell(s, 0, 12))
+        Assert.NotEqual(1000.0, p)
+        Assert.Equal("☞ 합     계", Cell(s, 2, 4))
+        Assert.Equal(Format(p * 6, "###,###,###"), Cell(s, 2, 13))
+        C(f, "cmdPrint").PerformClick()
+        Assert.NotEmpty(IO.Directory.GetFiles(FpSpread.PrintFolder))
+        s.ActiveSheet.SetActiveCell(0, 0)
+        Run(f, "sprMc_CellDoubleClick", s, New CellClickEventArgs(0, 0, 0, 0, MouseButtons.Left, False, False))
+        Dim g = Application.OpenForms.OfType(Of frm묶음등록).Last()
+        Assert.Equal("아이삼묶음", C(g, "txtMyung").Text)
+        g.Close()
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HerbalPrintScreenListsBundleTitles()
+        Seed("h")
+        Dim f As Form = OpenFromMenu("hMcPrint", "frm묶음출력한방")
+        C(f, "optTitlePrint").Checked = True
+        C(f, "txtStart").Text = "I3B1"
+        C(f, "txtEnd").Text = "I3B1"
+        C(f, "cmdShow").PerformClick()
+        Assert.Equal("아이삼묶음", Cell(C(f, "_sprMc1"), 0, 1))
         f.Close()
     End Sub
 End Class

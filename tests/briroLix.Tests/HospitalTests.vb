@@ -21,6 +21,10 @@ Public Class HospitalTests
         WKSREC(1).kSetup4 = k4 : WKSREC(1).kSetup10 = k10
         f = OpenFromMenu("Hospital", "Frm병원관련등록")
         C("cmbSaup").Text = "1 사업자"
+        Go(g)
+    End Sub
+
+    Private Sub Go(g As String)
         Dim nav = C("NavigationPane1")
         nav.SelectedPage = CType(nav.Pages, IEnumerable(Of Object)).First(Function(p) p.Tag = g)
     End Sub
@@ -31,6 +35,13 @@ Public Class HospitalTests
         C("btnSave").PerformClick()
         Return Value($"SELECT CONCAT_WS('|', {cols}) FROM foodstaff WHERE fs_saup = '1' AND fs_ymd = '{ymd}' AND fs_gubun LIKE '{gubun}'")
     End Function
+
+    ''' <summary>Opens the combo's list and picks item i.</summary>
+    Private Sub Pick(name As String, i As Integer)
+        C(name).DroppedDown = True
+        C(name).SelectedIndex = i
+        C(name).DroppedDown = False
+    End Sub
 
     Private Shared Function All(c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(All(x)))
@@ -104,6 +115,7 @@ Public Class HospitalTests
         History("20240301")
         Assert.Equal("12", C("txtYongYang").Text)
         Delete()
+        Assert.Equal("Delete", Value("SELECT log_kind FROM cs2002log.foodstafflog WHERE fs_saup = '1' AND fs_gubun = 'A' ORDER BY log_auto DESC LIMIT 1"))
     End Sub
 
     <Fact>
@@ -223,9 +235,9 @@ Public Class HospitalTests
         Exec("INSERT INTO jinryo1.jr201103 (jr_saup, jr_weibgu, jr_chart, jr_yuhyung, jr_jinchal, jr_ymd, jr_kwamok) VALUES ('1', '1', 'i11a', '04', '01', '20110320', '03')")
         Exec("INSERT INTO jinryo1.jr201104 (jr_saup, jr_weibgu, jr_chart, jr_yuhyung, jr_jinchal, jr_ymd, jr_kwamok) VALUES ('1', '1', 'i11b', '05', '01', '20110420', '03')")
         Exec("INSERT INTO jinryo1.js201103 (js_saup, js_weibgu, js_chart, js_yuhyung, js_ymd, js_skcode) VALUES ('1', '1', 'i11a', '04', '20110320', 'F200')")
-        Open("I")
+        Open("A")
         WSREC.Setup191 = "3"
-        f.SelectedControl.SetView(f)
+        Go("I")
         C("btnGrade").PerformClick()
         Dim g As Form = Application.OpenForms("frmGradeCalculate")
         g.Controls.Find("cmbSaup", True)(0).Text = "1"
@@ -280,7 +292,7 @@ Public Class HospitalTests
     <Fact>
     Public Sub QualityRate()
         Open("M")
-        C("cmbQuality0").Text = "5 5등급(2%)" : C("chkQuality1").Checked = True
+        Pick("cmbQuality0", 5) : C("chkQuality1").Checked = True
         Assert.Equal("5|1|0", Save("20240301", "fs_grade, fs_yes, fs_etc1"))
         History("20240301")
         Assert.StartsWith("5 ", C("cmbQuality0").Text)
@@ -290,7 +302,7 @@ Public Class HospitalTests
     <Fact>
     Public Sub QualityGrade5IsNoneBefore2024()
         Open("M")
-        C("cmbQuality0").Text = "5 5등급(2%)"
+        Pick("cmbQuality0", 5)
         Assert.Equal("0", Save("20231201", "fs_grade"))
         f.Close()
     End Sub

@@ -19,21 +19,21 @@ Public Class PriceTests
     Private Shared Sub Seed(h As String)
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ko-KR")
         Start()
-        For Each t In {"ys", "jk", "yj", "doctor", "ysquery", "sitelist", "kt", "br", "dp", "sung", "ysrep", "gm", "tbjbd43", "tbjbd44", "tbjbd46", "tbjbd47", "tbjbd48", "tbjbd52"}
-            TableCreate(myCon, "", WSREC.DBDir, h & t)
+        For Each t In {"ys", "jk", "yj", "kt", "ysquery", "doctor", "sitelist", "br", "dp", "sung", "ysrep", "gm", "tbjbd43", "tbjbd44", "tbjbd46", "tbjbd47", "tbjbd48", "tbjbd52"}
+            TableCreate(myCon, "", WSREC.DBDir, If(t.Length < 8, h, "") & t)
         Next
         For Each t In {"ys", "yj"}
             Exec($"DELETE FROM {h}{t} WHERE ys_code LIKE 'I4%' OR ys_code LIKE 'ZZZ9_404'")
         Next
         Exec($"DELETE FROM {h}jk WHERE jk_code LIKE 'I4%' OR jk_code LIKE 'ZZZ9_404'")
-        For Each y In {"I4A01", "I4A02", "ZZZ92404", "ZZZ90404", "ZZZ91404"}
+        For Each y In {"I4A01", "I4A02", "ZZZ92404", "ZZZ90404", "ZZZ91404", "ZZZ93404"}
             Dim s = If(y = "I4A02", "I4S02", "I4S01")
-            Exec($"INSERT INTO {h}ys (ys_code, ys_yakgu, ys_hmcode, ys_bunryu, ys_gmcode, ys_sungbun, ys_sutakgu, ys_etc3) VALUES ('{y}', '3', '0301', 'I41', 'I4G', '{s}', 'I4', '001')")
-            Exec($"INSERT INTO {h}yj (ys_code, jk_ycode, ys_hcode, jk_kormyung, jk_ymd, jk_bogu, ys_etc1) VALUES ('{y}', 'I4Y{Right(y, 2)}', '03', 'I4약{y}', '20200101', '0', '1')")
+            Exec($"INSERT INTO {h}ys (ys_code, ys_yakgu, ys_hmcode, ys_bunryu, ys_gmcode, ys_sungbun, ys_sutakgu, ys_etc3) VALUES ('{y}', '{If(y = "I4A02", 1, 3)}', '0301', 'I41', 'I4G', '{s}', 'I4', '001')")
+            Exec($"INSERT INTO {h}yj (ys_code, jk_ycode, ys_hcode, jk_kormyung, jk_ymd, jk_bogu, ys_etc1) VALUES ('{y}', 'I4Y{Right(y, 2)}', '03', 'I4약{y}', '20200101', '{If(y = "I4A02", 3, 0)}', '1')")
             Exec($"INSERT INTO {h}jk (jk_code, jk_ymd, jk_ycode, jk_kormyung, jk_bodanga, jk_dur, jk_age, jk_agedanwi) VALUES ('{y}', '20200101', 'I4Y{Right(y, 2)}', 'I4약{y}', '1000', 'Y', '12', '3')")
         Next
         Exec("REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_myung) VALUES ('I4', '20000101', '아이사')")
-        Exec("INSERT IGNORE INTO kt (kt_code, kt_myung) VALUES ('0300', '주사')")
+        Exec($"INSERT IGNORE INTO {h}kt (kt_code, kt_myung) VALUES ('0300', '주사')")
         Exec("REPLACE INTO br (br_code, br_myung) VALUES ('01I41', '아이분류')")
         Exec("REPLACE INTO dp (dp_gubun, dp_code, dp_myung) VALUES ('01', 'I4', '아이검사')")
         Exec("REPLACE INTO sung (sung_code, sung_myung) VALUES ('I4S01', '아이성분')")
@@ -45,18 +45,12 @@ Public Class PriceTests
         Exec("REPLACE INTO tbjbd52 VALUES ('I4Y01', 'A', '20200101', '99991231', 'T', 'I4Y02')")
     End Sub
 
-    <Fact>
-    Public Sub YsPrintListsTheDrugUnderEverySearchOption()
-        Seed("")
-        Dim f = OpenFromMenu("YsPrint", "frm약수가출력")
+    ''' <summary>Runs every search option ("opt|start|end", "opt|combo value", "opt|grid", "opt|code") and returns those not listing their code.</summary>
+    Private Shared Function Search(f As Object, ys As Object, opts As String()) As List(Of String)
         Dim bad As New List(Of String)
-        For Each o In {"optCode|I4A|I4Z", "optMyung|I4|I4힣", "optHcode|03", "optYcode|I4Y|I4Z", "optBr|I41|I41", "optYakga|3", "optChYmd",
-                       "optCompany|I4G|I4G", "optWitak", "optBigub", "optSungbun|I4S01|I4S01", "optH", "optDur|sprDur", "optBesu|sprBe",
-                       "optAge|sprAge", "optAnjun|sprAnjun", "optKibon1|ZZZ92404", "optYakGuk|ZZZ90404", "optKibon2|ZZZ91404", "rbYsRep|sprYs"}
-            Dim p = o.Split("|"c)
+        For Each o In opts
+            Dim p = o.Split("|"c), spr = ys, code = "I4A01"
             C(f, p(0)).Checked = True
-            Dim spr As Object = C(f, "sprYs")
-            Dim code = "I4A01"
             If p.Length = 3 Then
                 C(f, "txtStart").Text = p(1) : C(f, "txtEnd").Text = p(2)
             ElseIf p(0) = "optHcode" OrElse p(0) = "optYakga" Then
@@ -73,9 +67,29 @@ Public Class PriceTests
                 code = p(1)
             End If
             C(f, "cmdOk").PerformClick()
-            If Not Has(spr, code) Then bad.Add(p(0))
+            If Not Has(spr, code) Then bad.Add(p(0) & ":" & String.Join("/", Said) & ":" & spr.ActiveSheet.RowCount & ":" & spr.ActiveSheet.Cells(0, 0).Value & ":" & spr.ActiveSheet.Cells(0, 1).Value)
         Next
+        Return bad
+    End Function
+
+    <Fact>
+    Public Sub YsPrintListsTheDrugUnderEverySearchOption()
+        Seed("")
+        Dim f As frm약수가출력 = OpenFromMenu("YsPrint", "frm약수가출력")
+        Dim bad = Search(f, f.sprYs, {"optCode|I4A|I4Z", "optMyung|I4|I4힣", "optHcode|03", "optYcode|I4Y|I4Z", "optBr|I41|I41", "optYakga|3", "optChYmd",
+            "optCompany|I4G|I4G", "optWitak|I4A02", "optBigub", "optSungbun|I4S01|I4S01", "optH", "optDur|sprDur", "optBesu|sprBe", "optAge|sprAge",
+            "optAnjun|sprAnjun", "optKibon1|ZZZ92404", "optYakGuk|ZZZ90404", "optKibon2|ZZZ91404", "rbYsRep"})
         f.Close()
-        Assert.Empty(bad)
+        IO.File.WriteAllText(/tmp/i4bad, String.Join(vbLf, bad)) : Assert.Empty(bad)
+    End Sub
+
+    <Fact>
+    Public Sub HanbangYsPrintListsTheDrugUnderEverySearchOption()
+        Seed("h")
+        Dim f As frm약수가출력한방 = OpenFromMenu("hYsPrint", "frm약수가출력한방")
+        Dim bad = Search(f, f.sprYs, {"optCode|I4A|I4Z", "optMyung|I4|I4힣", "optHcode|03", "optYcode|I4Y|I4Z", "optYakga|3", "optChYmd",
+            "optBigub|I4A02", "optKibon|ZZZ93404", "optKibon1|ZZZ91404"})
+        f.Close()
+        IO.File.WriteAllText(/tmp/i4bad, String.Join(vbLf, bad)) : Assert.Empty(bad)
     End Sub
 End Class

@@ -1,0 +1,166 @@
+Imports System.Reflection
+
+<Collection("db")>
+Public Class DrugMasterTests
+    Private Shared Function Open(h As String) As frm약수가등록
+        Start()
+        For Each t In {"ys", "jk", "yj", "yslog", "jklog", "medinfo", "kcd", "sk", "sknames"}
+            TableCreate(myCon, "", WSREC.DBDir, h & t)
+        Next
+        For Each t In {"ys", "yj"} : Exec($"DELETE FROM {h}{t} WHERE ys_code LIKE 'I5%'") : Next
+        Exec($"DELETE FROM {h}jk WHERE jk_code LIKE 'I5%'")
+        Exec($"DELETE FROM {h}yslog WHERE ys_code LIKE 'I5%'")
+        Exec($"DELETE FROM {h}jklog WHERE jk_code LIKE 'I5%'")
+        Exec($"DELETE FROM {h}medinfo WHERE m_code LIKE 'I5%'")
+        Exec($"DELETE FROM {h}kcd WHERE kcd_code LIKE 'I5%'")
+        Return OpenFromMenu(If(h = "", "OpenYakSugaRegistration", "OpenHanbangYakSugaRegistration"), If(h = "", "frm약수가등록", "frm약수가등록한방"))
+    End Function
+
+    Private Shared Sub Seed(code As String)
+        Exec($"INSERT INTO ys (ys_code, ys_hmcode, ys_class) VALUES ('{code}', '0301', 'I5CL')")
+        Exec($"INSERT INTO jk (jk_code, jk_ymd, jk_ycode, jk_kormyung, jk_bogu, jk_bodanga) VALUES ('{code}', '20200101', 'I5Y', '아이오약', '1', '1000')")
+        Exec($"INSERT INTO yj (ys_code, jk_ycode, jk_kormyung) VALUES ('{code}', 'I5Y', '아이오약')")
+        Exec($"INSERT INTO medinfo (m_code, m_hyoneung) VALUES ('{code}', '해열')")
+        Exec($"INSERT INTO kcd (kcd_code, kcd_skcode, kcd_kormyung, kcd_seq) VALUES ('{code}', 'I5K1', '아이병', 1)")
+    End Sub
+
+    Private Shared Function Sheet(f As frm약수가등록) As FarPoint.Win.Spread.SheetView
+        Return f.UserMedicInfo1.UserMedicSangbyeong1.sprCBSk.ActiveSheet
+    End Function
+
+    ''' <summary>Picks the first row of the next list dialog titled title.</summary>
+    Private Shared Sub PickFirst(title As String)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Text = title AndAlso x.Visible)
+                               If d Is Nothing Then Exit Sub
+                               t.Stop()
+                               d.GetType().GetMethod("Pick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(d, Nothing)
+                           End Sub
+        t.Start()
+    End Sub
+
+    <Fact>
+    Public Sub AddsDrugWithDatedPricePanelsAndLogs()
+        Dim f = Open("")
+        f.cmdNew.PerformClick()
+        f.txtCode.Text = "I5A01" : f.txtMyung.Text = "아이오약" : f.txtYcode.Text = "I5Y01"
+        f.grdJk.Rows(0).Cells(0).Value = "20200101" : f.grdJk.Rows(0).Cells(2).Value = 1200
+        f.UserMedicInfo1.UserMedicText1.TextValue = "두통"
+        Sheet(f).Cells(0, 0).Value = "I5K1" : Sheet(f).Cells(0, 1).Value = "아이병"
+        f.UserSugaClassBases1.txtbunruucode.EditValue = "I5CL"
+        f.User비급여보고1.txtNhicCode.Text = "I5N1"
+        f.cmdSave.PerformClick()
+        Assert.Equal("1200", Value("SELECT jk_bodanga FROM jk WHERE jk_code = 'I5A01' AND jk_ymd = '20200101'"))
+        Assert.Equal("아이오약", Value("SELECT jk_kormyung FROM yj WHERE ys_code = 'I5A01'"))
+        Assert.Equal("I5CL|I5N1", Value("SELECT CONCAT(ys_class, '|', ys_etc24) FROM ys WHERE ys_code = 'I5A01'"))
+        Assert.Equal("A", Value("SELECT GROUP_CONCAT(log_gubun) FROM yslog WHERE ys_code = 'I5A01'"))
+        Assert.Equal("A", Value("SELECT GROUP_CONCAT(log_gubun) FROM jklog WHERE jk_code = 'I5A01'"))
+        Assert.Equal("두통", Value("SELECT m_hyoneung FROM medinfo WHERE m_code = 'I5A01'"))
+        Assert.Equal("I5K1", Value("SELECT kcd_skcode FROM kcd WHERE kcd_code = 'I5A01'"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LooksUpACodeShowsItsPanelsAndLogsAPriceChange()
+        Dim f = Open("")
+        Seed("I5A02")
+        f.txtSearch.Text = "I5A02"
+        f.cmdSearch.PerformClick()
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.grdList, {New DataGridViewCellEventArgs(0, 0)})
+        Assert.Equal("아이오약", f.txtMyung.Text)
+        Assert.Equal("해열", f.UserMedicInfo1.UserMedicText1.TextValue)
+        Assert.Equal("I5K.1", Sheet(f).Cells(0, 0).Value)
+        Assert.Equal("I5CL", f.UserSugaClassBases1.txtbunruucode.Text)
+        f.grdJk.Rows(0).Cells(2).Value = 1100
+        f.grdJk.Rows.Add("20300101", "1", 1500, 0, 0)
+        f.cmdSave.PerformClick()
+        Assert.Equal("A,U", Value("SELECT GROUP_CONCAT(log_gubun ORDER BY log_auto) FROM jklog WHERE jk_code = 'I5A02' AND jk_ymd = '20200101'"))
+        Assert.Equal("1500", Value("SELECT jk_bodanga FROM yj WHERE ys_code = 'I5A02'"))
+        Assert.Equal("1", Value("SELECT COUNT(*) FROM kcd WHERE kcd_code = 'I5A02'"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DeletesACodeWithItsPricesAndPanels()
+        Open("").Close()
+        Seed("I5A03")
+        Call New clsKicho().OpenYakSugaRegistration(WSREC, myCon, modStart.LoginUser, "I5A03")
+        Dim f = CType(Application.OpenForms("frm약수가등록"), frm약수가등록)
+        f.cmdDelete.PerformClick()
+        Assert.Equal("0", Value("SELECT (SELECT COUNT(*) FROM ys WHERE ys_code = 'I5A03') + (SELECT COUNT(*) FROM jk WHERE jk_code = 'I5A03') + (SELECT COUNT(*) FROM yj WHERE ys_code = 'I5A03') + (SELECT COUNT(*) FROM medinfo WHERE m_code = 'I5A03') + (SELECT COUNT(*) FROM kcd WHERE kcd_code = 'I5A03')"))
+        Assert.Equal("D", Value("SELECT log_gubun FROM yslog WHERE ys_code = 'I5A03'"))
+        Assert.Equal("D", Value("SELECT log_gubun FROM jklog WHERE jk_code = 'I5A03'"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AddsHerbalDrugOnTheHTables()
+        Dim f = Open("h")
+        f.cmdNew.PerformClick()
+        f.txtCode.Text = "I5H01" : f.txtMyung.Text = "아이한약"
+        f.UserMedicInfo1.UserMedicText2.TextValue = "식후"
+        f.cmdSave.PerformClick()
+        Assert.Equal("아이한약", Value("SELECT jk_kormyung FROM hyj WHERE ys_code = 'I5H01'"))
+        Assert.Equal("A", Value("SELECT GROUP_CONCAT(log_gubun) FROM hjklog WHERE jk_code = 'I5H01'"))
+        Assert.Equal("식후", Value("SELECT m_annae FROM hmedinfo WHERE m_code = 'I5H01'"))
+        Assert.Null(Value("SELECT 1 FROM ys WHERE ys_code = 'I5H01'"))
+        f.Close()
+    End Sub
+
+    <Theory>
+    <InlineData("OpenHanbangMedicineRegistration", "frm한방약재등록", "hyakjae", "hj_code")>
+    <InlineData("SungApp", "frm성분코드등록", "sung", "sung_code")>
+    Public Sub CodeScreensAddAndDelete(entry As String, form As String, table As String, col As String)
+        Start()
+        Dim f = OpenFromMenu(entry, form)
+        Exec($"DELETE FROM {table} WHERE {col} = 'I5C1'")
+        f.Controls.Find("txtCode", True)(0).Text = "I5C1"
+        f.Controls.Find("txtMyung", True)(0).Text = "아이코드"
+        CType(f.Controls.Find("cmdSave", True)(0), Button).PerformClick()
+        Assert.Equal("1", Value($"SELECT COUNT(*) FROM {table} WHERE {col} = 'I5C1'"))
+        CType(f.Controls.Find("cmdDelete", True)(0), Button).PerformClick()
+        Assert.Equal("0", Value($"SELECT COUNT(*) FROM {table} WHERE {col} = 'I5C1'"))
+        f.Close()
+    End Sub
+
+    <Theory>
+    <InlineData("I5B1")>
+    <InlineData("I5B")>
+    Public Sub DiagnosisPanelReplacesStoppedAndIncompleteCodesByPick(typed As String)
+        Dim f = Open("")
+        Exec("DELETE FROM sk WHERE sk_code LIKE 'I5B%'")
+        Exec("INSERT INTO sk (sk_code, sk_ymd, sk_kormyung, sk_etc1, sk_imperfect) VALUES ('I5B', '20000101', '아이군', '', '1'), ('I5B1', '20000101', '옛병', '20100101', '0'), ('I5B2', '20000101', '새병', '', '0')")
+        f.cmdNew.PerformClick()
+        Dim p = f.UserMedicInfo1.UserMedicSangbyeong1
+        PickFirst("상병 조회")
+        p.CBSK(typed, 0, False)
+        Assert.Equal("I5B2", Replace(Sheet(f).Cells(0, 0).Value & "", ".", ""))
+        Assert.Equal("새병", Sheet(f).Cells(0, 1).Value)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DiagnosisSearchDialogSendsThePickedCodeToThePanel()
+        Dim f = Open("")
+        Exec("DELETE FROM sk WHERE sk_code LIKE 'I5D%'")
+        Exec("INSERT INTO sk (sk_code, sk_ymd, sk_kormyung, sk_etc1, sk_imperfect) VALUES ('I5D1', '20000101', '아이디병', '', '0')")
+        f.cmdNew.PerformClick()
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim d = Application.OpenForms.OfType(Of frmSangByeongSearch).FirstOrDefault(Function(x) x.Visible)
+                               If d Is Nothing Then Exit Sub
+                               t.Stop()
+                               Dim u = d.UserSangByeongSearch1
+                               u.cmb상병조회.Text = "코드" : u.txt상병조회.Text = "I5D1" : u.ListLoad()
+                               u.GetType().GetMethod("spr상병조회_CellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(u, {u.sprCBSk, New FarPoint.Win.Spread.CellClickEventArgs(0, 0, 0, 0, MouseButtons.Left, False, False)})
+                               d.cmdSend.PerformClick()
+                           End Sub
+        t.Start()
+        Dim p = f.UserMedicInfo1.UserMedicSangbyeong1
+        p.GetType().GetMethod("lbGubun_MouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(p, {Nothing, Nothing})
+        Assert.Equal("I5D.1", Sheet(f).Cells(0, 0).Value)
+        Assert.Equal("아이디병", Sheet(f).Cells(0, 1).Value)
+        f.Close()
+    End Sub
+End Class
