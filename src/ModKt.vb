@@ -543,7 +543,7 @@ Module ModKt
             Dim SugaCnt As Integer = SeekData(otherConn, $" SELECT COUNT(1) FROM suga.yakga WHERE ya_cymd = '{SugaMax}'")
             Dim DbCnt As Integer = SeekData(myCon, $" SELECT COUNT(1) FROM cs2002.yakga WHERE ya_cymd = '{SugaMax}'")
 
-            If SugaCnt < DbCnt Then
+            If SugaCnt <> DbCnt Then
                 TableCreate(myCon, "", WSREC.DBDir, "ysch")
                 Dim frm = New frm약수가업데이트()
                 frm.YakgaAdd(otherConn, Cymd1, Cymd2, 3, False, Gno1, True, False)

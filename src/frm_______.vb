@@ -73,7 +73,7 @@ Partial Public Class frm약수가업데이트
         drugAdd()
     End Sub
     Private Sub drugAdd()
-        Dim SvCon As Object = Nothing
+        Dim SvCon As Object = New OdbcConnection
 
         Dim convGubun As Integer
         Dim ysAdd As Boolean

@@ -359,7 +359,7 @@ Partial Public Class frm약수가업데이트
 
         If ysAdd = True Then ysAddValue = 1
 
-        tempSql = " REPLACE INTO Ysch "
+        tempSql = " REPLACE INTO ysch "
         tempSql = tempSql & "(ysch_cymd    , ysch_startym, ysch_endym , ysch_datagubun, ysch_gubun, "
         tempSql = tempSql & " ysch_cnt     , ysch_jogun  , ysch_yscode, ysch_ycode    , ysch_kormyung, "
         tempSql = tempSql & " ysch_hmcode  , ysch_yakgu  , ysch_ymd   , ysch_bodanga  , ysch_jbdanga, "

@@ -9,6 +9,7 @@ Public Module modStart
     Public LoginUser As userRecord
 
     Public Function StartUp(args As IEnumerable(Of String)) As Boolean
+        ' The host runs in the clinic's Korean locale; dates and numbers are read and written in it.
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ko-KR")
         Dim db = SetupValue("Database", "Name", "cs2002")
         myCon = New MySqlConnection($"Server={SetupValue("Database", "Host", "127.0.0.1")};Port={SetupValue("Database", "Port", "3306")};" &

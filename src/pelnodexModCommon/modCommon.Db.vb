@@ -245,7 +245,7 @@ Namespace Global.pelnodexModCommon
         Public Function TableCreate(con As MySqlConnection, kind As String, db As String, table As String) As Boolean
             Dim dir = Path.Combine(BasePath, "Schema")
             Dim baseName = table.TrimEnd("0123456789".ToCharArray())
-            Dim file = {kind & "." & table, table, kind & "." & baseName, baseName}.Select(Function(n) Path.Combine(dir, n & ".sql")).FirstOrDefault(Function(f) IO.File.Exists(f))
+            Dim file = {kind & "." & table, table, kind & "." & baseName, baseName}.Select(Function(n) Path.Combine(dir, n.ToLower() & ".sql")).FirstOrDefault(Function(f) IO.File.Exists(f))
             If file Is Nothing Then
                 ErrLog2("TableCreate - no schema file for " & table, True)
                 Return False

@@ -184,6 +184,7 @@ Namespace Global.pelnodexModCommon
             If TypeOf value Is Date Then Return Format(value, mask)
             Dim t = Trim(value & "")
             If t = "" Then Return ""
+            If mask.Trim("0"c) = "" AndAlso IsNumeric(t) Then Return t.PadLeft(mask.Length, "0"c)
             Dim sb As New System.Text.StringBuilder
             Dim i = 0
             For Each ch In mask

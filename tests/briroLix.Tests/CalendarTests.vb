@@ -1,6 +1,7 @@
 Imports System.Reflection
 Imports System.Drawing
 Imports FarPoint.Win.Spread
+Imports DevExpressLib.ComboBoxEditL.Extensions
 
 ''' <summary>Closure calendar, holidays and outpatient periods (issue 8): doctor room 88, charts 8800000*, holiday 2099-05-05.</summary>
 <Collection("db")>
@@ -20,11 +21,11 @@ Public Class CalendarTests
     Private Shared Sub Modal(Of T As Form)(entry As String, act As Action(Of T))
         Dim err As Exception = Nothing, tm As New Timer With {.Interval = 50}
         AddHandler tm.Tick, Sub()
-                                Dim d = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
-                                If d Is Nothing Then Exit Sub
-                                tm.Stop()
-                                Try : act(d) : Catch ex As Exception : err = ex : Finally : d.Close() : End Try
-                            End Sub
+            Dim d = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+            If d Is Nothing Then Exit Sub
+            tm.Stop()
+            Try : act(d) : Catch ex As Exception : err = ex : Finally : d.Close() : End Try
+        End Sub
         tm.Start()
         If entry = "" Then Exit Sub
         OpenFromMenu(entry, GetType(T).Name)
@@ -146,10 +147,10 @@ Public Class CalendarTests
     Public Sub RoomColoursAreSavedAndShown()
         Dim f = OpenCalendar()
         Modal(Of frmJinColorSet)("", Sub(d)
-                                         Dim i = d.grdDoctor.Rows.Cast(Of DataGridViewRow).First(Function(g) g.Cells(0).Value = "88").Index
-                                         Run(d, "SetColor", i, Color.Yellow, Color.Navy)
-                                         d.cmdSave.PerformClick()
-                                     End Sub)
+            Dim i = d.grdDoctor.Rows.Cast(Of DataGridViewRow).First(Function(g) g.Cells(0).Value = "88").Index
+            Run(d, "SetColor", i, Color.Yellow, Color.Navy)
+            d.cmdSave.PerformClick()
+        End Sub)
         f.btnJinColorChg.PerformClick()
         Assert.Equal("255,255,255,0|255,0,0,128", Value("SELECT CONCAT_WS('|', doctor_etc12, doctor_etc13) FROM doctor WHERE doctor_code = '88'"))
         Dim l = f.sprJinRyoList.Sheets(0), r = Mark(f, "")
@@ -164,10 +165,10 @@ Public Class CalendarTests
         Closure(ymd)
         Dim d = DayCell(f, New Date(Today.Year, Today.Month, 14))
         Modal(Of frmJinCdetail)("", Sub(x)
-                                        Assert.Equal("팔의사", x.grdDetail.Rows(0).Cells(0).Value)
-                                        x.grdDetail.Rows(0).Cells(2).Value = "세미나"
-                                        x.cmdSave.PerformClick()
-                                    End Sub)
+            Assert.Equal("팔의사", x.grdDetail.Rows(0).Cells(0).Value)
+            x.grdDetail.Rows(0).Cells(2).Value = "세미나"
+            x.cmdSave.PerformClick()
+        End Sub)
         Raise(f.sprCalendar, "CellDoubleClick", d.R, d.C)
         Assert.Equal("세미나|admin", Value($"SELECT CONCAT_WS('|', jc_sayu, jc_user) FROM jinryoclose WHERE jc_code = '88' AND jc_ymd = '{ymd}'"))
         f.Close()
@@ -185,21 +186,19 @@ Public Class CalendarTests
     <Fact>
     Public Sub HolidayRegistrationListsAddsChangesAndDeletes()
         Start()
-        Dim listed = False, changed = "", left = "x"
+        Dim q = "SELECT CONCAT(khd_name, khd_gubun) FROM kholidays WHERE khd_ymd = '20990505'"
         Modal(Of frm공휴일등록)("OpenHolidayRegistration", Sub(d)
-                                                         d.txtYmd.Text = "20990505" : d.txtName.Text = "팔팔절" : d.chkGubun.Checked = True
-                                                         d.cmdSave.PerformClick()
-                                                         listed = d.Grid.Rows.Cast(Of DataGridViewRow).Any(Function(g) g.Cells(0).Value = "20990505")
-                                                         d.txtName.Text = "팔팔데이"
-                                                         d.cmdSave.PerformClick()
-                                                         changed = Value("SELECT CONCAT(khd_name, khd_gubun) FROM kholidays WHERE khd_ymd = '20990505'")
-                                                         d.cmdDelete.PerformClick()
-                                                         left = Value("SELECT khd_name FROM kholidays WHERE khd_ymd = '20990505'")
-                                                     End Sub)
-        Assert.True(listed)
-        Assert.Equal("팔팔데이Y", changed)
-        Assert.Null(left)
+            d.txtYmd.Text = "20990505" : d.txtName.Text = "팔팔절" : d.chkGubun.Checked = True
+            d.cmdSave.PerformClick()
+            Assert.Contains(d.Grid.Rows.Cast(Of DataGridViewRow), Function(g) g.Cells(0).Value = "20990505")
+            d.txtName.Text = "팔팔데이"
+            d.cmdSave.PerformClick()
+            Assert.Equal("팔팔데이Y", Value(q))
+            d.cmdDelete.PerformClick()
+            Assert.Null(Value(q))
+        End Sub)
     End Sub
+
     ''' <summary>Opens the outpatient-period screen with this month's visit of chart in db.JRyyyyMM and runs act on it.</summary>
     Private Shared Sub Tongwon(db As String, chart As String, act As Action(Of frmTongwon))
         Start()
@@ -210,9 +209,11 @@ Public Class CalendarTests
         Exec("REPLACE INTO jh (jh_saupkiho, jh_saupmyung) VALUES ('88888888', '팔팔산업')")
         Exec("DELETE FROM tr WHERE tr_chart LIKE '8800000%'")
         Dim jr = "JR" & Format(Today, "yyyyMM")
-        TableCreate(myCon, "jinryo", db, jr)
+        Exec($"CREATE DATABASE IF NOT EXISTS {db}")
+        Exec(IO.File.ReadAllText(IO.Path.Combine(BasePath, "Schema", "jr.sql")).Replace("EXISTS jr ", $"EXISTS {db}.{jr} "))
         My_EXECUTE(myCon, $"DELETE FROM {jr} WHERE jr_chart = '{chart}'", db)
         My_EXECUTE(myCon, $"INSERT INTO {jr} (jr_weibgu, jr_chart, jr_yuhyung, jr_suname) VALUES ('2', '{chart}', '08', '팔환자')", db)
+        WSREC.HanbangYn = db.StartsWith("h")
         Modal("TongwonLoad", act)
     End Sub
 
@@ -221,51 +222,51 @@ Public Class CalendarTests
     End Sub
 
     Private Shared Function Charts(s As FpSpread) As String()
-        Return Enumerable.Range(0, s.ActiveSheet.RowCount).Select(Function(r) s.ActiveSheet.Cells(r, 0).Value & "").ToArray
+        Return Enumerable.Range(0, s.ActiveSheet.RowCount).Select(Function(r) CStr(s.ActiveSheet.Cells(r, 0).Value & "")).ToArray
     End Function
 
     <Fact>
     Public Sub TongwonListsVisitsAndPeriodsAndSearches()
         Tongwon("jinryo01", "88000001", Sub(d)
-                                             Exec("INSERT INTO tr (tr_saup, tr_yuhyung, tr_chart, tr_startymd, tr_endymd, tr_suname) VALUES ('01', '08', '88000001', '20200101', '20201231', '팔환자'), ('01', '08', '88000002', '20190101', '20191231', '팔둘')")
-                                             d.CmbSaup.SetValue("01")
-                                             Enter(d.dt_Ymd)
-                                             Raise(d.sprJr, "CellDoubleClick", Array.IndexOf(Charts(d.sprJr), "88000001"), 0)
-                                             Assert.Equal("팔팔산업", d.TxtSaupMyung.Text)
-                                             Enter(d.TxtChart)
-                                             Assert.Equal(#2020-12-31#, d.dt_eYmd.DateTime)
-                                             d.TxtStartymd.Text = "20200101"
-                                             Enter(d.TxtStartymd)
-                                             Assert.Equal({"88000001"}, Charts(d.SprTr).Where(Function(c) c.StartsWith("8800000")))
-                                         End Sub)
+            Exec("INSERT INTO tr (tr_saup, tr_yuhyung, tr_chart, tr_startymd, tr_endymd, tr_suname) VALUES ('01', '08', '88000001', '20200101', '20201231', '팔환자'), ('01', '08', '88000002', '20190101', '20191231', '팔둘')")
+            d.CmbSaup.SetValue("01")
+            Enter(d.dt_Ymd)
+            Raise(d.sprJr, "CellDoubleClick", Array.IndexOf(Charts(d.sprJr), "88000001"), 0)
+            Assert.Equal("팔팔산업", d.TxtSaupMyung.Text)
+            Enter(d.TxtChart)
+            Assert.Equal(#2020-12-31#, d.dt_eYmd.DateTime)
+            d.TxtStartymd.Text = "20200101"
+            Enter(d.TxtStartymd)
+            Assert.Equal({"88000001"}, Charts(d.SprTr).Where(Function(c) c.StartsWith("8800000")))
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub TongwonPeriodIsSavedUpdatedAndDeleted()
         Dim q = "SELECT CONCAT(tr_endymd, tr_username) FROM tr WHERE tr_saup = '01' AND tr_chart = '88000002' AND tr_startymd = '20260301'"
         Tongwon("jinryo01", "88000002", Sub(d)
-                                             d.CmbSaup.SetValue("01")
-                                             d.TxtChart.Text = "88000002"
-                                             Enter(d.TxtChart)
-                                             d.dt_sYmd.DateTime = #2026-03-01# : d.dt_eYmd.DateTime = #2026-03-31#
-                                             d.cmdSave.PerformClick()
-                                             Assert.Equal("20260331관리자", Value(q))
-                                             Assert.Contains("88000002", Charts(d.SprTr))
-                                             d.TxtChart.Text = "88000002" : d.dt_eYmd.DateTime = #2026-04-30#
-                                             d.cmdSave.PerformClick()
-                                             Assert.Equal("20260430관리자", Value(q))
-                                             d.TxtChart.Text = "88000002"
-                                             d.cmdDelete.PerformClick()
-                                             Assert.Null(Value(q))
-                                         End Sub)
+            d.CmbSaup.SetValue("01")
+            d.TxtChart.Text = "88000002"
+            Enter(d.TxtChart)
+            d.dt_sYmd.DateTime = #2026-03-01# : d.dt_eYmd.DateTime = #2026-03-31#
+            d.cmdSave.PerformClick()
+            Assert.Equal("20260331관리자", Value(q))
+            Assert.Contains("88000002", Charts(d.SprTr))
+            d.TxtChart.Text = "88000002" : d.dt_eYmd.DateTime = #2026-04-30#
+            d.cmdSave.PerformClick()
+            Assert.Equal("20260430관리자", Value(q))
+            d.TxtChart.Text = "88000002"
+            d.cmdDelete.PerformClick()
+            Assert.Null(Value(q))
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub TongwonKoreanMedicineModeReadsHerbalVisits()
         Tongwon("hjinryo01", "88000003", Sub(d)
-                                              d.OptHan.PerformClick()
-                                              Assert.True(d.Hanbang)
-                                              Assert.Contains("88000003", Charts(d.sprJr))
-                                          End Sub)
+            d.OptHan.PerformClick()
+            Assert.True(d.Hanbang)
+            Assert.Contains("88000003", Charts(d.sprJr))
+        End Sub)
     End Sub
 End Class

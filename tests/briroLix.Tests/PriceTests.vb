@@ -30,7 +30,7 @@ Public Class PriceTests
             Dim s = If(y = "I4A02", "I4S02", "I4S01")
             Exec($"INSERT INTO {h}ys (ys_code, ys_yakgu, ys_hmcode, ys_bunryu, ys_gmcode, ys_sungbun, ys_sutakgu, ys_etc3) VALUES ('{y}', '{If(y = "I4A02", 1, 3)}', '0301', 'I41', 'I4G', '{s}', 'I4', '001')")
             Exec($"INSERT INTO {h}yj (ys_code, jk_ycode, ys_hcode, jk_kormyung, jk_ymd, jk_bogu, ys_etc1) VALUES ('{y}', 'I4Y{Right(y, 2)}', '03', 'I4약{y}', '20200101', '{If(y = "I4A02", 3, 0)}', '1')")
-            Exec($"INSERT INTO {h}jk (jk_code, jk_ymd, jk_ycode, jk_kormyung, jk_bodanga, jk_dur, jk_age, jk_agedanwi) VALUES ('{y}', '20200101', 'I4Y{Right(y, 2)}', 'I4약{y}', '1000', 'Y', '12', '3')")
+            Exec($"INSERT INTO {h}jk (jk_code, jk_ymd, jk_ycode, jk_kormyung, jk_bodanga, jk_jbdanga, jk_ildanga, jk_bokdanga, jk_tejang, jk_dur, jk_age, jk_agedanwi) VALUES ('{y}', '20200101', 'I4Y{Right(y, 2)}', 'I4약{y}', '1000', '1000', '1000', '0', '0', 'Y', '12', '3')")
         Next
         Exec("REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_myung) VALUES ('I4', '20000101', '아이사')")
         Exec($"INSERT IGNORE INTO {h}kt (kt_code, kt_myung) VALUES ('0300', '주사')")
@@ -67,7 +67,7 @@ Public Class PriceTests
                 code = p(1)
             End If
             C(f, "cmdOk").PerformClick()
-            If Not Has(spr, code) Then bad.Add(p(0) & ":" & String.Join("/", Said) & ":" & spr.ActiveSheet.RowCount & ":" & spr.ActiveSheet.Cells(0, 0).Value & ":" & spr.ActiveSheet.Cells(0, 1).Value)
+            If Not Has(spr, code) Then bad.Add(p(0))
         Next
         Return bad
     End Function
@@ -78,9 +78,16 @@ Public Class PriceTests
         Dim f As frm약수가출력 = OpenFromMenu("YsPrint", "frm약수가출력")
         Dim bad = Search(f, f.sprYs, {"optCode|I4A|I4Z", "optMyung|I4|I4힣", "optHcode|03", "optYcode|I4Y|I4Z", "optBr|I41|I41", "optYakga|3", "optChYmd",
             "optCompany|I4G|I4G", "optWitak|I4A02", "optBigub", "optSungbun|I4S01|I4S01", "optH", "optDur|sprDur", "optBesu|sprBe", "optAge|sprAge",
-            "optAnjun|sprAnjun", "optKibon1|ZZZ92404", "optYakGuk|ZZZ90404", "optKibon2|ZZZ91404", "rbYsRep"})
+            "optAnjun|sprAnjun", "optKibon1|ZZZ92404", "optYakGuk|ZZZ90404", "optKibon2|ZZZ91404", "rbYsRep", "optCode|I4A|I4Z"})
+        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "i4print")
+        If IO.Directory.Exists(dir) Then IO.Directory.Delete(dir, True)
+        FarPoint.Win.Spread.FpSpread.PrintFolder = dir
+        For Each b In {"cmdPrint", "cmdprintPreview", "cmdPrtSet"}
+            C(f, b).PerformClick()
+        Next
         f.Close()
-        IO.File.WriteAllText(/tmp/i4bad, String.Join(vbLf, bad)) : Assert.Empty(bad)
+        Assert.Equal(3, IO.Directory.GetFiles(dir).Length)
+        Assert.Empty(bad)
     End Sub
 
     <Fact>
@@ -90,6 +97,56 @@ Public Class PriceTests
         Dim bad = Search(f, f.sprYs, {"optCode|I4A|I4Z", "optMyung|I4|I4힣", "optHcode|03", "optYcode|I4Y|I4Z", "optYakga|3", "optChYmd",
             "optBigub|I4A02", "optKibon|ZZZ93404", "optKibon1|ZZZ91404"})
         f.Close()
-        IO.File.WriteAllText(/tmp/i4bad, String.Join(vbLf, bad)) : Assert.Empty(bad)
+        Assert.Empty(bad)
+    End Sub
+    ''' <summary>The price server stand-in (suga, cpm, test on this MariaDB) holding this month's price for I4A01's claim code.</summary>
+    ''' <summary>The price server stand-in (suga, cpm, test on this MariaDB) holding this month's price 800 for drug I4U01 (claim code I4YU1, 1000 now).</summary>
+    Private Shared Function Server() As String
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ko-KR")
+        Start()
+        Exec("REPLACE INTO setup (st_saup, st_code, st_value) VALUES ('00', 'JaboPer', '100'), ('00', 'IlbanPer', '100')")
+        Start()
+        For Each t In {"suga.yakga", "suga.jaeryo", "suga.hyakga", "cpm.yakgaupdate", "cpm.yakgaupdatenew", "test.yakga", WSREC.DBDir & ".ysch", WSREC.DBDir & ".ys", WSREC.DBDir & ".jk", WSREC.DBDir & ".yj"}
+            TableCreate(myCon, "", t.Split("."c)(0), t.Split("."c)(1))
+        Next
+        Dim ymd = Format(Today, "yyyyMM01")
+        For Each q In {"DELETE FROM suga.yakga", "DELETE FROM cpm.yakgaupdate", "DELETE FROM ysch WHERE ysch_yscode = 'I4U01'", "DELETE FROM ys WHERE ys_code = 'I4U01'",
+                "DELETE FROM jk WHERE jk_code = 'I4U01'", "DELETE FROM yj WHERE ys_code = 'I4U01'",
+                "INSERT INTO ys (ys_code, ys_yakgu, ys_hmcode) VALUES ('I4U01', '3', '0301')",
+                "INSERT INTO yj (ys_code, jk_ycode, jk_kormyung, jk_ymd, jk_bodanga) VALUES ('I4U01', 'I4YU1', '아이약', '20200101', '1000')",
+                "INSERT INTO jk (jk_code, jk_ymd, jk_ycode, jk_kormyung, jk_bodanga, jk_jbdanga, jk_ildanga, jk_bokdanga, jk_tejang) VALUES ('I4U01', '20200101', 'I4YU1', '아이약', '1000', '1000', '1000', '0', '0')",
+                $"INSERT INTO suga.yakga (ya_code, ya_ymd, ya_danga, ya_myung, ya_bigub, ya_site) VALUES ('I4YU1', '{ymd}', 800, '아이약', '급여', '아이제약')"}
+            Exec(q)
+        Next
+        Return ymd
+    End Function
+
+    <Fact>
+    Public Sub DrugUpdateAppliesTheServerPriceListsItAndReportsBack()
+        Dim ymd = Server()
+        Dim f As frm약수가업데이트 = OpenFromMenu("drugAdd", "frm약수가업데이트")
+        f.cmdStart.PerformClick()
+        Assert.Equal("800", Value($"SELECT jk_bodanga FROM jk WHERE jk_code = 'I4U01' AND jk_ymd = '{ymd}'"))
+        Assert.Equal(ymd, Value("SELECT jk_ymd FROM yj WHERE ys_code = 'I4U01'"))
+        Assert.True(Has(f.sprList0, "I4U01"))
+        Assert.Equal("800", Value("SELECT ysch_nbodanga FROM ysch WHERE ysch_yscode = 'I4U01'"))
+        Assert.Equal("12345678", Value("SELECT y_yoyangkiho FROM cpm.yakgaupdate"))
+        Dim rows = -1
+        f.BeginInvoke(Sub()
+                          Dim h As frm약수가변환내역 = Application.OpenForms("frm약수가변환내역")
+                          rows = CType(h.grdList.DataSource, DataTable).Select("코드 = 'I4U01'").Length
+                          h.Close()
+                      End Sub)
+        f.cmdDrugHistory.PerformClick()
+        Assert.Equal(1, rows)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AutoUpdateFetchesThePriceMasterWhenTheServerHasNewRows()
+        Server()
+        Exec("DELETE FROM yakga")
+        OpenFromMenu("drugAutoUpdate", "")
+        Assert.Equal("800", Value("SELECT ya_danga FROM yakga WHERE ya_code = 'I4YU1'"))
     End Sub
 End Class

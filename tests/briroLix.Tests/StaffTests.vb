@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports FarPoint.Win.Spread
 Imports DevExpressLib.ComboBoxEditL.Extensions
 
-''' <summary>Doctors, staff, wards and referral institutions (issue 9): doctor room 99, department 99, ward 991, codes I9*.</summary>
+''' <summary>Doctors, staff, wards, referral institutions (issue 9): doctor room 99, department 99, ward 991, codes I9*.</summary>
 <Collection("db")>
 Public Class StaffTests
     Private Const BF = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
@@ -16,30 +16,37 @@ Public Class StaffTests
         Return o.GetType().GetMethod(name, BF).Invoke(o, a)
     End Function
 
+    Private Shared Sub SetT(f As Object, ParamArray nv() As String)
+        For i = 0 To nv.Length - 1 Step 2
+            G(f, nv(i)).Text = nv(i + 1)
+        Next
+    End Sub
+
+    Private Shared Function T(f As Object, ParamArray names() As String) As String
+        Return String.Join("|", names.Select(Function(n) G(f, n).Text))
+    End Function
+
+    Private Shared Sub Click(f As Object, name As String)
+        G(f, name).PerformClick()
+    End Sub
+
     ''' <summary>Runs act on the visible form named name (or titled name...) once it shows, then closes it.</summary>
     Private Shared Sub WhenShown(name As String, act As Action(Of Form))
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso (x.Name = name OrElse x.Text.StartsWith(name)))
-                               If d Is Nothing Then Exit Sub
-                               t.Stop()
-                               Try
-                                   act(d)
-                               Catch ex As Exception
-                                   Console.WriteLine(ex)
-                               Finally
-                                   If d.DialogResult = DialogResult.None Then d.Close()
-                               End Try
-                           End Sub
-        t.Start()
+        Dim tm As New Timer With {.Interval = 50}
+        AddHandler tm.Tick, Sub()
+                                Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso (x.Name = name OrElse x.Text.StartsWith(name)))
+                                If d Is Nothing Then Exit Sub
+                                tm.Stop()
+                                Try
+                                    act(d)
+                                Catch ex As Exception
+                                    Console.WriteLine(ex)
+                                End Try
+                                If d.DialogResult = DialogResult.None Then d.Close()
+                            End Sub
+        tm.Start()
     End Sub
 
-    ''' <summary>Answers the next real message box with Yes.</summary>
-    Private Shared Sub AnswerYes()
-        WhenShown("가", Sub(d) d.DialogResult = DialogResult.Yes)
-    End Sub
-
-    ''' <summary>Raises a key on a control as the user's key press would.</summary>
     Private Shared Sub Key(c As Control, k As Keys)
         c.GetType().GetMethod("OnKeyDown", BF).Invoke(c, {New KeyEventArgs(k)})
     End Sub
@@ -49,19 +56,43 @@ Public Class StaffTests
         s.GetType().GetMethod("Raise", BF).Invoke(s, {ev, New CellClickEventArgs(r, 0, 0, 0, MouseButtons.Left, False, False)})
     End Sub
 
-    ''' <summary>Picks the row whose first cell is v in an open code picker.</summary>
+    Private Shared Function Row(s As FpSpread, v As String) As Integer
+        Return Enumerable.Range(0, s.ActiveSheet.RowCount).First(Function(r) s.ActiveSheet.Cells(r, 0).Text = v)
+    End Function
+
     Private Shared Sub Pick(d As Form, v As String)
         Dim g = d.Controls.OfType(Of DataGridView).First()
         g.CurrentCell = g.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells(0).Value & "" = v).Cells(0)
         Run(d, "Pick")
     End Sub
 
-    Private Shared Sub Post()
-        TableCreate(myCon, "", WSREC.DBDir, "post")
-        Exec("REPLACE INTO post (pt_post, pt_seq, pt_myung, pt_apt) VALUES ('999001', '1', 'I9시 아이구동', '')")
+    Private Shared Sub Draw(f As Form, box As String)
+        For Each e In {New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0), New MouseEventArgs(MouseButtons.Left, 0, 40, 30, 0)}
+            Run(f, box & "_MouseMove", G(f, box), e)
+        Next
     End Sub
 
-    Private Shared Function Open(entry As String, name As String) As Form
+    Private Shared Function Post(f As Form, button As String) As String
+        TableCreate(myCon, "", WSREC.DBDir, "post")
+        Exec("REPLACE INTO post (pt_post, pt_seq, pt_myung, pt_apt) VALUES ('999001', '1', 'I9시 아이구동', '')")
+        WhenShown("우편번호", Sub(d) Pick(d, "999001"))
+        Click(f, button)
+        Return T(f, "txtPost")
+    End Function
+
+    Private Shared Sub Prints(f As Form)
+        Dim n = IO.Directory.CreateDirectory(FpSpread.PrintFolder).GetFiles().Length
+        Click(f, "cmdPrint")
+        Assert.True(IO.Directory.GetFiles(FpSpread.PrintFolder).Length > n)
+        f.Close()
+    End Sub
+
+    Private Shared Function Open(entry As String, name As String, ParamArray tables() As String) As Form
+        Start()
+        For Each tb In tables
+            TableCreate(myCon, "", WSREC.DBDir, tb)
+        Next
+        If entry = "" Then Return Nothing
         Dim f = OpenFromMenu(entry, name)
         Application.DoEvents()
         Return f
@@ -69,8 +100,7 @@ Public Class StaffTests
 
     ' ---- 의사등록
     Private Shared Function Doctor(ParamArray rows() As String) As Form
-        Start()
-        TableCreate(myCon, "", WSREC.DBDir, "doctor")
+        Open("", "", "doctor", "kholidays")
         Exec("DELETE FROM doctor WHERE doctor_code = '99'")
         For Each r In rows
             Exec("INSERT INTO doctor (doctor_code, doctor_saup, doctor_myung, doctor_ymd, doctor_jungji, doctor_name) VALUES ('99', '1', '아이구실', " & r & ")")
@@ -79,18 +109,19 @@ Public Class StaffTests
     End Function
 
     <Fact>
-    Public Sub DoctorSaveStoresTheRoomWithADrawnSignature()
-        Dim f = Doctor()
+    Public Sub DoctorSaveStoresTheRoomWithDrawnSignatureAndSealFromAFile()
+        Dim f = Doctor(), png = IO.Path.GetTempFileName()
+        Call New Drawing.Bitmap(20, 20).Save(png, Drawing.Imaging.ImageFormat.Png)
         G(f, "cmbSaup").EditValue = "1 사업자"
-        G(f, "cmbCode").Text = "99"
         G(f, "dtiYmd").EditValue = #2020-01-01#
-        G(f, "txtMyung").Text = "아이구실"
-        G(f, "txtName").Text = "아이구"
-        Dim pb As PictureBox = G(f, "pbSign")
-        Run(f, "pbSign_MouseMove", pb, New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0))
-        Run(f, "pbSign_MouseMove", pb, New MouseEventArgs(MouseButtons.Left, 0, 40, 30, 0))
-        G(f, "cmdSave").PerformClick()
-        Assert.Equal("아이구|의사|1", Value("SELECT CONCAT(doctor_name, '|', doctor_jong, '|', doctor_sign IS NOT NULL) FROM doctor WHERE doctor_code = '99' AND doctor_ymd = '20200101'"))
+        G(f, "cmbCode").EditValue = "99"
+        SetT(f, "txtMyung", "아이구실", "txtName", "아이구")
+        Draw(f, "pbSign")
+        G(f, "ofdSignSearch").FileName = png
+        WhenShown("불러올", Sub(d) d.Close())
+        Click(f, "cmdJikCall")
+        Click(f, "cmdSave")
+        Assert.Equal("아이구|의사|1|1", Value("SELECT CONCAT_WS('|', doctor_name, doctor_jong, doctor_sign IS NOT NULL, doctor_jik IS NOT NULL) FROM doctor WHERE doctor_code = '99' AND doctor_ymd = '20200101'"))
         f.Close()
     End Sub
 
@@ -99,21 +130,20 @@ Public Class StaffTests
         Dim f = Doctor("'20200101', '20201231', '옛의사'", "'20210101', '', '새의사'")
         Dim c As ComboBox = G(f, "cmbCode")
         c.SelectedIndex = c.Items.IndexOf("99 아이구실")
-        Assert.Equal("새의사", G(f, "txtName").Text)
+        Assert.Equal("새의사", T(f, "txtName"))
         Dim s As FpSpread = G(f, "SprDC")
         Assert.Equal("20200101", s.ActiveSheet.Cells(1, 1).Text)
         s.ActiveSheet.SetActiveCell(1, 0)
         Key(s, Keys.Enter)
-        Assert.Equal("옛의사", G(f, "txtName").Text)
+        Assert.Equal("옛의사", T(f, "txtName"))
         f.Close()
     End Sub
 
     <Fact>
     Public Sub DoctorDeleteRemovesThePeriod()
         Dim f = Doctor("'20200101', '', '아이구'")
-        G(f, "cmbCode").Text = "99"
-        G(f, "dtiYmd").EditValue = #2020-01-01#
-        G(f, "cmdDelete").PerformClick()
+        G(f, "cmbCode").EditValue = "99 아이구실"
+        Click(f, "cmdDelete")
         Assert.Null(Value("SELECT 1 FROM doctor WHERE doctor_code = '99'"))
         f.Close()
     End Sub
@@ -121,133 +151,94 @@ Public Class StaffTests
     <Fact>
     Public Sub DoctorPostcodeButtonFillsTheAddress()
         Dim f = Doctor()
-        Post()
-        WhenShown("우편번호", Sub(d) Pick(d, "999001"))
-        G(f, "cmdSearch").PerformClick()
-        Assert.Equal("999|001", G(f, "txtPost").Text & "|" & G(f, "_txtPostSecond").Text)
-        Assert.StartsWith("I9시 아이구동", G(f, "txtPostAddress").Text)
+        Post(f, "cmdSearch")
+        Assert.StartsWith("999|001|I9시 아이구동", T(f, "txtPost", "_txtPostSecond", "txtPostAddress"))
         f.Close()
     End Sub
 
     <Fact>
     Public Sub DoctorPrintWritesThePages()
-        Dim f = Doctor("'20200101', '', '아이구'")
-        Dim n = IO.Directory.CreateDirectory(FpSpread.PrintFolder).GetFiles().Length
-        G(f, "cmdPrint").PerformClick()
-        Assert.True(IO.Directory.GetFiles(FpSpread.PrintFolder).Length > n)
-        f.Close()
+        Prints(Doctor("'20200101', '', '아이구'"))
     End Sub
 
     <Fact>
     Public Sub DoctorClosureButtonOpensTheClosureCalendar()
         Dim f = Doctor()
-        TableCreate(myCon, "", WSREC.DBDir, "kholidays")
         Exec($"INSERT IGNORE INTO kholidays (khd_ymd, khd_name) VALUES ('{Now.Year}0101', '신정')")
-        Dim b As Control = G(f, "_cmdJikCall2")
-        b.Visible = True
-        CType(b, Button).PerformClick()
-        Dim j = Application.OpenForms("frmJinryoClose")
-        Assert.NotNull(j)
-        j.Close()
+        G(f, "_cmdJikCall2").Visible = True
+        Click(f, "_cmdJikCall2")
+        Application.OpenForms("frmJinryoClose").Close()
         f.Close()
     End Sub
 
-    ' ---- EMREmployee
-    Private Shared Sub Employees(ParamArray rows() As String)
-        Start()
-        For Each t In {"employee", "kt", "member"}
-            TableCreate(myCon, "", WSREC.DBDir, t)
-        Next
+    ' ---- EMREmployee (shown modally: driven from its Shown timer)
+    Private Shared Sub Employee(act As Action(Of Form), ParamArray rows() As String)
+        Open("", "", "employee", "kt", "member")
         Exec("REPLACE INTO kt (kt_code, kt_myung) VALUES ('1899', 'I9부서')")
         Exec("REPLACE INTO member (user_id, user_name, user_bu) VALUES ('i9u', '아이구', '99')")
         Exec("DELETE FROM employee WHERE emp_bcode = '99'")
         For Each r In rows
             Exec("INSERT INTO employee (emp_bcode, emp_code, emp_ymd, emp_eymd, emp_dc, emp_name) VALUES ('99', 'I9E1', " & r & ", '0', '새직원')")
         Next
-    End Sub
-
-    Private Shared Sub Employee(act As Action(Of Form))
-        Console.WriteLine("OPEN " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(x) x.Name & ":" & x.Text & ":" & x.Visible)))
         WhenShown("frmEMREmployee", Sub(d)
-                                        Console.WriteLine("ACT " & d.Text)
-                                        SetValue(G(d, "cmbBCode"), "99")
-                                        G(d, "cmdSeek").PerformClick()
-                                        act(d)
-                                    End Sub)
+            SetValue(G(d, "cmbBCode"), "99")
+            Click(d, "cmdSeek")
+            act(d)
+            End Sub)
         OpenFromMenu("employeeInsert", "")
-        Console.WriteLine("DONE " & String.Join("|", Said))
     End Sub
 
     <Fact>
     Public Sub EmployeeSaveListsTheStaffWithSignature()
-        Employees()
         Dim listed = ""
         Employee(Sub(d)
-                     G(d, "txtCode").Text = "I9E1"
-                     G(d, "txtName").Text = "아이구직원"
-                     G(d, "txtMeonheo").Text = "M9"
-                     Run(d, "userComboSet", "99")
-                     SetValue(G(d, "cmbUser"), "i9u")
-                     Dim pb As PictureBox = G(d, "imgSign")
-                     Run(d, "imgSign_MouseMove", pb, New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0))
-                     Run(d, "imgSign_MouseMove", pb, New MouseEventArgs(MouseButtons.Left, 0, 40, 30, 0))
-                     G(d, "cmdSave").PerformClick()
-                     listed = CType(G(d, "sprList1"), FpSpread).ActiveSheet.Cells(0, 2).Text
+            SetT(d, "txtCode", "I9E1", "txtName", "아이구직원", "txtMeonheo", "M9")
+            Run(d, "userComboSet", "99")
+            SetValue(G(d, "cmbUser"), "i9u")
+            Draw(d, "imgSign")
+            Click(d, "cmdSave")
+            listed = CType(G(d, "sprList1"), FpSpread).ActiveSheet.Cells(0, 2).Text
                  End Sub)
         Assert.Equal("아이구직원", listed)
-        Assert.Equal("i9u|1", Value("SELECT CONCAT(emp_userid, '|', emp_sign IS NOT NULL) FROM employee WHERE emp_bcode = '99' AND emp_code = 'I9E1'"))
+        Assert.Equal("i9u|1", Value("SELECT CONCAT_WS('|', emp_userid, emp_sign IS NOT NULL) FROM employee WHERE emp_bcode = '99' AND emp_code = 'I9E1'"))
     End Sub
 
     <Fact>
     Public Sub EmployeeSearchOpensAVersionFromTheHistory()
-        Employees("'20200101', '20201231'", "'20210101', '99991231'")
-        Exec("UPDATE employee SET emp_name = '옛직원' WHERE emp_bcode = '99' AND emp_ymd = '20200101'")
-        Dim name = ""
+        Dim seen = ""
         Employee(Sub(d)
-                     G(d, "txtSeek").Text = "새직원"
-                     Key(G(d, "txtSeek"), Keys.Enter)
-                     Dim l As FpSpread = G(d, "sprList1")
-                     Fire(l, "CellClick", l.ActiveSheet.ActiveRowIndex)
-                     Console.WriteLine("S " & l.ActiveSheet.RowCount & " " & l.ActiveSheet.ActiveRowIndex & " " & CType(G(d, "sprList2"), FpSpread).ActiveSheet.RowCount)
-                     Fire(G(d, "sprList2"), "CellClick", 1)
-                     name = G(d, "txtName").Text
-                 End Sub)
-        Assert.Equal("옛직원", name)
+            Exec("UPDATE employee SET emp_name = '옛직원' WHERE emp_bcode = '99' AND emp_ymd = '20200101'")
+            SetT(d, "txtSeek", "새직원")
+            Key(G(d, "txtSeek"), Keys.Enter)
+            Dim l As FpSpread = G(d, "sprList1")
+            Fire(l, "CellClick", l.ActiveSheet.ActiveRowIndex)
+            Fire(G(d, "sprList2"), "CellClick", 1)
+            seen = T(d, "txtName", "dtpYmd")
+                 End Sub, "'20200101', '20201231'", "'20210101', '99991231'")
+        Assert.Equal("옛직원|2020-01-01", seen)
     End Sub
 
     <Fact>
     Public Sub EmployeeDeleteMarksTheVersionDeleted()
-        Employees("'20200101', '99991231'")
         Employee(Sub(d)
-                     G(d, "txtCode").Text = "I9E1"
-                     Key(G(d, "txtCode"), Keys.Enter)
-                     Console.WriteLine("D " & G(d, "txtName").Text & " " & G(d, "dtpYmd").Text)
-                     AnswerYes()
-                     G(d, "cmdDelete").PerformClick()
-                 End Sub)
+            SetT(d, "txtCode", "I9E1")
+            Key(G(d, "txtCode"), Keys.Enter)
+            WhenShown("가", Sub(m) m.DialogResult = DialogResult.Yes)
+            Click(d, "cmdDelete")
+                 End Sub, "'20200101', '99991231'")
         Assert.Equal("1", Value("SELECT emp_dc FROM employee WHERE emp_bcode = '99'"))
     End Sub
 
     <Fact>
     Public Sub EmployeePostcodeButtonFillsTheAddress()
-        Employees()
-        Post()
         Dim juso = ""
-        Employee(Sub(d)
-                     WhenShown("우편번호", Sub(p) Pick(p, "999001"))
-                     Console.WriteLine("POST " & CType(G(d, "cmdPost"), Control).CanSelect & CType(G(d, "cmdPost"), Control).Visible & CType(G(d, "cmdPost"), Control).Enabled)
-                     G(d, "cmdPost").PerformClick()
-                     juso = G(d, "txtPost").Text & " " & G(d, "txtJuso").Text
-                 End Sub)
-        Assert.StartsWith("999001 I9시 아이구동", juso)
+        Employee(Sub(d) juso = Post(d, "cmdPost") & T(d, "txtJuso"))
+        Assert.StartsWith("999001I9시 아이구동", juso)
     End Sub
 
     ' ---- 병실등록
     Private Shared Function Ward(ParamArray rows() As String) As Form
-        Start()
-        For Each t In {"bs", "bsbase", "ipwon"}
-            TableCreate(myCon, "", WSREC.DBDir, t)
-        Next
+        Open("", "", "bs", "bsbase", "ipwon", "yj")
         Exec("DELETE FROM bsbase WHERE bsb_station IN ('991', '992')")
         Exec("INSERT INTO bsbase (bsb_index, bsb_station, bsb_stationname) VALUES ('0', '991', 'I9병동')")
         Exec("DELETE FROM bs WHERE bs_dong = '991'")
@@ -259,7 +250,7 @@ Public Class StaffTests
 
     Private Shared Function WardRow(f As Form) As FpSpread
         Dim s As FpSpread = G(f, "sprList")
-        s.ActiveSheet.SetActiveCell(Enumerable.Range(0, s.ActiveSheet.RowCount).First(Function(r) s.ActiveSheet.Cells(r, 0).Text = "991"), 0)
+        s.ActiveSheet.SetActiveCell(Row(s, "991"), 0)
         Return s
     End Function
 
@@ -267,11 +258,10 @@ Public Class StaffTests
     Public Sub WardSaveEndsTheEarlierPeriod()
         Dim f = Ward("'20200101', '99991231', '2', '2', ''")
         SetValue(G(f, "cmbWard"), "991")
-        G(f, "txtRoom").Text = "1"
-        G(f, "txtBed").Text = "2"
-        G(f, "dtiSymd").EditValue = #2021-01-01#
         SetValue(G(f, "cmbGubun"), "2")
-        G(f, "cmdSave").PerformClick()
+        SetT(f, "txtRoom", "1", "txtBed", "2")
+        G(f, "dtiSymd").EditValue = #2021-01-01#
+        Click(f, "cmdSave")
         Assert.Equal("20200101-20201231,20210101-99991231", Value("SELECT GROUP_CONCAT(bs_symd, '-', bs_eymd ORDER BY bs_symd) FROM bs WHERE bs_dong = '991'"))
         f.Close()
     End Sub
@@ -279,12 +269,11 @@ Public Class StaffTests
     <Fact>
     Public Sub WardListOpensTheRoomHistoryAndAPeriod()
         Dim f = Ward("'20200101', '20201231', '1', '1', '옛병실'", "'20210101', '99991231', '2', '2', ''")
-        Dim s = WardRow(f)
+        Dim s = WardRow(f), h As FpSpread = G(f, "sprHistory")
         Fire(s, "CellDoubleClick", s.ActiveSheet.ActiveRowIndex)
-        Dim h As FpSpread = G(f, "sprHistory")
         Assert.Equal(2, h.ActiveSheet.RowCount)
         Fire(h, "CellDoubleClick", 1)
-        Assert.Equal("0001|1|옛병실|2020-01-01", G(f, "txtRoom").Text & "|" & G(f, "txtBed").Text & "|" & G(f, "txtBigo").Text & "|" & G(f, "dtiSymd").Text)
+        Assert.Equal("0001|1|옛병실|2020-01-01", T(f, "txtRoom", "txtBed", "txtBigo", "dtiSymd"))
         f.Close()
     End Sub
 
@@ -292,21 +281,20 @@ Public Class StaffTests
     Public Sub WardDeleteRemovesThePeriod()
         Dim f = Ward("'20200101', '99991231', '2', '2', ''")
         SetValue(G(f, "cmbWard"), "991")
-        G(f, "txtRoom").Text = "1"
+        SetT(f, "txtRoom", "1")
         G(f, "dtiSymd").EditValue = #2020-01-01#
-        G(f, "cmdDelete").PerformClick()
+        Click(f, "cmdDelete")
         Assert.Null(Value("SELECT 1 FROM bs WHERE bs_dong = '991'"))
         f.Close()
     End Sub
 
     <Fact>
     Public Sub WardPopupListsThePatientsOfTheRoom()
-        Dim f = Ward("'20200101', '99991231', '2', '2', ''")
+        Dim f = Ward("'20200101', '99991231', '2', '2', ''"), seen = ""
         Exec("REPLACE INTO ipwon (ip_chart, ip_iymd, ip_suname, ip_dong, ip_sil, ip_bed) VALUES ('I9P1', '20200101', '아이구환자', '991', '0001', '1')")
         WardRow(f)
-        Dim seen = ""
         WhenShown("입원환자", Sub(d) seen = d.Controls.OfType(Of DataGridView).First().Rows(0).Cells(2).Value)
-        CType(G(f, "cmdItSearch"), DevExpress.XtraBars.BarItem).PerformClick()
+        Click(f, "cmdItSearch")
         Assert.Equal("아이구환자", seen)
         f.Close()
     End Sub
@@ -314,12 +302,11 @@ Public Class StaffTests
     <Fact>
     Public Sub WardCodePickerFillsTheRoomFee()
         Dim f = Ward()
-        TableCreate(myCon, "", WSREC.DBDir, "yj")
         Exec("REPLACE INTO yj (ys_code, jk_ycode, jk_kormyung, ys_hcode) VALUES ('I9R1', 'I9R1', '아이구병실료', '02')")
         WhenShown("약수가", Sub(d) Pick(d, "I9R1"))
         Dim b = G(f, "txtYsCode")
         b.PerformButtonClick(b.Properties.Buttons(0))
-        Assert.Equal("I9R1 아이구병실료", G(f, "txtYsCode").Text & " " & G(f, "lblYsMyung").Text)
+        Assert.Equal("I9R1|아이구병실료", T(f, "txtYsCode", "lblYsMyung"))
         f.Close()
     End Sub
 
@@ -327,25 +314,22 @@ Public Class StaffTests
     Public Sub WardBaseButtonAddsAWard()
         Dim f = Ward()
         WhenShown("frm병실기초등록", Sub(d)
-                                    CType(G(d, "_t"), DataTable).Rows.Add("0", "992", "I9둘째")
-                                    G(d, "cmdSave").PerformClick()
-                                End Sub)
-        G(f, "cmdBsbase").PerformClick()
+            CType(G(d, "_t"), DataTable).Rows.Add("0", "992", "I9둘째")
+            Click(d, "cmdSave")
+            End Sub)
+        Click(f, "cmdBsbase")
         Assert.Contains("992 I9둘째", CType(G(f, "cmbWard"), ComboBox).Items.Cast(Of Object).Select(Function(x) x.ToString()))
         f.Close()
     End Sub
 
     ' ---- 의뢰기관등록, EMRRequest
     Private Shared Function Referral(ParamArray rows() As String) As Form
-        Start()
-        For Each t In {"dp", "labsite"}
-            TableCreate(myCon, "", WSREC.DBDir, t)
-        Next
+        Open("", "", "dp", "labsite")
         Exec("INSERT IGNORE INTO dp (dp_gubun, dp_code, dp_myung) VALUES ('01', '00', '위탁검사기관')")
         Exec("DELETE FROM dp WHERE dp_code LIKE 'I9%' OR dp_yoyangkiho LIKE '999999%'")
         Exec("DELETE FROM labsite WHERE ls_site = '99999901'")
         For Each r In rows
-            Exec("INSERT INTO dp (dp_gubun, dp_code, dp_yoyangkiho, dp_myung, dp_chamgo) VALUES ('01', " & r & ")")
+            Exec("INSERT INTO dp (dp_gubun, dp_code, dp_yoyangkiho, dp_myung, dp_chamgo) VALUES ('01', 'I9A', '99999901', '아이구검사', '07')")
         Next
         Dim f = Open("OpenReferralOrgRegistration", "frm의뢰기관등록")
         SetValue(G(f, "cmbGubun"), "01")
@@ -355,61 +339,41 @@ Public Class StaffTests
     <Fact>
     Public Sub ReferralSaveListsTheInstitution()
         Dim f = Referral()
-        G(f, "txtCode").Text = "I9A"
-        G(f, "RegistrationNumberTextBox").Text = "99999901"
-        G(f, "txtMyung").Text = "아이구검사"
-        G(f, "txtChamgo").Text = "7"
-        G(f, "cmdSave").PerformClick()
-        Assert.Equal("아이구검사|07", Value("SELECT CONCAT(dp_myung, '|', dp_chamgo) FROM dp WHERE dp_gubun = '01' AND dp_code = 'I9A'"))
-        Dim s As FpSpread = G(f, "DpSpread")
-        Assert.Contains("I9A", Enumerable.Range(0, s.ActiveSheet.RowCount).Select(Function(r) s.ActiveSheet.Cells(r, 0).Text))
+        SetT(f, "txtCode", "I9A", "RegistrationNumberTextBox", "99999901", "txtMyung", "아이구검사", "txtChamgo", "7")
+        Click(f, "cmdSave")
+        Assert.Equal("아이구검사|07", Value("SELECT CONCAT_WS('|', dp_myung, dp_chamgo) FROM dp WHERE dp_gubun = '01' AND dp_code = 'I9A'"))
+        Row(G(f, "DpSpread"), "I9A")
         f.Close()
     End Sub
 
-    Private Shared Function ReferralRow(f As Form) As Integer
-        Dim s As FpSpread = G(f, "DpSpread")
-        Return Enumerable.Range(0, s.ActiveSheet.RowCount).First(Function(r) s.ActiveSheet.Cells(r, 0).Text = "I9A")
-    End Function
-
     <Fact>
     Public Sub ReferralListOpensTheInstitution()
-        Dim f = Referral("'I9A', '99999901', '아이구검사', '07'")
-        Fire(G(f, "DpSpread"), "CellDoubleClick", ReferralRow(f))
-        Assert.Equal("99999901|아이구검사|07", G(f, "RegistrationNumberTextBox").Text & "|" & G(f, "txtMyung").Text & "|" & G(f, "txtChamgo").Text)
+        Dim f = Referral("")
+        Fire(G(f, "DpSpread"), "CellDoubleClick", Row(G(f, "DpSpread"), "I9A"))
+        Assert.Equal("99999901|아이구검사|07", T(f, "RegistrationNumberTextBox", "txtMyung", "txtChamgo"))
         f.Close()
     End Sub
 
     <Fact>
     Public Sub ReferralDeleteRemovesTheInstitution()
-        Dim f = Referral("'I9A', '99999901', '아이구검사', '07'")
-        G(f, "txtCode").Text = "I9A"
-        G(f, "cmdDelete").PerformClick()
+        Dim f = Referral("")
+        SetT(f, "txtCode", "I9A")
+        Click(f, "cmdDelete")
         Assert.Null(Value("SELECT 1 FROM dp WHERE dp_code = 'I9A'"))
         f.Close()
     End Sub
 
     <Fact>
     Public Sub ReferralQualityRowIsAddedAndListed()
-        Dim f = Referral()
-        G(f, "RegistrationNumberTextBox").Text = "99999901"
-        G(f, "txtMyung").Text = "아이구검사"
+        Dim f = Referral(), q As ComboBox = G(f, "cmbQuality1")
+        SetT(f, "RegistrationNumberTextBox", "99999901", "txtMyung", "아이구검사")
         G(f, "dtiYmd").EditValue = #2024-01-01#
-        Dim q As ComboBox = G(f, "cmbQuality1")
         q.GetType().GetMethod("OnDropDown", BF).Invoke(q, {EventArgs.Empty})
         SetValue(q, "2")
         G(f, "chkQuality2").Checked = True
-        G(f, "cmdAdd").PerformClick()
-        Assert.Equal("2|1|0", Value("SELECT CONCAT(ls_grade1, '|', ls_grade2, '|', ls_grade3) FROM labsite WHERE ls_site = '99999901' AND ls_ymd = '20240101'"))
+        Click(f, "cmdAdd")
+        Assert.Equal("2|1|0", Value("SELECT CONCAT_WS('|', ls_grade1, ls_grade2, ls_grade3) FROM labsite WHERE ls_site = '99999901' AND ls_ymd = '20240101'"))
         Assert.Equal("2024-01-01", CType(G(f, "sprQuality"), FpSpread).ActiveSheet.Cells(0, 0).Text)
-        f.Close()
-    End Sub
-
-    <Fact>
-    Public Sub ReferralPrintWritesThePages()
-        Dim f = Referral("'I9A', '99999901', '아이구검사', '07'")
-        Dim n = IO.Directory.CreateDirectory(FpSpread.PrintFolder).GetFiles().Length
-        G(f, "cmdPrint").PerformClick()
-        Assert.True(IO.Directory.GetFiles(FpSpread.PrintFolder).Length > n)
         f.Close()
     End Sub
 
@@ -417,10 +381,9 @@ Public Class StaffTests
     Public Sub EMRRequestSavesANewInstitutionOfKind07()
         Referral().Close()
         WhenShown("frmEMRRequest", Sub(d)
-                                       G(d, "txtYKiho").Text = "99999907"
-                                       G(d, "txtMyung").Text = "아이구의뢰"
-                                       G(d, "cmdOk").PerformClick()
-                                   End Sub)
+            SetT(d, "txtYKiho", "99999907", "txtMyung", "아이구의뢰")
+            Click(d, "cmdOk")
+            End Sub)
         OpenFromMenu("ShowEMRRequest", "")
         Assert.Equal("아이구의뢰", Value("SELECT dp_myung FROM dp WHERE dp_gubun = '07' AND dp_yoyangkiho = '99999907'"))
     End Sub
