@@ -66,6 +66,10 @@ Partial Public Class frmDRG코드등록
         End With
     End Sub
 
+    Private Shared Function Ymd8(text As String) As String
+        Return Trim(text).Replace("-", "")
+    End Function
+
     Private Function Num(r As Integer, c As Integer) As Double
         Return Val(Replace(ActiveDrgSheet.Cells(r, c).Text, ",", ""))
     End Function
@@ -78,13 +82,13 @@ Partial Public Class frmDRG코드등록
         For r = 0 To sv.GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data)
             If Trim(sv.Cells(r, 1).Text) = "" Then Continue For
             RowCalc(r)
-            If Not IsDate(sFormat(Dtrim(sv.Cells(r, 0).Text), "0000-00-00")) Then Msg($"{r + 1}번째줄의 일자를 확인하세요.!!", MessageBoxButtons.OK, 1, "") : Exit Sub
+            If Not IsDate(Dtrim(Ymd8(sv.Cells(r, 0).Text))) Then Msg($"{r + 1}번째줄의 일자를 확인하세요.!!", MessageBoxButtons.OK, 1, "") : Exit Sub
             rows.Add(r)
         Next
         If rows.Count = 0 Then Msg("등록된 자료가 없습니다.!!", MessageBoxButtons.OK, 1, "") : Exit Sub
         For Each r In rows
-            Dim d = Dtrim(sv.Cells(r, 0).Text), y = Trim(sv.Cells(r, 1).Text)
-            Dim prev = rows.Where(Function(p) Trim(sv.Cells(p, 1).Text) = y AndAlso Dtrim(sv.Cells(p, 0).Text) < d).OrderByDescending(Function(p) Dtrim(sv.Cells(p, 0).Text)).DefaultIfEmpty(-1).First()
+            Dim d = Ymd8(sv.Cells(r, 0).Text), y = Trim(sv.Cells(r, 1).Text)
+            Dim prev = rows.Where(Function(p) Trim(sv.Cells(p, 1).Text) = y AndAlso Ymd8(sv.Cells(p, 0).Text) < d).OrderByDescending(Function(p) Ymd8(sv.Cells(p, 0).Text)).DefaultIfEmpty(-1).First()
             If prev < 0 Then Continue For
             For i = 0 To PreOf.Length - 1
                 If PreOf(i) >= 0 Then sv.Cells(r, 14 + i).Value = sv.Cells(prev, PreOf(i)).Value
@@ -95,7 +99,7 @@ Partial Public Class frmDRG코드등록
         For Each r In rows
             Dim p As New List(Of Object) From {DrCode, Ib}
             For c = 0 To DrCols.Length - 1
-                p.Add(If(c = 0, Dtrim(sv.Cells(r, c).Text), If(c < 4, Trim(sv.Cells(r, c).Text), CObj(Num(r, c)))))
+                p.Add(If(c = 0, Ymd8(sv.Cells(r, c).Text), If(c < 4, Trim(sv.Cells(r, c).Text), CObj(Num(r, c)))))
             Next
             PX(sql, p.ToArray())
         Next

@@ -207,14 +207,15 @@ Namespace Global.pelnodexModCommon
             Return Round(value, digits)
         End Function
 
-        ''' <summary>A date text without separators (2024-01-02 -> 20240102).</summary>
+        ''' <summary>A yyyyMMdd date text as yyyy-MM-dd; other text trimmed.</summary>
         Public Function Dtrim(s As Object) As String
-            Return Trim(s & "").Replace("-", "").Replace("/", "").Replace(".", "").Replace(" ", "")
+            Dim t = Trim(s & "")
+            Return If(t.Length = 8 AndAlso IsNumeric(t), Format(Val(t), "0000-00-00"), t)
         End Function
 
         ''' <summary>A yyyyMMdd (or any date) text as Date, else def.</summary>
         Public Function getDate(value As Object, def As Date) As Date
-            Dim t = Dtrim(value)
+            Dim t = Trim(value & "").Replace("-", "")
             Dim d As Date
             If Date.TryParseExact(t, "yyyyMMdd", Nothing, Globalization.DateTimeStyles.None, d) Then Return d
             If Date.TryParse(value & "", d) Then Return d

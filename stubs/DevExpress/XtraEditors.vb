@@ -403,6 +403,17 @@ Namespace DevExpress.XtraEditors
     Public Class ComboBoxEdit
         Inherits ComboBox
         Implements IPropertiesOwner
+        ' SelectedValueChanged is raised with every change of the chosen item (Mono raises it only for data-bound lists).
+        Private _valueRaised As Boolean
+        Protected Overrides Sub OnSelectedValueChanged(e As EventArgs)
+            _valueRaised = True
+            MyBase.OnSelectedValueChanged(e)
+        End Sub
+        Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+            _valueRaised = False
+            MyBase.OnSelectedIndexChanged(e)
+            If Not _valueRaised Then OnSelectedValueChanged(e)
+        End Sub
         Private ReadOnly _props As New RepositoryItemComboBox
         Private _value As Object
         Public Property MenuManager As Object

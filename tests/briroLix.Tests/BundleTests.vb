@@ -4,30 +4,9 @@ Imports FarPoint.Win.Spread
 ''' <summary>Order bundle screens (issue 3): codes I3*, department 93.</summary>
 <Collection("db")>
 Public Class BundleTests
-    Private Shared Sub Run(f As Object, name As String, ParamArray a() As Object)
-        f.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, a)
-    End Sub
-
-    Private Shared Function C(f As Object, name As String) As Object
-        Return f.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(f)
-    End Function
-
     Private Shared Function Cell(s As FpSpread, r As Integer, c As Integer) As String
         Return s.ActiveSheet.Cells(r, c).Text
     End Function
-
-    ''' <summary>Runs act on the dialog of type name once it shows, then closes it.</summary>
-    Private Shared Sub WhenShown(name As String, act As Action(Of Form))
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = name AndAlso x.Visible)
-                               If d Is Nothing Then Exit Sub
-                               t.Stop()
-                               act(d)
-                               d.Close()
-                           End Sub
-        t.Start()
-    End Sub
 
     ''' <summary>Drug I3D1 (score 1000, converted), diagnosis I3S1, bundle I3B1 (rooms 00 and 01) of department 93 with both.</summary>
     Private Shared Sub Seed(Optional h As String = "")
@@ -54,18 +33,18 @@ Public Class BundleTests
     Public Sub BundleIsBuiltFromTheCandidateListAndSaved()
         Seed()
         Dim f As Form = OpenFromMenu("OpenBundleRegistration", "frm묶음등록")
-        C(f, "DepartmentCombo").Text = "93 I3과"
-        C(f, "txtCode").Text = "I3B2"
-        Run(f, "txtCode_KeyDown", C(f, "txtCode"), New KeyEventArgs(Keys.Enter))
-        C(f, "txtMyung").Text = "새묶음"
-        C(f, "stab1").SelectedPageIndex = 1
-        C(f, "txtYmyung").Text = "아이삼"
-        Run(f, "txtYmyung_KeyDown", C(f, "txtYmyung"), New KeyEventArgs(Keys.Enter))
-        Assert.Equal("I3D1", Cell(C(f, "CandidateSheet"), 0, 0))
-        C(f, "CandidateSheet").ActiveSheet.SetActiveCell(0, 0)
-        Run(f, "sprYr_CellDoubleClick", C(f, "CandidateSheet"), New CellClickEventArgs(0, 0, 0, 0, MouseButtons.Left, False, False))
-        C(f, "BundleItemSheet").ActiveSheet.Cells(0, 5).Value = "2"
-        C(f, "cmdSave").PerformClick()
+        Ctl(f, "DepartmentCombo").Text = "93 I3과"
+        Ctl(f, "txtCode").Text = "I3B2"
+        Run(f, "txtCode_KeyDown", Ctl(f, "txtCode"), New KeyEventArgs(Keys.Enter))
+        Ctl(f, "txtMyung").Text = "새묶음"
+        Ctl(f, "stab1").SelectedPageIndex = 1
+        Ctl(f, "txtYmyung").Text = "아이삼"
+        Run(f, "txtYmyung_KeyDown", Ctl(f, "txtYmyung"), New KeyEventArgs(Keys.Enter))
+        Assert.Equal("I3D1", Cell(Ctl(f, "CandidateSheet"), 0, 0))
+        Ctl(f, "CandidateSheet").ActiveSheet.SetActiveCell(0, 0)
+        Run(f, "sprYr_CellDoubleClick", Ctl(f, "CandidateSheet"), New CellClickEventArgs(0, 0, 0, 0, MouseButtons.Left, False, False))
+        Ctl(f, "BundleItemSheet").ActiveSheet.Cells(0, 5).Value = "2"
+        Ctl(f, "cmdSave").PerformClick()
         Assert.Equal("새묶음", Value("SELECT mc_myung FROM mc WHERE mc_code = 'I3B2'"))
         Assert.Equal("93", Value("SELECT mc_hmcode FROM mc WHERE mc_code = 'I3B2'"))
         Assert.Equal("I3D1", Value("SELECT mce_yscode FROM mce WHERE mce_code = 'I3B2' AND mce_index = 'A'"))
@@ -76,19 +55,19 @@ Public Class BundleTests
     Public Sub BundleIsFoundByItsDrugOpenedAndDeleted()
         Seed()
         Dim f As Form = OpenFromMenu("OpenBundleRegistration", "frm묶음등록")
-        C(f, "cmbMmyung").Text = "03 약수가명칭"
-        C(f, "txtMmyung").Text = "아이삼정"
-        Run(f, "txtMmyung_KeyDown", C(f, "txtMmyung"), New KeyEventArgs(Keys.Enter))
-        Assert.Equal("I3B1", Cell(C(f, "BundleSpread"), 0, 0))
-        C(f, "BundleSpread").ActiveSheet.SetActiveCell(0, 0)
-        Run(f, "sprMu_CellDoubleClick", C(f, "BundleSpread"), New CellClickEventArgs(0, 0, 0, 0, MouseButtons.Left, False, False))
-        Assert.Equal("아이삼묶음", C(f, "txtMyung").Text)
-        Assert.Equal("I3D1", Cell(C(f, "BundleItemSheet"), 0, 0))
-        Assert.Equal(2, C(C(f, "mcJinList"), "spr").ActiveSheet.RowCount)
-        C(f, "cmdDelete").PerformClick()
+        Ctl(f, "cmbMmyung").Text = "03 약수가명칭"
+        Ctl(f, "txtMmyung").Text = "아이삼정"
+        Run(f, "txtMmyung_KeyDown", Ctl(f, "txtMmyung"), New KeyEventArgs(Keys.Enter))
+        Assert.Equal("I3B1", Cell(Ctl(f, "BundleSpread"), 0, 0))
+        Ctl(f, "BundleSpread").ActiveSheet.SetActiveCell(0, 0)
+        Run(f, "sprMu_CellDoubleClick", Ctl(f, "BundleSpread"), New CellClickEventArgs(0, 0, 0, 0, MouseButtons.Left, False, False))
+        Assert.Equal("아이삼묶음", Ctl(f, "txtMyung").Text)
+        Assert.Equal("I3D1", Cell(Ctl(f, "BundleItemSheet"), 0, 0))
+        Assert.Equal(2, Ctl(Ctl(f, "mcJinList"), "spr").ActiveSheet.RowCount)
+        Ctl(f, "cmdDelete").PerformClick()
         Assert.Equal("0", Value("SELECT COUNT(*) FROM mc WHERE mc_code = 'I3B1'"))
         Assert.Equal("0", Value("SELECT COUNT(*) FROM mce WHERE mce_code = 'I3B1'"))
-        Assert.Equal("", C(f, "txtCode").Text)
+        Assert.Equal("", Ctl(f, "txtCode").Text)
         f.Close()
     End Sub
 
@@ -96,16 +75,16 @@ Public Class BundleTests
     Public Sub GroupAddedFromTheBundleScreenFillsTheGroupCombo()
         Seed()
         Dim f As Form = OpenFromMenu("OpenBundleRegistration", "frm묶음등록")
-        C(f, "DepartmentCombo").Text = "93 I3과"
+        Ctl(f, "DepartmentCombo").Text = "93 I3과"
         WhenShown("frm묶음그룹등록", Sub(d)
-                                      C(d, "txtCode").Text = "I3G1"
-                                      C(d, "txtMyung").Text = "아이삼그룹"
-                                      C(d, "cmdSave").PerformClick()
+                                      Ctl(d, "txtCode").Text = "I3G1"
+                                      Ctl(d, "txtMyung").Text = "아이삼그룹"
+                                      Ctl(d, "cmdSave").PerformClick()
                                   End Sub)
-        C(f, "cmdGroupbase").PerformClick()
+        Ctl(f, "cmdGroupbase").PerformClick()
         Assert.Equal("아이삼그룹", Value("SELECT gb_groupname FROM groupbase WHERE gb_section = '00' AND gb_gubun = '93' AND gb_index = '0' AND gb_group = 'I3G1'"))
-        Run(f, "cmbGroup_Enter", C(f, "cmbLgroup"), EventArgs.Empty)
-        Assert.StartsWith("I3G1", C(f, "cmbLgroup").Properties.Items(0).ToString())
+        Run(f, "cmbGroup_Enter", Ctl(f, "cmbLgroup"), EventArgs.Empty)
+        Assert.StartsWith("I3G1", Ctl(f, "cmbLgroup").Properties.Items(0).ToString())
         f.Close()
     End Sub
 
@@ -114,13 +93,13 @@ Public Class BundleTests
         Seed()
         Dim f As Form = OpenFromMenu("OpenBundleRegistration", "frm묶음등록")
         WhenShown("frm기타코드등록", Sub(d)
-                                     C(d, "txtCode").Text = "94"
-                                     C(d, "txtMyung").Text = "I3새과"
-                                     C(d, "cmdSave").PerformClick()
+                                     Ctl(d, "txtCode").Text = "94"
+                                     Ctl(d, "txtMyung").Text = "I3새과"
+                                     Ctl(d, "cmdSave").PerformClick()
                                  End Sub)
-        Run(f, "lblYewe1_MouseClick", C(f, "lblBu"), New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Run(f, "lblYewe1_MouseClick", Ctl(f, "lblBu"), New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         Assert.Equal("I3새과", Value("SELECT kt_myung FROM kt WHERE kt_code = '1994'"))
-        Assert.Contains("94 I3새과", CType(C(f, "DepartmentCombo").Properties.Items, IEnumerable).Cast(Of Object).Select(Function(x) x.ToString()))
+        Assert.Contains("94 I3새과", CType(Ctl(f, "DepartmentCombo").Properties.Items, IEnumerable).Cast(Of Object).Select(Function(x) x.ToString()))
         f.Close()
     End Sub
 
@@ -129,7 +108,7 @@ Public Class BundleTests
         Seed()
         Dim f As Object = OpenFromMenu("OpenBundleRegistration", "frm묶음등록")
         f.Ohno("I3B1", "")
-        Dim l = C(f, "mcJinList"), s As FpSpread = C(l, "spr")
+        Dim l = Ctl(f, "mcJinList"), s As FpSpread = Ctl(l, "spr")
         Assert.Equal("01", Cell(s, 1, 0))
         Run(l, "spr_ButtonClicked", s, New EditorNotifyEventArgs(1, 3, Nothing))
         Assert.Equal("00", Value("SELECT GROUP_CONCAT(mc_jinchal) FROM mc WHERE mc_code = 'I3B1'"))
@@ -141,23 +120,23 @@ Public Class BundleTests
     Public Sub HerbalBundleTakesItemsOfAShownBundleIsSavedAndDeleted()
         Seed("h")
         Dim f As Form = OpenFromMenu("OpenHanbangBundleRegistration", "frm묶음등록한방")
-        Dim mu As FpSpread = C(f, "MuSheet"), md As FpSpread = C(f, "sprMd")
-        C(f, "txtCode").Text = "I3B3"
-        Run(f, "txtCode_KeyDown", C(f, "txtCode"), New KeyEventArgs(Keys.Enter))
+        Dim mu As FpSpread = Ctl(f, "MuSheet"), md As FpSpread = Ctl(f, "sprMd")
+        Ctl(f, "txtCode").Text = "I3B3"
+        Run(f, "txtCode_KeyDown", Ctl(f, "txtCode"), New KeyEventArgs(Keys.Enter))
         Dim r = Enumerable.Range(0, mu.ActiveSheet.RowCount).First(Function(i) Cell(mu, i, 0) = "I3B1")
         Run(f, "sprMu_CellClick", mu, New CellClickEventArgs(r, 0, 0, 0, MouseButtons.Left, False, False))
-        C(f, "BuComboBox").Text = "93 I3과"
-        C(f, "txtMyung").Text = "새한방"
+        Ctl(f, "BuComboBox").Text = "93 I3과"
+        Ctl(f, "txtMyung").Text = "새한방"
         For Each code In {"I3D1", "I3S.1"}
             md.ActiveSheet.SetActiveCell(Enumerable.Range(0, 10).First(Function(i) Cell(md, i, 0) = code), 0)
             Run(f, "sprMd_CellDoubleClick", md, New CellClickEventArgs(0, 0, 0, 0, MouseButtons.Left, False, False))
         Next
-        Assert.Equal("아이삼정", Cell(C(f, "JkSpread"), 0, 1))
-        C(f, "cmdSave").PerformClick()
+        Assert.Equal("아이삼정", Cell(Ctl(f, "JkSpread"), 0, 1))
+        Ctl(f, "cmdSave").PerformClick()
         Assert.Equal("93", Value("SELECT mc_hmcode FROM hmc WHERE mc_code = 'I3B3'"))
         Assert.Equal("A:I3D1,B:I3S.1", Value("SELECT GROUP_CONCAT(mce_index, ':', mce_yscode ORDER BY mce_index) FROM hmce WHERE mce_code = 'I3B3'"))
-        C(f, "txtCode").Text = "I3B3"
-        C(f, "cmdDelete").PerformClick()
+        Ctl(f, "txtCode").Text = "I3B3"
+        Ctl(f, "cmdDelete").PerformClick()
         Assert.Equal("0", Value("SELECT COUNT(*) FROM hmce WHERE mce_code = 'I3B3'"))
         f.Close()
     End Sub
@@ -176,23 +155,23 @@ Public Class BundleTests
                                     gr.CurrentCell = gr.Rows(0).Cells(0)
                                     Run(d, "Pick")
                                 End Sub)
-        C(f, "cmdStart").PerformClick()
-        Assert.Equal("I3B1", C(f, "txtStart").Text)
-        C(f, "txtEnd").Text = "I3B1"
-        C(f, "cmdShow").PerformClick()
-        Dim s As FpSpread = C(f, "sprMc")
+        Ctl(f, "cmdStart").PerformClick()
+        Assert.Equal("I3B1", Ctl(f, "txtStart").Text)
+        Ctl(f, "txtEnd").Text = "I3B1"
+        Ctl(f, "cmdShow").PerformClick()
+        Dim s As FpSpread = Ctl(f, "sprMc")
         Assert.Equal("I3B1", Cell(s, 0, 0))
         Assert.Equal("I3D1", Cell(s, 0, 4))
         Dim p = CDbl(Cell(s, 0, 12))
         Assert.NotEqual(1000.0, p)
         Assert.Equal("☞ 합     계", Cell(s, 2, 4))
         Assert.Equal(Format(p * 6, "###,###,###"), Cell(s, 2, 13))
-        C(f, "cmdPrint").PerformClick()
+        Ctl(f, "cmdPrint").PerformClick()
         Assert.NotEmpty(IO.Directory.GetFiles(FpSpread.PrintFolder))
         s.ActiveSheet.SetActiveCell(0, 0)
         Run(f, "sprMc_CellDoubleClick", s, New CellClickEventArgs(0, 0, 0, 0, MouseButtons.Left, False, False))
         Dim g = Application.OpenForms.OfType(Of frm묶음등록).Last()
-        Assert.Equal("아이삼묶음", C(g, "txtMyung").Text)
+        Assert.Equal("아이삼묶음", Ctl(g, "txtMyung").Text)
         g.Close()
         f.Close()
     End Sub
@@ -201,11 +180,11 @@ Public Class BundleTests
     Public Sub HerbalPrintScreenListsBundleTitles()
         Seed("h")
         Dim f As Form = OpenFromMenu("hMcPrint", "frm묶음출력한방")
-        C(f, "optTitlePrint").Checked = True
-        C(f, "txtStart").Text = "I3B1"
-        C(f, "txtEnd").Text = "I3B1"
-        C(f, "cmdShow").PerformClick()
-        Assert.Equal("아이삼묶음", Cell(C(f, "_sprMc1"), 0, 1))
+        Ctl(f, "optTitlePrint").Checked = True
+        Ctl(f, "txtStart").Text = "I3B1"
+        Ctl(f, "txtEnd").Text = "I3B1"
+        Ctl(f, "cmdShow").PerformClick()
+        Assert.Equal("아이삼묶음", Cell(Ctl(f, "_sprMc1"), 0, 1))
         f.Close()
     End Sub
 End Class

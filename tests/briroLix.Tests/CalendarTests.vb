@@ -8,10 +8,6 @@ Imports DevExpressLib.ComboBoxEditL.Extensions
 Public Class CalendarTests
     Private Const BF = BindingFlags.NonPublic Or BindingFlags.Instance
 
-    Private Shared Function Run(o As Object, name As String, ParamArray a() As Object) As Object
-        Return o.GetType().GetMethod(name, BF).Invoke(o, a)
-    End Function
-
     Private Shared Sub Raise(s As FpSpread, ev As String, r As Integer, c As Integer)
         s.ActiveSheet.SetActiveCell(r, c)
         Run(s, "Raise", ev, New CellClickEventArgs(r, c, 0, 0, MouseButtons.Left, False, False))

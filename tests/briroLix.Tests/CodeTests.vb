@@ -4,15 +4,6 @@ Imports DevExpressLib.ComboBoxEditL.Extensions
 
 <Collection("db")>
 Public Class CodeTests
-    ''' <summary>Runs a screen's private handler, as its event would.</summary>
-    Private Shared Sub Run(o As Object, name As String, ParamArray a() As Object)
-        Dim t = o.GetType()
-        Do Until t.GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.DeclaredOnly) IsNot Nothing
-            t = t.BaseType
-        Loop
-        t.GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.DeclaredOnly).Invoke(o, a)
-    End Sub
-
     ''' <summary>Once a dialog whose name starts with name shows, runs act on it and closes it.</summary>
     Private Shared Sub OnDialog(Of T As Form)(name As String, act As Action(Of T))
         Dim tm As New Timer With {.Interval = 50}

@@ -1,3 +1,5 @@
+Imports System.Reflection
+
 ''' <summary>Shared by the tests: the program started as the README's setup user, messages collected instead of shown.</summary>
 Public Module Db
     Public Said As New List(Of String)
@@ -26,4 +28,37 @@ Public Module Db
         CType(m.MainMenuStrip.Items(0), ToolStripMenuItem).DropDownItems(entry).PerformClick()
         Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = formName)
     End Function
+
+    Private Const BF = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
+
+    ''' <summary>Runs a screen's own method (the handler an event runs), looked up on its class or a base class.</summary>
+    Public Function Run(o As Object, name As String, ParamArray a() As Object) As Object
+        Dim t = o.GetType()
+        Do Until t.GetMethod(name, BF Or BindingFlags.DeclaredOnly) IsNot Nothing
+            t = t.BaseType
+        Loop
+        Return t.GetMethod(name, BF Or BindingFlags.DeclaredOnly).Invoke(o, a)
+    End Function
+
+    ''' <summary>A control of a screen by its property name.</summary>
+    Public Function Ctl(f As Object, name As String) As Object
+        Return f.GetType().GetProperty(name, BF).GetValue(f)
+    End Function
+
+    ''' <summary>Runs act on the visible form of that type name, name or title once it shows (a modal dialog), then closes it.</summary>
+    Public Sub WhenShown(name As String, act As Action(Of Form))
+        Dim tm As New Timer With {.Interval = 50}
+        AddHandler tm.Tick, Sub()
+                                Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso (x.GetType().Name = name OrElse x.Name = name OrElse x.Text.StartsWith(name)))
+                                If d Is Nothing Then Exit Sub
+                                tm.Stop()
+                                Try
+                                    act(d)
+                                Catch ex As Exception
+                                    Console.WriteLine(ex)
+                                End Try
+                                If d.Visible AndAlso d.DialogResult = DialogResult.None Then d.Close()
+                            End Sub
+        tm.Start()
+    End Sub
 End Module

@@ -5,14 +5,6 @@ Imports DevExpressLib.ComboBoxEditL.Extensions
 ''' <summary>Drug purchases (issue 6: saup 96, drug I6D1, suppliers 9606/9607) and DRG codes (issue 7: codes I7*).</summary>
 <Collection("db")>
 Public Class PurchaseDrgTests
-    Private Shared Sub Run(f As Object, name As String, ParamArray a() As Object)
-        f.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, a)
-    End Sub
-
-    Private Shared Function C(f As Object, name As String) As Object
-        Return f.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(f)
-    End Function
-
     Private Shared Function Click(r As Integer, Optional b As MouseButtons = MouseButtons.Left) As CellClickEventArgs
         Return New CellClickEventArgs(r, 0, 0, 0, b, False, False)
     End Function
@@ -20,19 +12,6 @@ Public Class PurchaseDrgTests
     Private Shared Function Opened(name As String) As Form
         Return Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Name = name)
     End Function
-
-    ''' <summary>Runs act on the dialog of type name once it shows, then closes it.</summary>
-    Private Shared Sub WhenShown(name As String, act As Action(Of Form))
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = name AndAlso x.Visible)
-                               If d Is Nothing Then Exit Sub
-                               t.Stop()
-                               act(d)
-                               d.Close()
-                           End Sub
-        t.Start()
-    End Sub
 
     Private Shared Sub Seed()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ko-KR")
@@ -57,20 +36,20 @@ Public Class PurchaseDrgTests
     Private Shared Function Buy() As Form
         Seed()
         Dim f As Form = OpenFromMenu("DrugInList", "frmDrug구입내역")
-        CType(C(f, "cmbSaup"), DevExpress.XtraEditors.ComboBoxEdit).SetValue("96")
-        C(f, "chkApply").Checked = True
-        C(f, "txtHospital").Text = "아이육병원"
-        C(f, "sTabList").SelectedPageIndex = 1
-        C(f, "cmbSeek").SelectedIndex = 1
-        C(f, "txtSeekCode").Text = "I6D1"
+        CType(Ctl(f, "cmbSaup"), DevExpress.XtraEditors.ComboBoxEdit).SetValue("96")
+        Ctl(f, "chkApply").Checked = True
+        Ctl(f, "txtHospital").Text = "아이육병원"
+        Ctl(f, "sTabList").SelectedPageIndex = 1
+        Ctl(f, "cmbSeek").SelectedIndex = 1
+        Ctl(f, "txtSeekCode").Text = "I6D1"
         Run(f, "txtSeekCode_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
         Run(f, "sprList1_CellDoubleClick", Nothing, Click(0))
-        Dim s As SheetView = C(f, "sprDrugList").ActiveSheet
+        Dim s As SheetView = Ctl(f, "sprDrugList").ActiveSheet
         Assert.Equal("아이육정", s.Cells(0, 1).Text)
         s.Cells(0, 2).Value = "1. 최초 구입"
         s.Cells(0, 4).Value = LSet("아이육약품", 30) & " 123-45-67890 9606"
         s.Cells(0, 5).Value = "9000" : s.Cells(0, 6).Value = "10" : s.Cells(0, 7).Value = "900"
-        C(f, "cmdSave").PerformClick()
+        Ctl(f, "cmdSave").PerformClick()
         Return f
     End Function
 
@@ -88,20 +67,20 @@ Public Class PurchaseDrgTests
     <Fact>
     Public Sub PastPurchaseIsOpenedSearchedAndDeleted()
         Dim f = Buy()
-        C(f, "sTabList").SelectedPageIndex = 0
-        Dim l As SheetView = C(f, "sprList0").ActiveSheet
+        Ctl(f, "sTabList").SelectedPageIndex = 0
+        Dim l As SheetView = Ctl(f, "sprList0").ActiveSheet
         Dim r = Enumerable.Range(0, l.RowCount).First(Function(i) l.Cells(i, 6).Text = Value("SELECT di_auto FROM drugin WHERE di_saup = '96'"))
         l.SetActiveCell(r, 0)
         Run(f, "sprList0_CellDoubleClick", Nothing, Click(r))
-        Dim s As SheetView = C(f, "sprDrugList").ActiveSheet
+        Dim s As SheetView = Ctl(f, "sprDrugList").ActiveSheet
         Assert.Equal("I6D1", s.Cells(0, 0).Text)
         s.SetActiveCell(0, 0)
         Run(f, "cmdSprDrugListSearch_Click", Nothing, Nothing)
         Dim g = Opened("frm약품구입내역조회")
-        Assert.Equal(1, C(g, "grdList").Rows.Count)
-        Assert.Contains("금액 9,000", C(g, "lblSum").Text)
+        Assert.Equal(1, Ctl(g, "grdList").Rows.Count)
+        Assert.Contains("금액 9,000", Ctl(g, "lblSum").Text)
         g.Close()
-        C(f, "cmdDelete").PerformClick()
+        Ctl(f, "cmdDelete").PerformClick()
         Assert.Equal("1", Value("SELECT di_dc FROM drugin WHERE di_saup = '96'"))
         Assert.Equal("1", Value("SELECT dil_dc FROM druginlist WHERE dil_saup = '96'"))
         f.Close()
@@ -113,26 +92,26 @@ Public Class PurchaseDrgTests
         Dim f As Form = OpenFromMenu("DrugInList", "frmDrug구입내역")
         Dim names As New List(Of String)
         WhenShown("frmDrug거래처등록", Sub(d)
-                                          C(d, "txtCode").Text = "9607" : C(d, "txtName").Text = "아이육상사"
-                                          C(d, "cmdSave").PerformClick()
-                                          C(d, "cmbSeek").SelectedIndex = 1 : C(d, "txtSeekCode").Text = "아이육상"
+                                          Ctl(d, "txtCode").Text = "9607" : Ctl(d, "txtName").Text = "아이육상사"
+                                          Ctl(d, "cmdSave").PerformClick()
+                                          Ctl(d, "cmbSeek").SelectedIndex = 1 : Ctl(d, "txtSeekCode").Text = "아이육상"
                                           Run(d, "txtSeekCode_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
-                                          C(d, "sprSiteList").ActiveSheet.SetActiveCell(0, 0)
+                                          Ctl(d, "sprSiteList").ActiveSheet.SetActiveCell(0, 0)
                                           Run(d, "sprSiteList_CellDoubleClick", Nothing, Click(0))
-                                          names.Add(C(d, "txtCode").Text)
+                                          names.Add(Ctl(d, "txtCode").Text)
                                           WhenShown("SeekDialog", Sub(p)
                                                                       Dim g As DataGridView = p.Controls.OfType(Of DataGridView).First()
                                                                       g.CurrentCell = g.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells("pt_post").Value = "996067").Cells(0)
                                                                       Run(p, "Pick")
                                                                   End Sub)
-                                          C(d, "cmdPost").PerformClick()
-                                          names.Add(C(d, "txtJuso").Text)
-                                          C(d, "cmdSave").PerformClick()
+                                          Ctl(d, "cmdPost").PerformClick()
+                                          names.Add(Ctl(d, "txtJuso").Text)
+                                          Ctl(d, "cmdSave").PerformClick()
                                           names.Add(Value("SELECT gm_post FROM gm WHERE gm_code = '19607'"))
-                                          C(d, "txtCode").Text = "9607"
-                                          C(d, "cmdDelete").PerformClick()
+                                          Ctl(d, "txtCode").Text = "9607"
+                                          Ctl(d, "cmdDelete").PerformClick()
                                       End Sub)
-        CType(C(f, "cmdSiteAdd"), Button).PerformClick()
+        CType(Ctl(f, "cmdSiteAdd"), Button).PerformClick()
         Assert.Equal("9607|아이육로|996067", String.Join("|", names))
         Assert.Equal("0", Value("SELECT COUNT(*) FROM gm WHERE gm_code = '19607'"))
         f.Close()
@@ -142,20 +121,20 @@ Public Class PurchaseDrgTests
     Public Sub DrgCodeIsSavedFoundByNameAndDeleted()
         Seed()
         Dim f As Form = OpenFromMenu("DRG", "frmDRG코드등록")
-        C(f, "txtCode").Text = "I7A1"
-        C(f, "txtMyung").Text = "아이칠수술"
-        Dim s As SheetView = C(f, "sprDrg").ActiveSheet
+        Ctl(f, "txtCode").Text = "I7A1"
+        Ctl(f, "txtMyung").Text = "아이칠수술"
+        Dim s As SheetView = Ctl(f, "sprDrg").ActiveSheet
         For Each v In {"2023-01-01|I7Y1|100|80|20", "2024-01-01|I7Y1|120|90|30"}
             Dim p = v.Split("|"c), r = If(p(0) = "2023-01-01", 0, 1)
             s.Cells(r, 0).Value = p(0) : s.Cells(r, 1).Value = p(1) : s.Cells(r, 4).Value = p(2) : s.Cells(r, 11).Value = p(3) : s.Cells(r, 12).Value = p(4)
         Next
-        C(f, "cmdSave").PerformClick()
+        Ctl(f, "cmdSave").PerformClick()
         Assert.Equal("25|100|아이칠수술", Value("SELECT CONCAT(dr_budamyul, '|', dr_prejumsu, '|', dr_myung) FROM dr WHERE dr_code = 'I7A1' AND dr_ymd = '20240101'"))
-        C(f, "cmdCancel").PerformClick()
-        C(f, "txtMyung").Text = "아이칠"
+        Ctl(f, "cmdCancel").PerformClick()
+        Ctl(f, "txtMyung").Text = "아이칠"
         Run(f, "txtMyung_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
-        Assert.Equal("I7A1|2024-01-01|120", C(f, "txtCode").Text & "|" & s.Cells(0, 0).Text & "|" & s.Cells(0, 4).Value)
-        C(f, "cmdDelete").PerformClick()
+        Assert.Equal("I7A1|2024-01-01|120", Ctl(f, "txtCode").Text & "|" & s.Cells(0, 0).Text & "|" & s.Cells(0, 4).Value)
+        Ctl(f, "cmdDelete").PerformClick()
         Assert.Equal("0", Value("SELECT COUNT(*) FROM dr WHERE dr_code = 'I7A1'"))
         f.Close()
     End Sub
@@ -165,12 +144,12 @@ Public Class PurchaseDrgTests
         Seed()
         Exec("INSERT INTO dr (dr_code, dr_ib, dr_ymd, dr_ycode, dr_myung, dr_bohum, dr_bonin) VALUES ('I7B1', 3, '20240101', 'I7Z1', '아이칠삼일', 900, 100)")
         Dim f As Form = OpenFromMenu("DRG", "frmDRG코드등록")
-        C(f, "TxtYcode1").Text = "I7Z"
-        C(f, "chkIb").Checked = True
-        Dim d = C(f, "SprData")
+        Ctl(f, "TxtYcode1").Text = "I7Z"
+        Ctl(f, "chkIb").Checked = True
+        Dim d = Ctl(f, "SprData")
         Assert.Equal("I7B1|3", d.ActiveSheet.Cells(0, 0).Text & "|" & d.ActiveSheet.Cells(0, 1).Text)
         Run(f, "SprData_CellClick", d, Click(0))
-        Assert.Equal("3|아이칠삼일", C(f, "txtIb").Text & "|" & C(f, "txtMyung").Text)
+        Assert.Equal("3|아이칠삼일", Ctl(f, "txtIb").Text & "|" & Ctl(f, "txtMyung").Text)
         f.Close()
     End Sub
 
@@ -179,9 +158,9 @@ Public Class PurchaseDrgTests
         Seed()
         Exec("REPLACE INTO sdr (sdr_ycode, sdr_ymd, sdr_myung, sdr_mdc) VALUES ('I7R1', '20240101', '아이칠참조', 'I7')")
         Dim f As Form = OpenFromMenu("DRG", "frmDRG코드등록")
-        C(f, "cmdSdr").PerformClick()
+        Ctl(f, "cmdSdr").PerformClick()
         Dim g = Opened("frm심평원DRG조회")
-        Dim s As SheetView = C(g, "sprYs_Sheet1")
+        Dim s As SheetView = Ctl(g, "sprYs_Sheet1")
         Dim r = Enumerable.Range(0, s.RowCount).First(Function(i) s.Cells(i, 0).Text = "I7R1")
         Assert.Equal("2024-01-01|아이칠참조|I7", s.Cells(r, 1).Text & "|" & s.Cells(r, 2).Text & "|" & s.Cells(r, 17).Text)
         g.Close()
@@ -193,10 +172,10 @@ Public Class PurchaseDrgTests
         Seed()
         Exec("INSERT INTO dr (dr_code, dr_ymd, dr_ycode, dr_myung, dr_skcode) VALUES ('I7C1', '20200101', 'I7Y9', '아이칠기초', 'I7S9')")
         WhenShown("frmDRGBaseCode", Sub(d)
-                                        C(d, "txtSearch").Text = "I7C1"
-                                        C(d, "cmdSearch").PerformClick()
-                                        C(d, "grdDrg").Rows(0).Cells(0).Value = True
-                                        C(d, "cmdOk").PerformClick()
+                                        Ctl(d, "txtSearch").Text = "I7C1"
+                                        Ctl(d, "cmdSearch").PerformClick()
+                                        Ctl(d, "grdDrg").Rows(0).Cells(0).Value = True
+                                        Ctl(d, "cmdOk").PerformClick()
                                     End Sub)
         Dim ys = "", sk = ""
         Call New clsKicho().DRGBaseCodeLoad(WSREC, myCon, ys, sk, modStart.LoginUser)

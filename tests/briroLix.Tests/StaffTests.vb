@@ -12,10 +12,6 @@ Public Class StaffTests
         Return If(p IsNot Nothing, p.GetValue(o), o.GetType().GetField(name, BF).GetValue(o))
     End Function
 
-    Private Shared Function Run(o As Object, name As String, ParamArray a() As Object) As Object
-        Return o.GetType().GetMethod(name, BF).Invoke(o, a)
-    End Function
-
     Private Shared Sub SetT(f As Object, ParamArray nv() As String)
         For i = 0 To nv.Length - 1 Step 2
             G(f, nv(i)).Text = nv(i + 1)
@@ -28,23 +24,6 @@ Public Class StaffTests
 
     Private Shared Sub Click(f As Object, name As String)
         G(f, name).PerformClick()
-    End Sub
-
-    ''' <summary>Runs act on the visible form named name (or titled name...) once it shows, then closes it.</summary>
-    Private Shared Sub WhenShown(name As String, act As Action(Of Form))
-        Dim tm As New Timer With {.Interval = 50}
-        AddHandler tm.Tick, Sub()
-                                Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso (x.Name = name OrElse x.Text.StartsWith(name)))
-                                If d Is Nothing Then Exit Sub
-                                tm.Stop()
-                                Try
-                                    act(d)
-                                Catch ex As Exception
-                                    Console.WriteLine(ex)
-                                End Try
-                                If d.DialogResult = DialogResult.None Then d.Close()
-                            End Sub
-        tm.Start()
     End Sub
 
     Private Shared Sub Key(c As Control, k As Keys)
@@ -184,7 +163,7 @@ Public Class StaffTests
             SetValue(G(d, "cmbBCode"), "99")
             Click(d, "cmdSeek")
             act(d)
-            End Sub)
+        End Sub)
         OpenFromMenu("employeeInsert", "")
     End Sub
 
@@ -198,7 +177,7 @@ Public Class StaffTests
             Draw(d, "imgSign")
             Click(d, "cmdSave")
             listed = CType(G(d, "sprList1"), FpSpread).ActiveSheet.Cells(0, 2).Text
-                 End Sub)
+        End Sub)
         Assert.Equal("아이구직원", listed)
         Assert.Equal("i9u|1", Value("SELECT CONCAT_WS('|', emp_userid, emp_sign IS NOT NULL) FROM employee WHERE emp_bcode = '99' AND emp_code = 'I9E1'"))
     End Sub
@@ -214,7 +193,7 @@ Public Class StaffTests
             Fire(l, "CellClick", l.ActiveSheet.ActiveRowIndex)
             Fire(G(d, "sprList2"), "CellClick", 1)
             seen = T(d, "txtName", "dtpYmd")
-                 End Sub, "'20200101', '20201231'", "'20210101', '99991231'")
+        End Sub, "'20200101', '20201231'", "'20210101', '99991231'")
         Assert.Equal("옛직원|2020-01-01", seen)
     End Sub
 
@@ -225,7 +204,7 @@ Public Class StaffTests
             Key(G(d, "txtCode"), Keys.Enter)
             WhenShown("가", Sub(m) m.DialogResult = DialogResult.Yes)
             Click(d, "cmdDelete")
-                 End Sub, "'20200101', '99991231'")
+        End Sub, "'20200101', '99991231'")
         Assert.Equal("1", Value("SELECT emp_dc FROM employee WHERE emp_bcode = '99'"))
     End Sub
 
@@ -316,7 +295,7 @@ Public Class StaffTests
         WhenShown("frm병실기초등록", Sub(d)
             CType(G(d, "_t"), DataTable).Rows.Add("0", "992", "I9둘째")
             Click(d, "cmdSave")
-            End Sub)
+        End Sub)
         Click(f, "cmdBsbase")
         Assert.Contains("992 I9둘째", CType(G(f, "cmbWard"), ComboBox).Items.Cast(Of Object).Select(Function(x) x.ToString()))
         f.Close()
@@ -383,7 +362,7 @@ Public Class StaffTests
         WhenShown("frmEMRRequest", Sub(d)
             SetT(d, "txtYKiho", "99999907", "txtMyung", "아이구의뢰")
             Click(d, "cmdOk")
-            End Sub)
+        End Sub)
         OpenFromMenu("ShowEMRRequest", "")
         Assert.Equal("아이구의뢰", Value("SELECT dp_myung FROM dp WHERE dp_gubun = '07' AND dp_yoyangkiho = '99999907'"))
     End Sub
