@@ -13,7 +13,15 @@ Namespace Global.pelnodexModCommon
         ''' <summary>Opens con if needed and makes db its current database.</summary>
         Private Sub UseDb(con As Object, db As String)
             If con.State <> ConnectionState.Open Then con.Open()
-            If Trim(db & "") <> "" AndAlso Not String.Equals(con.Database, db, StringComparison.OrdinalIgnoreCase) Then con.ChangeDatabase(db)
+            If Trim(db & "") = "" OrElse String.Equals(con.Database, db, StringComparison.OrdinalIgnoreCase) Then Return
+            If TypeOf con Is OdbcConnection Then
+                ' MariaDB's ODBC driver fails now and then on a catalog change; a USE statement does the same.
+                Using cmd As New OdbcCommand($"USE `{db}`", con)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Else
+                con.ChangeDatabase(db)
+            End If
         End Sub
 
         Public Function My_SELECT(con As MySqlConnection, sql As String, db As String) As DataTable
