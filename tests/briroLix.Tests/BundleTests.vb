@@ -12,7 +12,7 @@ Public Class BundleTests
     Private Shared Sub Seed(Optional h As String = "")
         Start()
         For Each o In Application.OpenForms.Cast(Of Form).ToList() : o.Close() : Next
-        For Each t In {"mc", "mce", "mcc", "yj", "jk", "ys", "sk", "kt", "groupbase", "doctor", "jumdanga"}
+        For Each t In {"mc", "mce", "mcc", "yj", "jk", "ys", "sk", "kt", "groupbase", "doctor", "jumdanga", "br"}
             TableCreate(myCon, "", WSREC.DBDir, If(t.Length > 4, "", h) & t)
         Next
         Exec($"DELETE FROM {h}mc WHERE mc_code LIKE 'I3%'")

@@ -176,6 +176,7 @@ Public Class CodeTests
     <Fact>
     Public Sub CodeScreenAddsChangesAndDeletesRows()
         Start()
+        TableCreate(myCon, "", WSREC.DBDir, "ed")
         Exec("DELETE FROM ed WHERE ed_code LIKE 'I10%'")
         Dim f As frmEDI코드등록 = OpenFromMenu("OpenEdiCodeRegistration", "frmEDI코드등록")
         f.txtCode.Text = "I10E" : f.txtMyung.Text = "i10 가"

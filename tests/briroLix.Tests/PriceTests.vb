@@ -20,7 +20,7 @@ Public Class PriceTests
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ko-KR")
         Start()
         For Each t In {"ys", "jk", "yj", "kt", "ysquery", "doctor", "sitelist", "br", "dp", "sung", "ysrep", "gm", "tbjbd43", "tbjbd44", "tbjbd46", "tbjbd47", "tbjbd48", "tbjbd52"}
-            TableCreate(myCon, "", WSREC.DBDir, If(t.Length < 8, h, "") & t)
+            TableCreate(myCon, "", WSREC.DBDir, If(t.Length < 8 AndAlso Not t.StartsWith("tbjbd") AndAlso t <> "doctor", h, "") & t)
         Next
         For Each t In {"ys", "yj"}
             Exec($"DELETE FROM {h}{t} WHERE ys_code LIKE 'I4%' OR ys_code LIKE 'ZZZ9_404'")
@@ -106,7 +106,7 @@ Public Class PriceTests
         Start()
         Exec("REPLACE INTO setup (st_saup, st_code, st_value) VALUES ('00', 'JaboPer', '100'), ('00', 'IlbanPer', '100')")
         Start()
-        For Each t In {"suga.yakga", "suga.jaeryo", "suga.hyakga", "cpm.yakgaupdate", "cpm.yakgaupdatenew", "test.yakga", WSREC.DBDir & ".ysch", WSREC.DBDir & ".ys", WSREC.DBDir & ".jk", WSREC.DBDir & ".yj"}
+        For Each t In {"suga.yakga", "suga.jaeryo", "suga.hyakga", "cpm.yakgaupdate", "cpm.yakgaupdatenew", "test.yakga", WSREC.DBDir & ".ysch", WSREC.DBDir & ".yakga", WSREC.DBDir & ".sitelist", WSREC.DBDir & ".ys", WSREC.DBDir & ".jk", WSREC.DBDir & ".yj"}
             TableCreate(myCon, "", t.Split("."c)(0), t.Split("."c)(1))
         Next
         Dim ymd = Format(Today, "yyyyMM01")
