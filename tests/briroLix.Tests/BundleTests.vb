@@ -187,4 +187,16 @@ Public Class BundleTests
         Assert.Equal("아이삼묶음", Cell(Ctl(f, "_sprMc1"), 0, 1))
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub CancelClearsTheOpenBundleAndExitCloses()
+        Seed()
+        Dim f As Form = OpenFromMenu("OpenBundleRegistration", "frm묶음등록")
+        Assert.True(CType(f, pelnodexModCommon.OrderLink.IOrderLink).Ohno("I3B1"))
+        Assert.Equal("아이삼묶음", Ctl(f, "txtMyung").Text)
+        Ctl(f, "cmdCancel").PerformClick()
+        Assert.Equal("", Ctl(f, "txtMyung").Text & Ctl(f, "txtCode").Text)
+        Ctl(f, "cmdExit").PerformClick()
+        Assert.DoesNotContain(f, Application.OpenForms.Cast(Of Form))
+    End Sub
 End Class
