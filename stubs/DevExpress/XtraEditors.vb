@@ -50,6 +50,12 @@ Namespace DevExpress.XtraEditors
                 _saved.Remove(c)
             End If
         End Sub
+        Friend Sub MoveOn(c As Control, e As KeyEventArgs)
+            If Not e.Handled AndAlso e.KeyCode = Keys.Enter Then
+                c.Parent?.SelectNextControl(c, True, True, True, True)
+                e.Handled = True
+            End If
+        End Sub
         Friend Sub ApplyBack(c As Control, p As RepositoryItem)
             If _saved.ContainsKey(c) Then Return
             c.BackColor = If(p.Appearance.Options.UseBackColor, p.Appearance.BackColor, SystemColors.Window)
@@ -152,10 +158,7 @@ Namespace DevExpress.XtraEditors
         End Sub
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
-            If EnterMoveNextControl AndAlso Not e.Handled AndAlso e.KeyCode = Keys.Enter AndAlso Not Multiline Then
-                Parent?.SelectNextControl(Me, True, True, True, True)
-                e.Handled = True
-            End If
+            If EnterMoveNextControl AndAlso Not Multiline Then EditHelper.MoveOn(Me, e)
         End Sub
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
             If _props.MaskSettings.IsNumeric AndAlso Not Char.IsControl(e.KeyChar) AndAlso Not Char.IsDigit(e.KeyChar) AndAlso e.KeyChar <> "."c AndAlso e.KeyChar <> "-"c Then e.Handled = True
@@ -293,10 +296,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             If _props.TextEditStyle <> TextEditStyles.Standard AndAlso e.KeyCode = Keys.Delete Then e.Handled = True : e.SuppressKeyPress = True
             MyBase.OnKeyDown(e)
-            If EnterMoveNextControl AndAlso Not e.Handled AndAlso e.KeyCode = Keys.Enter Then
-                Parent?.SelectNextControl(Me, True, True, True, True)
-                e.Handled = True
-            End If
+            If EnterMoveNextControl Then EditHelper.MoveOn(Me, e)
         End Sub
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
             If _props.TextEditStyle <> TextEditStyles.Standard Then e.Handled = True
@@ -472,10 +472,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             If TextLocked AndAlso (e.KeyCode = Keys.Delete OrElse (_props.ReadOnly AndAlso (e.KeyCode = Keys.Up OrElse e.KeyCode = Keys.Down))) Then e.Handled = True : e.SuppressKeyPress = True
             MyBase.OnKeyDown(e)
-            If EnterMoveNextControl AndAlso Not e.Handled AndAlso e.KeyCode = Keys.Enter Then
-                Parent?.SelectNextControl(Me, True, True, True, True)
-                e.Handled = True
-            End If
+            If EnterMoveNextControl Then EditHelper.MoveOn(Me, e)
         End Sub
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
             If TextLocked Then e.Handled = True

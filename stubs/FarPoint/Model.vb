@@ -224,13 +224,17 @@ Namespace FarPoint.Win.Spread
         End Property
     End Class
 
-    Public Class Row
+    ' What a row and a column share: the area they belong to, their size (else the area's default one) and visibility.
+    Public MustInherit Class Band
         Inherits StyleInfo
         Friend A As Area
-        Friend D As New Dictionary(Of Column, Dictionary(Of String, Object))
-        Private h As Single = -1, vis As Boolean = True
-        Friend Sub New(a As Area)
+        Private ReadOnly unset As Single, list As Func(Of Area, IList), dflt As Func(Of Area, Band)
+        Private sz As Single = -1, vis As Boolean = True
+        Friend Sub New(a As Area, unset As Single, list As Func(Of Area, IList), dflt As Func(Of Area, Band))
             Me.A = a
+            Me.unset = unset
+            Me.list = list
+            Me.dflt = dflt
         End Sub
         Friend Overrides Sub SetP(n As String, v As Object)
             MyBase.SetP(n, v)
@@ -238,21 +242,21 @@ Namespace FarPoint.Win.Spread
         End Sub
         Public ReadOnly Property Index As Integer
             Get
-                Return If(A Is Nothing, -1, A.RowsL.IndexOf(Me))
+                Return If(A Is Nothing, -1, list(A).IndexOf(Me))
             End Get
         End Property
-        Public Property Height As Single
+        Protected Property Extent As Single
             Get
-                Return If(h >= 0 OrElse A Is Nothing, If(h < 0, 20, h), A.Rows.Default.Height)
+                Return If(sz >= 0 OrElse A Is Nothing, If(sz < 0, unset, sz), dflt(A).Extent)
             End Get
             Set(v As Single)
-                h = v
+                sz = v
                 A?.Touch(True)
             End Set
         End Property
-        Friend ReadOnly Property HeightSet As Boolean
+        Friend ReadOnly Property SizeSet As Boolean
             Get
-                Return h >= 0
+                Return sz >= 0
             End Get
         End Property
         Public Property Visible As Boolean
@@ -265,42 +269,42 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
         Public Property Tag As Object
-        Public Property Label As String
         Public Property Resizable As Boolean = True
     End Class
 
-    Public Class Column
-        Inherits StyleInfo
-        Friend A As Area
-        Private w As Single = -1, vis As Boolean = True
+    Public Class Row
+        Inherits Band
+        Friend D As New Dictionary(Of Column, Dictionary(Of String, Object))
         Friend Sub New(a As Area)
-            Me.A = a
+            MyBase.New(a, 20, Function(x) x.RowsL, Function(x) x.Rows.Default)
         End Sub
-        Friend Overrides Sub SetP(n As String, v As Object)
-            MyBase.SetP(n, v)
-            A?.Touch(False)
-        End Sub
-        Public ReadOnly Property Index As Integer
+        Public Property Height As Single
             Get
-                Return If(A Is Nothing, -1, A.ColsL.IndexOf(Me))
-            End Get
-        End Property
-        Public Property Width As Single
-            Get
-                Return If(w >= 0 OrElse A Is Nothing, If(w < 0, 60, w), A.Columns.Default.Width)
+                Return Extent
             End Get
             Set(v As Single)
-                w = v
-                A?.Touch(True)
+                Extent = v
             End Set
         End Property
-        Public Property Visible As Boolean
+        Friend ReadOnly Property HeightSet As Boolean
             Get
-                Return vis
+                Return SizeSet
             End Get
-            Set(v As Boolean)
-                vis = v
-                A?.Touch(True)
+        End Property
+        Public Property Label As String
+    End Class
+
+    Public Class Column
+        Inherits Band
+        Friend Sub New(a As Area)
+            MyBase.New(a, 60, Function(x) x.ColsL, Function(x) x.Columns.Default)
+        End Sub
+        Public Property Width As Single
+            Get
+                Return Extent
+            End Get
+            Set(v As Single)
+                Extent = v
             End Set
         End Property
         ' The text of the column header's last row.
@@ -315,9 +319,7 @@ Namespace FarPoint.Win.Spread
                 If h IsNot Nothing AndAlso h.RowCount > 0 Then h.Cells(h.RowCount - 1, Index).Value = v
             End Set
         End Property
-        Public Property Tag As Object
         Public Property DataField As String
-        Public Property Resizable As Boolean = True
         Public Property AllowAutoSort As Boolean
     End Class
 
@@ -362,76 +364,57 @@ Namespace FarPoint.Win.Spread
         End Property
     End Class
 
-    Public Class Rows
-        Implements IEnumerable(Of Row)
-        Private ReadOnly A As Area
-        Public ReadOnly Property [Default] As Row
-        Friend Sub New(a As Area)
-            Me.A = a
-            [Default] = New Row(Nothing)
+    ' An area's rows or columns, with the default one that gives the size of those not sized.
+    Public MustInherit Class Bands(Of T As Band)
+        Implements IEnumerable(Of T)
+        Protected ReadOnly L As List(Of T)
+        Public ReadOnly Property [Default] As T
+        Friend Sub New(l As List(Of T), dflt As T)
+            Me.L = l
+            [Default] = dflt
         End Sub
-        Default Public ReadOnly Property Item(i As Integer) As Row
+        Default Public ReadOnly Property Item(i As Integer) As T
             Get
-                Return A.RowsL(i)
+                Return L(i)
             End Get
         End Property
         Default Public ReadOnly Property Item(i As Integer, i2 As Integer) As Block
             Get
-                Return New Block(A.RowsL.GetRange(i, i2 - i + 1))
+                Return New Block(L.GetRange(i, i2 - i + 1))
             End Get
         End Property
-        Public Function [Get](i As Integer) As Row
-            Return A.RowsL(i)
+        Public Function [Get](i As Integer) As T
+            Return L(i)
         End Function
-        Public Function GetEnumerator() As IEnumerator(Of Row) Implements IEnumerable(Of Row).GetEnumerator
-            Return A.RowsL.GetEnumerator
+        Public Function GetEnumerator() As IEnumerator(Of T) Implements IEnumerable(Of T).GetEnumerator
+            Return L.GetEnumerator
         End Function
         Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
             Return GetEnumerator()
         End Function
         Public ReadOnly Property Count As Integer
             Get
-                Return A.RowsL.Count
+                Return L.Count
             End Get
         End Property
     End Class
 
-    Public Class Columns
-        Implements IEnumerable(Of Column)
-        Private ReadOnly A As Area
-        Public ReadOnly Property [Default] As Column
+    Public Class Rows
+        Inherits Bands(Of Row)
         Friend Sub New(a As Area)
-            Me.A = a
-            [Default] = New Column(Nothing)
+            MyBase.New(a.RowsL, New Row(Nothing))
         End Sub
-        Default Public ReadOnly Property Item(i As Integer) As Column
-            Get
-                Return A.ColsL(i)
-            End Get
-        End Property
+    End Class
+
+    Public Class Columns
+        Inherits Bands(Of Column)
+        Friend Sub New(a As Area)
+            MyBase.New(a.ColsL, New Column(Nothing))
+        End Sub
         ' A column found by its label (header text), else by its tag.
-        Default Public ReadOnly Property Item(label As String) As Column
+        Default Public Overloads ReadOnly Property Item(label As String) As Column
             Get
-                Return If(A.ColsL.FirstOrDefault(Function(c) c.Label = label), A.ColsL.FirstOrDefault(Function(c) Equals(c.Tag, label)))
-            End Get
-        End Property
-        Default Public ReadOnly Property Item(i As Integer, i2 As Integer) As Block
-            Get
-                Return New Block(A.ColsL.GetRange(i, i2 - i + 1))
-            End Get
-        End Property
-        Public Function [Get](i As Integer) As Column
-            Return A.ColsL(i)
-        End Function
-        Public Function GetEnumerator() As IEnumerator(Of Column) Implements IEnumerable(Of Column).GetEnumerator
-            Return A.ColsL.GetEnumerator
-        End Function
-        Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return GetEnumerator()
-        End Function
-        Public ReadOnly Property Count As Integer
-            Get
-                Return A.ColsL.Count
+                Return If(L.FirstOrDefault(Function(c) c.Label = label), L.FirstOrDefault(Function(c) Equals(c.Tag, label)))
             End Get
         End Property
     End Class
