@@ -93,7 +93,7 @@ Public Class frmCodeBase
     Friend Sub LoadRows()
         Dim c As New MySqlCommand
         c.CommandText = SelectSql(c, False)
-        Grid.DataSource = KichoRows(c)
+        Grid.DataSource = PRows(c)
         For Each f In Fields : Grid.Columns(f.Col).HeaderText = f.Label : Next
     End Sub
 
@@ -101,7 +101,7 @@ Public Class frmCodeBase
     Protected Function Seek() As Boolean
         Dim c As New MySqlCommand
         c.CommandText = SelectSql(c, True)
-        Dim t = KichoRows(c)
+        Dim t = PRows(c)
         If t.Rows.Count = 0 Then Return False
         ShowRow(t.Rows(0))
         Return True
@@ -133,7 +133,7 @@ Public Class frmCodeBase
         For Each f In Fields : cols.Add(f.Col) : vals.Add(P(c, FieldValue(f.Col, f.Box))) : Next
         c.CommandText = "INSERT INTO " & KichoTb(Table) & " (" & String.Join(",", cols) & ") VALUES (" & String.Join(",", vals) &
             ") ON DUPLICATE KEY UPDATE " & String.Join(",", cols.Select(Function(x) x & "=VALUES(" & x & ")"))
-        KichoExec(c)
+        PExec(c)
         RowSaved()
         LoadRows()
     End Sub
@@ -142,7 +142,7 @@ Public Class frmCodeBase
         If ProgNm <> "" AndAlso Not AuthChk(cUsrR, ProgNm, "d", True) Then Exit Sub
         Dim c As New MySqlCommand
         c.CommandText = "DELETE FROM " & KichoTb(Table) & Where(c, True)
-        KichoExec(c)
+        PExec(c)
         RowDeleted()
         cmdNew.PerformClick()
         LoadRows()
@@ -163,18 +163,4 @@ Friend Module KichoDb
     Function KichoTb(name As String) As String
         Return WSREC.DBDir & "." & name
     End Function
-
-    Function KichoRows(c As MySqlCommand) As DataTable
-        If myCon.State <> ConnectionState.Open Then myCon.Open()
-        c.Connection = myCon
-        Dim t As New DataTable
-        Using r = c.ExecuteReader() : t.Load(r) : End Using
-        Return t
-    End Function
-
-    Sub KichoExec(c As MySqlCommand)
-        If myCon.State <> ConnectionState.Open Then myCon.Open()
-        c.Connection = myCon
-        c.ExecuteNonQuery()
-    End Sub
 End Module

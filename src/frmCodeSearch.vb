@@ -13,7 +13,7 @@ Public Class frmCodeSearch
         Dim c As New MySqlCommand("SELECT cc_code, cc_myung FROM " & KichoTb("cc") & " WHERE cc_gubun=@g AND cc_myung LIKE @s ORDER BY cc_code")
         c.Parameters.AddWithValue("@g", Gubun & "")
         c.Parameters.AddWithValue("@s", "%" & Trim(txtSearch.Text) & "%")
-        sprCode.DataSource = KichoRows(c)
+        sprCode.DataSource = PRows(c)
         sprCode.Columns(0).HeaderText = "코드"
         sprCode.Columns(1).HeaderText = "내용"
         sprCode.Columns(1).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill

@@ -14,7 +14,7 @@ Public Class frmEMRBatchCc
         Dim c As New MySqlCommand("SELECT cc_code, cc_myung FROM " & KichoTb("cc") & " WHERE cc_gubun=@g AND cc_jinchal IN ('', '00', @j) ORDER BY cc_code")
         c.Parameters.AddWithValue("@g", gbSection & "")
         c.Parameters.AddWithValue("@j", tJinchal & "")
-        Dim t = KichoRows(c)
+        Dim t = PRows(c)
         If t.Rows.Count = 0 Then pelnodexModCommon.modCommon.Msg("등록된 내용이 없습니다.") : Return False
         For Each r As DataRow In t.Rows : sprCc.Rows.Add(False, r(0) & "", r(1) & "") : Next
         Return True

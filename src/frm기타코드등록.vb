@@ -25,7 +25,7 @@ Public Class frm기타코드등록
 
     Private Sub frm기타코드등록_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim c As New MySqlCommand("SELECT kt_code, kt_myung FROM " & KichoTb(Table) & " WHERE kt_code LIKE '__00'")
-        Dim names = KichoRows(c).Rows.Cast(Of DataRow).ToDictionary(Function(r) Strings.Left(r(0) & "", 2), Function(r) r(1) & "")
+        Dim names = PRows(c).Rows.Cast(Of DataRow).ToDictionary(Function(r) Strings.Left(r(0) & "", 2), Function(r) r(1) & "")
         For i = 1 To 99
             Dim g = Format(i, "00"), n As String = ""
             names.TryGetValue(g, n)

@@ -18,13 +18,13 @@ Public Class frm한방경혈등록
     Protected Overrides Sub RowShown(r As DataRow)
         Dim c As New MySqlCommand
         c.CommandText = "SELECT hy_skcode FROM " & KichoTb("hysk") & " WHERE hy_code=" & P(c, txtCode.Text) & " AND hy_index='1' ORDER BY hy_seq"
-        txtSkCodes.Text = String.Join(" ", KichoRows(c).Rows.Cast(Of DataRow).Select(Function(x) x(0) & ""))
+        txtSkCodes.Text = String.Join(" ", PRows(c).Rows.Cast(Of DataRow).Select(Function(x) x(0) & ""))
     End Sub
 
     Protected Overrides Sub RowDeleted()
         Dim c As New MySqlCommand
         c.CommandText = "DELETE FROM " & KichoTb("hysk") & " WHERE hy_code=" & P(c, Trim(txtCode.Text)) & " AND hy_index='1'"
-        KichoExec(c)
+        PExec(c)
     End Sub
 
     Protected Overrides Sub RowSaved()
@@ -35,7 +35,7 @@ Public Class frm한방경혈등록
             Dim c As New MySqlCommand
             c.CommandText = "INSERT INTO " & KichoTb("hysk") & " (hy_code, hy_index, hy_seq, hy_skcode) VALUES (" &
                 P(c, Trim(txtCode.Text)) & ",'1'," & P(c, i) & "," & P(c, sk) & ")"
-            KichoExec(c)
+            PExec(c)
         Next
     End Sub
 End Class

@@ -3,29 +3,46 @@ Imports MySql.Data.MySqlClient
 
 Friend Module modPq
     Private Function PCmd(sql As String, p() As Object) As MySqlCommand
-        Dim con = pelnodexModCommon.modCommon.myCon
-        If con.State <> ConnectionState.Open Then con.Open()
-        Dim db As String = pelnodexModCommon.modCommon.WSREC.DBDir & ""
-        If db <> "" AndAlso con.Database <> db Then con.ChangeDatabase(db)
-        Dim c As New MySqlCommand(sql, con)
+        Dim c As New MySqlCommand(sql)
         For i = 0 To p.Length - 1
             c.Parameters.AddWithValue("@p" & i, If(p(i), ""))
         Next
         Return c
     End Function
 
-    ''' <summary>Rows of sql with @p0, @p1 ... bound to p.</summary>
-    Function PQ(sql As String, ParamArray p() As Object) As DataTable
+    ''' <summary>Puts c on modCommon.myCon, open and in the clinic's database.</summary>
+    Private Function OnCon(c As MySqlCommand) As MySqlCommand
+        Dim con = pelnodexModCommon.modCommon.myCon
+        If con.State <> ConnectionState.Open Then con.Open()
+        Dim db As String = pelnodexModCommon.modCommon.WSREC.DBDir & ""
+        If db <> "" AndAlso con.Database <> db Then con.ChangeDatabase(db)
+        c.Connection = con
+        Return c
+    End Function
+
+    ''' <summary>Rows of a command that carries its own parameters.</summary>
+    Function PRows(c As MySqlCommand) As DataTable
         Dim t As New DataTable
-        Using c = PCmd(sql, p), a As New MySqlDataAdapter(c)
+        Using a As New MySqlDataAdapter(OnCon(c))
             a.Fill(t)
         End Using
         Return t
     End Function
 
+    Function PExec(c As MySqlCommand) As Integer
+        Return OnCon(c).ExecuteNonQuery()
+    End Function
+
+    ''' <summary>Rows of sql with @p0, @p1 ... bound to p.</summary>
+    Function PQ(sql As String, ParamArray p() As Object) As DataTable
+        Using c = PCmd(sql, p)
+            Return PRows(c)
+        End Using
+    End Function
+
     Function PX(sql As String, ParamArray p() As Object) As Integer
         Using c = PCmd(sql, p)
-            Return c.ExecuteNonQuery()
+            Return PExec(c)
         End Using
     End Function
 
