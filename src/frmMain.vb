@@ -25,6 +25,8 @@ Public Class frmMain
             Item("YsPrint", "약수가출력", Sub() K.YsPrint(WSREC, myCon, u)),
             Item("hYsPrint", "약수가출력(한방)", Sub() K.hYsPrint(WSREC, myCon, u)),
             Item("drugAdd", "약수가업데이트", Sub() K.drugAdd(WSREC, WKSREC, myCon, 0, u)),
+            Item("drugAdd1", "재료대업데이트", Sub() K.drugAdd(WSREC, WKSREC, myCon, 1, u)),
+            Item("drugAdd2", "한약가업데이트", Sub() K.drugAdd(WSREC, WKSREC, myCon, 2, u)),
             Item("drugAutoUpdate", "약수가자동업데이트", Sub() K.drugAutoUpdate()),
             Item("DrugInList", "약품구입내역", Sub() K.DrugInList(WSREC, myCon, u)),
             Item("DRG", "DRG코드등록", Sub() K.DRG(u)),

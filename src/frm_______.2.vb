@@ -25,7 +25,7 @@ Partial Public Class frm약수가업데이트
 
         Sql = " SELECT * FROM jaeryo "
         Sql += " ORDER BY ij_code ASC, ij_ymd DESC "
-        dTable = ODBC_SELECT(CType(tbCon, Odbc.OdbcConnection), Sql, "suga")
+        dTable = If(TypeOf tbCon Is Odbc.OdbcConnection, ODBC_SELECT(tbCon, Sql, "suga"), My_SELECT(tbCon, Sql, "test"))
         If dTable.Rows.Count = 0 Then
             Msg("업데이트할 데이타가 없습니다.!!!", MessageBoxButtons.OK, 1, ""): jaeryoUpdate = False
             Exit Function

@@ -387,7 +387,7 @@ Partial Public Class frm약수가업데이트
     End Sub
 
 
-    Private Sub ServerSend(svCon As OdbcConnection, Sym As String, Eym As String, convGubun As Integer, ysAdd As Boolean, tServer As String)
+    Private Sub ServerSend(svCon As Object, Sym As String, Eym As String, convGubun As Integer, ysAdd As Boolean, tServer As String)
         Dim wSql As String
         Dim bohun As String = If(BaseListData.약수가등록.보험100 = True, "1", "")
         Dim cymd As String = Format(DateTime.Now, "yyyyMMdd")
@@ -410,12 +410,12 @@ REPLACE INTO cpm.yakgaupdate(
     cymd, Sym, Eym, tServer, convGubun,
     ysAddValue, bohun)
 
-            Call ODBC_EXECUTE(svCon, wSql, "test")
+            If tServer = 1 Then ODBC_EXECUTE(svCon, wSql, "test") Else My_EXECUTE(svCon, wSql, "test")
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub ServerSend2(svCon As OdbcConnection, Sym As String, Eym As String, convGubun As Integer, ysAdd As Boolean, tServer As String)
+    Private Sub ServerSend2(svCon As Object, Sym As String, Eym As String, convGubun As Integer, ysAdd As Boolean, tServer As String)
         On Error Resume Next
 
         Dim wSql As String
@@ -438,7 +438,7 @@ REPLACE INTO cpm.yakgaupdate(
         wSql = wSql & " DATE_FORMAT(now(),'%Y%m%d%H%i%s'), "
         wSql = wSql & " '' ) "
 
-        Call ODBC_EXECUTE(svCon, wSql, "test")
+        If tServer = 1 Then ODBC_EXECUTE(svCon, wSql, "test") Else My_EXECUTE(svCon, wSql, "test")
         On Error GoTo 0
 
     End Sub

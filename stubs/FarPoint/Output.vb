@@ -66,7 +66,7 @@ Namespace FarPoint.Win.Spread
 
         Public Sub PrintSheet(s As SheetView)
             Dim pi = s.PrintInfo, pos = 0, page = 0
-            Dim rows = Enumerable.Range(0, s.RowCount).Where(Function(r) s.Rows(r).Visible).ToList
+            Dim rows = Enumerable.Range(0, If(pi.UseMax, s.GetLastNonEmptyRow(NonEmptyItemFlag.Data) + 1, s.RowCount)).Where(Function(r) s.Rows(r).Visible).ToList
             Dim name = If(pi.JobName, s.SheetName)
             If PrinterSettings.InstalledPrinters.Count = 0 Then
                 Dim w = 827, h = 1169, m = pi.Margin, more = True

@@ -8,6 +8,15 @@ Public Class BundleTests
         Return s.ActiveSheet.Cells(r, c).Text
     End Function
 
+    ''' <summary>Right-clicks a cell (CellClick handler h), then picks item of the context menu it set.</summary>
+    Private Shared Sub RightClick(f As Object, h As String, s As FpSpread, r As Integer, c As Integer, Optional item As String = Nothing)
+        Run(f, h, s, New CellClickEventArgs(r, c, 0, 0, MouseButtons.Right, False, False))
+        If item Is Nothing Then Exit Sub
+        s.ContextMenuStrip.Show(s, Drawing.Point.Empty)
+        s.ContextMenuStrip.Items.Find(item, True)(0).PerformClick()
+        s.ContextMenuStrip.Close()
+    End Sub
+
     ''' <summary>Drug I3D1 (score 1000, converted), diagnosis I3S1, bundle I3B1 (rooms 00 and 01) of department 93 with both.</summary>
     Private Shared Sub Seed(Optional h As String = "")
         Start()
@@ -17,6 +26,7 @@ Public Class BundleTests
         Next
         Exec($"DELETE FROM {h}mc WHERE mc_code LIKE 'I3%'")
         Exec($"DELETE FROM {h}mce WHERE mce_code LIKE 'I3%'")
+        Exec($"DELETE FROM {h}mcc WHERE cc_mccode LIKE 'I3%'")
         Exec($"DELETE FROM groupbase WHERE gb_group LIKE 'I3%'")
         Exec($"DELETE FROM {h}kt WHERE kt_code = '1994'")
         Exec($"REPLACE INTO {h}kt (kt_code, kt_myung) VALUES ('1993', 'I3과')")
@@ -198,5 +208,92 @@ Public Class BundleTests
         Assert.Equal("", Ctl(f, "txtMyung").Text & Ctl(f, "txtCode").Text)
         Ctl(f, "cmdExit").PerformClick()
         Assert.DoesNotContain(f, Application.OpenForms.Cast(Of Form))
+    End Sub
+
+    <Fact>
+    Public Sub PrintScreensExportTheListToExcelAndPreviewIt()
+        For Each k In {({"", "McPrint", "frm묶음출력"}), ({"h", "hMcPrint", "frm묶음출력한방"})}
+            Seed(k(0))
+            Dim f As Form = OpenFromMenu(k(1), k(2))
+            Ctl(f, "txtStart").Text = "I3B1" : Ctl(f, "txtEnd").Text = "I3B1"
+            Ctl(f, "cmdShow").PerformClick()
+            Dim p = SaveAs("i3" & k(1))
+            Ctl(f, "cmdExcel").PerformClick()
+            Dim v = MiniExcelLibs.MiniExcel.Query(p).SelectMany(Function(r) CType(r, IDictionary(Of String, Object)).Values).Select(Function(x) x & "")
+            Assert.True(v.Contains("I3B1") AndAlso v.Contains("I3D1"))
+            FpSpread.PrintFolder = IO.Path.Combine(IO.Path.GetTempPath(), "i3pv" & k(0))
+            If IO.Directory.Exists(FpSpread.PrintFolder) Then IO.Directory.Delete(FpSpread.PrintFolder, True)
+            Ctl(f, "cmdPreview").PerformClick()
+            Assert.NotEmpty(IO.Directory.GetFiles(FpSpread.PrintFolder))
+            f.Close()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub TreeItemMenusClassPickerEquipmentFreeTextSaveAndPrint()
+        Seed()
+        Exec("UPDATE kt SET kt_kita = '05' WHERE kt_code = '1993'")
+        Exec("REPLACE INTO kt (kt_code, kt_myung, kt_kita) VALUES ('4493', 'I3장비', ''), ('4593', 'I3부장비', '93')")
+        Exec("REPLACE INTO br (br_code, br_myung) VALUES ('03I3X', 'I3예외')")
+        Exec("REPLACE INTO sk (sk_code, sk_ymd, sk_kormyung) VALUES ('I3S2', '20000101', '아이삼이병')")
+        Exec("INSERT INTO mc (mc_code, mc_jinchal, mc_myung, mc_hmcode) VALUES ('I3B9', '00', '딴과', '94')")
+        WSREC.Setup120 = "Y"
+        Dim f As Object = OpenFromMenu("OpenBundleRegistration", "frm묶음등록"), tv As TreeView = Ctl(f, "CategoryTree")
+        tv.SelectedNode = tv.Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "I3과")
+        Assert.Equal("I3B1", Cell(Ctl(f, "BundleSpread"), 0, 0) & Cell(Ctl(f, "BundleSpread"), 1, 0))
+        f.Ohno("I3B1", "")
+        Dim jk As FpSpread = Ctl(f, "BundleItemSheet")
+        RightClick(f, "sprJk_CellClick", jk, 0, 0, "소아약수가로이동")
+        Ctl(f, "stab1").SelectedPageIndex = 1
+        Ctl(f, "txtYmyung").Text = "아이삼"
+        Run(f, "txtYmyung_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
+        RightClick(f, "sprYr_CellClick", Ctl(f, "CandidateSheet"), 0, 0, "소아약수가추가")
+        WhenShown("SeekDialog", Sub(d)
+                                    d.Controls.OfType(Of TextBox).First().Text = "I3X"
+                                    Run(d, "Fill")
+                                    Run(d, "Pick")
+                                End Sub)
+        RightClick(f, "sprJk_CellClick", jk, 0, 3)
+        RightClick(f, "sprSK_CellClick", Ctl(f, "DiagnosisSheet"), 0, 0, "상병삭제")
+        Ctl(f, "txtSmyung").Text = "아이삼이"
+        Run(f, "txtSmyung_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
+        Run(f, "sprSr_CellDoubleClick", Nothing, Nothing)
+        jk.ActiveSheet.Cells(1, 1).Value = "I3메모"
+        Ctl(f, "cmbjangbi").Text = "93 I3장비"
+        Ctl(f, "cmbSjangbi").Text = Ctl(f, "cmbSjangbi").Properties.Items(0)
+        Ctl(f, "cmdSave").PerformClick()
+        Assert.Equal("A:I3D1:I3X,B:I3S2:,C:I3D1:,C:I3D1:", Value("SELECT GROUP_CONCAT(mce_index, ':', mce_yscode, ':', TRIM(mce_yewe) ORDER BY mce_index) FROM mce WHERE mce_code = 'I3B1'"))
+        Assert.Equal("A:I3메모", Value("SELECT CONCAT(cc_gubun, ':', cc_myung) FROM mcc WHERE cc_mccode = 'I3B1'"))
+        Assert.Equal("9393", Value("SELECT mc_etc3 FROM mc WHERE mc_code = 'I3B1' LIMIT 1"))
+        Ctl(f, "cmdPrint").PerformClick()
+        Application.OpenForms("frm묶음출력").Close()
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HerbalFindByDrugMenusGroupButtonSavePrintCancelExit()
+        Seed("h")
+        Dim f As Object = OpenFromMenu("OpenHanbangBundleRegistration", "frm묶음등록한방")
+        Ctl(f, "cmbMmyung").Text = "03 약수가명칭" : Ctl(f, "txtMmyung").Text = "아이삼정"
+        Run(f, "txtMmyung_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
+        Assert.Equal("I3B1", Cell(Ctl(f, "MuSheet"), 0, 0))
+        f.Ohno("I3B1", "")
+        WhenShown("frm묶음그룹등록", Sub(d)
+                                      Ctl(d, "txtCode").Text = "I3G2"
+                                      Ctl(d, "cmdSave").PerformClick()
+                                  End Sub)
+        Ctl(f, "cmdGroupbase").PerformClick()
+        Run(f, "cmbGroup_Enter", Ctl(f, "cmbLgroup"), EventArgs.Empty)
+        Assert.StartsWith("I3G2", Ctl(f, "cmbLgroup").Items(0).ToString())
+        RightClick(f, "sprJk_CellClick", Ctl(f, "JkSpread"), 0, 0, "소아약수가로이동")
+        RightClick(f, "SkSpread_CellClick", Ctl(f, "SkSpread"), 0, 0, "상병삭제")
+        Ctl(f, "cmdSave").PerformClick()
+        Assert.Equal("A:I3D1,C:I3D1", Value("SELECT GROUP_CONCAT(mce_index, ':', mce_yscode ORDER BY mce_index) FROM hmce WHERE mce_code = 'I3B1'"))
+        Ctl(f, "cmdPrint").PerformClick()
+        Application.OpenForms("frm묶음출력한방").Close()
+        f.Ohno("I3B1", "") : Ctl(f, "cmdCancel").PerformClick()
+        Assert.Equal("", Ctl(f, "txtMyung").Text)
+        Ctl(f, "cmdExit").PerformClick()
+        Assert.Null(Application.OpenForms("frm묶음등록한방"))
     End Sub
 End Class

@@ -30,6 +30,10 @@ Public Class CodeTests
         Return Enumerable.Range(0, s.ActiveSheet.RowCount).Select(Function(r) CStr(s.ActiveSheet.Cells(r, c).Value & "")).ToList
     End Function
 
+    Private Shared Function Book(p As String) As List(Of String)
+        Return MiniExcelLibs.MiniExcel.Query(p).Cast(Of IDictionary(Of String, Object)).SelectMany(Function(r) r.Values).Select(Function(v) CStr(v)).ToList
+    End Function
+
     Private Shared Function Jung() As frm증상등록
         Start()
         TableCreate(myCon, "", WSREC.DBDir, "cc")
@@ -50,6 +54,10 @@ Public Class CodeTests
         f.txtJo.Text = "i10 복"
         Run(f, "txtJo_KeyDown", f.txtJo, New KeyEventArgs(Keys.Enter))
         Assert.Equal({"I10B"}, Col(f.GeneralSpread, 1))
+        Exec("REPLACE INTO groupbase (gb_section, gb_gubun, gb_index, gb_group, gb_groupname) VALUES ('01','00','0','I1','i10군')")
+        Run(f, "cmbGubun_Enter", f.cmbGubun, EventArgs.Empty)
+        f.cmbGubun.SetValue("I1")
+        Assert.Equal({"I10A"}, Col(f.GeneralSpread, 1))
         f.Close()
     End Sub
 
@@ -93,9 +101,12 @@ Public Class CodeTests
     End Sub
 
     <Fact>
-    Public Sub JungPrintsTheList()
+    Public Sub JungPrintsAndExportsTheList()
         Dim f = Jung()
         Assert.True(Printed(f.cmdPrint, "증상분류 자료"))
+        Dim p = SaveAs("i10jung")
+        f.cmdExcel.PerformClick()
+        Assert.Contains("I10B", Book(p))
         f.Close()
     End Sub
 
@@ -119,14 +130,14 @@ Public Class CodeTests
         f.Close()
     End Sub
 
-    Private Shared Function Br(gubun As String) As frm분류코드등록
+    Private Shared Function Br(gubun As String, Optional yh As String = "Y") As frm분류코드등록
         Start()
         TableCreate(myCon, "", WSREC.DBDir, "kt")
         TableCreate(myCon, "", WSREC.DBDir, "br")
         Exec("INSERT IGNORE INTO kt (kt_code, kt_myung) VALUES ('2001','약품성분별'), ('2098','i10분류')")
         Exec("DELETE FROM br WHERE br_code LIKE '98I10%'")
         Exec("INSERT INTO br (br_code, br_myung) VALUES ('98I10A','i10 가'), ('98I10B','i10 나')")
-        Call New clsKicho().OpenClassCodeRegistration(WSREC, myCon, gubun, "Y", modStart.LoginUser, "", False)
+        Call New clsKicho().OpenClassCodeRegistration(WSREC, myCon, gubun, yh, modStart.LoginUser, "", False)
         Application.DoEvents()
         Return Application.OpenForms("frm분류코드등록")
     End Function
@@ -162,7 +173,23 @@ Public Class CodeTests
     End Sub
 
     <Fact>
-    Public Sub ClassCodeHeaderSearchAndPrint()
+    Public Sub ClassCodeOfHanbangKeepsHbr()
+        Start()
+        TableCreate(myCon, "", WSREC.DBDir, "hkt")
+        Exec("INSERT IGNORE INTO hkt (kt_code, kt_myung) VALUES ('2098','i10분류')")
+        Dim f = Br("98", "H")
+        f.txtCode.Text = "I10H" : f.txtMyung.Text = "i10 한방"
+        f.cmdSave.PerformClick()
+        Assert.Equal("i10 한방", Value("SELECT br_myung FROM hbr WHERE br_code='98I10H'"))
+        Assert.Contains("I10H", Col(f.BranchSpread, 0))
+        f.txtCode.Text = "I10H"
+        f.cmdDelete.PerformClick()
+        Assert.Null(Value("SELECT br_code FROM hbr WHERE br_code='98I10H'"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ClassCodeHeaderSearchPrintAndExcel()
         Dim f = Br("98")
         Run(f, "sprBr_CellClick", f.BranchSpread, New CellClickEventArgs(-1, 0, 0, 0, MouseButtons.Right, True, False))
         Assert.True(f.txtScode.Visible)
@@ -170,27 +197,65 @@ Public Class CodeTests
         Run(f, "txtScode_KeyDown", f.txtScode, New KeyEventArgs(Keys.Enter))
         Assert.Equal(1, f.BranchSpread.ActiveSheet.ActiveRowIndex)
         Assert.True(Printed(f.cmdPrint, "분  류  코  드"))
+        Dim p = SaveAs("i10br")
+        f.cmdExcel.PerformClick()
+        Assert.Contains("i10 나", Book(p))
         f.Close()
     End Sub
 
-    <Fact>
-    Public Sub CodeScreenAddsChangesAndDeletesRows()
+    <Theory>
+    <InlineData("OpenEdiCodeRegistration", "frmEDI코드등록", "ed", "ed_code", "txtCode", "txtMyung", "ed_myung")>
+    <InlineData("ICD", "frmICD코드등록", "icd", "icd_code", "txtCode", "txtMyung", "icd_myung")>
+    <InlineData("SisulApp", "frm시설기호등록", "bo", "bo_code", "txtCode", "txtMyung", "bo_myung")>
+    <InlineData("OpenDiseaseRegistration", "frm상병등록", "sk", "sk_code", "txtCode txtYmd", "txtKorMyung", "sk_kormyung")>
+    <InlineData("OpenWorkplaceCodeRegistration", "frm사업장기호등록", "jh", "jh_saupkiho", "txtCode", "txtMyung", "jh_saupmyung")>
+    <InlineData("Post", "frm우편번호등록", "post", "pt_post", "txtPost txtPost_1 txtSeq", "txtMyung", "pt_myung")>
+    <InlineData("HyApp", "frm한방경혈등록", "hhy", "hy_code", "txtCode", "txtMyung", "hy_myung")>
+    <InlineData("Jnapp", "frmPromiseCode", "jin", "jin_code", "txtCode", "txtMyung", "jin_myung")>
+    <InlineData("SoApp", "frmPromiseCode", "so", "so_code", "txtCode", "txtMyung", "so_myung")>
+    Public Sub CodeScreenAddsChangesAndDeletesRows(entry$, form$, tb$, key$, keyBoxes$, box$, myung$)
         Start()
-        TableCreate(myCon, "", WSREC.DBDir, "ed")
-        Exec("DELETE FROM ed WHERE ed_code LIKE 'I10%'")
-        Dim f As frmEDI코드등록 = OpenFromMenu("OpenEdiCodeRegistration", "frmEDI코드등록")
-        f.txtCode.Text = "I10E" : f.txtMyung.Text = "i10 가"
-        f.cmdSave.PerformClick()
-        f.txtMyung.Text = "i10 나"
-        f.cmdSave.PerformClick()
-        Assert.Equal("i10 나", Value("SELECT ed_myung FROM ed WHERE ed_code='I10E'"))
-        f.cmdNew.PerformClick()
-        Dim r = f.Grid.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells("ed_code").Value = "I10E").Index
-        Run(f, "Grid_CellClick", f.Grid, New DataGridViewCellEventArgs(0, r))
-        Assert.Equal("i10 나", f.txtMyung.Text)
-        f.cmdDelete.PerformClick()
-        Assert.Null(Value("SELECT ed_code FROM ed WHERE ed_code='I10E'"))
-        f.Close()
+        TableCreate(myCon, "", WSREC.DBDir, tb)
+        Exec($"DELETE FROM {tb} WHERE {key} LIKE 'I10E%'")
+        Dim sql = $"SELECT {myung} FROM {tb} WHERE {key} LIKE 'I10E%'", saved = "", shown = "", done = False
+        OnDialog(Of frmCodeBase)(form, Sub(f)
+                                           For Each k In keyBoxes.Split(" "c) : Ctl(f, k).Text = If(k = keyBoxes.Split(" "c)(0), "I10E", "1") : Next
+                                           Ctl(f, box).Text = "i10 가"
+                                           f.cmdSave.PerformClick()
+                                           Ctl(f, box).Text = "i10 나"
+                                           f.cmdSave.PerformClick()
+                                           saved = Value(sql)
+                                           f.cmdNew.PerformClick()
+                                           Dim r = f.Grid.Rows.Cast(Of DataGridViewRow).First(Function(x) CStr(x.Cells(key).Value).StartsWith("I10E")).Index
+                                           Run(f, "Grid_CellClick", f.Grid, New DataGridViewCellEventArgs(0, r))
+                                           shown = Ctl(f, box).Text
+                                           f.cmdDelete.PerformClick()
+                                           done = True
+                                       End Sub)
+        OpenFromMenu(entry, form)
+        Dim w = Now.AddSeconds(20)
+        Do Until done OrElse Now > w : Application.DoEvents() : Loop
+        Assert.Equal({"i10 나", "i10 나"}, {saved, shown})
+        Assert.Null(Value(sql))
+    End Sub
+
+    <Fact>
+    Public Sub MiscCodeKeepsTheCallersGroupInHkt()
+        Start()
+        TableCreate(myCon, "", WSREC.DBDir, "hkt")
+        Exec("DELETE FROM hkt WHERE kt_code='9801'")
+        Dim saved = "", codes As New List(Of String)
+        OnDialog(Of frm기타코드등록)("frm기타코드등록", Sub(d)
+                                                         d.txtCode.Text = "1" : d.txtMyung.Text = "i10 기타"
+                                                         d.cmdSave.PerformClick()
+                                                         saved = Value("SELECT kt_myung FROM hkt WHERE kt_code='9801'")
+                                                         codes = d.Grid.Rows.Cast(Of DataGridViewRow).Select(Function(x) Left(x.Cells("kt_code").Value, 2)).ToList
+                                                         d.cmdDelete.PerformClick()
+                                                     End Sub)
+        Call New clsKicho().OpenMiscCodeRegistration(WSREC, myCon, "98", "H", modStart.LoginUser)
+        Assert.Equal("i10 기타", saved)
+        Assert.Equal({"98"}, codes.Distinct)
+        Assert.Null(Value("SELECT kt_code FROM hkt WHERE kt_code='9801'"))
     End Sub
 
     <Fact>

@@ -8,7 +8,7 @@ Public Module Db
         Said.Clear()
         MsgHook = Function(t, b)
                       Said.Add(t)
-                      Return If(b = MessageBoxButtons.OK, DialogResult.OK, DialogResult.Yes)
+                      Return If(b = MessageBoxButtons.OK OrElse b = MessageBoxButtons.OKCancel, DialogResult.OK, DialogResult.Yes)
                   End Function
         Assert.True(modStart.StartUp({"/user:" & user}))
     End Sub
@@ -61,4 +61,15 @@ Public Module Db
                             End Sub
         tm.Start()
     End Sub
+
+    ''' <summary>Answers the next save dialog (an Excel export) with a new file in the temp folder; returns its path.</summary>
+    Public Function SaveAs(name As String) As String
+        Dim p = IO.Path.Combine(IO.Path.GetTempPath(), name & ".xlsx")
+        IO.File.Delete(p)
+        WhenShown("Save As", Sub(d)
+                                 d.Controls.OfType(Of ComboBox)().First(Function(c) c.Text.EndsWith(".xlsx") AndAlso Not c.Text.StartsWith("Excel")).Text = p
+                                 d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
+                             End Sub)
+        Return p
+    End Function
 End Module

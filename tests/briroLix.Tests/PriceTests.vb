@@ -7,14 +7,27 @@ Public Class PriceTests
     End Function
 
     Private Shared Function Has(spr As Object, code As String) As Boolean
+        Return RowOf(spr, code) >= 0
+    End Function
+
+    Private Shared Function RowOf(spr As Object, code As String) As Integer
         Dim sv = spr.ActiveSheet
         For r = 0 To Math.Min(sv.RowCount, 5000) - 1
             For k = 0 To sv.ColumnCount - 1
-                If Trim(sv.Cells(r, k).Value & "") = code Then Return True
+                If Trim(sv.Cells(r, k).Value & "") = code Then Return r
             Next
         Next
-        Return False
+        Return -1
     End Function
+
+    ''' <summary>Picks the row of code in the next code picker (clsSeek's list dialog) that shows.</summary>
+    Private Shared Sub Pick(code As String)
+        WhenShown("SeekDialog", Sub(d)
+                                    Dim g = d.Controls.OfType(Of DataGridView)().First()
+                                    g.CurrentCell = g.Rows.Cast(Of DataGridViewRow).First(Function(r) Trim(r.Cells(0).Value & "") = code).Cells(0)
+                                    Run(d, "Pick")
+                                End Sub)
+    End Sub
 
     Private Shared Sub Seed(h As String)
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ko-KR")
@@ -91,6 +104,43 @@ Public Class PriceTests
     End Sub
 
     <Fact>
+    Public Sub StartAndEndPickersPutThePickedCodeInTheBox()
+        Dim bad As New List(Of String)
+        For Each o In {"|optCode|cmdStart|txtStart|I4A01", "|optBr|cmdEnd|txtEnd|I41", "|optCompany|cmdStart|txtStart|I4G", "|optSungbun|cmdEnd|txtEnd|I4S01", "h|optCode|cmdEnd|txtEnd|I4A01"}
+            Dim p = o.Split("|"c)
+            Seed(p(0))
+            Dim f = OpenFromMenu(p(0) & "YsPrint", "frm약수가출력" & If(p(0) = "", "", "한방"))
+            C(f, p(1)).Checked = True
+            Pick(p(4))
+            C(f, p(2)).PerformClick()
+            If C(f, p(3)).Text <> p(4) Then bad.Add(o)
+            f.Close()
+        Next
+        Assert.Empty(bad)
+    End Sub
+
+    <Fact>
+    Public Sub ListsGoToExcelOpenTheDrugOnDoubleClickAndCancel()
+        For Each h In {"", "h"}
+            Seed(h)
+            Dim f = OpenFromMenu(h & "YsPrint", "frm약수가출력" & If(h = "", "", "한방")), spr = Ctl(f, "sprYs")
+            C(f, "optCode").Checked = True : C(f, "txtStart").Text = "I4A" : C(f, "txtEnd").Text = "I4Z"
+            C(f, "cmdOk").PerformClick()
+            Dim path = SaveAs("i4ys" & h)
+            C(f, "cmdExcel").PerformClick()
+            Assert.Contains(MiniExcelLibs.MiniExcel.Query(path), Function(r) CType(r, IDictionary(Of String, Object)).Values.Any(Function(v) v & "" = "I4A01"))
+            Dim row = RowOf(spr, "I4A01"), opened = ""
+            spr.ActiveSheet.SetActiveCell(row, 0)
+            WhenShown("frm약수가등록" & If(h = "", "", "한방"), Sub(d) opened = Ctl(d, "txtCode").Text)
+            Run(f, "sprYs_CellDoubleClick", spr, New FarPoint.Win.Spread.CellClickEventArgs(row, 0, 0, 0, MouseButtons.Left, False, False))
+            Assert.Equal("I4A01", opened)
+            C(f, "cmdCancel").PerformClick()
+            Assert.False(Has(spr, "I4A01"))
+            f.Close()
+        Next
+    End Sub
+
+    <Fact>
     Public Sub HanbangYsPrintListsTheDrugUnderEverySearchOption()
         Seed("h")
         Dim f As frm약수가출력한방 = OpenFromMenu("hYsPrint", "frm약수가출력한방")
@@ -139,7 +189,44 @@ Public Class PriceTests
                       End Sub)
         f.cmdDrugHistory.PerformClick()
         Assert.Equal(1, rows)
+        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "i4upd")
+        If IO.Directory.Exists(dir) Then IO.Directory.Delete(dir, True)
+        FarPoint.Win.Spread.FpSpread.PrintFolder = dir
+        f.cmdPrint.PerformClick()
+        Assert.NotEmpty(IO.Directory.GetFiles(dir))
         f.Close()
+    End Sub
+
+    ''' <summary>Materials (jaeryo into jk) and herbal drugs (hyakga into hjk) from the price server, then all three kinds from the
+    ''' Local copy (database test); each run reports itself in cpm (y_etc1: 1 server, 2 Local).</summary>
+    <Fact>
+    Public Sub EveryKindUpdatesFromTheServerAndTheLocalCopy()
+        Dim bad As New List(Of String)
+        For Each o In {"1|suga|800", "2|suga|800", "0|test|700", "1|test|700", "2|test|700"}
+            Dim p = o.Split("|"c), k = CInt(p(0)), ymd = Server()
+            For Each t In {"hys", "hjk", "hyj", "test.jaeryo", "test.hyakga"}
+                TableCreate(myCon, "", If(t.Contains("."), "test", WSREC.DBDir), t.Split("."c).Last())
+            Next
+            For Each q In {"DELETE FROM cpm.yakgaupdatenew", $"DELETE FROM {p(1)}.yakga", $"DELETE FROM {p(1)}.jaeryo", $"DELETE FROM {p(1)}.hyakga", "DELETE FROM ys WHERE ys_code = 'I4J01'",
+                    "DELETE FROM jk WHERE jk_code = 'I4J01'", "DELETE FROM hys WHERE ys_code = 'I4H01'", "DELETE FROM hjk WHERE jk_code = 'I4H01'", "DELETE FROM hyj WHERE ys_code = 'I4H01'",
+                    "INSERT INTO ys (ys_code, ys_yakgu) VALUES ('I4J01', '8')", "INSERT INTO hys (ys_code, ys_yakgu) VALUES ('I4H01', '3')",
+                    "INSERT INTO jk (jk_code, jk_ymd, jk_ycode, jk_kormyung, jk_bodanga, jk_jbdanga, jk_ildanga, jk_bokdanga, jk_tejang) VALUES ('I4J01', '20200101', 'I4YJ1', '아이재료', '1000', '1000', '1000', '0', '0')",
+                    "INSERT INTO hjk (jk_code, jk_ymd, jk_ycode, jk_kormyung, jk_bodanga, jk_jbdanga, jk_ildanga) VALUES ('I4H01', '20200101', 'I4YH1', '아이한약', '1000', '1000', '1000')",
+                    "INSERT INTO hyj (ys_code, jk_ycode, jk_ymd, jk_bodanga) VALUES ('I4H01', 'I4YH1', '20200101', '1000')",
+                    $"INSERT INTO {p(1)}.yakga (ya_code, ya_ymd, ya_danga, ya_myung, ya_bigub, ya_site) VALUES ('I4YU1', '{ymd}', {p(2)}, '아이약', '급여', '아이제약')",
+                    $"INSERT INTO {p(1)}.jaeryo (ij_code, ij_ymd, ij_danga, ij_myung) VALUES ('I4YJ1', '{ymd}', {p(2)}, '아이재료')",
+                    $"INSERT INTO {p(1)}.hyakga (ya_code, ya_ymd, ya_danga, ya_myung) VALUES ('I4YH1', '{ymd}', {p(2)}, '아이한약')"}
+                Exec(q)
+            Next
+            Dim f As frm약수가업데이트 = OpenFromMenu({"drugAdd", "drugAdd1", "drugAdd2"}(k), "frm약수가업데이트")
+            f.OptServer(If(p(1) = "test", 1, 0)).Checked = True
+            f.cmdStart.PerformClick()
+            f.Close()
+            Dim code = {"jk WHERE jk_code = 'I4U01'", "jk WHERE jk_code = 'I4J01'", "hjk WHERE jk_code = 'I4H01'"}(k)
+            If Value($"SELECT jk_bodanga FROM {code} AND jk_ymd = '{ymd}'") <> p(2) Then bad.Add(o & " price")
+            If Value($"SELECT y_etc1 FROM cpm.yakgaupdate{If(k = 0, "", "new")}") <> If(p(1) = "test", "2", "1") Then bad.Add(o & " report")
+        Next
+        Assert.Empty(bad)
     End Sub
 
     <Fact>

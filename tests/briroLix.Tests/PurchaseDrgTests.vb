@@ -96,6 +96,7 @@ Public Class PurchaseDrgTests
                                           Ctl(d, "cmdSave").PerformClick()
                                           Ctl(d, "cmbSeek").SelectedIndex = 1 : Ctl(d, "txtSeekCode").Text = "아이육상"
                                           Run(d, "txtSeekCode_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
+                                          names.Add(Pages(d, "cmdPrint") & "|" & Book(d, "i6gm"))
                                           Ctl(d, "sprSiteList").ActiveSheet.SetActiveCell(0, 0)
                                           Run(d, "sprSiteList_CellDoubleClick", Nothing, Click(0))
                                           names.Add(Ctl(d, "txtCode").Text)
@@ -112,8 +113,67 @@ Public Class PurchaseDrgTests
                                           Ctl(d, "cmdDelete").PerformClick()
                                       End Sub)
         CType(Ctl(f, "cmdSiteAdd"), Button).PerformClick()
-        Assert.Equal("9607|아이육로|996067", String.Join("|", names))
+        Assert.Matches("^1\|.*\|9607\|아이육상사\|.*\|9607\|아이육로\|996067$", String.Join("|", names))
         Assert.Equal("0", Value("SELECT COUNT(*) FROM gm WHERE gm_code = '19607'"))
+        f.Close()
+    End Sub
+
+    Private Shared Function Pages(f As Object, b As String) As Integer
+        FpSpread.PrintFolder = IO.Path.Combine(IO.Path.GetTempPath(), "i6print")
+        Dim n = IO.Directory.CreateDirectory(FpSpread.PrintFolder).GetFiles().Length
+        Ctl(f, b).PerformClick()
+        Return IO.Directory.GetFiles(FpSpread.PrintFolder).Length - n
+    End Function
+
+    Private Shared Function Book(f As Object, name As String) As String
+        Dim p = SaveAs(name)
+        Ctl(f, "cmdExcel").PerformClick()
+        Return String.Join("|", MiniExcelLibs.MiniExcel.Query(p).Cast(Of IDictionary(Of String, Object)).SelectMany(Function(r) r.Values))
+    End Function
+
+    <Fact>
+    Public Sub LinesAreAddedByCodeAndFromTheListAndEditedWithPricesRecomputed()
+        Seed()
+        TableCreate(myCon, "", WSREC.DBDir, "yj")
+        Exec("REPLACE INTO yj (ys_code, jk_ycode) VALUES ('I6D1', 'I6Y1')")
+        Dim f As Form = OpenFromMenu("DrugInList", "frmDrug구입내역")
+        Dim sp As FpSpread = Ctl(f, "sprDrugList"), s = sp.ActiveSheet
+        s.SetActiveCell(0, 0) : s.Cells(0, 0).Text = "I6D1"
+        Run(sp, "Raise", "DialogKey", New DialogKeyEventArgs(Keys.Enter))
+        Ctl(f, "sTabList").SelectedPageIndex = 1
+        Ctl(f, "txtSeekCode").Text = "아이육정"
+        Run(f, "txtSeekCode_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
+        Dim l As SheetView = Ctl(f, "sprList1").ActiveSheet
+        Assert.Equal("I6D1|아이육정|I6Y1|1,000.00|1,200.00|03|01", String.Join("|", Enumerable.Range(0, 7).Select(Function(c) l.Cells(0, c).Text)))
+        l.SetActiveCell(0, 0)
+        Run(f, "sprList1_CellDoubleClick", Nothing, Click(0))
+        Assert.Equal("I6D1|아이육정|1,000", s.Cells(0, 0).Text & "|" & s.Cells(1, 1).Text & "|" & s.Cells(1, 7).Text)
+        Dim got As New List(Of String)
+        For Each v In {"2|3. 반품", "4|아이육약", "5|10000", "6|4", "7|3000"}
+            Dim c = CInt(v(0).ToString)
+            s.SetActiveCell(1, c) : s.Cells(1, c).Text = v.Substring(2)
+            If c = 2 Then Run(sp, "Raise", "ComboCloseUp", New EditorNotifyEventArgs(1, 2, Nothing)) Else Run(sp, "Raise", "EditModeOff", EventArgs.Empty)
+            got.Add(s.Cells(1, 5).Text & "/" & s.Cells(1, 7).Text)
+        Next
+        Run(sp, "Raise", "Change", New ChangeEventArgs(1, 7))
+        Assert.Equal(Drawing.Color.Red, s.Rows(1).ForeColor)
+        Assert.Equal(LSet("아이육약품", 30) & " 123-45-67890 9606", s.Cells(1, 4).Text)
+        Assert.Equal("1,000/1,000|1,000/1,000|10,000/10,000|10,000/2,500|12,000/3,000|13,000", String.Join("|", got) & "|" & Ctl(f, "txtChong").Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseOfThePickedDateIsShownPrintedAndExported()
+        Dim f = Buy()
+        Dim d As DateTimePicker = Ctl(f, "PurchaseDatePicker"), s As SheetView = Ctl(f, "sprDrugList").ActiveSheet
+        d.Value = Today.AddDays(-1)
+        Run(f, "dtpymd_CloseUp", Nothing, EventArgs.Empty)
+        Assert.Equal("", s.Cells(0, 0).Text)
+        d.Value = Today
+        Run(f, "cmbQuarter_Enter", Nothing, EventArgs.Empty)
+        Assert.Equal("I6D1|9,000", s.Cells(0, 0).Text & "|" & s.Cells(0, 5).Text)
+        Assert.True(Pages(f, "cmdPrint") > 0 And Pages(f, "cmdPreview") > 0)
+        Assert.Contains("I6D1|아이육정|1. 최초 구입", Book(f, "i6drugin"))
         f.Close()
     End Sub
 

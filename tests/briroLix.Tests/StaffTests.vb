@@ -66,6 +66,23 @@ Public Class StaffTests
         f.Close()
     End Sub
 
+    Private Shared Function Xls(f As Form, name As String) As String
+        Dim p = SaveAs(name)
+        Click(f, "cmdExcel")
+        Return String.Join("|", MiniExcelLibs.MiniExcel.Query(p).Cast(Of IDictionary(Of String, Object)).SelectMany(Function(r) r.Values))
+    End Function
+
+    ' The signature pad stand-in: a stroke drawn in its window, then OK.
+    Private Shared Sub Pad(f As Form)
+        WhenShown("서명", Sub(d)
+            Dim pb = d.Controls.OfType(Of PictureBox).First()
+            Run(pb, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Run(pb, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 60, 40, 0))
+            d.AcceptButton.PerformClick()
+        End Sub)
+        Click(f, "btnSignPad")
+    End Sub
+
     Private Shared Function Open(entry As String, name As String, ParamArray tables() As String) As Form
         Start()
         For Each tb In tables
@@ -136,8 +153,20 @@ Public Class StaffTests
     End Sub
 
     <Fact>
-    Public Sub DoctorPrintWritesThePages()
-        Prints(Doctor("'20200101', '', '아이구'"))
+    Public Sub DoctorPrintAndExcelWriteTheRoom()
+        Dim f = Doctor("'20200101', '', '아이구'")
+        G(f, "cmbCode").EditValue = "99 아이구실"
+        Assert.Contains("아이구", Xls(f, "i9doctor"))
+        Prints(f)
+    End Sub
+
+    <Fact>
+    Public Sub DoctorSignPadShowsThePadSignature()
+        Dim f = Doctor()
+        Pad(f)
+        Assert.Equal(400, CType(G(f, "pbSign"), PictureBox).Image.Width)
+        Assert.True(G(f, "SignExist"))
+        f.Close()
     End Sub
 
     <Fact>
@@ -180,6 +209,17 @@ Public Class StaffTests
         End Sub)
         Assert.Equal("아이구직원", listed)
         Assert.Equal("i9u|1", Value("SELECT CONCAT_WS('|', emp_userid, emp_sign IS NOT NULL) FROM employee WHERE emp_bcode = '99' AND emp_code = 'I9E1'"))
+    End Sub
+
+    <Fact>
+    Public Sub EmployeeDepartmentListsItsStaffAndSignPadSigns()
+        Dim seen = ""
+        Employee(Sub(d)
+            Dim l As FpSpread = G(d, "sprList1")
+            Pad(d)
+            seen = l.ActiveSheet.RowCount & "|" & l.ActiveSheet.Cells(0, 0).Text & "|" & CType(G(d, "imgSign"), PictureBox).Image.Width
+        End Sub, "'20200101', '99991231'")
+        Assert.Equal("1|99 I9부서|400", seen)
     End Sub
 
     <Fact>
@@ -285,7 +325,9 @@ Public Class StaffTests
         WhenShown("약수가", Sub(d) Pick(d, "I9R1"))
         Dim b = G(f, "txtYsCode")
         b.PerformButtonClick(b.Properties.Buttons(0))
-        Assert.Equal("I9R1|아이구병실료", T(f, "txtYsCode", "lblYsMyung"))
+        WhenShown("약수가", Sub(d) Pick(d, "I9R1"))
+        Run(G(f, "txtYsCode2"), "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal("I9R1|아이구병실료|I9R1|아이구병실료", T(f, "txtYsCode", "lblYsMyung", "txtYsCode2", "lblYsMyung2"))
         f.Close()
     End Sub
 
@@ -304,7 +346,7 @@ Public Class StaffTests
     ' ---- 의뢰기관등록, EMRRequest
     Private Shared Function Referral(ParamArray rows() As String) As Form
         Open("", "", "dp", "labsite")
-        Exec("INSERT IGNORE INTO dp (dp_gubun, dp_code, dp_myung) VALUES ('01', '00', '위탁검사기관')")
+        Exec("INSERT IGNORE INTO dp (dp_gubun, dp_code, dp_myung) VALUES ('01', '00', '위탁검사기관'), ('03', '00', '의뢰의사')")
         Exec("DELETE FROM dp WHERE dp_code LIKE 'I9%' OR dp_yoyangkiho LIKE '999999%'")
         Exec("DELETE FROM labsite WHERE ls_site = '99999901'")
         For Each r In rows
@@ -331,6 +373,18 @@ Public Class StaffTests
         Fire(G(f, "DpSpread"), "CellDoubleClick", Row(G(f, "DpSpread"), "I9A"))
         Assert.Equal("99999901|아이구검사|07", T(f, "RegistrationNumberTextBox", "txtMyung", "txtChamgo"))
         f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ReferralCategoryListsItsRowsPrintsAndExports()
+        Dim f = Referral("")
+        Exec("INSERT INTO dp (dp_gubun, dp_code, dp_yoyangkiho, dp_myung) VALUES ('03', 'I9D', 'M9', '아이구의사')")
+        SetValue(G(f, "cmbGubun"), "03")
+        Dim s As FpSpread = G(f, "DpSpread")
+        Assert.Equal("면허번호|M9|아이구의사", s.ActiveSheet.ColumnHeader.Columns(1).Label & "|" & s.ActiveSheet.Cells(Row(s, "I9D"), 1).Text & "|" & s.ActiveSheet.Cells(Row(s, "I9D"), 2).Text)
+        Assert.DoesNotContain("I9A", Enumerable.Range(0, s.ActiveSheet.RowCount).Select(Function(r) s.ActiveSheet.Cells(r, 0).Text))
+        Assert.Contains("아이구의사", Xls(f, "i9referral"))
+        Prints(f)
     End Sub
 
     <Fact>
