@@ -13,7 +13,7 @@ Public Class BundleTests
         Run(f, h, s, New CellClickEventArgs(r, c, 0, 0, MouseButtons.Right, False, False))
         If item Is Nothing Then Exit Sub
         s.ContextMenuStrip.Show(s, Drawing.Point.Empty)
-        s.ContextMenuStrip.Items.Find(item, True)(0).PerformClick()
+        s.ContextMenuStrip.Items.Cast(Of ToolStripItem).First(Function(i) i.Name = item OrElse i.Text = item).PerformClick()
         s.ContextMenuStrip.Close()
     End Sub
 
@@ -102,24 +102,28 @@ Public Class BundleTests
     Public Sub DepartmentLabelOpensMiscCodesAndTheNewDepartmentIsOffered()
         Seed()
         Dim f As Form = OpenFromMenu("OpenBundleRegistration", "frm묶음등록")
-        WhenShown("frm기타코드등록", Sub(d)
-                                     Ctl(d, "txtCode").Text = "94"
-                                     Ctl(d, "txtMyung").Text = "I3새과"
-                                     Ctl(d, "cmdSave").PerformClick()
-                                 End Sub)
-        Run(f, "lblYewe1_MouseClick", Ctl(f, "lblBu"), New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        AddDepartment94(f, "lblBu")
         Assert.Equal("I3새과", Value("SELECT kt_myung FROM kt WHERE kt_code = '1994'"))
         Assert.Contains("94 I3새과", CType(Ctl(f, "DepartmentCombo").Properties.Items, IEnumerable).Cast(Of Object).Select(Function(x) x.ToString()))
         f.Close()
     End Sub
 
     <Fact>
-    Public Sub RoomListRemovesOneRoomOfTheBundle()
+    Public Sub RoomListChangesAndRemovesARoomOfTheBundle()
         Seed()
+        Exec("INSERT IGNORE INTO doctor (doctor_code, doctor_ymd, doctor_kwamok, doctor_myung) VALUES ('93', '20000101', '01', 'I3진료실')")
         Dim f As Object = OpenFromMenu("OpenBundleRegistration", "frm묶음등록")
         f.Ohno("I3B1", "")
         Dim l = Ctl(f, "mcJinList"), s As FpSpread = Ctl(l, "spr")
         Assert.Equal("01", Cell(s, 1, 0))
+        WhenShown("변경할 진료실", Sub(d)
+                                  Dim lb = d.Controls.OfType(Of ListBox).First()
+                                  lb.SelectedItem = lb.Items.Cast(Of KeyValuePair(Of String, String)).First(Function(x) x.Key = "93")
+                                  d.DialogResult = DialogResult.OK
+                              End Sub)
+        Run(l, "spr_ButtonClicked", s, New EditorNotifyEventArgs(1, 2, Nothing))
+        Assert.Equal("00,93", Value("SELECT GROUP_CONCAT(mc_jinchal ORDER BY mc_jinchal) FROM mc WHERE mc_code = 'I3B1'"))
+        Assert.Equal("I3진료실", Cell(s, 1, 1))
         Run(l, "spr_ButtonClicked", s, New EditorNotifyEventArgs(1, 3, Nothing))
         Assert.Equal("00", Value("SELECT GROUP_CONCAT(mc_jinchal) FROM mc WHERE mc_code = 'I3B1'"))
         Assert.Equal(1, s.ActiveSheet.RowCount)
@@ -238,6 +242,7 @@ Public Class BundleTests
         Exec("REPLACE INTO sk (sk_code, sk_ymd, sk_kormyung) VALUES ('I3S2', '20000101', '아이삼이병')")
         Exec("INSERT INTO mc (mc_code, mc_jinchal, mc_myung, mc_hmcode) VALUES ('I3B9', '00', '딴과', '94')")
         WSREC.Setup120 = "Y"
+        Exec("INSERT IGNORE INTO baselist (bl_section, bl_key) VALUES ('투석실', '투석오더사용여부')")
         Dim f As Object = OpenFromMenu("OpenBundleRegistration", "frm묶음등록"), tv As TreeView = Ctl(f, "CategoryTree")
         tv.SelectedNode = tv.Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "I3과")
         Assert.Equal("I3B1", Cell(Ctl(f, "BundleSpread"), 0, 0) & Cell(Ctl(f, "BundleSpread"), 1, 0))
@@ -259,12 +264,31 @@ Public Class BundleTests
         Run(f, "txtSmyung_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
         Run(f, "sprSr_CellDoubleClick", Nothing, Nothing)
         jk.ActiveSheet.Cells(1, 1).Value = "I3메모"
+        Dim c As FpSpread = Ctl(f, "ItemSpreadC")
+        RightClick(f, "sprJk_CellClick", jk, 0, 0, "투석실입력")
+        RightClick(f, "sprJk1_CellClick", c, 0, 0, "소아투석실입력")
+        RightClick(f, "sprJk1_CellClick", c, 1, 0, "소아투석실입력")
+        RightClick(f, "sprJk1_CellClick", c, 1, 0, "소아투석실입력취소")
         Ctl(f, "cmbjangbi").Text = "93 I3장비"
         Ctl(f, "cmbSjangbi").Text = Ctl(f, "cmbSjangbi").Properties.Items(0)
         Ctl(f, "cmdSave").PerformClick()
-        Assert.Equal("A:I3D1:I3X,B:I3S2:,C:I3D1:,C:I3D1:", Value("SELECT GROUP_CONCAT(mce_index, ':', mce_yscode, ':', TRIM(mce_yewe) ORDER BY mce_index) FROM mce WHERE mce_code = 'I3B1'"))
+        Dim items = "SELECT GROUP_CONCAT(mce_index, ':', mce_yscode, ':', TRIM(mce_yewe), ':', TRIM(mce_etc4) ORDER BY mce_index, mce_dup) FROM mce WHERE mce_code = 'I3B1'"
+        Assert.Equal("A:I3D1:I3X:di,B:I3S2::,C:I3D1::di,C:I3D1::", Value(items))
         Assert.Equal("A:I3메모", Value("SELECT CONCAT(cc_gubun, ':', cc_myung) FROM mcc WHERE cc_mccode = 'I3B1'"))
         Assert.Equal("9393", Value("SELECT mc_etc3 FROM mc WHERE mc_code = 'I3B1' LIMIT 1"))
+        f.Ohno("I3B1", "")
+        RightClick(f, "sprJk_CellClick", jk, 1, 0, "투석실입력취소")
+        RightClick(f, "sprJk1_CellClick", c, 0, 0, "소아약수가삭제")
+        Ctl(f, "cmdSave").PerformClick()
+        Assert.Equal("A:I3D1:I3X:,B:I3S2::,C:I3D1::", Value(items))
+        f.Ohno("I3B1", "")
+        RightClick(f, "sprJk_CellClick", jk, 1, 0, "약수가삭제")
+        Assert.Equal("I3메모,", Cell(jk, 0, 1) & "," & Cell(jk, 1, 0))
+        RightClick(f, "sprJk_CellClick", jk, 0, 0, "약수가모두삭제")
+        RightClick(f, "sprJk1_CellClick", c, 0, 0, "소아약수가모두삭제")
+        Ctl(f, "cmdSave").PerformClick()
+        Assert.Equal("B:I3S2::", Value(items))
+        Assert.Equal("0", Value("SELECT COUNT(*) FROM mcc WHERE cc_mccode = 'I3B1'"))
         Ctl(f, "cmdPrint").PerformClick()
         Application.OpenForms("frm묶음출력").Close()
         f.Close()
@@ -295,5 +319,40 @@ Public Class BundleTests
         Assert.Equal("", Ctl(f, "txtMyung").Text)
         Ctl(f, "cmdExit").PerformClick()
         Assert.Null(Application.OpenForms("frm묶음등록한방"))
+    End Sub
+
+    <Fact>
+    Public Sub HerbalTreeListMenusDepartmentLabelAndPaediatricItem()
+        Seed("h")
+        Dim f As Object = OpenFromMenu("OpenHanbangBundleRegistration", "frm묶음등록한방"), mu As FpSpread = Ctl(f, "MuSheet")
+        AddDepartment94(f, "BuLabel")
+        Assert.Equal("I3새과", Value("SELECT kt_myung FROM hkt WHERE kt_code = '1994'"))
+        Dim tv As TreeView = Ctl(f, "Tv")
+        tv.SelectedNode = tv.Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "I3과")
+        Assert.Equal("I3B1", Cell(mu, 0, 0) & Cell(mu, 1, 0))
+        Ctl(f, "txtCode").Text = "I3B4"
+        Run(f, "txtCode_KeyDown", Ctl(f, "txtCode"), New KeyEventArgs(Keys.Enter))
+        RightClick(f, "sprMu_CellClick", mu, 0, 0, "묶음에 추가")
+        Assert.Equal("I3B1", Cell(Ctl(f, "JkSpread"), 0, 0))
+        Ctl(f, "stab1").SelectedTabIndex = 1
+        Ctl(f, "txtYmyung").Text = "아이삼"
+        Run(f, "txtYmyung_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
+        RightClick(f, "sprYr_CellClick", Ctl(f, "YearSheet"), 0, 0, "소아약수가추가")
+        Assert.Equal("I3D1", Cell(Ctl(f, "Jk1Spread"), 0, 0))
+        RightClick(f, "sprMu_CellClick", mu, 0, 0, "I3새과")
+        Assert.Equal("94,94", Value("SELECT GROUP_CONCAT(mc_hmcode) FROM hmc WHERE mc_code = 'I3B1'"))
+        RightClick(f, "sprMu_CellClick", mu, Enumerable.Range(0, 99).First(Function(i) Cell(mu, i, 0) = "I3B1"), 0, "삭제")
+        Assert.Equal("0", Value("SELECT COUNT(*) FROM hmc WHERE mc_code = 'I3B1'"))
+        f.Close()
+    End Sub
+
+    ''' <summary>Clicks the department label and saves department 94 "I3새과" in the misc-code screen it opens.</summary>
+    Private Sub AddDepartment94(f As Object, label As String)
+        WhenShown("frm기타코드등록", Sub(d)
+                                     Ctl(d, "txtCode").Text = "94"
+                                     Ctl(d, "txtMyung").Text = "I3새과"
+                                     Ctl(d, "cmdSave").PerformClick()
+                                 End Sub)
+        Run(f, "lblYewe1_MouseClick", Ctl(f, label), New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
     End Sub
 End Class
