@@ -394,6 +394,131 @@ Friend Module modStructure
         Dim Lgroup, Mgroup, Sgroup As String     ' 항목 대/중/소분류,(코드)
         Dim LgroupName, MgroupName, SgroupName As String      '대/중/소분류 명
     End Structure
+    Structure hYakgaRecord
+        '2014-01-14 추가
+        Dim Code As String
+        Dim Ymd As String '약가년월 hmayayak    CHAR(8) NOT NULL DEFAULT ''
+        Dim Myung As String '약품명
+        Dim siteCode As String '약품 site inject/clip/일용/외용/내복....etc (CodeGubun = 253)
+        Dim Site As String '약품 site inject/clip/일용/외용/내복....etc
+        Dim Danwi As String '약품 단위 AMP/TABLE/AP/AT
+        Dim Content As String
+        ''' <summary>
+        ''' Double here, while YakgaRecord.Danga is String.
+        ''' </summary>
+        Dim Danga As Double
+        Dim oCode As String
+        Dim Gubun As String
+        Dim Sungbun As String
+        Dim Etc1 As String 'hmAyaYakGa table 에는 문자열 static
+        Dim Etc2 As String 'hmAyaYakGa table 에는 문자열 static
+        Dim Etc3 As String 'hmAyaYakGa table 에는 문자열 static
+        Dim Etc4 As String '적용날짜
+        Dim Etc5 As String
+
+    End Structure
+
+    Structure hjkRecord
+        '2020-01-09추가
+        Dim Code As String
+        Dim Ymd As String
+        Dim yCode As String
+        Dim korMyung As String
+        Dim engMyung As String
+        ''' <summary>
+        ''' Tejang is Double here but String in JkRecord.
+        ''' </summary>
+        Dim Tejang As Double
+        Dim boGu As String
+        Dim boGasan As String
+        Dim jbGu As String
+        Dim jbGasan As String
+        Dim sjGu As String
+        Dim sjGasan As String
+        Dim GhCheck As String
+        Dim SmCheck As String
+        Dim NaiCheck As String
+        Dim XrayCheck As String
+        Dim MaCheck As String
+        Dim yCodeCheck As String
+        Dim BoDanga As Double
+        Dim BoKDanga As Double
+        Dim BoSDanga As Double
+        Dim jbDanga As Double
+        Dim JbKDanga As Double
+        Dim JbSDanga As Double
+        Dim IlDanga As Double
+        Dim NoinCheck As String 'nohin password잠금
+        Dim Extend As String
+        Dim Daeche As String
+        Dim Username As String
+        Dim AddPct As String
+        Dim MinusPct As String '2스플릿 다이어로그 다이어로그 증가/감산 적용 %
+        Dim Dur As String
+        Dim Age As String
+        Dim ageDanwi As String
+        Dim Etc1 As String 'HmJK
+        Dim Etc2 As String 'HmJK
+        Dim Etc3 As String 'HmJK
+    End Structure
+
+    Structure hysRecord
+        Dim Code As String
+        Dim hmCode As String
+        Dim Yakgu As String
+        Dim sutakGu As String
+        Dim Yoyangno As String
+        Dim Bunryu As String 'char[1]
+        Dim Danwi As String
+        Dim DCode As String
+        Dim Haesu As String
+        Dim Ilto As String
+        Dim Day As String
+        Dim buCode As String
+        Dim skCode As String
+        Dim Jungji As String
+        Dim Yewe As String
+        Dim gmCode As String
+        Dim Amp As String
+        Dim DayCheck As String
+        Dim HaesuCheck As String
+        Dim Yongbup As String
+        Dim Jobang As String
+        Dim Chamgo As String
+        Dim Sungbun As String
+        Dim Username As String
+        Dim Minwg As String
+        Dim Maxwg As String
+        Dim Addwg As String
+        Dim MinIlto As String
+        Dim AddIlto As String
+        Dim WeChk As String
+        Dim spCode As String '약품 분류(DA:일반약)
+        Dim hChk As String '행위수가여부
+        Dim notLDRG As String
+        Dim Bigup As String
+        Dim boHoon As String
+        Dim Jinchal As String
+        ''' <summary>
+        ''' Double here; YsRecord holds MaxIlto and the Childilto values as String.
+        ''' </summary>
+        Dim MaxIlto As Double
+        Dim notJumsu As String '약품성분 수가에서 제외한
+        Dim childIlto1 As Double
+        Dim childIlto2 As Double
+        Dim childIlto3 As Double
+        Dim childIlto4 As Double
+
+        Dim subChk As String '보조약품 여부
+        Dim Basis As String
+
+        Dim Etc1 As String 'Schedule Drug
+        Dim Etc2 As String '약가
+        Dim Etc3 As String  'integer
+        Dim Etc4 As String
+        Dim Etc5 As String
+    End Structure
+
     '2017-02-07 추가
     Structure mcRecord
         Dim Code As String
