@@ -10,5 +10,8 @@ USE cs2002;
 source src/Schema/usr.sql
 source src/Schema/usrauth.sql
 source src/Schema/setup.sql
+source src/Schema/baselist.sql
 INSERT IGNORE INTO usr (us_id, us_name, us_admin) VALUES ('admin', '관리자', 'Y');
 INSERT IGNORE INTO setup (st_saup, st_code, st_value) VALUES ('00', 'HanbangYn', 'False'), ('00', 'JaboPer', '100'), ('00', 'IlbanPer', '100'), ('01', 'Yoyangno', '12345678'), ('01', 'SangHo', '브리로의원');
+USE cs2002log;
+source src/Schema/loginlog.sql

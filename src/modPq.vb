@@ -12,11 +12,8 @@ Friend Module modPq
 
     ''' <summary>Puts c on modCommon.myCon, open and in the clinic's database.</summary>
     Private Function OnCon(c As MySqlCommand) As MySqlCommand
-        Dim con = pelnodexModCommon.modCommon.myCon
-        If con.State <> ConnectionState.Open Then con.Open()
-        Dim db As String = pelnodexModCommon.modCommon.WSREC.DBDir & ""
-        If db <> "" AndAlso con.Database <> db Then con.ChangeDatabase(db)
-        c.Connection = con
+        UseDb(myCon, WSREC.DBDir)
+        c.Connection = myCon
         Return c
     End Function
 

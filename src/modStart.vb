@@ -16,21 +16,18 @@ Public Module modStart
                                     $"Uid={SetupValue("Database", "User", "briro")};Pwd={SetupValue("Database", "Password", "")};" &
                                     "CharSet=utf8mb4;Allow User Variables=true;Convert Zero Datetime=true")
         myCon.Open()
-        For Each t In {"usr", "usrauth", "setup", "baselist"}
-            TableCreate(myCon, "", db, t)
-        Next
-        TableCreate(myCon, "", SetupValue("Database", "Log", "cs2002log"), "loginlog")
         SetupLoad(myCon, db)
         Dim printFolder = SetupValue("Print", "Folder", "")
         If printFolder <> "" Then FarPoint.Win.Spread.FpSpread.PrintFolder = printFolder
 
         Dim id = args.Where(Function(a) a.StartsWith("/user:", StringComparison.OrdinalIgnoreCase)).Select(Function(a) a.Substring(6)).FirstOrDefault()
         If id Is Nothing Then id = SetupValue("User", "ID", "")
-        If DpQueryFirst(Of Long)(myCon, "SELECT COUNT(*) FROM usr WHERE us_id = @id", New With {id}, db) = 0 Then
+        Dim admin = DpQueryFirst(Of String)(myCon, "SELECT us_admin FROM usr WHERE us_id = @id", New With {id}, db)
+        If admin Is Nothing Then
             Msg($"[{id}] 등록되지 않은 사용자입니다.")
             Return False
         End If
-        LoginUser = New userRecord With {.ID = id, .aDelete = If(DpQueryFirst(Of String)(myCon, "SELECT us_admin FROM usr WHERE us_id = @id", New With {id}, db) = "Y", "1", "")}
+        LoginUser = New userRecord With {.ID = id, .aDelete = If(admin = "Y", "1", "")}
         USERNAME = userNameSeek(id)
         Return True
     End Function

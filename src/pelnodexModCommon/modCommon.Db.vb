@@ -11,7 +11,7 @@ Namespace Global.pelnodexModCommon
         Public WKSREC(99) As KwaSuRec
 
         ''' <summary>Opens con if needed and makes db its current database.</summary>
-        Private Sub UseDb(con As Object, db As String)
+        Friend Sub UseDb(con As Object, db As String)
             If con.State <> ConnectionState.Open Then con.Open()
             If Trim(db & "") = "" OrElse String.Equals(con.Database, db, StringComparison.OrdinalIgnoreCase) Then Return
             If TypeOf con Is OdbcConnection Then
