@@ -139,6 +139,7 @@ Public Class frmCodeBase
     End Sub
 
     Private Sub cmdDelete_Click(sender As Object, e As EventArgs) Handles cmdDelete.Click
+        If Not Ready() Then Msg("코드를 입력하세요.") : Exit Sub
         If ProgNm <> "" AndAlso Not AuthChk(cUsrR, ProgNm, "d", True) Then Exit Sub
         Dim c As New MySqlCommand
         c.CommandText = "DELETE FROM " & KichoTb(Table) & Where(c, True)

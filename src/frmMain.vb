@@ -30,7 +30,11 @@ Public Class frmMain
             Item("drugAutoUpdate", "약수가자동업데이트", Sub() K.drugAutoUpdate()),
             Item("DrugInList", "약품구입내역", Sub() K.DrugInList(WSREC, myCon, u)),
             Item("DRG", "DRG코드등록", Sub() K.DRG(u)),
-            Item("DRGBaseCodeLoad", "DRG기본코드", Sub() K.DRGBaseCodeLoad(WSREC, myCon, "", "", u)),
+            Item("DRGBaseCodeLoad", "DRG기본코드", Sub()
+                                                 Dim ys = "", sk = ""
+                                                 K.DRGBaseCodeLoad(WSREC, myCon, ys, sk, u)
+                                                 Picked(ys & sk, "전산코드: " & ys & vbCrLf & "질병군세부코드: " & sk)
+                                             End Sub),
             Item("Doctor", "의사등록", Sub() K.Doctor(WSREC, myCon, u)),
             Item("JinryoCloseLoad", "진료마감", Sub() K.JinryoCloseLoad(WSREC, myCon, u)),
             Item("OpenReferralOrgRegistration", "의뢰기관등록", Sub() K.OpenReferralOrgRegistration(WSREC, myCon, "0", "", "", u)),
@@ -50,11 +54,15 @@ Public Class frmMain
             Item("SungApp", "성분코드등록", Sub() K.SungApp(WSREC, myCon, u)),
             Item("Jnapp", "약속코드", Sub() K.Jnapp(WSREC, myCon, "")),
             Item("SoApp", "소견약속코드", Sub() K.SoApp(WSREC, myCon, "")),
-            Item("BatchCcAdd", "증상일괄등록", Sub() K.BatchCcAdd(WSREC, myCon, "01", u)),
-            Item("CodeSearchApp", "코드검색", Sub() K.CodeSearchApp(WSREC, myCon, u, "01")),
+            Item("BatchCcAdd", "증상일괄등록", Sub() Picked(K.BatchCcAdd(WSREC, myCon, "01", u))),
+            Item("CodeSearchApp", "코드검색", Sub()
+                                              Dim m = ""
+                                              K.CodeSearchApp(WSREC, myCon, u, "01", m)
+                                              Picked(m)
+                                          End Sub),
             Item("groupBaseAdd", "묶음그룹등록", Sub() K.groupBaseAdd("4", "오더", "", "", u)),
             Item("gradeCalculateLoad", "정신과등급계산", Sub() K.gradeCalculateLoad(u)),
-            Item("ShowEMRRequest", "EMR의뢰기관", Sub() K.ShowEMRRequest("", Nothing)),
+            Item("ShowEMRRequest", "EMR의뢰기관", Sub() K.ShowEMRRequest("", Sub(d) Picked(d.code & " " & d.yoyangkiho & " " & d.myung))),
             Item("MainUpdateCall", "자료갱신", Sub() K.MainUpdateCall())}
         Dim top As New ToolStripMenuItem("코드등록")
         For Each e In entries
@@ -64,6 +72,11 @@ Public Class frmMain
         menu.Items.Add(top)
         MainMenuStrip = menu
         Controls.Add(menu)
+    End Sub
+
+    ''' <summary>Shows what a picker handed back (shown, or the value itself); nothing when it gave nothing.</summary>
+    Private Shared Sub Picked(value As String, Optional shown As String = Nothing)
+        If Trim(value) <> "" Then Msg(If(shown, value))
     End Sub
 
     Private Shared Function Item(name As String, caption As String, act As Action) As KeyValuePair(Of String, Action)

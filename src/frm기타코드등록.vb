@@ -38,7 +38,7 @@ Public Class frm기타코드등록
     End Sub
 
     Protected Overrides Function Ready() As Boolean
-        Return PrefixVal() <> ""
+        Return PrefixVal() <> "" AndAlso Trim(txtCode.Text) <> ""
     End Function
 
     Protected Overrides Function PrefixVal() As String

@@ -338,19 +338,65 @@ Public Class CodeTests
                                                         d.sprCc.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells(1).Value = "I10B").Cells(0).Value = True
                                                         d.cmdOk.PerformClick()
                                                     End Sub)
-        Assert.Equal("i10 복통", New clsKicho().BatchCcAdd(WSREC, myCon, "01", modStart.LoginUser))
+        OpenFromMenu("BatchCcAdd", "")
+        Assert.Contains("i10 복통", Said)
         Assert.Equal("", New clsKicho().BatchCcAdd(WSREC, myCon, "99", modStart.LoginUser))
     End Sub
 
     <Fact>
     Public Sub CodeSearchHandsBackTheChosenPhrase()
         Jung().Close()
-        Dim myung = ""
         OnDialog(Of frmCodeSearch)("frmCodeSearch", Sub(d)
                                                         d.txtSearch.Text = "i10 복"
                                                         d.cmdOk.PerformClick()
                                                     End Sub)
-        Call New clsKicho().CodeSearchApp(WSREC, myCon, modStart.LoginUser, "01", myung)
-        Assert.Equal("i10 복통", myung)
+        OpenFromMenu("CodeSearchApp", "")
+        Assert.Contains("i10 복통", Said)
+    End Sub
+
+    <Fact>
+    Public Sub MiscCodeRefusesAnEmptyCodeOnSaveAndDelete()
+        Start()
+        TableCreate(myCon, "", WSREC.DBDir, "kt")
+        Exec("DELETE FROM kt WHERE kt_code LIKE '97%'")
+        Exec("INSERT INTO kt (kt_code, kt_myung) VALUES ('9700','i10그룹'), ('9701','i10하나')")
+        OnDialog(Of frm기타코드등록)("frm기타코드등록", Sub(d)
+                                                         d.cmbGubun.SetValue("97")
+                                                         d.txtCode.Text = "" : d.txtMyung.Text = "i10새"
+                                                         d.cmdSave.PerformClick()
+                                                         d.cmdDelete.PerformClick()
+                                                     End Sub)
+        OpenFromMenu("OpenMiscCodeRegistration", "")
+        Assert.Equal("9700 i10그룹,9701 i10하나", Value("SELECT GROUP_CONCAT(kt_code, ' ', kt_myung ORDER BY kt_code) FROM kt WHERE kt_code LIKE '97%'"))
+        Assert.Equal(2, Said.Where(Function(x) x = "코드를 입력하세요.").Count)
+    End Sub
+
+    <Fact>
+    Public Sub MainMenuShowsThePickedDrgCodes()
+        Start()
+        TableCreate(myCon, "", WSREC.DBDir, "dr")
+        Exec("REPLACE INTO dr (dr_code, dr_ymd, dr_ycode, dr_myung, dr_skcode) VALUES ('I10D', '20200101', 'I10Y', 'i10기초', 'I10S')")
+        OnDialog(Of frmDRGBaseCode)("frmDRGBaseCode", Sub(d)
+                                                         d.txtSearch.Text = "I10D"
+                                                         d.cmdSearch.PerformClick()
+                                                         d.grdDrg.Rows(0).Cells(0).Value = True
+                                                         d.cmdOk.PerformClick()
+                                                     End Sub)
+        OpenFromMenu("DRGBaseCodeLoad", "")
+        Assert.Contains("전산코드: I10Y" & vbCrLf & "질병군세부코드: I10S", Said)
+    End Sub
+
+    <Fact>
+    Public Sub MainMenuShowsThePickedReferralInstitution()
+        Start()
+        TableCreate(myCon, "", WSREC.DBDir, "dp")
+        Exec("REPLACE INTO dp (dp_gubun, dp_code, dp_yoyangkiho, dp_myung) VALUES ('07', '97', '99999997', 'i10의뢰')")
+        OnDialog(Of frmEMRRequest)("frmEMRRequest", Sub(d)
+                                                        Dim r = d.grdList.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells(0).Value = "97").Index
+                                                        Run(d, "grdList_CellClick", d.grdList, New DataGridViewCellEventArgs(0, r))
+                                                        d.cmdOk.PerformClick()
+                                                    End Sub)
+        OpenFromMenu("ShowEMRRequest", "")
+        Assert.Contains("97 99999997 i10의뢰", Said)
     End Sub
 End Class
