@@ -9,7 +9,6 @@ Friend Module Module1
         For Each col As DataColumn In row.Table.Columns
             Dim n = col.ColumnName
             Dim f = If(n.Contains("_"), n.Substring(n.IndexOf("_"c) + 1), n).ToLower()
-            f = If(f = "kormyung", "myung", If(f = "engmyung", "cmyung", f))
             Dim fi = GetType(T).GetField(f, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.IgnoreCase)
             If fi Is Nothing OrElse IsDBNull(row(col)) Then Continue For
             fi.SetValue(o, Convert.ChangeType(row(col), fi.FieldType))

@@ -211,8 +211,8 @@ ys_class = @p8, ys_lclass = @p9, ys_mclass = @p10, ys_sclass = @p11, ys_etc23 = 
     Private Sub YjRefresh(code As String)
         Dim yj = Tb(Han, "yj")
         PX($"DELETE FROM {yj} WHERE ys_code = @p0", code)
-        PX($"INSERT INTO {yj} (ys_code, ys_hcode, ys_mcode, ys_jungji, jk_ycode, jk_kormyung, jk_ymd, jk_bogu, jk_bodanga)
-SELECT y.ys_code, LEFT(y.ys_hmcode, 2), MID(y.ys_hmcode, 3, 2), y.ys_jungji, j.jk_ycode, j.jk_kormyung, j.jk_ymd, j.jk_bogu, j.jk_bodanga
+        PX($"INSERT INTO {yj} (ys_code, ys_hcode, ys_mcode, ys_jungji, ys_etc1, ys_yewe, ys_yakgu, ys_wechk, ys_jinchal, jk_ycode, jk_kormyung, jk_ymd, jk_bogu, jk_bodanga, jk_tejang, jk_bogasan)
+SELECT y.ys_code, LEFT(y.ys_hmcode, 2), MID(y.ys_hmcode, 3, 2), y.ys_jungji, y.ys_etc1, y.ys_yewe, y.ys_yakgu, y.ys_wechk, y.ys_jinchal, j.jk_ycode, j.jk_kormyung, j.jk_ymd, j.jk_bogu, j.jk_bodanga, j.jk_tejang, j.jk_bogasan
 FROM {Tb(Han, "ys")} y JOIN {Tb(Han, "jk")} j ON j.jk_code = y.ys_code
 WHERE y.ys_code = @p0 ORDER BY j.jk_ymd DESC LIMIT 1", code)
     End Sub

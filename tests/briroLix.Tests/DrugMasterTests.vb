@@ -163,4 +163,26 @@ Public Class DrugMasterTests
         Assert.Equal("아이디병", Sheet(f).Cells(0, 1).Value)
         f.Close()
     End Sub
+
+    ''' <summary>A code saved here fills its whole yj row: 묶음등록's candidate list shows its 약구분, 외용, 진료실 and 특장 (issue 18).</summary>
+    <Fact>
+    Public Sub SavedCodeShowsItsKindsInTheBundleCandidateList()
+        Dim f = Open("")
+        Seed("I5A04")
+        Exec("UPDATE ys SET ys_wechk = '1', ys_jinchal = 'I5', ys_yewe = '2' WHERE ys_code = 'I5A04'")
+        Exec("UPDATE jk SET jk_tejang = '5' WHERE jk_code = 'I5A04'")
+        Exec("REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_myung) VALUES ('I5', '20000101', '아이오의사')")
+        f.txtSearch.Text = "I5A04" : f.cmdSearch.PerformClick()
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.grdList, {New DataGridViewCellEventArgs(0, 0)})
+        f.txtYakgu.Text = "1"
+        f.cmdSave.PerformClick()
+        f.Close()
+        Dim b = OpenFromMenu("OpenBundleRegistration", "frm묶음등록")
+        Ctl(b, "stab1").SelectedPageIndex = 1
+        Ctl(b, "ConsultDoctorCombo").Text = "I5 아이오의사" : Ctl(b, "cmbYmyung").Text = "02 코드" : Ctl(b, "txtYmyung").Text = "I5A04"
+        Run(b, "txtYmyung_KeyDown", Ctl(b, "txtYmyung"), New KeyEventArgs(Keys.Enter))
+        Dim s = Ctl(b, "CandidateSheet").ActiveSheet
+        Assert.Equal("I5A04|5|2|1|1", String.Join("|", {0, 6, 7, 11, 12}.Select(Function(c) s.Cells(0, c).Value & "")))
+        b.Close()
+    End Sub
 End Class

@@ -236,4 +236,25 @@ Public Class PriceTests
         OpenFromMenu("drugAutoUpdate", "")
         Assert.Equal("800", Value("SELECT ya_danga FROM yakga WHERE ya_code = 'I4YU1'"))
     End Sub
+
+    ''' <summary>A drug and a material update keep the names: the new jk row, yj and the screen's 명칭 column (issue 18).</summary>
+    <Fact>
+    Public Sub DrugAndMaterialUpdatesKeepTheNames()
+        Dim got As New List(Of String)
+        For Each k In {0, 1}
+            Dim ymd = Server(), c = {"I4U01", "I4J01"}(k)
+            For Each q In {"DELETE FROM suga.jaeryo", "DELETE FROM ys WHERE ys_code = 'I4J01'", "DELETE FROM jk WHERE jk_code = 'I4J01'", "DELETE FROM yj WHERE ys_code = 'I4J01'",
+                    "INSERT INTO ys (ys_code, ys_yakgu) VALUES ('I4J01', '8')", "INSERT INTO yj (ys_code, jk_ycode, jk_kormyung, jk_ymd) VALUES ('I4J01', 'I4YJ1', '아이재료', '20200101')",
+                    "INSERT INTO jk (jk_code, jk_ymd, jk_ycode, jk_kormyung, jk_bodanga, jk_jbdanga, jk_ildanga, jk_bokdanga, jk_tejang) VALUES ('I4J01', '20200101', 'I4YJ1', '아이재료', '1000', '1000', '1000', '0', '0')",
+                    $"INSERT INTO suga.jaeryo (ij_code, ij_ymd, ij_danga, ij_myung) VALUES ('I4YJ1', '{ymd}', 800, '새재료')"}
+                Exec(q)
+            Next
+            Dim f As frm약수가업데이트 = OpenFromMenu({"drugAdd", "drugAdd1"}(k), "frm약수가업데이트")
+            f.cmdStart.PerformClick()
+            Dim r = RowOf(f.sprList0, c)
+            got.Add(Value($"SELECT jk_kormyung FROM jk WHERE jk_code = '{c}' AND jk_ymd = '{ymd}'") & "|" & Value($"SELECT jk_kormyung FROM yj WHERE ys_code = '{c}'") & "|" & If(r < 0, "", f.sprList0.ActiveSheet.Cells(r, 2).Value))
+            f.Close()
+        Next
+        Assert.Equal({"아이약|아이약|아이약", "아이재료|아이재료|아이재료"}, got)
+    End Sub
 End Class
