@@ -30,8 +30,8 @@ Namespace DevComponents.Editors.DateTimeAdv
     Public Class DateTimeInput
         Inherits DateTimePicker
         Implements ISupportInitialize
-        ' Value = Date.MinValue leaves the input empty (Text "").
-        Private _empty As Boolean
+        ' It starts empty; Value = Date.MinValue empties it (Text "").
+        Private _empty As Boolean = True
 
         Public Shadows Property Value As Date
             Get
@@ -41,6 +41,7 @@ Namespace DevComponents.Editors.DateTimeAdv
                 _empty = v = Date.MinValue
                 If Not _empty Then MyBase.Value = v
                 CustomFormat = If(_empty, " ", "yyyy-MM-dd")
+                Invalidate()
             End Set
         End Property
 
@@ -68,7 +69,7 @@ Namespace DevComponents.Editors.DateTimeAdv
 
         Public Sub New()
             Format = DateTimePickerFormat.Custom
-            CustomFormat = "yyyy-MM-dd"
+            CustomFormat = " "
         End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub

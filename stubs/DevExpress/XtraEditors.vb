@@ -445,6 +445,16 @@ Namespace DevExpress.XtraEditors
                 If idx < 0 Then Text = If(value Is Nothing, "", value.ToString())
             End Set
         End Property
+        ' Text that is no item's drops the choice (Text = "" clears the box).
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                If SelectedIndex >= 0 AndAlso FindStringExact(value) < 0 Then SelectedIndex = -1
+                MyBase.Text = value
+            End Set
+        End Property
         Private ReadOnly Property TextLocked As Boolean
             Get
                 Return _props.TextEditStyle <> TextEditStyles.Standard OrElse _props.ReadOnly
@@ -660,7 +670,7 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    ''' Panel with an optional (coloured) border.
+    ''' Panel with an optional (coloured) border; its text is drawn at its left.
     Public Class PanelControl
         Inherits Panel
         Implements ISupportInitialize
@@ -691,6 +701,11 @@ Namespace DevExpress.XtraEditors
                     e.Graphics.DrawRectangle(p, 0, 0, Width - 1, Height - 1)
                 End Using
             End If
+            TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPrefix)
+        End Sub
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            Invalidate()
         End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub

@@ -355,4 +355,14 @@ Public Class BundleTests
                                  End Sub)
         Run(f, "lblYewe1_MouseClick", Ctl(f, label), New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
     End Sub
+
+    <Fact>
+    Public Sub HerbalBundleSavedFromAFreshScreenHasNoStopDate()
+        Seed("h")
+        Dim f As Object = OpenFromMenu("OpenHanbangBundleRegistration", "frm묶음등록한방")
+        Ctl(f, "txtCode").Text = "I3B6" : Ctl(f, "txtMyung").Text = "새한방"
+        Ctl(f, "cmdSave").PerformClick()
+        Assert.Equal("", Value("SELECT mc_jungji FROM hmc WHERE mc_code = 'I3B6'"))
+        f.Close()
+    End Sub
 End Class

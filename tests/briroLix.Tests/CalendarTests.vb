@@ -265,4 +265,19 @@ Public Class CalendarTests
             Assert.Contains("88000003", Charts(d.sprJr))
         End Sub)
     End Sub
+
+    <Fact>
+    Public Sub TongwonTitlePanelShowsTheMonthSearched()
+        Tongwon("jinryo01", "88000001", Sub(d)
+            Enter(d.dt_Ymd)
+            Dim ink = Function()
+                          Dim b As New Bitmap(d.PnlTitle.Width, d.PnlTitle.Height)
+                          d.PnlTitle.DrawToBitmap(b, New Rectangle(Point.Empty, b.Size))
+                          Return Enumerable.Range(2, 500).Count(Function(x) b.GetPixel(x, b.Height \ 2).GetBrightness() < 0.4)
+                      End Function
+            Dim shown = ink()
+            d.PnlTitle.Text = ""
+            Assert.True(shown > ink())
+        End Sub)
+    End Sub
 End Class

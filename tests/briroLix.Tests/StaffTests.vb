@@ -420,4 +420,23 @@ Public Class StaffTests
         OpenFromMenu("ShowEMRRequest", "")
         Assert.Equal("아이구의뢰", Value("SELECT dp_myung FROM dp WHERE dp_gubun = '07' AND dp_yoyangkiho = '99999907'"))
     End Sub
+
+    <Fact>
+    Public Sub EmployeeClearedAfterASaveAsksForTheIdOfTheNext()
+        Dim asked = False
+        Employee(Sub(d)
+            SetT(d, "txtCode", "I9E1", "txtName", "아이구직원", "txtMeonheo", "M9")
+            Run(d, "userComboSet", "99")
+            SetValue(G(d, "cmbUser"), "i9u")
+            Click(d, "cmdSave")
+            SetT(d, "txtCode", "I9E2", "txtName", "둘째직원", "txtMeonheo", "M9")
+            WhenShown("가 나 다", Sub(m)
+                                  asked = True
+                                  m.DialogResult = DialogResult.Yes
+                              End Sub)
+            Click(d, "cmdSave")
+        End Sub)
+        Assert.True(asked)
+        Assert.Equal("", Value("SELECT emp_userid FROM employee WHERE emp_bcode = '99' AND emp_code = 'I9E2'"))
+    End Sub
 End Class
