@@ -165,11 +165,22 @@ Namespace Global.pelnodexModComSpread
             For c = 0 To col - 1
                 If sv.Columns(c).Visible Then x += sv.Columns(c).Width
             Next
-            Dim p = spr.PointToScreen(New Point(CInt(x) + xOffset, Math.Max(yOffset, 0)))
-            ctrl.Location = If(ctrl.Parent Is Nothing, p, ctrl.Parent.PointToClient(p))
+            Dim p As New Point(CInt(x) + xOffset, Math.Max(yOffset, 0))
+            ' Through the parents' positions, not the screen: a sheet on a hidden tab must get no window here.
+            If ctrl.Parent Is Nothing Then p = spr.PointToScreen(p) Else p += CType(TopLeft(spr), Size) - CType(TopLeft(ctrl.Parent), Size)
+            ctrl.Location = p
             ctrl.Width = CInt(sv.Columns(col).Width)
             ctrl.BringToFront()
         End Sub
+
+        Private Function TopLeft(c As Control) As Point
+            Dim p As Point
+            Do Until c.Parent Is Nothing
+                p.Offset(c.Location)
+                c = c.Parent
+            Loop
+            Return p
+        End Function
 
         ''' <summary>Readies the sheet's headers for a printout: column headers shown, row numbers hidden.</summary>
         Public Sub SetSprHearder(spr As FpSpread)

@@ -228,7 +228,12 @@ Namespace FarPoint.Win.Spread
 
         Friend Sub ModelChanged(s As SheetView, structural As Boolean)
             If s IsNot ActiveSheet Then Return
+            G.CellsChanged()
             If structural Then G.Dirty() Else G.Invalidate()
+        End Sub
+        ' Rows from r on are about to move: an edit in progress there is first kept in its own row.
+        Friend Sub RowsMoving(s As SheetView, r As Integer)
+            If s Is ActiveSheet AndAlso EditMode AndAlso G.CurrentCell?.RowIndex >= r Then StopCellEditing()
         End Sub
         Friend Sub ShowActive(s As SheetView)
             If s Is ActiveSheet Then G.ShowActive()

@@ -9,6 +9,7 @@ Namespace FarPoint.Win.Spread
         Private pending, syncing, changed As Boolean
         Private lastTop, lastLeft As Integer
         Friend Editor As Control
+        Private edCell As Cell, edText As String
         Private dragFrom As Integer = -1
 
         Friend Sub New(sp As FpSpread)
@@ -89,7 +90,8 @@ Namespace FarPoint.Win.Spread
             If ColumnHeadersVisible Then ColumnHeadersHeight = Math.Max(4, CInt(Enumerable.Range(0, h.RowCount).Sum(Function(r) h.Rows(r).Height)))
             RowHeadersVisible = s.RowHeader.Visible AndAlso s.RowHeader.ColumnCount > 0
             If RowHeadersVisible Then RowHeadersWidth = Math.Max(4, CInt(s.RowHeader.ColsL.Sum(Function(x) If(x.Visible, x.Width, 0))))
-            RowTemplate.Height = Math.Max(3, CInt(s.Rows.Default.Height))
+            ' Rows are at least as tall as the font needs (Mono draws no text that does not fit).
+            RowTemplate.Height = Math.Max(TextRenderer.MeasureText("Ag가", Sp.Font).Height + 4, CInt(s.Rows.Default.Height))
             Dim n = Math.Min(s.RowCount, s.GetLastNonEmptyRow(NonEmptyItemFlag.Data) + 1001) ' (big preset sheets show their filled part and 1000 rows)
             If ColumnCount > 0 AndAlso RowCount <> n Then
                 CurrentCell = Nothing
@@ -284,6 +286,12 @@ Namespace FarPoint.Win.Spread
             AddHandler tb.TextChanged, AddressOf EditorTextChanged
             RemoveHandler tb.KeyPress, AddressOf EditorKeyPress
             AddHandler tb.KeyPress, AddressOf EditorKeyPress
+            RemoveHandler tb.KeyDown, AddressOf EditorKeyDown
+            AddHandler tb.KeyDown, AddressOf EditorKeyDown
+        End Sub
+        ' Keys the text box has no use for (Insert, Ctrl+Delete) reach the spread's KeyDown while a cell is edited.
+        Private Sub EditorKeyDown(sender As Object, e As KeyEventArgs)
+            If e.KeyCode = Keys.Insert OrElse (e.KeyCode = Keys.Delete AndAlso e.Control) Then Sp.Raise("KeyDown", e)
         End Sub
         Private Sub EditorTextChanged(sender As Object, e As EventArgs)
             If IsCurrentCellInEditMode Then Sp.Raise("EditChange", New EditorNotifyEventArgs(CurrentCell.RowIndex, CurrentCell.ColumnIndex, sender))
@@ -327,8 +335,14 @@ Namespace FarPoint.Win.Spread
             ed.Font = Font
             Controls.Add(ed)
             If list Then cb.SelectedIndex = cb.FindStringExact(old) Else ed.Text = old
+            edCell = cell
+            edText = old
             Dim commit = Sub()
-                             If ed.Text <> cell.Text AndAlso Not (list AndAlso cb.SelectedIndex < 0) Then cell.Text = ed.Text
+                             If ed.Text <> cell.Text AndAlso Not (list AndAlso cb.SelectedIndex < 0) Then
+                                 edText = Nothing
+                                 cell.Text = ed.Text
+                             End If
+                             edText = cell.Text
                          End Sub
             If cb IsNot Nothing Then
                 AddHandler cb.DropDown, Sub() Sp.Raise("ComboDropDown", New EditorNotifyEventArgs(r, c, cb))
@@ -348,11 +362,11 @@ Namespace FarPoint.Win.Spread
                                        End If
                                    End Sub
             AddHandler ed.Leave, Sub() If Editor Is ed Then BeginInvoke(New MethodInvoker(AddressOf EndEditor))
-            ed.Tag = Sub()
-                         commit()
-                         Sp.Raise("EditModeOff", EventArgs.Empty)
-                         If cell.Text <> old Then Sp.Raise("Change", New ChangeEventArgs(r, c))
-                     End Sub
+            ed.Tag = New Action(Sub()
+                                    commit()
+                                    Sp.Raise("EditModeOff", EventArgs.Empty)
+                                    If cell.Text <> old Then Sp.Raise("Change", New ChangeEventArgs(r, c))
+                                End Sub)
             Sp.Raise("EditModeOn", EventArgs.Empty)
             ed.Focus()
             If cb IsNot Nothing Then cb.DroppedDown = True
@@ -366,6 +380,14 @@ Namespace FarPoint.Win.Spread
             Focus()
             done()
             ed.Dispose()
+        End Sub
+        ' Code that changes the cell under the editor (or moves rows under it) closes the editor; the cell keeps the code's value.
+        Friend Sub CellsChanged()
+            Dim ed = Editor
+            If ed Is Nothing OrElse edText Is Nothing OrElse edCell.Text = edText Then Return
+            Editor = Nothing
+            Controls.Remove(ed)
+            BeginInvoke(New MethodInvoker(AddressOf ed.Dispose))
         End Sub
 
         ' ---- mouse

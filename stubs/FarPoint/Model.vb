@@ -462,10 +462,12 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
         Public Sub AddRows(r As Integer, n As Integer)
+            If Me Is Sv Then Sv.Owner?.RowsMoving(Sv, r)
             RowsL.InsertRange(r, Enumerable.Range(0, Math.Max(n, 0)).Select(Function(i) New Row(ro)).ToArray())
             Touch(True)
         End Sub
         Public Sub RemoveRows(r As Integer, n As Integer)
+            If Me Is Sv Then Sv.Owner?.RowsMoving(Sv, r)
             RowsL.RemoveRange(r, Math.Min(n, RowsL.Count - r))
             Touch(True)
         End Sub

@@ -1,0 +1,179 @@
+Imports System.Reflection
+Imports FarPoint.Win.Spread
+Imports DevExpressLib.ComboBoxEditL.Extensions
+
+''' <summary>Grids of the screens as a user meets them (issue 16): drug I16D*, supplier 11616, bundle I16B, DRG I16*, closure room 88.</summary>
+<Collection("db")>
+Public Class GridTests
+    Private Shared Sub Pump()
+        For i = 1 To 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+    End Sub
+
+    Private Shared Function View(s As FpSpread) As DataGridView
+        Return s.Controls.OfType(Of DataGridView).First()
+    End Function
+
+    ''' <summary>Opens the combo cell (r, c) as a click or F2 does and returns the list laid over it.</summary>
+    Private Shared Function OpenCombo(s As FpSpread, r As Integer, c As Integer) As ComboBox
+        s.ActiveSheet.SetActiveCell(r, c)
+        s.StartCellEditing(Nothing, False)
+        Pump()
+        Return View(s).Controls.OfType(Of ComboBox).Single()
+    End Function
+
+    ''' <summary>A key pressed on the grid or the editor of its cell: the message loop pre-processes it, then hands it to the control.</summary>
+    Private Shared Sub Press(s As FpSpread, k As Keys)
+        Dim g As Control = If(View(s).EditingControl, View(s)), m = Message.Create(g.Handle, &H100, CType(CInt(k), IntPtr), IntPtr.Zero)
+        If g.PreProcessControlMessage(m) = PreProcessControlState.MessageProcessed Then Return
+        GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {m})
+    End Sub
+
+    Private Shared Function Purchase() As Form
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ko-KR")
+        Start()
+        For Each o In Application.OpenForms.Cast(Of Form).ToList() : o.Close() : Next
+        For Each t In {"doctor", "ys", "jk", "yakga", "gm", "drugin", "druginlist", "yj"}
+            TableCreate(myCon, "", WSREC.DBDir, t)
+        Next
+        Exec("DELETE FROM drugin WHERE di_saup = '16'")
+        Exec("DELETE FROM druginlist WHERE dil_saup = '16'")
+        Exec("DELETE FROM jk WHERE jk_code = 'I16D1'")
+        Exec("REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_saup, doctor_kwamok) VALUES ('I16', '20000101', '16', '01')")
+        Exec("REPLACE INTO ys (ys_code, ys_yakgu, ys_hmcode) VALUES ('I16D1', '3', '0301')")
+        Exec("REPLACE INTO yj (ys_code, jk_ycode) VALUES ('I16D1', 'I16Y1')")
+        Exec("INSERT INTO jk (jk_code, jk_ymd, jk_ycode, jk_kormyung, jk_bodanga, jk_bogu) VALUES ('I16D1', '20000101', 'I16Y1', '일육정', '1000', '0')")
+        Exec("REPLACE INTO gm (gm_code, gm_myung, gm_sanum) VALUES ('11616', '일육약품', '1234567890')")
+        Dim f As Form = OpenFromMenu("DrugInList", "frmDrug구입내역")
+        CType(Ctl(f, "cmbSaup"), DevExpress.XtraEditors.ComboBoxEdit).SetValue("16")
+        Dim sp As FpSpread = Ctl(f, "sprDrugList")
+        sp.ActiveSheet.SetActiveCell(0, 0) : sp.ActiveSheet.Cells(0, 0).Text = "I16D1"
+        Run(sp, "Raise", "DialogKey", New DialogKeyEventArgs(Keys.Enter))
+        Pump()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub GridRowsAreTallEnoughForTheirTextToShow()
+        Dim f = Purchase()
+        Dim g = View(Ctl(f, "sprDrugList"))
+        Assert.Equal("I16D1", g.Rows(0).Cells(0).FormattedValue)
+        Assert.True(g.Rows(0).Height >= TextRenderer.MeasureText("I16D1 일육정", g.DefaultCellStyle.Font).Height + 4, "row " & g.Rows(0).Height)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SupplierPickedInALineIsSaved()
+        Dim f = Purchase()
+        Dim sp As FpSpread = Ctl(f, "sprDrugList"), s = sp.ActiveSheet
+        s.Cells(0, 2).Value = "1. 최초 구입"
+        s.Cells(0, 5).Value = "9000" : s.Cells(0, 6).Value = "10" : s.Cells(0, 7).Value = "900"
+        Dim cb = OpenCombo(sp, 0, 4)
+        cb.SelectedIndex = Enumerable.Range(0, cb.Items.Count).First(Function(i) cb.Items(i).ToString().EndsWith("1616"))
+        Run(cb, "OnSelectionChangeCommitted", EventArgs.Empty)
+        cb.DroppedDown = False
+        Pump()
+        Assert.Empty(View(sp).Controls.OfType(Of ComboBox))
+        Ctl(f, "cmdSave").PerformClick()
+        Assert.Equal("1616|10", Value("SELECT CONCAT(dil_site, '|', dil_amount) FROM druginlist WHERE dil_saup = '16'"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub InsertAndCtrlDeleteKeysAddAndRemoveDrgLines()
+        Start()
+        For Each o In Application.OpenForms.Cast(Of Form).ToList() : o.Close() : Next
+        TableCreate(myCon, "", WSREC.DBDir, "dr")
+        Dim f As Form = OpenFromMenu("DRG", "frmDRG코드등록")
+        Dim sp As FpSpread = Ctl(f, "sprDrg"), s = sp.ActiveSheet
+        s.Cells(0, 1).Value = "I16Y1" : s.Cells(1, 1).Value = "I16Y2"
+        Pump()
+        s.SetActiveCell(1, 1)
+        sp.StartCellEditing(Nothing, False)
+        Press(sp, Keys.Insert)
+        Assert.Equal("I16Y1||I16Y2", s.Cells(0, 1).Text & "|" & s.Cells(1, 1).Text & "|" & s.Cells(2, 1).Text)
+        s.SetActiveCell(0, 1)
+        sp.StartCellEditing(Nothing, False)
+        Press(sp, Keys.Delete Or Keys.Control)
+        Assert.Equal("|I16Y2", s.Cells(0, 1).Text & "|" & s.Cells(1, 1).Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BundleLineDeletedWhileItsCellIsEditedLeavesTheOtherLine()
+        Start()
+        For Each o In Application.OpenForms.Cast(Of Form).ToList() : o.Close() : Next
+        For Each t In {"mc", "mce", "mcc", "yj", "jk", "ys", "sk", "kt", "doctor", "jumdanga"}
+            TableCreate(myCon, "", WSREC.DBDir, t)
+        Next
+        Exec("DELETE FROM mc WHERE mc_code = 'I16B'")
+        Exec("DELETE FROM mce WHERE mce_code = 'I16B'")
+        For Each d In {"I16D1|일육일정|1000", "I16D2|일육이정|2000"}
+            Dim p = d.Split("|"c)
+            Exec($"REPLACE INTO yj (ys_code, jk_ycode, jk_kormyung, jk_ymd, jk_bogu, jk_bodanga, ys_yakgu) VALUES ('{p(0)}', '{p(0)}', '{p(1)}', '20000101', '0', '{p(2)}', '1')")
+            Exec($"REPLACE INTO ys (ys_code, ys_yakgu, ys_ilto, ys_day) VALUES ('{p(0)}', '1', '1', '1')")
+        Next
+        Exec("INSERT INTO mc (mc_code, mc_jinchal, mc_myung, mc_hmcode, mc_grpcheck) VALUES ('I16B', '00', '일육묶음', '16', '0')")
+        Exec("INSERT INTO mce (mce_code, mce_index, mce_dup, mce_yscode, mce_ilto, mce_chongto) VALUES ('I16B', 'A', 1, 'I16D2', '2', '2'), ('I16B', 'A', 2, 'I16D1', '3', '3')")
+        Dim f As Object = OpenFromMenu("OpenBundleRegistration", "frm묶음등록")
+        f.Ohno("I16B", "")
+        Dim jk As FpSpread = Ctl(f, "BundleItemSheet")
+        Assert.Equal("I16D2", jk.ActiveSheet.Cells(0, 0).Text)
+        jk.ActiveSheet.SetActiveCell(0, 0)
+        jk.StartCellEditing(Nothing, False)
+        Run(f, "sprJk_CellClick", jk, New CellClickEventArgs(0, 0, 0, 0, MouseButtons.Right, False, False))
+        jk.ContextMenuStrip.Show(jk, Drawing.Point.Empty)
+        jk.ContextMenuStrip.Items.Cast(Of ToolStripItem).First(Function(i) i.Name = "약수가삭제").PerformClick()
+        jk.ContextMenuStrip.Close()
+        Ctl(f, "cmdSave").PerformClick()
+        Assert.Equal("I16D1:3", Value("SELECT GROUP_CONCAT(mce_yscode, ':', TRIM(mce_ilto)) FROM mce WHERE mce_code = 'I16B'"))
+        f.Close()
+        Exec("DELETE FROM mc WHERE mc_code = 'I16B'")
+    End Sub
+
+    <Fact>
+    Public Sub ClosureTypeEditorGoesWhenSaveOrCancelEmptiesTheCell()
+        Start()
+        For Each o In Application.OpenForms.Cast(Of Form).ToList() : o.Close() : Next
+        For Each t In {"doctor", "kholidays", "jinryoclose", "jcbasictime"} : TableCreate(myCon, "", WSREC.DBDir, t) : Next
+        Exec("DELETE FROM doctor WHERE doctor_code = '88'")
+        Exec("INSERT INTO doctor (doctor_code, doctor_ymd, doctor_saup, doctor_kwamok, doctor_myung, doctor_name, doctor_etc12, doctor_etc13) VALUES ('88', '20000101', '01', '01', '팔진료실', '팔의사', '255,255,230,200', '255,0,0,128')")
+        Dim f As frmJinryoClose = OpenFromMenu("JinryoCloseLoad", "frmJinryoClose")
+        Dim l = f.sprJinRyoList.Sheets(0), r = Enumerable.Range(0, l.RowCount).First(Function(i) l.Cells(i, 0).Value = "88")
+        For Each b In {f.btnSave, f.btnReset}
+            Dim cb = OpenCombo(f.sprJinRyoList, r, 3)
+            cb.SelectedIndex = cb.FindStringExact("오전")
+            Run(cb, "OnSelectionChangeCommitted", EventArgs.Empty)
+            b.PerformClick()
+            Pump()
+            Assert.Empty(View(f.sprJinRyoList).Controls.OfType(Of ComboBox))
+            f.sprJinRyoList.StopCellEditing()
+            Assert.Equal("", l.Cells(r, 3).Text)
+        Next
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PeriodTabShowsItsSheetInsideTheTab()
+        Start()
+        For Each o In Application.OpenForms.Cast(Of Form).ToList() : o.Close() : Next
+        Dim got = "", tm As New Timer With {.Interval = 50}
+        AddHandler tm.Tick, Sub()
+                                Dim d = Application.OpenForms.OfType(Of frmTongwon).FirstOrDefault(Function(x) x.Visible)
+                                If d Is Nothing Then Exit Sub
+                                tm.Stop()
+                                Try
+                                    d.TabChungTong.SelectedIndex = 1
+                                    Pump()
+                                    got = (d.SprTr.PointToScreen(Drawing.Point.Empty) - CType(d.TabPage2.PointToScreen(Drawing.Point.Empty), Drawing.Size)).ToString() & "=" & d.SprTr.Location.ToString()
+                                Finally
+                                    d.Close()
+                                End Try
+                            End Sub
+        tm.Start()
+        OpenFromMenu("TongwonLoad", "frmTongwon")
+        Assert.Matches("^(.+)=\1$", got)
+    End Sub
+End Class
