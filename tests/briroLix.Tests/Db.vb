@@ -29,6 +29,11 @@ Public Module Db
         Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = formName)
     End Function
 
+    ''' <summary>Every control inside c, at any depth.</summary>
+    Public Function All(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(All(x)))
+    End Function
+
     Private Const BF = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
 
     ''' <summary>Runs a screen's own method (the handler an event runs), looked up on its class or a base class.</summary>

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Collection("db")>
 Public Class DrugMasterTests
     Private Shared Function Open(h As String) As frm약수가등록
@@ -35,7 +33,7 @@ Public Class DrugMasterTests
                                Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Text = title AndAlso x.Visible)
                                If d Is Nothing Then Exit Sub
                                t.Stop()
-                               d.GetType().GetMethod("Pick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(d, Nothing)
+                               Run(d, "Pick")
                            End Sub
         t.Start()
     End Sub
@@ -67,7 +65,7 @@ Public Class DrugMasterTests
         Seed("I5A02")
         f.txtSearch.Text = "I5A02"
         f.cmdSearch.PerformClick()
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.grdList, {New DataGridViewCellEventArgs(0, 0)})
+        Run(f.grdList, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
         Assert.Equal("아이오약", f.txtMyung.Text)
         Assert.Equal("해열", f.UserMedicInfo1.UserMedicText1.TextValue)
         Assert.Equal("I5K.1", Sheet(f).Cells(0, 0).Value)
@@ -153,12 +151,12 @@ Public Class DrugMasterTests
                                t.Stop()
                                Dim u = d.UserSangByeongSearch1
                                u.cmb상병조회.Text = "코드" : u.txt상병조회.Text = "I5D1" : u.ListLoad()
-                               u.GetType().GetMethod("spr상병조회_CellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(u, {u.sprCBSk, New FarPoint.Win.Spread.CellClickEventArgs(0, 0, 0, 0, MouseButtons.Left, False, False)})
+                               Run(u, "spr상병조회_CellDoubleClick", u.sprCBSk, New FarPoint.Win.Spread.CellClickEventArgs(0, 0, 0, 0, MouseButtons.Left, False, False))
                                d.cmdSend.PerformClick()
                            End Sub
         t.Start()
         Dim p = f.UserMedicInfo1.UserMedicSangbyeong1
-        p.GetType().GetMethod("lbGubun_MouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(p, {Nothing, Nothing})
+        Run(p, "lbGubun_MouseClick", Nothing, Nothing)
         Assert.Equal("I5D.1", Sheet(f).Cells(0, 0).Value)
         Assert.Equal("아이디병", Sheet(f).Cells(0, 1).Value)
         f.Close()
@@ -173,7 +171,7 @@ Public Class DrugMasterTests
         Exec("UPDATE jk SET jk_tejang = '5' WHERE jk_code = 'I5A04'")
         Exec("REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_myung) VALUES ('I5', '20000101', '아이오의사')")
         f.txtSearch.Text = "I5A04" : f.cmdSearch.PerformClick()
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.grdList, {New DataGridViewCellEventArgs(0, 0)})
+        Run(f.grdList, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
         f.txtYakgu.Text = "1"
         f.cmdSave.PerformClick()
         f.Close()

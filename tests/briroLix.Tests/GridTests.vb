@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports FarPoint.Win.Spread
 Imports DevExpressLib.ComboBoxEditL.Extensions
 
@@ -10,6 +9,12 @@ Public Class GridTests
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Next
+    End Sub
+
+    ''' <summary>The program started anew with no screen open.</summary>
+    Private Shared Sub Fresh()
+        Start()
+        For Each o In Application.OpenForms.Cast(Of Form).ToList() : o.Close() : Next
     End Sub
 
     Private Shared Function View(s As FpSpread) As DataGridView
@@ -28,13 +33,12 @@ Public Class GridTests
     Private Shared Sub Press(s As FpSpread, k As Keys)
         Dim g As Control = If(View(s).EditingControl, View(s)), m = Message.Create(g.Handle, &H100, CType(CInt(k), IntPtr), IntPtr.Zero)
         If g.PreProcessControlMessage(m) = PreProcessControlState.MessageProcessed Then Return
-        GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {m})
+        Run(g, "WndProc", m)
     End Sub
 
     Private Shared Function Purchase() As Form
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ko-KR")
-        Start()
-        For Each o In Application.OpenForms.Cast(Of Form).ToList() : o.Close() : Next
+        Fresh()
         For Each t In {"doctor", "ys", "jk", "yakga", "gm", "drugin", "druginlist", "yj"}
             TableCreate(myCon, "", WSREC.DBDir, t)
         Next
@@ -83,8 +87,7 @@ Public Class GridTests
 
     <Fact>
     Public Sub InsertAndCtrlDeleteKeysAddAndRemoveDrgLines()
-        Start()
-        For Each o In Application.OpenForms.Cast(Of Form).ToList() : o.Close() : Next
+        Fresh()
         TableCreate(myCon, "", WSREC.DBDir, "dr")
         Dim f As Form = OpenFromMenu("DRG", "frmDRG코드등록")
         Dim sp As FpSpread = Ctl(f, "sprDrg"), s = sp.ActiveSheet
@@ -103,8 +106,7 @@ Public Class GridTests
 
     <Fact>
     Public Sub BundleLineDeletedWhileItsCellIsEditedLeavesTheOtherLine()
-        Start()
-        For Each o In Application.OpenForms.Cast(Of Form).ToList() : o.Close() : Next
+        Fresh()
         For Each t In {"mc", "mce", "mcc", "yj", "jk", "ys", "sk", "kt", "doctor", "jumdanga"}
             TableCreate(myCon, "", WSREC.DBDir, t)
         Next
@@ -135,8 +137,7 @@ Public Class GridTests
 
     <Fact>
     Public Sub ClosureTypeEditorGoesWhenSaveOrCancelEmptiesTheCell()
-        Start()
-        For Each o In Application.OpenForms.Cast(Of Form).ToList() : o.Close() : Next
+        Fresh()
         For Each t In {"doctor", "kholidays", "jinryoclose", "jcbasictime"} : TableCreate(myCon, "", WSREC.DBDir, t) : Next
         Exec("DELETE FROM doctor WHERE doctor_code = '88'")
         Exec("INSERT INTO doctor (doctor_code, doctor_ymd, doctor_saup, doctor_kwamok, doctor_myung, doctor_name, doctor_etc12, doctor_etc13) VALUES ('88', '20000101', '01', '01', '팔진료실', '팔의사', '255,255,230,200', '255,0,0,128')")
@@ -157,22 +158,14 @@ Public Class GridTests
 
     <Fact>
     Public Sub PeriodTabShowsItsSheetInsideTheTab()
-        Start()
-        For Each o In Application.OpenForms.Cast(Of Form).ToList() : o.Close() : Next
-        Dim got = "", tm As New Timer With {.Interval = 50}
-        AddHandler tm.Tick, Sub()
-                                Dim d = Application.OpenForms.OfType(Of frmTongwon).FirstOrDefault(Function(x) x.Visible)
-                                If d Is Nothing Then Exit Sub
-                                tm.Stop()
-                                Try
+        Fresh()
+        Dim got = ""
+        WhenShown("frmTongwon", Sub(x)
+                                    Dim d As frmTongwon = x
                                     d.TabChungTong.SelectedIndex = 1
                                     Pump()
                                     got = (d.SprTr.PointToScreen(Drawing.Point.Empty) - CType(d.TabPage2.PointToScreen(Drawing.Point.Empty), Drawing.Size)).ToString() & "=" & d.SprTr.Location.ToString()
-                                Finally
-                                    d.Close()
-                                End Try
-                            End Sub
-        tm.Start()
+                                End Sub)
         OpenFromMenu("TongwonLoad", "frmTongwon")
         Assert.Matches("^(.+)=\1$", got)
     End Sub

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports FarPoint.Win.Spread
 
 ''' <summary>Hospital settings (issue 11): Frm병원관련등록 on business units 1 and 2 (doctor codes i11*), table foodstaff.</summary>
@@ -43,10 +42,6 @@ Public Class HospitalTests
         C(name).DroppedDown = False
     End Sub
 
-    Private Shared Function All(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(All(x)))
-    End Function
-
     Private ReadOnly Property Sheet As SheetView
         Get
             Return All(f.SelectedControl).OfType(Of FpSpread).First().Sheets(0)
@@ -56,8 +51,7 @@ Public Class HospitalTests
     ''' <summary>Double-clicks history row 0 of the page; it must open the entry of ymd.</summary>
     Private Sub History(ymd As String)
         Sheet.SetActiveCell(0, 0)
-        GetType(FpSpread).GetMethod("Raise", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(All(f.SelectedControl).OfType(Of FpSpread).First(),
-            {"CellDoubleClick", New CellClickEventArgs(0, 0, 0, 0, MouseButtons.Left, False, False)})
+        Run(All(f.SelectedControl).OfType(Of FpSpread).First(), "Raise", "CellDoubleClick", New CellClickEventArgs(0, 0, 0, 0, MouseButtons.Left, False, False))
         Assert.Equal(ymd, f.Ymd)
     End Sub
 

@@ -27,12 +27,12 @@ Public Class StaffTests
     End Sub
 
     Private Shared Sub Key(c As Control, k As Keys)
-        c.GetType().GetMethod("OnKeyDown", BF).Invoke(c, {New KeyEventArgs(k)})
+        Run(c, "OnKeyDown", New KeyEventArgs(k))
     End Sub
 
     Private Shared Sub Fire(s As FpSpread, ev As String, r As Integer)
         s.ActiveSheet.SetActiveCell(r, 0)
-        s.GetType().GetMethod("Raise", BF).Invoke(s, {ev, New CellClickEventArgs(r, 0, 0, 0, MouseButtons.Left, False, False)})
+        Run(s, "Raise", ev, New CellClickEventArgs(r, 0, 0, 0, MouseButtons.Left, False, False))
     End Sub
 
     Private Shared Function Row(s As FpSpread, v As String) As Integer
@@ -401,7 +401,7 @@ Public Class StaffTests
         Dim f = Referral(), q As ComboBox = G(f, "cmbQuality1")
         SetT(f, "RegistrationNumberTextBox", "99999901", "txtMyung", "아이구검사")
         G(f, "dtiYmd").EditValue = #2024-01-01#
-        q.GetType().GetMethod("OnDropDown", BF).Invoke(q, {EventArgs.Empty})
+        Run(q, "OnDropDown", EventArgs.Empty)
         SetValue(q, "2")
         G(f, "chkQuality2").Checked = True
         Click(f, "cmdAdd")

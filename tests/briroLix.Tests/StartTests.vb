@@ -101,18 +101,14 @@ Public Class StartTests
             Next
             For Each g In All(f).OfType(Of FarPoint.Win.Spread.FpSpread).Where(Function(x) x.ActiveSheet.RowCount > 0 AndAlso x.ActiveSheet.Cells(0, 0).Text <> "")
                 g.ActiveSheet.SetActiveCell(0, 0)
-                g.GetType().GetMethod("Raise", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {"CellDoubleClick", New FarPoint.Win.Spread.CellClickEventArgs(0, 0, 0, 0, MouseButtons.Left, False, False)})
+                Run(g, "Raise", "CellDoubleClick", New FarPoint.Win.Spread.CellClickEventArgs(0, 0, 0, 0, MouseButtons.Left, False, False))
             Next
             For Each g In All(f).OfType(Of DataGridView).Where(Function(x) x.Rows.Count > 0)
-                g.GetType().GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(0, 0)})
+                Run(g, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
             Next
         Catch ex As Exception
             errs.Add(cur & " " & f.Name & ": " & ex.GetBaseException().Message)
         End Try
         If Not f.IsDisposed Then f.Close()
     End Sub
-
-    Private Shared Function All(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(All(x)))
-    End Function
 End Class
