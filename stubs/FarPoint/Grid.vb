@@ -447,6 +447,30 @@ Namespace FarPoint.Win.Spread
             Sp.Raise("CellDoubleClick", a)
             If Not a.Cancel AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso CurrentCell IsNot Nothing AndAlso Not IsCurrentCellInEditMode Then BeginEdit(True)
         End Sub
+        ' Mono calls the cell overrides above for data cells only: a press or double-click on a column header raises the
+        ' spread's event here, after the grid's own handling (so a box the handler focuses keeps the focus).
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            Dim a = HeaderArgs(e)
+            If a IsNot Nothing Then EndEditor()
+            MyBase.OnMouseDown(e)
+            If a IsNot Nothing Then Sp.Raise("CellClick", a)
+        End Sub
+        Protected Overrides Sub OnMouseDoubleClick(e As MouseEventArgs)
+            MyBase.OnMouseDoubleClick(e)
+            Dim a = HeaderArgs(e)
+            If a IsNot Nothing Then Sp.Raise("CellDoubleClick", a)
+        End Sub
+        ' The column header cell under the point (Row: the header row), Nothing elsewhere and on the edge that resizes a column.
+        Private Function HeaderArgs(e As MouseEventArgs) As CellClickEventArgs
+            Dim h = HitTest(e.X, e.Y)
+            If Sh Is Nothing OrElse h.Type <> DataGridViewHitTestType.ColumnHeader OrElse h.ColumnIndex < 0 OrElse Cursor = Cursors.VSplit Then Return Nothing
+            Dim b = GetCellDisplayRectangle(h.ColumnIndex, -1, False), y = e.Y - b.Y, r = 0
+            Do While r < Sh.ColumnHeader.RowCount - 1 AndAlso y >= Sh.ColumnHeader.Rows(r).Height
+                y -= CInt(Sh.ColumnHeader.Rows(r).Height)
+                r += 1
+            Loop
+            Return New CellClickEventArgs(r, h.ColumnIndex, e.X - b.X, e.Y - b.Y, e.Button, True, False)
+        End Function
 
         ' ---- moving, selecting, scrolling
         Protected Overrides Sub OnCurrentCellChanged(e As EventArgs)

@@ -1,7 +1,7 @@
 Imports FarPoint.Win.Spread
 Imports DevExpressLib.ComboBoxEditL.Extensions
 
-''' <summary>Grids of the screens as a user meets them (issue 16): drug I16D*, supplier 11616, bundle I16B, DRG I16*, closure room 88.</summary>
+''' <summary>Grids of the screens as a user meets them (issues 16, 22): drug I16D*, supplier 11616, bundle I16B, DRG I16*, closure room 88, class codes 96I22*.</summary>
 <Collection("db")>
 Public Class GridTests
     Private Shared Sub Pump()
@@ -34,6 +34,14 @@ Public Class GridTests
         Dim g As Control = If(View(s).EditingControl, View(s)), m = Message.Create(g.Handle, &H100, CType(CInt(k), IntPtr), IntPtr.Zero)
         If g.PreProcessControlMessage(m) = PreProcessControlState.MessageProcessed Then Return
         Run(g, "WndProc", m)
+    End Sub
+
+    ''' <summary>Mouse messages (WM_LBUTTONDOWN, WM_RBUTTONDOWN, ups, WM_LBUTTONDBLCLK) as the grid's window gets them over the header of column c.</summary>
+    Private Shared Sub OnHeader(s As FpSpread, c As Integer, ParamArray msgs() As Integer)
+        Dim g = View(s), b = g.GetCellDisplayRectangle(c, -1, False), at = New IntPtr((b.Y + b.Height \ 2) << 16 Or (b.X + b.Width \ 2))
+        For Each m In msgs
+            Run(g, "WndProc", Message.Create(g.Handle, m, New IntPtr(If(m = &H204, 2, If(m = &H201 OrElse m = &H203, 1, 0))), at))
+        Next
     End Sub
 
     Private Shared Function Purchase() As Form
@@ -153,6 +161,44 @@ Public Class GridTests
             f.sprJinRyoList.StopCellEditing()
             Assert.Equal("", l.Cells(r, 3).Text)
         Next
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ClassCodeHeaderSortsOnALeftClickAndOpensItsSearchBoxOnARightClick()
+        Fresh()
+        For Each t In {"kt", "br"} : TableCreate(myCon, "", WSREC.DBDir, t) : Next
+        Exec("REPLACE INTO kt (kt_code, kt_myung) VALUES ('2096', 'i22분류')")
+        Exec("DELETE FROM br WHERE br_code LIKE '96I22%'")
+        Exec("INSERT INTO br (br_code, br_myung) VALUES ('96I22A', 'i22 다'), ('96I22B', 'i22 가'), ('96I22C', 'i22 나')")
+        Dim sorted = "", boxes = ""
+        WhenShown("frm분류코드등록", Sub(x)
+                                     Dim f As frm분류코드등록 = x, s = f.BranchSpread.ActiveSheet
+                                     f.cmbGubun.SetValue("96")
+                                     Pump()
+                                     OnHeader(f.BranchSpread, 1, &H201, &H202)
+                                     sorted = String.Join(",", Enumerable.Range(0, 3).Select(Function(r) s.Cells(r, 0).Text))
+                                     OnHeader(f.BranchSpread, 1, &H204, &H205)
+                                     boxes = f.txtSmyung.Visible & "," & f.txtScode.Visible
+                                 End Sub)
+        OpenFromMenu("OpenClassCodeRegistration", "frm분류코드등록")
+        Assert.Equal("I22B,I22C,I22A", sorted)
+        Assert.Equal("True,False", boxes)
+    End Sub
+
+    <Fact>
+    Public Sub ClosureTypeHeaderDoubleClickedClearsTypeAndReasonOfEveryRow()
+        Fresh()
+        For Each t In {"doctor", "kholidays", "jinryoclose", "jcbasictime"} : TableCreate(myCon, "", WSREC.DBDir, t) : Next
+        Exec("DELETE FROM doctor WHERE doctor_code = '88'")
+        Exec("INSERT INTO doctor (doctor_code, doctor_ymd, doctor_saup, doctor_kwamok, doctor_myung, doctor_name) VALUES ('88', '20000101', '01', '01', '팔진료실', '팔의사')")
+        Dim f As frmJinryoClose = OpenFromMenu("JinryoCloseLoad", "frmJinryoClose"), l = f.sprJinRyoList.Sheets(0)
+        For r = 0 To l.RowCount - 1
+            l.Cells(r, 3).Text = "오전" : l.Cells(r, 4).Text = "휴가"
+        Next
+        Pump()
+        OnHeader(f.sprJinRyoList, 3, &H201, &H202, &H203, &H202)
+        Assert.Equal("", String.Concat(Enumerable.Range(0, l.RowCount).Select(Function(r) l.Cells(r, 3).Text & l.Cells(r, 4).Text)))
         f.Close()
     End Sub
 
