@@ -1,5 +1,6 @@
 ' Stand-in for DevComponents.Editors (DateTimeInput and its settings) and DevComponents.AdvTree.Node.
 Imports System.ComponentModel
+Imports System.Reflection
 Imports DevComponents.DotNetBar
 
 Namespace DevComponents.Editors
@@ -55,7 +56,7 @@ Namespace DevComponents.Editors.DateTimeAdv
         End Property
 
         Protected Overrides Sub OnValueChanged(e As EventArgs)
-            If _empty Then _empty = False : CustomFormat = "yyyy-MM-dd"
+            If _empty Then _empty = False : CustomFormat = "yyyy-MM-dd" : Invalidate()
             MyBase.OnValueChanged(e)
         End Sub
         Public ReadOnly Property BackgroundStyle As New ElementStyle
@@ -70,6 +71,14 @@ Namespace DevComponents.Editors.DateTimeAdv
         Public Sub New()
             Format = DateTimePickerFormat.Custom
             CustomFormat = " "
+            ' Mono drops down its own MonthCalendar (field month_calendar). Picking the day the box already holds inside
+            ' (today on an empty box) changes nothing, so an empty box takes it here. Its day cells are one Font.Height tall
+            ' and drawn with LineLimit, which drops a digit line a pixel taller: let the line overhang.
+            Dim mc = TryCast(GetType(DateTimePicker).GetField("month_calendar", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(Me), Windows.Forms.MonthCalendar)
+            If mc Is Nothing Then Exit Sub
+            AddHandler mc.DateSelected, Sub() If _empty Then OnValueChanged(EventArgs.Empty)
+            Dim sf = TryCast(GetType(Windows.Forms.MonthCalendar).GetField("centered_format", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(mc), StringFormat)
+            If sf IsNot Nothing Then sf.FormatFlags = sf.FormatFlags And Not StringFormatFlags.LineLimit
         End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub

@@ -365,4 +365,23 @@ Public Class BundleTests
         Assert.Equal("", Value("SELECT mc_jungji FROM hmc WHERE mc_code = 'I3B6'"))
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub TodayPickedOnTheEmptyStopDateIsShownAndSaved()
+        Seed("h")
+        Dim f As Object = OpenFromMenu("OpenHanbangBundleRegistration", "frm묶음등록한방"), d As DateTimePicker = Ctl(f, "dtiJungji")
+        For Each area In {MonthCalendar.HitArea.Date, MonthCalendar.HitArea.TodayLink}
+            d.Text = ""
+            Run(d, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, d.Width - 5, 5, 0))
+            Dim mc As MonthCalendar = GetType(DateTimePicker).GetField("month_calendar", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d)
+            Dim p = (From x In Enumerable.Range(0, mc.Width) From y In Enumerable.Range(0, mc.Height) Let h = mc.HitTest(x, y)
+                     Where h.HitArea = area AndAlso (area = MonthCalendar.HitArea.TodayLink OrElse h.Time = Today) Select New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)).First()
+            Run(mc, "OnMouseDown", p) : Run(mc, "OnMouseUp", p)
+            Assert.Equal(Today.ToString("yyyy-MM-dd"), d.Text)
+        Next
+        Ctl(f, "txtCode").Text = "I3B7" : Ctl(f, "txtMyung").Text = "새한방"
+        Ctl(f, "cmdSave").PerformClick()
+        Assert.Equal(Today.ToString("yyyyMMdd"), Value("SELECT mc_jungji FROM hmc WHERE mc_code = 'I3B7'"))
+        f.Close()
+    End Sub
 End Class
