@@ -648,6 +648,41 @@ Namespace DevExpress.XtraEditors
                                                  If Text = "" Then ImageAlign = ContentAlignment.MiddleCenter
                                              End Sub
         End Sub
+        ' Mono's Button lays out its caption with LineLimit in a box inside its border and drops a line that is not
+        ' wholly inside: a Hangul caption with a Latin letter is 17 px high (two fonts), too high for a 23 px button,
+        ' and what a too wide caption wraps is lost. So a caption without an image is drawn here on one line, centred
+        ' and clipped to the face (as on Windows); the base draws the rest.
+        Private _ownCaption As Boolean
+        Public Overrides Property Text As String
+            Get
+                Return If(_ownCaption, "", MyBase.Text)
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+            End Set
+        End Property
+        Protected Overrides Sub OnPaint(pevent As PaintEventArgs)
+            _ownCaption = Image Is Nothing
+            Try
+                MyBase.OnPaint(pevent)
+            Finally
+                _ownCaption = False
+            End Try
+            If Image IsNot Nothing OrElse Text = "" Then Return
+            Dim g = pevent.Graphics, r = ClientRectangle, w = TextRenderer.MeasureText(Text, Font).Width
+            r.Inflate(-2, -2)
+            g.IntersectClip(r)
+            r.Inflate(Math.Max(0, w - r.Width), 0)
+            If Capture AndAlso ClientRectangle.Contains(PointToClient(MousePosition)) Then r.Offset(1, 1)
+            Dim f = TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or If(ShowKeyboardCues, TextFormatFlags.Default, TextFormatFlags.HidePrefix)
+            If Enabled Then
+                TextRenderer.DrawText(g, Text, Font, r, ForeColor, f)
+            Else
+                TextRenderer.DrawText(g, Text, Font, New Rectangle(r.X + 1, r.Y + 1, r.Width, r.Height), ControlPaint.LightLight(BackColor), f)
+                TextRenderer.DrawText(g, Text, Font, r, ControlPaint.Dark(BackColor), f)
+            End If
+            g.ResetClip()
+        End Sub
     End Class
 
     ''' Button showing a drop-down arrow at its right side.

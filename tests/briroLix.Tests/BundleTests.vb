@@ -365,4 +365,15 @@ Public Class BundleTests
         Assert.Equal("", Value("SELECT mc_jungji FROM hmc WHERE mc_code = 'I3B6'"))
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub PrintScreenStartButtonShowsItsCaption()
+        Seed()
+        Dim f As Form = OpenFromMenu("McPrint", "frm묶음출력")
+        Dim b As Control = Ctl(f, "cmdStart"), bm As New Drawing.Bitmap(b.Width, b.Height)
+        b.DrawToBitmap(bm, b.ClientRectangle)
+        Dim dark = From x In Enumerable.Range(3, b.Width - 6), y In Enumerable.Range(3, b.Height - 6) Where bm.GetPixel(x, y).GetBrightness() < 0.3
+        Assert.True(dark.Count() > 20)
+        f.Close()
+    End Sub
 End Class
