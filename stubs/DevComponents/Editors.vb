@@ -1,6 +1,5 @@
 ' Stand-in for DevComponents.Editors (DateTimeInput and its settings) and DevComponents.AdvTree.Node.
 Imports System.ComponentModel
-Imports System.Reflection
 Imports DevComponents.DotNetBar
 
 Namespace DevComponents.Editors
