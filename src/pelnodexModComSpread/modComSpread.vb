@@ -161,7 +161,7 @@ Namespace Global.pelnodexModComSpread
         ''' <summary>Places ctrl over the header of column col (x, y offsets in pixels) with the column's width.</summary>
         Public Sub SprHeader_Ctrl(spr As FpSpread, col As Integer, ctrl As Control, xOffset As Integer, yOffset As Integer)
             Dim sv = spr.ActiveSheet
-            Dim x As Single = If(sv.RowHeader.Visible, sv.RowHeader.Columns.Default.Width, 0)
+            Dim x As Single = If(sv.RowHeader.Visible, sv.RowHeader.Columns.Sum(Function(c) If(c.Visible, c.Width, 0)), 0)
             For c = 0 To col - 1
                 If sv.Columns(c).Visible Then x += sv.Columns(c).Width
             Next

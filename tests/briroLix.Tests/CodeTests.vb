@@ -203,6 +203,19 @@ Public Class CodeTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub ClassCodeSearchBoxSitsOverTheCodeHeader()
+        Start()
+        Dim box = 0, header = -99
+        WhenShown("frm분류코드등록", Sub(f)
+                                        Dim b = CType(f, frm분류코드등록).txtScode, g = All(f).OfType(Of DataGridView).First
+                                        box = b.Parent.PointToScreen(b.Location).X
+                                        header = g.RectangleToScreen(g.GetCellDisplayRectangle(0, -1, False)).Left
+                                    End Sub)
+        OpenFromMenu("OpenClassCodeRegistration", "")
+        Assert.InRange(box, header - 1, header) ' (the grid's 1 px border lies between)
+    End Sub
+
     <Theory>
     <InlineData("OpenEdiCodeRegistration", "frmEDI코드등록", "ed", "ed_code", "txtCode", "txtMyung", "ed_myung")>
     <InlineData("ICD", "frmICD코드등록", "icd", "icd_code", "txtCode", "txtMyung", "icd_myung")>
