@@ -109,7 +109,7 @@ Namespace Global.pelnodexModComSpread
             Dim sv As SheetView = CType(sender, FpSpread).ActiveSheet
             Dim col = e.Column
             Dim asc = Not (SortState.ContainsKey(sv) AndAlso SortState(sv) = col + 1)
-            SortState(sv) = If(asc, -(col + 1), col + 1)
+            SortState(sv) = If(asc, col + 1, -(col + 1))
             Dim last = sv.GetLastNonEmptyRow(NonEmptyItemFlag.Data)
             If last < 1 Then Return
             Dim rows = Enumerable.Range(0, last + 1).Select(Function(r) RowData(sv, r)).ToList()

@@ -176,13 +176,15 @@ Public Class GridTests
                                      Dim f As frm분류코드등록 = x, s = f.BranchSpread.ActiveSheet
                                      f.cmbGubun.SetValue("96")
                                      Pump()
-                                     OnHeader(f.BranchSpread, 1, &H201, &H202)
-                                     sorted = String.Join(",", Enumerable.Range(0, 3).Select(Function(r) s.Cells(r, 0).Text))
+                                     For i = 1 To 2
+                                         OnHeader(f.BranchSpread, 1, &H201, &H202)
+                                         sorted &= String.Join(",", Enumerable.Range(0, 3).Select(Function(r) s.Cells(r, 0).Text)) & ";"
+                                     Next
                                      OnHeader(f.BranchSpread, 1, &H204, &H205)
                                      boxes = f.txtSmyung.Visible & "," & f.txtScode.Visible
                                  End Sub)
         OpenFromMenu("OpenClassCodeRegistration", "frm분류코드등록")
-        Assert.Equal("I22B,I22C,I22A", sorted)
+        Assert.Equal("I22B,I22C,I22A;I22A,I22C,I22B;", sorted)
         Assert.Equal("True,False", boxes)
     End Sub
 
