@@ -30,6 +30,7 @@ Namespace Global.pelnodexModCommon
         ''' <summary>True when a form with this name is open; it is brought to the front (restored when minimized).</summary>
         Public Function FormActing(name As String, Optional restore As Boolean = False) As Boolean
             For Each f As Form In Application.OpenForms
+                If f.IsDisposed Then Continue For
                 If String.Equals(f.Name, name, StringComparison.OrdinalIgnoreCase) OrElse String.Equals(f.GetType().Name, name, StringComparison.OrdinalIgnoreCase) Then
                     If f.WindowState = FormWindowState.Minimized Then f.WindowState = FormWindowState.Normal
                     f.BringToFront()
@@ -191,7 +192,7 @@ Namespace Global.pelnodexModCommon
                 If i >= t.Length Then Exit For
                 If ch = "0"c Then sb.Append(t(i)) : i += 1 Else sb.Append(ch)
             Next
-            Return sb.ToString() & t.Substring(i)
+            Return sb.ToString() & If(mask.IndexOf("0"c, sb.Length) < 0, mask.Substring(sb.Length), "") & t.Substring(i)
         End Function
 
         Public Function StrSame(a As Object, b As Object) As Boolean

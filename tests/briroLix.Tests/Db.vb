@@ -26,7 +26,7 @@ Public Module Db
     Public Function OpenFromMenu(entry As String, formName As String) As Form
         Dim m As New frmMain
         CType(m.MainMenuStrip.Items(0), ToolStripMenuItem).DropDownItems(entry).PerformClick()
-        Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = formName)
+        Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = formName AndAlso Not f.IsDisposed)
     End Function
 
     ''' <summary>Every control inside c, at any depth.</summary>

@@ -106,6 +106,7 @@ Public Class HospitalTests
         Open("A")
         C("txtYongYang").Text = "12" : C("chkFoodAdd").Checked = True
         Assert.Equal("12|2|1", Save("20240301", "fs_inwon, fs_grade, fs_yes"))
+        Assert.Contains("2024년 03월 01일 병원관련정보를 저장하시겠습니까?", Said)
         History("20240301")
         Assert.Equal("12", C("txtYongYang").Text)
         Delete()

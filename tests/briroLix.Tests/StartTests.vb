@@ -25,6 +25,21 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub ScreenRefusedWhileOpeningOpensOnceTheRightIsGiven()
+        Start()
+        Exec("INSERT IGNORE INTO usr (us_id, us_name, us_admin) VALUES ('guest', '손님', 'N')")
+        Exec("REPLACE INTO usrauth (ua_id, ua_prog, ua_auth) VALUES ('guest', '의사등록', 'R')")
+        Exec("DELETE FROM usrauth WHERE ua_id = 'guest' AND ua_prog = '처방전내용등록'")
+        Start("guest")
+        Assert.Null(OpenFromMenu("Doctor", "frm의사등록"))
+        Assert.Contains("[처방전내용등록] 조회 권한이 없습니다.", Said)
+        Exec("INSERT INTO usrauth (ua_id, ua_prog, ua_auth) VALUES ('guest', '처방전내용등록', 'S')")
+        Dim f = OpenFromMenu("Doctor", "frm의사등록")
+        Assert.NotNull(f)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub MenuOpensBundleRegistrationFromTheDatabase()
         Start()
         TableCreate(myCon, "", WSREC.DBDir, "mc")
