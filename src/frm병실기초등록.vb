@@ -4,31 +4,28 @@
 ''' </summary>
 Public Class frm병실기초등록
     Friend cUsrR As pelnodexVarSetup.clsVarSetup.userRecord
-    Private _t As DataTable
 
     Public Sub New()
         InitializeComponent()
     End Sub
 
     Private Sub frm병실기초등록_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        _t = PQ("SELECT bsb_index AS 구분, bsb_station AS 병동코드, bsb_stationname AS 병동명칭 FROM bsbase ORDER BY bsb_index, bsb_station")
-        _t.Columns(0).DefaultValue = "0"
-        grdBase.DataSource = _t
+        ' Unbound rows: under Mono a grid bound to a DataTable loses the row being typed and throws on Up or a click.
+        For Each c In {"구분", "병동코드", "병동명칭"} : grdBase.Columns.Add(c, c) : Next
+        For Each r As DataRow In PQ("SELECT bsb_index, bsb_station, bsb_stationname FROM bsbase ORDER BY bsb_index, bsb_station").Rows
+            grdBase.Rows.Add(r.ItemArray)
+        Next
     End Sub
 
     Private Sub cmdSave_Click(sender As Object, e As EventArgs) Handles cmdSave.Click
         grdBase.EndEdit()
-        Dim ch = _t.GetChanges()
-        If ch Is Nothing Then Close() : Exit Sub
-        For Each r As DataRow In ch.Rows
-            If r.RowState = DataRowState.Deleted OrElse r.RowState = DataRowState.Modified Then
-                PX("DELETE FROM bsbase WHERE bsb_index = @p0 AND bsb_station = @p1", r(0, DataRowVersion.Original), r(1, DataRowVersion.Original))
-            End If
-            If r.RowState <> DataRowState.Deleted AndAlso Trim(r(1) & "") <> "" Then
-                PX("REPLACE INTO bsbase (bsb_index, bsb_station, bsb_stationname) VALUES (@p0, @p1, @p2)", Trim(r(0) & ""), Trim(r(1) & ""), Trim(r(2) & ""))
+        ' The grid holds every row of bsbase: it is stored as shown (changed and deleted rows included); a blank kind is a ward ("0").
+        PX("DELETE FROM bsbase")
+        For Each r As DataGridViewRow In grdBase.Rows
+            If Not r.IsNewRow AndAlso Trim(r.Cells(1).Value & "") <> "" Then
+                PX("REPLACE INTO bsbase (bsb_index, bsb_station, bsb_stationname) VALUES (@p0, @p1, @p2)", If(Trim(r.Cells(0).Value & "") = "", "0", Trim(r.Cells(0).Value & "")), Trim(r.Cells(1).Value & ""), Trim(r.Cells(2).Value & ""))
             End If
         Next
-        _t.AcceptChanges()
         Close()
     End Sub
 

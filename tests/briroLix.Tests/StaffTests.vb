@@ -258,7 +258,7 @@ Public Class StaffTests
     ' ---- 병실등록
     Private Shared Function Ward(ParamArray rows() As String) As Form
         Open("", "", "bs", "bsbase", "ipwon", "yj")
-        Exec("DELETE FROM bsbase WHERE bsb_station IN ('991', '992')")
+        Exec("DELETE FROM bsbase WHERE bsb_station IN ('991', '992', '993')")
         Exec("INSERT INTO bsbase (bsb_index, bsb_station, bsb_stationname) VALUES ('0', '991', 'I9병동')")
         Exec("DELETE FROM bs WHERE bs_dong = '991'")
         For Each r In rows
@@ -331,15 +331,41 @@ Public Class StaffTests
         f.Close()
     End Sub
 
+    ''' <summary>Input as the grid's window gets it: (column, row) clicks that cell (column -1: the row header), Keys presses a key, a string types its characters.</summary>
+    Private Shared Sub UserInput(g As DataGridView, ParamArray input() As Object)
+        For Each x In input
+            If TypeOf x Is ValueTuple(Of Integer, Integer) Then
+                Dim b = g.GetCellDisplayRectangle(x.Item1, x.Item2, False), at = New IntPtr((b.Y + b.Height \ 2) << 16 Or (b.X + b.Width \ 2))
+                Run(g, "WndProc", Message.Create(g.Handle, &H201, New IntPtr(1), at))
+                Run(g, "WndProc", Message.Create(g.Handle, &H202, IntPtr.Zero, at))
+                Continue For
+            End If
+            For Each m In If(TypeOf x Is Keys, {(&H100, CInt(x))}, CStr(x).Select(Function(ch) (&H102, AscW(ch))))
+                Dim c As Control = If(g.EditingControl, g), msg = Message.Create(c.Handle, m.Item1, New IntPtr(m.Item2), IntPtr.Zero)
+                If m.Item1 = &H102 OrElse c.PreProcessControlMessage(msg) <> PreProcessControlState.MessageProcessed Then Run(c, "WndProc", msg)
+            Next
+        Next
+    End Sub
+
     <Fact>
-    Public Sub WardBaseButtonAddsAWard()
-        Dim f = Ward()
+    Public Sub WardBaseStoresTypedChangedAndDeletedWards()
+        Dim f = Ward(), wards = Function() CType(G(f, "cmbWard"), ComboBox).Items.Cast(Of Object).Select(Function(x) x.ToString()).ToList()
         WhenShown("frm병실기초등록", Sub(d)
-            CType(G(d, "_t"), DataTable).Rows.Add("0", "992", "I9둘째")
+            Dim grid As DataGridView = G(d, "grdBase")
+            UserInput(grid, (1, grid.NewRowIndex), "992", Keys.Tab, "I9둘째", Keys.Tab, "0", Keys.Tab, "993", Keys.Tab, "I9셋째", Keys.Up)
             Click(d, "cmdSave")
         End Sub)
         Click(f, "cmdBsbase")
-        Assert.Contains("992 I9둘째", CType(G(f, "cmbWard"), ComboBox).Items.Cast(Of Object).Select(Function(x) x.ToString()))
+        Assert.Contains("992 I9둘째", wards())
+        Assert.Contains("993 I9셋째", wards())
+        WhenShown("frm병실기초등록", Sub(d)
+            Dim grid As DataGridView = G(d, "grdBase"), at = Function(v As String) grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value & "" = v).Index
+            UserInput(grid, (2, at("992")), "I9둘", Keys.Enter, (-1, at("993")), Keys.Delete)
+            Click(d, "cmdSave")
+        End Sub)
+        Click(f, "cmdBsbase")
+        Assert.Contains("992 I9둘", wards())
+        Assert.DoesNotContain("993 I9셋째", wards())
         f.Close()
     End Sub
 
