@@ -1,7 +1,8 @@
 -- The README's setup step (run from the checkout's top folder as MariaDB's root: sudo mariadb < setup.sql):
 -- databases, the program's database user, every table of cs2002 and cs2002log (src/Schema: the per-month visit tables
--- jr/cjr/js/cj/cp, jyreduce and the price server's tables are left to the code), the first program user with all
--- rights, and the clinic setup rows.
+-- jr/cjr/js/cj/cp and jyreduce are left to the code), the first program user with all rights, the clinic setup rows,
+-- and the price server's stand-in: database test (where the automatic update connects) and suga with its price table
+-- yakga, empty until prices are put there.
 CREATE DATABASE IF NOT EXISTS cs2002 CHARACTER SET utf8mb4;
 CREATE DATABASE IF NOT EXISTS cs2002log CHARACTER SET utf8mb4;
 CREATE USER IF NOT EXISTS 'briro'@'localhost' IDENTIFIED BY 'briro';
@@ -110,3 +111,7 @@ source src/Schema/kcdlog.sql
 source src/Schema/loginlog.sql
 source src/Schema/medinfolog.sql
 source src/Schema/ysformulalog.sql
+CREATE DATABASE IF NOT EXISTS test CHARACTER SET utf8mb4;
+CREATE DATABASE IF NOT EXISTS suga CHARACTER SET utf8mb4;
+USE suga;
+source src/Schema/yakga.sql

@@ -594,12 +594,12 @@ cj_etc3, cj_etc4, cj_etc5
 
     Private Function GetSiteName(value As String)
         ' The combo text is fixed-width: the name fills characters 1–30 and the number characters
-        ' 31–42, with hyphens stripped from the number.
+        ' 32–43, with hyphens stripped from the number.
         GetSiteName = Strings.Left(value, 30)?.Trim
     End Function
 
     Private Function GetSiteNo(value As String)
-        GetSiteNo = Replace(Mid(value, 31, 12), "-", "")?.Trim
+        GetSiteNo = Replace(Mid(value, 32, 12), "-", "")?.Trim
     End Function
 
     Private Shared Function SqlText(value As Object) As String

@@ -57,7 +57,7 @@ Public Class PurchaseDrgTests
     Public Sub PurchaseIsSavedWithItsWeightedAveragePrice()
         Dim f = Buy()
         Assert.Equal("1", Value("SELECT COUNT(*) FROM drugin WHERE di_saup = '96' AND di_dc = '0'"))
-        Assert.Equal("9000|10|900|9606", Value("SELECT CONCAT(dil_kumak, '|', dil_amount, '|', dil_adanga, '|', dil_site) FROM druginlist WHERE dil_saup = '96'"))
+        Assert.Equal("9000|10|900|9606|1234567890", Value("SELECT CONCAT(dil_kumak, '|', dil_amount, '|', dil_adanga, '|', dil_site, '|', dil_siteno) FROM druginlist WHERE dil_saup = '96'"))
         Dim q = (Today.Month - 1) \ 3
         Dim nYmd = If(q = 3, Today.Year + 1 & "0201", Today.Year & {"05", "08", "11"}(q) & "01")
         Assert.Equal("900", Value($"SELECT jk_bodanga FROM jk WHERE jk_code = 'I6D1' AND jk_ymd = '{nYmd}'"))
@@ -74,6 +74,7 @@ Public Class PurchaseDrgTests
         Run(f, "sprList0_CellDoubleClick", Nothing, Click(r))
         Dim s As SheetView = Ctl(f, "sprDrugList").ActiveSheet
         Assert.Equal("I6D1", s.Cells(0, 0).Text)
+        Assert.Contains(" 123-45-67890 ", s.Cells(0, 4).Text)
         s.SetActiveCell(0, 0)
         Run(f, "cmdSprDrugListSearch_Click", Nothing, Nothing)
         Dim g = Opened("frm약품구입내역조회")

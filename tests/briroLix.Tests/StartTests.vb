@@ -48,7 +48,7 @@ Public Class StartTests
         Start()
         Dim top = AppDomain.CurrentDomain.BaseDirectory, ini = IO.Path.Combine(BasePath, "briroLix.ini")
         Do Until IO.File.Exists(IO.Path.Combine(top, "setup.sql")) : top = IO.Path.GetDirectoryName(top) : Loop
-        My_EXECUTE(myCon, "DROP DATABASE IF EXISTS cs2002log; DROP DATABASE IF EXISTS cs2002", "")
+        My_EXECUTE(myCon, "DROP DATABASE IF EXISTS cs2002log; DROP DATABASE IF EXISTS cs2002; DROP DATABASE IF EXISTS suga; DROP DATABASE IF EXISTS test", "")
         Dim s = Function(k As String) IniFile_Read(ini, "Database", k)
         Dim p = Process.Start(New ProcessStartInfo("mariadb", $"-h {s("Host")} -P {s("Port")} -u {s("User")} -p{s("Password")}") With {.WorkingDirectory = top, .UseShellExecute = False, .RedirectStandardInput = True})
         p.StandardInput.Write(IO.File.ReadAllText(IO.Path.Combine(top, "setup.sql"))) : p.StandardInput.Close() : p.WaitForExit()
@@ -86,6 +86,7 @@ Public Class StartTests
         tm.Stop()
         RemoveHandler Application.ThreadException, th
         Assert.True(errs.Count = 0, String.Join(vbLf, errs))
+        Assert.DoesNotContain(Said, Function(m) m.StartsWith("서버에 연결할 수 없습니다"))
     End Sub
 
     ''' <summary>Picks the first category if none is chosen, presses the screen's list/search button, opens the first filled row of each list, then closes the screen.</summary>
