@@ -14,6 +14,9 @@ Public Class frmCodeSearch
         c.Parameters.AddWithValue("@g", Gubun & "")
         c.Parameters.AddWithValue("@s", "%" & Trim(txtSearch.Text) & "%")
         sprCode.DataSource = PRows(c)
+    End Sub
+
+    Private Sub sprCode_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles sprCode.DataBindingComplete
         sprCode.Columns(0).HeaderText = "코드"
         sprCode.Columns(1).HeaderText = "내용"
         sprCode.Columns(1).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill

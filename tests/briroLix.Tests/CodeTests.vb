@@ -359,12 +359,17 @@ Public Class CodeTests
     <Fact>
     Public Sub CodeSearchHandsBackTheChosenPhrase()
         Jung().Close()
+        Dim heads = "", wide = False
         OnDialog(Of frmCodeSearch)("frmCodeSearch", Sub(d)
+                                                        heads = d.sprCode.Columns(0).HeaderText & " " & d.sprCode.Columns(1).HeaderText
+                                                        wide = d.sprCode.Columns(1).Width > d.sprCode.Width \ 2
                                                         d.txtSearch.Text = "i10 복"
                                                         d.cmdOk.PerformClick()
                                                     End Sub)
         OpenFromMenu("CodeSearchApp", "")
         Assert.Contains("i10 복통", Said)
+        Assert.Equal("코드 내용", heads)
+        Assert.True(wide)
     End Sub
 
     <Fact>
