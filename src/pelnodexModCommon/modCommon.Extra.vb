@@ -29,11 +29,11 @@ Namespace Global.pelnodexModCommon
     End Module
 
     Public Class clsSk
-        ''' <summary>True (and told) when the new diagnosis code has the same first len characters as an entered one.</summary>
-        Public Shared Function skDuplicateSeek(code As String, newCode As String, len As String) As Boolean
-            Dim n = CInt(Val(len))
+        ''' <summary>True (and told) when the new diagnosis code is an entered one at another level of detail (J06 and J06.9);
+        ''' mode is the caller's check ("4" each other row, "2" the main diagnosis in row 0), an exact repeat is the caller's.</summary>
+        Public Shared Function skDuplicateSeek(code As String, newCode As String, mode As String) As Boolean
             Dim a = UCase(Replace(Trim(code & ""), ".", "")), b = UCase(Replace(Trim(newCode & ""), ".", ""))
-            If n <= 0 OrElse a.Length < n OrElse b.Length < n OrElse a.Substring(0, n) <> b.Substring(0, n) Then Return False
+            If a = "" OrElse b = "" OrElse a = b OrElse Not (a.StartsWith(b, StringComparison.Ordinal) OrElse b.StartsWith(a, StringComparison.Ordinal)) Then Return False
             Msg($"중복된 상병입니다. ({code} / {newCode})", MessageBoxButtons.OK, 1, "")
             Return True
         End Function

@@ -162,6 +162,23 @@ Public Class DrugMasterTests
         f.Close()
     End Sub
 
+    ''' <summary>Codes typed in the panel: J03.9 and J06.9 are two diagnoses, J06 after J06.9 the same one at another level (issue 23).</summary>
+    <Fact>
+    Public Sub DiagnosisPanelRefusesOnlyTheSameDiagnosisAtAnotherLevel()
+        Dim f = Open("")
+        Exec("REPLACE INTO sk (sk_code, sk_ymd, sk_kormyung, sk_etc1, sk_imperfect) VALUES ('J039', '20000101', '급성 편도염', '', '0'), ('J069', '20000101', '급성 상기도감염', '', '0'), ('J06', '20000101', '상기도감염', '', '0')")
+        f.cmdNew.PerformClick()
+        Dim p = f.UserMedicInfo1.UserMedicSangbyeong1
+        For r = 0 To 2
+            Sheet(f).SetActiveCell(r, 0)
+            Sheet(f).Cells(r, 0).Value = {"J03.9", "J06.9", "J06"}(r)
+            Run(p, "sprCBSk_DialogKey", p.sprCBSk, New FarPoint.Win.Spread.DialogKeyEventArgs(Keys.Enter))
+        Next
+        Assert.Equal({"J03.9 급성 편도염", "J06.9 급성 상기도감염", " "}, Enumerable.Range(0, 3).Select(Function(r) Sheet(f).Cells(r, 0).Value & " " & Sheet(f).Cells(r, 1).Value))
+        Assert.Single(Said, Function(s) s.StartsWith("중복된 상병"))
+        f.Close()
+    End Sub
+
     ''' <summary>A code saved here fills its whole yj row: 묶음등록's candidate list shows its 약구분, 외용, 진료실 and 특장 (issue 18).</summary>
     <Fact>
     Public Sub SavedCodeShowsItsKindsInTheBundleCandidateList()
