@@ -101,7 +101,8 @@ source src/Schema/yslog.sql
 source src/Schema/ysquery.sql
 source src/Schema/ysrep.sql
 INSERT IGNORE INTO usr (us_id, us_name, us_admin) VALUES ('admin', '관리자', 'Y');
-INSERT IGNORE INTO setup (st_saup, st_code, st_value) VALUES ('00', 'HanbangYn', 'False'), ('00', 'JaboPer', '100'), ('00', 'IlbanPer', '100'), ('01', 'Yoyangno', '12345678'), ('01', 'SangHo', '브리로의원');
+INSERT IGNORE INTO setup (st_saup, st_code, st_value) VALUES ('00', 'HanbangYn', 'False'), ('00', 'JaboPer', '100'), ('00', 'IlbanPer', '100'), ('01', 'Yoyangno', '12345678'), ('01', 'SangHo', '브리로의원'),
+    ('01', '001', '12345678'), ('01', '005', '브리로의원');
 USE cs2002log;
 source src/Schema/doctorlog.sql
 source src/Schema/foodstafflog.sql
