@@ -389,10 +389,8 @@ Public Class BundleTests
     Public Sub PrintScreenStartButtonShowsItsCaption()
         Seed()
         Dim f As Form = OpenFromMenu("McPrint", "frm묶음출력")
-        Dim b As Control = Ctl(f, "cmdStart"), bm As New Drawing.Bitmap(b.Width, b.Height)
-        b.DrawToBitmap(bm, b.ClientRectangle)
-        Dim dark = From x In Enumerable.Range(3, b.Width - 6), y In Enumerable.Range(3, b.Height - 6) Where bm.GetPixel(x, y).GetBrightness() < 0.3
-        Assert.True(dark.Count() > 20)
+        Dim b As Control = Ctl(f, "cmdStart")
+        Assert.True(Dark(b, New Drawing.Rectangle(3, 3, b.Width - 6, b.Height - 6)) > 20)
         f.Close()
     End Sub
 End Class

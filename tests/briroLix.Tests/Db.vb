@@ -45,6 +45,29 @@ Public Module Db
         Return t.GetMethod(name, BF Or BindingFlags.DeclaredOnly).Invoke(o, a)
     End Function
 
+    ''' <summary>A key pressed on the grid or the editor of its cell: the message loop pre-processes it, then hands it to the control.</summary>
+    Public Sub Press(g As DataGridView, k As Keys)
+        Dim c As Control = If(g.EditingControl, g), m = Message.Create(c.Handle, &H100, CType(CInt(k), IntPtr), IntPtr.Zero)
+        If c.PreProcessControlMessage(m) = PreProcessControlState.MessageProcessed Then Return
+        Run(c, "WndProc", m)
+    End Sub
+
+    ''' <summary>Mouse messages (WM_LBUTTONDOWN, WM_RBUTTONDOWN, ups, WM_LBUTTONDBLCLK) as the grid's window gets them over cell (c, r); r -1 is the column header, c -1 the row header.</summary>
+    Public Sub MouseOn(g As DataGridView, c As Integer, r As Integer, ParamArray msgs() As Integer)
+        Dim b = g.GetCellDisplayRectangle(c, r, False), at = New IntPtr((b.Y + b.Height \ 2) << 16 Or (b.X + b.Width \ 2))
+        For Each m In msgs
+            Run(g, "WndProc", Message.Create(g.Handle, m, New IntPtr(If(m = &H204, 2, If(m = &H201 OrElse m = &H203, 1, 0))), at))
+        Next
+    End Sub
+
+    ''' <summary>Pixels darker than 0.3 brightness in that area of the control as it draws itself.</summary>
+    Public Function Dark(c As Control, area As Drawing.Rectangle) As Integer
+        Using bm As New Drawing.Bitmap(c.Width, c.Height)
+            c.DrawToBitmap(bm, c.ClientRectangle)
+            Return (From x In Enumerable.Range(area.X, area.Width), y In Enumerable.Range(area.Y, area.Height) Where bm.GetPixel(x, y).GetBrightness() < 0.3).Count()
+        End Using
+    End Function
+
     ''' <summary>A control of a screen by its property name.</summary>
     Public Function Ctl(f As Object, name As String) As Object
         Return f.GetType().GetProperty(name, BF).GetValue(f)

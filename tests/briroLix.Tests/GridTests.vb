@@ -29,21 +29,6 @@ Public Class GridTests
         Return View(s).Controls.OfType(Of ComboBox).Single()
     End Function
 
-    ''' <summary>A key pressed on the grid or the editor of its cell: the message loop pre-processes it, then hands it to the control.</summary>
-    Private Shared Sub Press(s As FpSpread, k As Keys)
-        Dim g As Control = If(View(s).EditingControl, View(s)), m = Message.Create(g.Handle, &H100, CType(CInt(k), IntPtr), IntPtr.Zero)
-        If g.PreProcessControlMessage(m) = PreProcessControlState.MessageProcessed Then Return
-        Run(g, "WndProc", m)
-    End Sub
-
-    ''' <summary>Mouse messages (WM_LBUTTONDOWN, WM_RBUTTONDOWN, ups, WM_LBUTTONDBLCLK) as the grid's window gets them over the header of column c.</summary>
-    Private Shared Sub OnHeader(s As FpSpread, c As Integer, ParamArray msgs() As Integer)
-        Dim g = View(s), b = g.GetCellDisplayRectangle(c, -1, False), at = New IntPtr((b.Y + b.Height \ 2) << 16 Or (b.X + b.Width \ 2))
-        For Each m In msgs
-            Run(g, "WndProc", Message.Create(g.Handle, m, New IntPtr(If(m = &H204, 2, If(m = &H201 OrElse m = &H203, 1, 0))), at))
-        Next
-    End Sub
-
     Private Shared Function Purchase() As Form
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ko-KR")
         Fresh()
@@ -103,11 +88,11 @@ Public Class GridTests
         Pump()
         s.SetActiveCell(1, 1)
         sp.StartCellEditing(Nothing, False)
-        Press(sp, Keys.Insert)
+        Press(View(sp), Keys.Insert)
         Assert.Equal("I16Y1||I16Y2", s.Cells(0, 1).Text & "|" & s.Cells(1, 1).Text & "|" & s.Cells(2, 1).Text)
         s.SetActiveCell(0, 1)
         sp.StartCellEditing(Nothing, False)
-        Press(sp, Keys.Delete Or Keys.Control)
+        Press(View(sp), Keys.Delete Or Keys.Control)
         Assert.Equal("|I16Y2", s.Cells(0, 1).Text & "|" & s.Cells(1, 1).Text)
         f.Close()
     End Sub
@@ -177,10 +162,10 @@ Public Class GridTests
                                      f.cmbGubun.SetValue("96")
                                      Pump()
                                      For i = 1 To 2
-                                         OnHeader(f.BranchSpread, 1, &H201, &H202)
+                                         MouseOn(View(f.BranchSpread), 1, -1, &H201, &H202)
                                          sorted &= String.Join(",", Enumerable.Range(0, 3).Select(Function(r) s.Cells(r, 0).Text)) & ";"
                                      Next
-                                     OnHeader(f.BranchSpread, 1, &H204, &H205)
+                                     MouseOn(View(f.BranchSpread), 1, -1, &H204, &H205)
                                      boxes = f.txtSmyung.Visible & "," & f.txtScode.Visible
                                  End Sub)
         OpenFromMenu("OpenClassCodeRegistration", "frm분류코드등록")
@@ -199,7 +184,7 @@ Public Class GridTests
             l.Cells(r, 3).Text = "오전" : l.Cells(r, 4).Text = "휴가"
         Next
         Pump()
-        OnHeader(f.sprJinRyoList, 3, &H201, &H202, &H203, &H202)
+        MouseOn(View(f.sprJinRyoList), 3, -1, &H201, &H202, &H203, &H202)
         Assert.Equal("", String.Concat(Enumerable.Range(0, l.RowCount).Select(Function(r) l.Cells(r, 3).Text & l.Cells(r, 4).Text)))
         f.Close()
     End Sub

@@ -173,14 +173,10 @@ Public Class HospitalTests
         Assert.Equal("1|3|1", Save("20240301", "fs_yes, fs_etc1, fs_etc2"))
         Assert.Equal("|0", Save("20240201", "fs_yes, fs_etc2"))
         ' row 0 (flags set) must be drawn checked, row 1 not: more dark pixels in its check cells
-        Dim g = All(All(f.SelectedControl).OfType(Of FpSpread).First()).OfType(Of DataGridView).First(), bm As New Drawing.Bitmap(g.Width, g.Height)
+        Dim g = All(All(f.SelectedControl).OfType(Of FpSpread).First()).OfType(Of DataGridView).First()
         Application.DoEvents()
-        g.DrawToBitmap(bm, g.ClientRectangle)
-        Dim dark = Function(r As Integer, c As Integer)
-                       Dim b = g.GetCellDisplayRectangle(c, r, False)
-                       Return (From x In Enumerable.Range(b.X, b.Width), y In Enumerable.Range(b.Y, b.Height) Where bm.GetPixel(x, y).GetBrightness() < 0.3).Count()
-                   End Function
-        Assert.True(dark(0, 1) > dark(1, 1) AndAlso dark(0, 3) > dark(1, 3))
+        Dim ink = Function(r As Integer, c As Integer) Dark(g, g.GetCellDisplayRectangle(c, r, False))
+        Assert.True(ink(0, 1) > ink(1, 1) AndAlso ink(0, 3) > ink(1, 3))
         History("20240301")
         Assert.StartsWith("3 ", C("MriCombo").Text)
         Delete()

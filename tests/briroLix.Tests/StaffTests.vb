@@ -335,15 +335,15 @@ Public Class StaffTests
     Private Shared Sub UserInput(g As DataGridView, ParamArray input() As Object)
         For Each x In input
             If TypeOf x Is ValueTuple(Of Integer, Integer) Then
-                Dim b = g.GetCellDisplayRectangle(x.Item1, x.Item2, False), at = New IntPtr((b.Y + b.Height \ 2) << 16 Or (b.X + b.Width \ 2))
-                Run(g, "WndProc", Message.Create(g.Handle, &H201, New IntPtr(1), at))
-                Run(g, "WndProc", Message.Create(g.Handle, &H202, IntPtr.Zero, at))
-                Continue For
+                MouseOn(g, x.Item1, x.Item2, &H201, &H202)
+            ElseIf TypeOf x Is Keys Then
+                Press(g, x)
+            Else
+                For Each ch In CStr(x)
+                    Dim c As Control = If(g.EditingControl, g)
+                    Run(c, "WndProc", Message.Create(c.Handle, &H102, New IntPtr(AscW(ch)), IntPtr.Zero))
+                Next
             End If
-            For Each m In If(TypeOf x Is Keys, {(&H100, CInt(x))}, CStr(x).Select(Function(ch) (&H102, AscW(ch))))
-                Dim c As Control = If(g.EditingControl, g), msg = Message.Create(c.Handle, m.Item1, New IntPtr(m.Item2), IntPtr.Zero)
-                If m.Item1 = &H102 OrElse c.PreProcessControlMessage(msg) <> PreProcessControlState.MessageProcessed Then Run(c, "WndProc", msg)
-            Next
         Next
     End Sub
 
