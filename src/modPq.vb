@@ -78,11 +78,13 @@ Friend Class SeekDialog
         AddHandler grd.CellDoubleClick, Sub(s, e) If e.RowIndex >= 0 Then Pick()
         AddHandler grd.KeyDown, Sub(s, e) If e.KeyCode = Keys.Enter Then Pick() : e.Handled = True
         AddHandler KeyDown, Sub(s, e) If e.KeyCode = Keys.Escape Then Close()
+        AddHandler Shown, Sub(s, e) grd.AutoResizeColumns()
         Fill()
     End Sub
 
     Private Sub Fill()
         grd.DataSource = _load(Trim(txt.Text))
+        If Visible Then grd.AutoResizeColumns()
     End Sub
 
     Private Sub Pick()

@@ -191,6 +191,24 @@ Public Class BundleTests
     End Sub
 
     <Fact>
+    Public Sub BundlePickerColumnsFitTheirTextWhenShownAndAfterAFilter()
+        Seed()
+        Exec("INSERT INTO mc (mc_code, mc_jinchal, mc_myung, mc_hmcode) VALUES ('I3W1', '00', 'Alpha bundle', '93'), ('I3W2', '00', 'Beta bundle', '93')")
+        Dim f As Form = OpenFromMenu("McPrint", "frm묶음출력"), fits As New List(Of Boolean)
+        WhenShown("SeekDialog", Sub(d)
+                                    Dim g = d.Controls.OfType(Of DataGridView).First()
+                                    Dim fit = Function() g.Columns.Cast(Of DataGridViewColumn).All(Function(c) g.Rows.Cast(Of DataGridViewRow).All(Function(r) TextRenderer.MeasureText(r.Cells(c.Index).FormattedValue & "", g.Font).Width <= c.Width))
+                                    fits.Add(fit())
+                                    d.Controls.OfType(Of TextBox).First().Text = "I3W"
+                                    Run(d, "Fill")
+                                    fits.Add(fit() AndAlso g.Rows.Count = 2)
+                                End Sub)
+        Ctl(f, "cmdStart").PerformClick()
+        Assert.Equal({True, True}, fits)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub HerbalPrintScreenListsBundleTitles()
         Seed("h")
         Dim f As Form = OpenFromMenu("hMcPrint", "frm묶음출력한방")
