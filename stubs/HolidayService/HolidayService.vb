@@ -13,7 +13,11 @@ Namespace HolidayService
                 If Not u.IsLoopback OrElse Served.Contains(prefix) Then Exit Sub
                 Dim l As New HttpListener
                 l.Prefixes.Add(prefix)
-                l.Start()
+                Try
+                    l.Start()
+                Catch ex As Sockets.SocketException When ex.SocketErrorCode = Sockets.SocketError.AddressAlreadyInUse
+                    Exit Sub ' the address is taken (another copy of the program): the listener there answers
+                End Try
                 Served.Add(prefix)
                 Dim t As New Threading.Thread(Sub()
                                                   Do

@@ -180,6 +180,39 @@ Public Class CalendarTests
     End Sub
 
     <Fact>
+    Public Sub CalendarFetchesFromTheOtherCopyHoldingTheHolidayPort()
+        ' the other copy's listener: a socket on the port of the holiday address ([Holiday] AuthFile) answering the service
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0), ymd = Format(Today, "yyyyMM") & "08"
+        l.Start()
+        Dim xml = System.Text.Encoding.UTF8.GetBytes($"<response><header/><body><items><item><dateKind>01</dateKind><dateName>이웃절</dateName><isHoliday>Y</isHoliday><locdate>{ymd}</locdate></item></items></body></response>")
+        Threading.Tasks.Task.Run(Sub()
+                                     Do
+                                         Using c = l.AcceptTcpClient(), s = c.GetStream(), r As New IO.StreamReader(s)
+                                             Do Until r.ReadLine() = "" : Loop
+                                             Dim h = System.Text.Encoding.UTF8.GetBytes($"HTTP/1.1 200 OK{vbCrLf}Content-Length: {xml.Length}{vbCrLf}Connection: close{vbCrLf}{vbCrLf}")
+                                             s.Write(h, 0, h.Length) : s.Write(xml, 0, xml.Length)
+                                         End Using
+                                     Loop
+                                 End Sub)
+        Dim ini = IO.Path.Combine(BasePath, "briroLix.ini"), was = IO.File.ReadAllText(ini), auth = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(auth, $"[auth]{vbLf}01=http://127.0.0.1:{CType(l.LocalEndpoint, Net.IPEndPoint).Port}/getRestDeInfo{vbLf}02=local")
+        IO.File.WriteAllText(ini, System.Text.RegularExpressions.Regex.Replace(was, "AuthFile=.*", "AuthFile=" & New Uri(auth).AbsoluteUri))
+        Start()
+        TableCreate(myCon, "", WSREC.DBDir, "kholidays")
+        Exec($"DELETE FROM kholidays WHERE khd_ymd LIKE '{Today.Year}%'")
+        Try
+            Dim f As frmJinryoClose = OpenFromMenu("JinryoCloseLoad", "frmJinryoClose")
+            Assert.Equal("이웃절", Value($"SELECT khd_name FROM kholidays WHERE khd_ymd = '{ymd}'"))
+            Dim d = DayCell(f, New Date(Today.Year, Today.Month, 8))
+            Assert.Equal("8/이웃절", f.sprCalendar.Sheets(0).Cells(d.R, d.C).Value)
+            f.Close()
+        Finally
+            IO.File.WriteAllText(ini, was) : IO.File.Delete(auth) : l.Stop()
+            Exec($"DELETE FROM kholidays WHERE khd_ymd LIKE '{Today.Year}%'")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub HolidayRegistrationListsAddsChangesAndDeletes()
         Start()
         Dim q = "SELECT CONCAT(khd_name, khd_gubun) FROM kholidays WHERE khd_ymd = '20990505'"
