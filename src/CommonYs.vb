@@ -63,7 +63,7 @@ Public Class CommonYs
         btnNormal.Tag = Tag
         btnNormal.ItemInMenuAppearance.Normal.ForeColor = ForeColor
 
-        Dim btnBold As New BarButtonItem(barManager, Text)
+        Dim btnBold As BarButtonItem = btnNormal
         btnBold.Tag = Tag
 
         Return btnBold
