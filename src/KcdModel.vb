@@ -32,7 +32,7 @@ Public Class KcdModel
     Get
       ' Puts the dot back after the third character, so "A123" shows as "A12.3". Codes of three
       ' characters or fewer come back unchanged apart from case.
-      Return If(Len(Me.SkCode) > 3, Left(SkCode, 3) + "." + Mid(SkCode, 4), SkCode.ToUpper)
+      Return If(Len(Me.SkCode) > 3, Left(SkCode, 3) + "." + Mid(SkCode, 4), SkCode?.ToUpper)
     End Get
   End Property
 
