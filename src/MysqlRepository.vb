@@ -47,8 +47,7 @@ AND table_name = '{3}' ", Esc(host), Esc(db), Esc(user), Esc(tableName))
   End Sub
 
   Public Shared Sub RevokeAllFromPacsTables()
-    ' Covers the first 21 tables granted by GrantToPacsTables; hrpersontable2 through
-    ' tb_hie_up_table keep their grants.
+    ' Covers all tables granted by GrantToPacsTables.
     Dim sql As String = "
 REVOKE ALL ON cs2002.resordertab FROM 'pacs'@'%';
 REVOKE ALL ON cs2002.resresulttab FROM 'pacs'@'%';
@@ -70,7 +69,12 @@ REVOKE ALL ON cs2002.zettapacsreport FROM 'pacs'@'%';
 REVOKE ALL ON cs2002.emtech FROM 'pacs'@'%';
 REVOKE ALL ON cs2002.emtechreport FROM 'pacs'@'%';
 REVOKE ALL ON cs2002.report_inviz FROM 'pacs'@'%';
-REVOKE ALL ON cs2002.order_table FROM 'pacs'@'%';"
+REVOKE ALL ON cs2002.order_table FROM 'pacs'@'%';
+REVOKE ALL ON cs2002.hrpersontable2 FROM 'pacs'@'%';
+REVOKE ALL ON cs2002.zhrt0010 FROM 'pacs'@'%';
+REVOKE ALL ON cs2002.khealth_report FROM 'pacs'@'%';
+REVOKE ALL ON cs2002.tb_hie_queue FROM 'pacs'@'%';
+REVOKE ALL ON cs2002.tb_hie_up_table FROM 'pacs'@'%';"
 
     modCommon.My_EXECUTE(modCommon.myCon, sql, "mysql")
 

@@ -90,7 +90,7 @@ Public Class MaintenanceTests
             Assert.True(MysqlRepository.ExistGrantInTables("pacs", "cs2002", "resordertab"))
             MysqlRepository.RevokeAllFromPacsTables()
             Assert.False(MysqlRepository.ExistGrantInTables("pacs", "cs2002", "resordertab"))
-            Assert.True(MysqlRepository.ExistGrantInTables("pacs", "cs2002", "tb_hie_up_table"))
+            Assert.False(MysqlRepository.ExistGrantInTables("pacs", "cs2002", "tb_hie_up_table"))
             Exec("GRANT SELECT ON cs2002.* TO 'pacs'@'%'")
             Assert.True(MysqlRepository.ExistGrantInDb("pacs", "cs2002"))
             MysqlRepository.RevokeAllFromPacs()
