@@ -25,7 +25,7 @@ Public Class SugaClassBaseRepository
     Public Shared Function GetSCBData(code As String) As List(Of SugaClassBasesModel)
 
         Return MyQuery(Of SugaClassBasesModel)(
-            "SELECT * FROM sugaclassbases", WSREC.DBDir)
+            $"SELECT * FROM sugaclassbases WHERE scb_lclass = '{MySqlHelper.EscapeString(code & "")}'", WSREC.DBDir)
 
     End Function
 
