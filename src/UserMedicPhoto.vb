@@ -72,7 +72,9 @@ Public Class UserMedicPhoto
 
         If Not String.IsNullOrWhiteSpace(path) Then
             ' 이미지 로드
-            MedicPhoto.Image = Image.FromFile(path)
+            Dim img As Image = Image.FromFile(path)
+            Call Clear()
+            MedicPhoto.Image = img
         End If
     End Sub
 
