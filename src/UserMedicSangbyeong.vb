@@ -48,12 +48,12 @@ Public Class UserMedicSangbyeong
             End If
             ' The grid holds the loaded count plus 100 empty rows for new entries. Setting
             ' RowCount to 0 first drops any old contents.
-            Me.Sv.RowCount = _kcdManager.hKcds.Count + 100
+            Me.Sv.RowCount = kcds.Count + 100
         Else
             If clear Then
                 Me.Sv.RowCount = 0
             End If
-            Me.Sv.RowCount = _kcdManager.Kcds.Count + 100
+            Me.Sv.RowCount = kcds.Count + 100
         End If
 
         For Each item In kcds
@@ -224,10 +224,9 @@ Public Class UserMedicSangbyeong
 
 
         ' A name combo is only built when the code has at least two names up to today. Otherwise
-        ' the cell keeps its current type.
-        If skNamesList.Count < 2 Then Exit Sub
+        ' the cell type is reset, so no combo of an earlier code stays in the cell.
         With sprCBSk.Sheets(0)
-            If skNamesList.Count = 1 Then
+            If skNamesList.Count < 2 Then
                 .Cells(Row, Col).CellType = Nothing
                 Exit Sub
             End If
@@ -821,8 +820,12 @@ Public Class UserMedicSangbyeong
     End Sub
 
     Private Sub 전체지우기ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 전체지우기ToolStripMenuItem.Click
-        For i = 0 To Sv.GetLastNonEmptyRow(NonEmptyItemFlag.Data)
-            줄지우기_Click(Nothing, Nothing)
+        For i = Sv.GetLastNonEmptyRow(NonEmptyItemFlag.Data) To 0 Step -1
+            Dim kcd = CType(CellX(Sv, i, "AUTO").Tag, KcdModel)
+            If kcd?.Auto > 0 Then
+                _kcdManager.AddDelAuto(kcd.Auto)
+            End If
+            Sv.RemoveRows(i, 1)
         Next
     End Sub
 End Class

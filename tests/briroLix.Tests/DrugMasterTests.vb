@@ -122,6 +122,21 @@ Public Class DrugMasterTests
         f.Close()
     End Sub
 
+    ''' <summary>전체지우기 with the cursor on the second diagnosis deletes both of the drug on save.</summary>
+    <Fact>
+    Public Sub ClearAllDiagnosesDeletesEveryOneOnSave()
+        Dim f = Open("")
+        Seed("I5A05")
+        Exec("INSERT INTO kcd (kcd_code, kcd_skcode, kcd_kormyung, kcd_seq) VALUES ('I5A05', 'I5K2', '아이병이', 2)")
+        f.txtSearch.Text = "I5A05" : f.cmdSearch.PerformClick()
+        Run(f.grdList, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+        Sheet(f).SetActiveCell(1, 0)
+        f.UserMedicInfo1.UserMedicSangbyeong1.전체지우기ToolStripMenuItem.PerformClick()
+        f.cmdSave.PerformClick()
+        Assert.Equal("0", Value("SELECT COUNT(*) FROM kcd WHERE kcd_code = 'I5A05'"))
+        f.Close()
+    End Sub
+
     <Theory>
     <InlineData("I5B1")>
     <InlineData("I5B")>
