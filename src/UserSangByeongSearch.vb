@@ -115,9 +115,9 @@ Public Class UserSangByeongSearch
     Private Sub sprCBSk_TopChange(sender As Object, e As FarPoint.Win.Spread.TopChangeEventArgs) Handles sprCBSk.TopChange
         Dim endView = sprCBSk.GetViewportBottomRow(0)
         With Sv
-            ' The bottom visible row reaching RowCount means the user has scrolled to the end, so
+            ' The bottom visible row reaching the last row means the user has scrolled to the end, so
             ' the next page is loaded.
-            If endView > 0 AndAlso endView = .RowCount Then '빈스프레드 방지
+            If endView > 0 AndAlso endView = .RowCount - 1 Then '빈스프레드 방지
                 ListLoad(Val(.Tag) + 1)
             End If
 

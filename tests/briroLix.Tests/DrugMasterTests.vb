@@ -177,6 +177,27 @@ Public Class DrugMasterTests
         f.Close()
     End Sub
 
+    ''' <summary>Scrolling the search list of the diagnosis dialog to its last row loads the next page of 300.</summary>
+    <Fact>
+    Public Sub DiagnosisSearchListLoadsTheNextPageAtItsEnd()
+        Dim f = Open("")
+        Exec("DELETE FROM sk WHERE sk_code LIKE 'I5P%'")
+        Exec("INSERT INTO sk (sk_code, sk_ymd, sk_kormyung, sk_imperfect) SELECT CONCAT('I5P', seq), '20000101', CONCAT('아이쪽', seq), '0' FROM seq_1_to_301")
+        Dim n = 0
+        WhenShown("frmSangByeongSearch", Sub(d)
+                                             Dim u = CType(d, frmSangByeongSearch).UserSangByeongSearch1
+                                             u.txt상병조회.Text = "아이쪽" : u.ListLoad()
+                                             Dim g = u.sprCBSk.Controls.OfType(Of DataGridView).First() : g.FirstDisplayedScrollingRowIndex = g.RowCount - g.DisplayedRowCount(False)
+                                             Run(u, "sprCBSk_TopChange", u.sprCBSk, New FarPoint.Win.Spread.TopChangeEventArgs(0, 299))
+                                             n = u.sprCBSk.ActiveSheet.RowCount
+                                             d.Close()
+                                         End Sub)
+        Run(f.UserMedicInfo1.UserMedicSangbyeong1, "lbGubun_MouseClick", Nothing, Nothing)
+        Exec("DELETE FROM sk WHERE sk_code LIKE 'I5P%'")
+        Assert.Equal(301, n)
+        f.Close()
+    End Sub
+
     ''' <summary>Codes typed in the panel: J03.9 and J06.9 are two diagnoses, J06 after J06.9 the same one at another level (issue 23).</summary>
     <Fact>
     Public Sub DiagnosisPanelRefusesOnlyTheSameDiagnosisAtAnotherLevel()
