@@ -75,10 +75,11 @@ Public Class User병원정보II
         chkFriday.Checked = values(5) = "1"
         chkSaturday.Checked = values(6) = "1"
         Dim time As DateTime
-        ' etc1 holds "HHmm". When it is empty or cannot be parsed, dptTime keeps its previous
-        ' value.
+        ' etc1 holds "HHmm". When it is empty or cannot be parsed, dptTime is cleared.
         If Date.TryParseExact(model.etc1, "HHmm", Nothing, System.Globalization.DateTimeStyles.None, time) Then
             dptTime.EditValue = time
+        Else
+            dptTime.EditValue = Nothing
         End If
     End Sub
 
