@@ -50,9 +50,9 @@ ORDER BY yf_symd DESC LIMIT 1
         modCommon.DpExecute(modCommon.myCon, sql, yf, "cs2002")
 
         If isExists Then
-            CsLog.Save(modCommon.WSREC.DBDir, "ysformula", SaveLogKind.EDIT, yf.User, $"AND yf_yscode ='{yf.Yscode}' AND yf_symd = '{yf.Symd}' AND yf_eymd = '{yf.Eymd}'")
+            CsLog.Save(modCommon.WSREC.DBDir, "ysformula", SaveLogKind.EDIT, yf.User, $"AND yf_index ='{yf.Index}' AND yf_yscode ='{yf.Yscode}' AND yf_symd = '{yf.Symd}' AND yf_eymd = '{yf.Eymd}'")
         Else
-            CsLog.Save(modCommon.WSREC.DBDir, "ysformula", SaveLogKind.INSERT, yf.User, $"AND yf_yscode ='{yf.Yscode}' AND yf_symd = '{yf.Symd}' AND yf_eymd = '{yf.Eymd}' ")
+            CsLog.Save(modCommon.WSREC.DBDir, "ysformula", SaveLogKind.INSERT, yf.User, $"AND yf_index ='{yf.Index}' AND yf_yscode ='{yf.Yscode}' AND yf_symd = '{yf.Symd}' AND yf_eymd = '{yf.Eymd}' ")
         End If
     End Sub
 
