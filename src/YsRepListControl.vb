@@ -96,5 +96,6 @@ Public Class FormUtils
 
         ' Modal, so the grid waits until the form closes.
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 End Class
