@@ -483,6 +483,10 @@ Partial Public Class frm의사등록
                     With DoctorRec
                         .Code = Strings.Left(cmbCode.EditValue, 2)
                         If .Code <> "" Then
+                            chkChuna.Checked = False
+                            chkOnlyDialysis.Checked = False
+                            cmbType.EditValue = Nothing
+                            dtiJungji.EditValue = Nothing
                             .Ymd = Replace(dtiYmd.DateTime, "-", "")
                             DcQuery(.Code, .Ymd)
                             DcQuery(.Code, "", True)
