@@ -200,6 +200,7 @@ Partial Public Class frm의뢰기관등록
         ' All optional controls are hidden first so nothing from the previous category stays
         ' visible; each case below shows only its own.
         Panel2.Visible = False : txtChamgo.Visible = False : cmbMethod.Visible = False : cmbResult.Visible = False
+        YoLabel.Text = "요양기관기호" : WeLabel.Text = "의뢰기관명칭"
 
         gbQuality.Visible = False
 
