@@ -182,7 +182,7 @@ Partial Public Class frm묶음등록한방
                         ' Bogu "3" sets column 2 to 2 and takes jk_ildanga as the price. Bogu "4"
                         ' sets column 2 to 3. Every other value keeps column 2 and takes
                         ' jk_bodanga.
-                        If ds.Rows(0).Item("jk_bogu") <> "" Then
+                        If (ds.Rows(0).Item("jk_bogu") & "") <> "" Then
                             T_Jabang = Trim(ds.Rows(0).Item("jk_bogu"))
                             If T_Jabang = "3" Then
                                 .Cells(LastRow, 2).Value = 2
