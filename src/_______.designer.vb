@@ -1001,7 +1001,7 @@ Partial Class frm약수가업데이트
         Me.sprList1_Sheet1.ColumnHeader.Cells.Get(0, 3).ColumnSpan = 8
         Me.sprList1_Sheet1.ColumnHeader.Cells.Get(0, 3).Value = "변환전"
         Me.sprList1_Sheet1.ColumnHeader.Cells.Get(0, 11).ColumnSpan = 8
-        Me.sprList1_Sheet1.ColumnHeader.Cells.Get(0, 11).Value = "변환전"
+        Me.sprList1_Sheet1.ColumnHeader.Cells.Get(0, 11).Value = "변환후"
         Me.sprList1_Sheet1.ColumnHeader.Cells.Get(0, 19).RowSpan = 2
         Me.sprList1_Sheet1.ColumnHeader.Cells.Get(0, 19).Value = "분류"
         Me.sprList1_Sheet1.ColumnHeader.Cells.Get(0, 20).RowSpan = 2
