@@ -42,6 +42,7 @@ Public Class clsKicho
         f.LogAuto = LoginLogInsert(tUsrR, "공휴일등록")
         ' This is modal, so this method returns only after the window closes.
         f.ShowDialog()
+        f.Dispose()
 
         ' For forms opened with Show, clearing f only drops this local reference. The window stays
         ' open.
@@ -643,6 +644,7 @@ Public Class clsKicho
         ' returns at once.
         If sDialog Then
             f.ShowDialog()
+            f.Dispose()
         Else
             f.Show()
         End If
@@ -696,6 +698,7 @@ Public Class clsKicho
         ' sDialog True, the default, shows the form modal. False returns immediately.
         If sDialog Then
             f.ShowDialog()
+            f.Dispose()
         Else
             f.Show()
         End If
@@ -885,6 +888,7 @@ Public Class clsKicho
 
         f.InputToTextBox(Myung, Idx)
         f.ShowDialog()
+        f.Dispose()
 
     End Sub
     ''' <summary>
@@ -904,6 +908,7 @@ Public Class clsKicho
         f.BaseSet() '약속코드 세팅 10행 1열 부터
         f.InputToTextBox(Myung, soGubun)
         f.ShowDialog()
+        f.Dispose()
 
     End Sub
 
@@ -925,6 +930,7 @@ Public Class clsKicho
         f.BaseSet() '약속코드 세팅 10행 1열 부터
         f.InputToTextBox(Myung, Idx)
         f.ShowDialog()
+        f.Dispose()
 
     End Sub
     Function BatchCcAdd(ByVal wSurec As SuRec, ByVal Connection As MySqlConnection, gbSection As String,
@@ -945,7 +951,7 @@ Public Class clsKicho
             .PJINCHAL = tJinchal : Dim Ret As Boolean = .ConferCCLoad(gbSection, tJinchal)
             If Not Ret Then f.Dispose() : Return ""
             ' soText is read only after the modal dialog closes.
-            .ShowDialog() : c = .soText
+            .ShowDialog() : c = .soText : f.Dispose()
         End With
         Return c
     End Function
@@ -1000,6 +1006,7 @@ Public Class clsKicho
         f.ShowDialog()
         ' The caller's Myung is always overwritten with f.Sayu after the dialog closes.
         Myung = f.Sayu
+        f.Dispose()
 
         f = Nothing
     End Sub
@@ -1027,6 +1034,7 @@ Public Class clsKicho
         f.SetDesktopLocation(0, 0)
         f.firstSetting(obCode)
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
     Sub DRGBaseCodeLoad(wSurec As SuRec, ByVal Connection As MySqlConnection, ByRef ysCodes As String, ByRef skCodes As String, Optional ByVal tusrR As userRecord = Nothing)
@@ -1045,6 +1053,7 @@ Public Class clsKicho
         ' form filled them. The results are trimmed.
         ysCodes = Trim(f.YsCodes)
         skCodes = Trim(f.SkCodes)
+        f.Dispose()
 
         f = Nothing
     End Sub
@@ -1063,6 +1072,7 @@ Public Class clsKicho
             .ProMyung = proMyung
             .ShowDialog()
         End With
+        f.Dispose()
     End Sub
 
     Sub TongwonLoad(Optional ByVal tusrR As userRecord = Nothing, Optional SearchYmd As String = "")
@@ -1087,6 +1097,7 @@ Public Class clsKicho
             f.dt_Ymd.DateTime = Format(Date.Now, "yyyy-MM-dd")
         End If
         f.ShowDialog()
+        f.Dispose()
         f = Nothing
 
     End Sub
@@ -1121,6 +1132,7 @@ Public Class clsKicho
         ' here.
         Dim cont As New EMRRequestController(f, oCode, action)
         f.ShowDialog()
+        f.Dispose()
     End Sub
     Sub MainUpdateCall()
         mainUpdate()
