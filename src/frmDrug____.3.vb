@@ -337,6 +337,7 @@ Partial Public Class frmDrug구입내역
         Catch ex As Exception
             DT = Nothing
             ErrLog2("저장 관련 - " & ex.Message, True)
+            Return False
         End Try
         Return True
     End Function
