@@ -337,11 +337,12 @@ cj_etc3, cj_etc4, cj_etc5
             Sql = " SELECT LAST_INSERT_ID() AS diauto FROM drugin "
         End If
 
-        ' Entries with di_dc = '1' are not filtered out. With no ORDER BY, the first of several
-        ' matches is returned.
+        ' When notFirst is True, entries with di_dc = '1' are filtered out. With no ORDER BY, the
+        ' first of several matches is returned.
         Sql = Sql & " WHERE di_saup = '" & SqlText(Saup) & "' "
         Sql = Sql & " AND di_quarter = '" & SqlText(Quarter) & "' "
         Sql = Sql & " AND di_ymd = '" & SqlText(Ymd) & "' "
+        If notFirst = True Then Sql = Sql & " AND di_dc <> '1' "
 
         rs = My_SELECT(myCon, Sql, WSREC.DBDir)
         If rs.Rows.Count = 0 Then
