@@ -185,6 +185,7 @@ Partial Public Class frmDrug구입내역
                             If .Rows(.ActiveRowIndex).Visible = False Then
                                 .Cells(.ActiveRowIndex, 0).Text = sRealCode
                                 .ActiveRowIndex = .ActiveRowIndex + 1
+                                Call SetChongKumak()
                             End If
                         Case 1
                             If Trim(minCode) <> "" Then
@@ -257,6 +258,7 @@ Partial Public Class frmDrug구입내역
                         .RemoveRows(.ActiveRowIndex, 1)
                         .AddRows(.RowCount, 1)
                     End If
+                    Call SetChongKumak()
 
                 ' 40 is the Down arrow key code.
                 Case 40 '아래키
@@ -523,8 +525,8 @@ goon:
     End Sub
 
     ''' <summary>
-    ''' Only rows whose 코드 is non-blank are added, up to the last row holding data. Row visibility
-    ''' is not checked, so rows hidden by Delete or Enter still count toward the total. With the
+    ''' Only visible rows whose 코드 is non-blank are added, up to the last row holding data. Rows
+    ''' hidden by Delete or Enter are left out of the total. With the
     ''' "#,###.##" format, a zero total shows as an empty box and 1234.5 shows as "1,234.5".
     ''' </summary>
     Private Sub SetChongKumak()
@@ -533,7 +535,7 @@ goon:
         Dim tChong As Decimal
         For i As Integer = 0 To sv.GetLastNonEmptyRow(NonEmptyItemFlag.Data)
             Dim strCode As String = sv.Cells(i, sv.Columns("코드").Index).Value
-            If strCode?.Trim <> "" Then
+            If strCode?.Trim <> "" AndAlso sv.Rows(i).Visible Then
                 tChong += sv.Cells(i, colKumak).Value
             End If
         Next

@@ -119,6 +119,25 @@ Public Class PurchaseDrgTests
         f.Close()
     End Sub
 
+    ''' <summary>A line deleted in an opened purchase leaves the total; a delete then hits the live entry of that day, not the cancelled one.</summary>
+    <Fact>
+    Public Sub DeletedLineLeavesTheTotalAndDeleteHitsTheLiveEntry()
+        Dim f = Buy()
+        Ctl(f, "sTabList").SelectedPageIndex = 0
+        Dim l As SheetView = Ctl(f, "sprList0").ActiveSheet, sp As FpSpread = Ctl(f, "sprDrugList")
+        Dim r = Enumerable.Range(0, l.RowCount).First(Function(i) l.Cells(i, 6).Text = Value("SELECT di_auto FROM drugin WHERE di_saup = '96'"))
+        l.SetActiveCell(r, 0)
+        Run(f, "sprList0_CellDoubleClick", Nothing, Click(r))
+        sp.ActiveSheet.SetActiveCell(0, 0)
+        Run(sp, "Raise", "DialogKey", New DialogKeyEventArgs(Keys.Delete))
+        Assert.Equal("", Ctl(f, "txtChong").Text)
+        Ctl(f, "cmdSave").PerformClick()
+        Exec("INSERT INTO drugin (di_saup, di_quarter, di_ymd, di_dc) SELECT di_saup, di_quarter, di_ymd, '0' FROM drugin WHERE di_saup = '96'")
+        Ctl(f, "cmdDelete").PerformClick()
+        Assert.Equal("1,1", Value("SELECT GROUP_CONCAT(di_dc ORDER BY di_auto) FROM drugin WHERE di_saup = '96'"))
+        f.Close()
+    End Sub
+
     Private Shared Function Pages(f As Object, b As String) As Integer
         FpSpread.PrintFolder = IO.Path.Combine(IO.Path.GetTempPath(), "i6print")
         Dim n = IO.Directory.CreateDirectory(FpSpread.PrintFolder).GetFiles().Length
