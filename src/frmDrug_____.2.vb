@@ -183,6 +183,7 @@ Partial Public Class frmDrug거래처등록
             My_EXECUTE(myCon, xSQL, WSREC.DBDir)
         Catch ex As Exception
             ErrLog2("저장 관련 - " & ex.Message, True)
+            Exit Sub
         End Try
 
         ClearInputs()
@@ -211,6 +212,10 @@ Partial Public Class frmDrug거래처등록
             Msg("코드를 입력하세요.!!", MessageBoxButtons.OK, 1, "")
             txtCode.Focus()
             Exit Sub
+        End If
+
+        If IsNumeric(xstrSite) Then
+            xstrSite = Format(Val(xstrSite), "0000")
         End If
 
         ' Answering No skips the delete, but the caller still clears the inputs and reloads the
