@@ -78,6 +78,9 @@ Partial Public Class frmDrug거래처등록
         txtAddname.Text = ""
         txtBigo.Text = ""
         txtUserName.Text = ""
+        txtIndutyCd.Text = ""
+        txtBsshSeqNo.Text = ""
+        txtHptlNo.Text = ""
     End Sub
 
     ''' <summary>
@@ -199,9 +202,9 @@ Partial Public Class frmDrug거래처등록
     End Function
 
     ''' <summary>
-    ''' Moves focus to the search box whenever the search-type list is opened.
+    ''' Moves focus to the search box whenever the search-type list is closed.
     ''' </summary>
-    Private Sub cmbSeek_DropDownClosed(sender As Object, e As EventArgs) Handles cmbSeek.QueryPopUp
+    Private Sub cmbSeek_DropDownClosed(sender As Object, e As EventArgs) Handles cmbSeek.Closed
         txtSeekCode.Focus()
     End Sub
 
@@ -245,7 +248,7 @@ Partial Public Class frmDrug거래처등록
         If dt.Rows.Count = 0 Then
             postNameSeek = ""
         Else
-            Apt = Trim(dt.Rows(0).Item("pt_apt"))
+            Apt = Trim(dt.Rows(0).Item("pt_apt") & "")
             postNameSeek = Trim(dt.Rows(0).Item("pt_myung") & "")
         End If
         dt = Nothing

@@ -420,6 +420,7 @@ Namespace DevExpress.XtraEditors
         Public Property EnterMoveNextControl As Boolean
         Public Event EditValueChanged As EventHandler
         Public Event QueryPopUp As CancelEventHandler
+        Public Event Closed As EventHandler
         Public Sub New()
             _props.Owner = Me
         End Sub
@@ -474,6 +475,10 @@ Namespace DevExpress.XtraEditors
             RaiseEvent QueryPopUp(Me, ce)
             MyBase.OnDropDown(e)
             If ce.Cancel Then BeginInvoke(New MethodInvoker(Sub() DroppedDown = False))
+        End Sub
+        Protected Overrides Sub OnDropDownClosed(e As EventArgs)
+            MyBase.OnDropDownClosed(e)
+            RaiseEvent Closed(Me, e)
         End Sub
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
             MyBase.OnMouseDown(e)

@@ -138,6 +138,31 @@ Public Class PurchaseDrgTests
         f.Close()
     End Sub
 
+    ''' <summary>A supplier typed as 96 is saved and deleted as 0096, and gets none of the hidden numbers of the supplier shown before.</summary>
+    <Fact>
+    Public Sub ShortSupplierCodeIsDeletedAndTakesNoHiddenNumbersOfTheLastShown()
+        Seed()
+        Exec("DELETE FROM gm WHERE gm_code = '10096'")
+        Exec("UPDATE gm SET gm_hptl_no = '96000001' WHERE gm_code = '19606'")
+        Dim f As Form = OpenFromMenu("DrugInList", "frmDrug구입내역")
+        Dim got = ""
+        WhenShown("frmDrug거래처등록", Sub(d)
+                                          Ctl(d, "cmbSeek").SelectedIndex = 0 : Ctl(d, "txtSeekCode").Text = "9606"
+                                          Run(d, "txtSeekCode_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
+                                          Ctl(d, "sprSiteList").ActiveSheet.SetActiveCell(0, 0)
+                                          Run(d, "sprSiteList_CellDoubleClick", Nothing, Click(0))
+                                          Ctl(d, "cmdCancel").PerformClick()
+                                          Ctl(d, "txtCode").Text = "96" : Ctl(d, "txtName").Text = "구육상사"
+                                          Ctl(d, "cmdSave").PerformClick()
+                                          got = Value("SELECT CONCAT(gm_myung, '|', gm_hptl_no) FROM gm WHERE gm_code = '10096'")
+                                          Ctl(d, "txtCode").Text = "96"
+                                          Ctl(d, "cmdDelete").PerformClick()
+                                      End Sub)
+        CType(Ctl(f, "cmdSiteAdd"), Button).PerformClick()
+        Assert.Equal("구육상사||0", got & "|" & Value("SELECT COUNT(*) FROM gm WHERE gm_code = '10096'"))
+        f.Close()
+    End Sub
+
     Private Shared Function Pages(f As Object, b As String) As Integer
         FpSpread.PrintFolder = IO.Path.Combine(IO.Path.GetTempPath(), "i6print")
         Dim n = IO.Directory.CreateDirectory(FpSpread.PrintFolder).GetFiles().Length
