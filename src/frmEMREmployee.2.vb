@@ -35,8 +35,8 @@ Partial Public Class frmEMREmployee
 
         ' Dates are kept as yyyyMMdd text, so the string comparison orders them correctly. Equal
         ' start and end dates are accepted.
-        empR.Ymd = Replace(dtpYmd.EditValue, "-", "")
-        empR.Eymd = Replace(dtpEymd.EditValue, "-", "")
+        empR.Ymd = Ymd
+        empR.Eymd = dtpEymd.DateTime.ToString("yyyyMMdd")
         If Trim(empR.Ymd) > Trim(empR.Eymd) Then
             Msg("적용일자자 종료일자보다 큽니다!!", MessageBoxButtons.OK, 1, "")
             Return False
@@ -242,7 +242,7 @@ Partial Public Class frmEMREmployee
             Return False
         End If
 
-        Dim Ymd As String = Replace(dtpYmd.EditValue, "-", "")
+        Dim Ymd As String = Me.Ymd
         If Not employeeExist(bCode, Code, Ymd) Then
             Return False
         End If
@@ -272,7 +272,11 @@ Partial Public Class frmEMREmployee
     Private Sub imageClear()
 
         Try
+            Dim oldImage As System.Drawing.Image = imgSign.Image
             imgSign.Image = Nothing
+            If oldImage IsNot Nothing AndAlso oldImage IsNot img.bit Then oldImage.Dispose()
+            If img.Canvas IsNot Nothing Then img.Canvas.Dispose()
+            If img.bit IsNot Nothing Then img.bit.Dispose()
             img.bit = Nothing
             img.bit = New Bitmap(imgSign.Width, imgSign.Height)
             img.Canvas = Graphics.FromImage(img.bit)
@@ -343,7 +347,7 @@ Partial Public Class frmEMREmployee
     ''' </summary>
     Private Sub cmdSign_Click(sender As Object, e As EventArgs) Handles cmdSign.Click
 
-        Dim opnDlg As New OpenFileDialog
+        Using opnDlg As New OpenFileDialog
 
         Try
             With opnDlg
@@ -352,7 +356,11 @@ Partial Public Class frmEMREmployee
                 .FileName = "등록할 사인을 선택하세요.!!"
                 .ShowDialog()
 
-                imgSign.Image = System.Drawing.Image.FromFile(.FileName)
+                Using fileImg As System.Drawing.Image = System.Drawing.Image.FromFile(.FileName)
+                    Dim oldImage As System.Drawing.Image = imgSign.Image
+                    imgSign.Image = New Bitmap(fileImg)
+                    If oldImage IsNot Nothing AndAlso oldImage IsNot img.bit Then oldImage.Dispose()
+                End Using
                 imgSign.SizeMode = PictureBoxSizeMode.StretchImage
                 imgSign.Refresh()
 
@@ -360,6 +368,7 @@ Partial Public Class frmEMREmployee
         Catch ex As Exception
 
         End Try
+        End Using
 
     End Sub
 
@@ -555,7 +564,9 @@ ORDER BY emp_code ASC, emp_ymd DESC "
             If ImageByteArray.Length > 0 Then
                 Dim ms As New MemoryStream(ImageByteArray, True)
                 ms.Write(ImageByteArray, 0, ImageByteArray.Length)
-                byteImg = New Bitmap(ms)
+                Using streamBmp As New Bitmap(ms)
+                    byteImg = New Bitmap(streamBmp)
+                End Using
                 ms.Close()
             End If
         Catch ex As Exception
@@ -642,6 +653,8 @@ ORDER BY emp_code ASC, emp_ymd DESC "
         Else
             img.point2 = e.Location
         End If
+
+        p.Dispose()
 
     End Sub
 

@@ -204,11 +204,13 @@ Public Class StaffTests
             Run(d, "userComboSet", "99")
             SetValue(G(d, "cmbUser"), "i9u")
             Draw(d, "imgSign")
+            G(d, "dtpYmd").PerformButtonClick(G(d, "dtpYmd").Properties.Buttons(0))
             Click(d, "cmdSave")
             listed = CType(G(d, "sprList1"), FpSpread).ActiveSheet.Cells(0, 2).Text
         End Sub)
         Assert.Equal("아이구직원", listed)
         Assert.Equal("i9u|1", Value("SELECT CONCAT_WS('|', emp_userid, emp_sign IS NOT NULL) FROM employee WHERE emp_bcode = '99' AND emp_code = 'I9E1'"))
+        Assert.Equal(Format(Today, "yyyyMMdd") & "99991231", Value("SELECT CONCAT(emp_ymd, emp_eymd) FROM employee WHERE emp_bcode = '99' AND emp_code = 'I9E1'"))
     End Sub
 
     <Fact>
