@@ -29,6 +29,8 @@ Partial Public Class frmEMREmployee
     Friend WithEvents chkOnlyDialysis As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents btnSignPad As DevExpress.XtraEditors.SimpleButton
 
+    Private loadSeq As Integer = 0
+
     Private ReadOnly Property BCode As String
         Get
             ' The department code is the first two characters of the combo text, because each item
@@ -144,9 +146,9 @@ Partial Public Class frmEMREmployee
 
     Private Sub listLoad()
         If Val(BCode) < 1 Then Exit Sub
-        ' dtpDate is set as "yyyy-MM-dd" text. Removing the dashes gives the yyyyMMdd form used
+        ' The selected date is formatted as yyyyMMdd, the form used
         ' for the emp_ymd/emp_eymd comparison.
-        Dim Ymd = Replace(dtpDate.EditValue, "-", "")
+        Dim Ymd = dtpDate.DateTime.ToString("yyyyMMdd")
         Call employeeLoad(BCode, Ymd)
     End Sub
 
@@ -233,6 +235,8 @@ Partial Public Class frmEMREmployee
     Private Sub employeeLoad(buseoCode As String, Ymd As String)
 
         Dim empR As New employeeRecord, strQuery As String, dt As DataTable, i As Long = 0
+        loadSeq += 1
+        Dim mySeq As Integer = loadSeq
         With sprList1.Sheets(0)
             ' Both sheets are emptied on every load, even when the query then returns no rows.
             .ClearRange(0, 0, .RowCount, .ColumnCount, True)
@@ -273,6 +277,7 @@ Partial Public Class frmEMREmployee
             .RowCount = dt.Rows.Count
             For Each dr As DataRow In dt.Rows
                 Call Application.DoEvents()
+                If mySeq <> loadSeq Then Exit For
 
                 empR.bCode = Trim(dr("emp_bcode") & "")
                 empR.Code = Trim(dr("emp_code") & "")
