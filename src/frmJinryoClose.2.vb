@@ -32,7 +32,7 @@ Partial Public Class frmJinryoClose
         Dim DiKey As String
         Dim holidays As New List(Of String)()
         Dim holidays2 As New Dictionary(Of String, String)()
-        bbb = Strings.Left(SYmd, 4)
+        bbb = Format(baseDate, "yyyy")
         jSql = String.Format(" SELECT * FROM kholidays WHERE khd_gubun = 'Y' AND left(khd_ymd, 4) = '{0}'", bbb)
         dt = modCommon.My_SELECT(modCommon.myCon, jSql, modCommon.WSREC.DBDir)
 
@@ -291,6 +291,7 @@ Partial Public Class frmJinryoClose
                     .StartPosition = FormStartPosition.CenterScreen
                 }
                 dialog.ShowDialog()
+                dialog.Dispose()
 
                 ' The screen is reset after the dialog closes, whatever was done in it.
                 Reset()
