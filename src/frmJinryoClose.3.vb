@@ -318,7 +318,11 @@ Partial Public Class frmJinryoClose
                 Else
                     strDay = arySp(0)
                 End If
-                hDay(0) = Strings.Left(Me.CalendarLabel.Text, 4) + strMonth + strDay
+                If Len(Trim(arySp(0))) = 2 Then
+                    hDay(0) = DateSerial(CInt(Strings.Left(Me.CalendarLabel.Text, 4)), CInt(strMonth) - 1, CInt(Trim(arySp(0)))).ToString("yyyyMMdd")
+                Else
+                    hDay(0) = Strings.Left(Me.CalendarLabel.Text, 4) + strMonth + strDay
+                End If
 
                 For j = 2 To 6
                     arySp1 = Split(.Cells(j, e.Column).Value, "/")
@@ -417,7 +421,12 @@ Partial Public Class frmJinryoClose
                 Else
                     strDay = arySp(0)
                 End If
-                hDay(4) = Strings.Left(Me.CalendarLabel.Text, 4) + strMonth + strDay
+                ' Week 5 starts on day 23 or later, so a day below 15 there is of the next month.
+                If Val(arySp(0)) < 15 Then
+                    hDay(4) = DateSerial(CInt(Strings.Left(Me.CalendarLabel.Text, 4)), CInt(strMonth) + 1, CInt(Trim(arySp(0)))).ToString("yyyyMMdd")
+                Else
+                    hDay(4) = Strings.Left(Me.CalendarLabel.Text, 4) + strMonth + strDay
+                End If
 
                 For j = 26 To 30
                     arySp1 = Split(.Cells(j, e.Column).Value, "/")
@@ -441,7 +450,13 @@ Partial Public Class frmJinryoClose
                 Else
                     strDay = arySp(0)
                 End If
-                hDay(5) = Strings.Left(Me.CalendarLabel.Text, 4) + strMonth + strDay
+                ' Week 6 starts on day 30 or later; a 28-day February starting on a Sunday shows 8 to
+                ' 14 of March there, so any day below 15 is of the next month.
+                If Val(arySp(0)) < 15 Then
+                    hDay(5) = DateSerial(CInt(Strings.Left(Me.CalendarLabel.Text, 4)), CInt(strMonth) + 1, CInt(Trim(arySp(0)))).ToString("yyyyMMdd")
+                Else
+                    hDay(5) = Strings.Left(Me.CalendarLabel.Text, 4) + strMonth + strDay
+                End If
 
 
                 For j = 32 To 36

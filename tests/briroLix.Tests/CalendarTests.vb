@@ -170,6 +170,28 @@ Public Class CalendarTests
         f.Close()
     End Sub
 
+    ''' <summary>Moves the calendar on to a month whose fifth week ends in the next month.</summary>
+    Private Shared Sub ToWeek5OfNextMonth(f As frmJinryoClose)
+        Do Until CDate(f.sprCalendar.Sheets(0).Cells(26, 6).Tag).Day < 15 : f.btnNextYmd.PerformClick() : Loop
+    End Sub
+
+    <Fact>
+    Public Sub DayDetailOfAGreyDayOfTheNextMonthEditsThatDay()
+        Dim f = OpenCalendar(), s = f.sprCalendar.Sheets(0)
+        ToWeek5OfNextMonth(f)
+        For Each r In {26, 32}
+            Dim ymd = Format(CDate(s.Cells(r, 6).Tag), "yyyyMMdd")
+            Closure(ymd)
+            Modal(Of frmJinCdetail)("", Sub(x)
+                x.grdDetail.Rows(0).Cells(2).Value = "세미나" & r
+                x.cmdSave.PerformClick()
+            End Sub)
+            Raise(f.sprCalendar, "CellDoubleClick", r, 6)
+            Assert.Equal("세미나" & r, Value($"SELECT jc_sayu FROM jinryoclose WHERE jc_code = '88' AND jc_ymd = '{ymd}'"))
+        Next
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub HolidayResetFetchesTheYearAgain()
         Dim f = OpenCalendar()
