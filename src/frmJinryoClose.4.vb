@@ -80,6 +80,9 @@ Partial Public Class frmJinryoClose
                             .Cells(row, col).Value = DrName(r) & "/" & DrGubun(r) & "휴진"
                         End If
                         JinColor = Split(JinColorGet(DrJinryo(r)), "/")
+                        If JinColor.Length < 2 Then
+                            Exit Sub
+                        End If
                         JinFColor = Split(JinColor(0), ",")
 
                         Dim Fcolors As String() = Split(JinColor(1), ",")
@@ -90,9 +93,9 @@ Partial Public Class frmJinryoClose
 
                     End With
 
-                    ' Lp was set on the previous pass, so this exits right after writing the
-                    ' block's last entry row.
-                    If Lp Then
+                    ' Lp was set on the previous pass, or this row is itself a last entry row, so
+                    ' this exits right after writing the block's last entry row.
+                    If Lp OrElse row Mod 6 = 0 Then
                         Exit Sub
                     End If
                     row = row + 1
@@ -430,6 +433,7 @@ Partial Public Class frmJinryoClose
             MakeCal(Strings.Left(Trim(CalendarLabel.Text), 4) & Mid(Trim(CalendarLabel.Text), 7, 2))
             ScheduleLoad()
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click
