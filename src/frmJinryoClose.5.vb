@@ -44,7 +44,7 @@ Partial Public Class frmJinryoClose
                                     tmpDay(i) = Temp1(0)
                                 End If
                             ElseIf i >= 4 Then
-                                If Val(Trim(tmpDay(i))) > 31 Then
+                                If Val(Trim(tmpDay(i - 1))) + 7 > DateTime.DaysInMonth(CInt(Strings.Left(Trim(CalendarLabel.Text), 4)), CInt(Mid(Trim(CalendarLabel.Text), 7, 2))) Then
                                     Exit For
                                 Else
                                     tmpDay(i) = Val(tmpDay(i - 1)) + 7
@@ -68,9 +68,11 @@ Partial Public Class frmJinryoClose
                 ElseIf IsNumeric(Temp(0)) And (.ActiveRowIndex = 1 Or .ActiveRowIndex = 7 _
                     Or .ActiveRowIndex = 13 Or .ActiveRowIndex = 19 Or .ActiveRowIndex = 25 _
                     Or .ActiveRowIndex = 31) AndAlso .Cells(.ActiveRowIndex + 1, .ActiveColumnIndex).Value <> "" Then
-                    If Msg(Strings.Left(Trim(CalendarLabel.Text), 4) & "년 " & Mid(Trim(CalendarLabel.Text), 7, 2) & "월 " & Temp(0) & "일 기록을 전부 삭제하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = System.Windows.Forms.DialogResult.Yes Then
-                        sSQL = String.Format(" DELETE FROM jinryoclose WHERE jc_ymd = '{0}'",
-                                Strings.Left(Trim(CalendarLabel.Text), 4) & Mid(Trim(CalendarLabel.Text), 7, 2) & IIf(Trim(Len(Temp(0))) = 1, "0" & Temp(0), Temp(0)))
+                    ' The rows under the day number keep the day's date as their Tag, so a grey day of
+                    ' the month before or after is deleted on its own date.
+                    sSelDate = Format(.Cells(.ActiveRowIndex + 1, .ActiveColumnIndex).Tag, "yyyyMMdd")
+                    If Msg(Strings.Left(sSelDate, 4) & "년 " & Mid(sSelDate, 5, 2) & "월 " & Temp(0) & "일 기록을 전부 삭제하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = System.Windows.Forms.DialogResult.Yes Then
+                        sSQL = String.Format(" DELETE FROM jinryoclose WHERE jc_ymd = '{0}'", sSelDate)
                         My_EXECUTE(myCon, sSQL, WSREC.DBDir)
                         Msg("삭제되었습니다.", MessageBoxButtons.OK, 1, "")
                         Reset()
@@ -94,7 +96,7 @@ Partial Public Class frmJinryoClose
                     ElseIf (.ActiveRowIndex >= 31) And (.ActiveRowIndex <= 36) Then
                         iTmpColIndex = 31
                     End If
-                    sSelDate = Strings.Left(Trim(CalendarLabel.Text), 4) & Mid(Trim(CalendarLabel.Text), 7, 2) & IIf(Len(Trim(.Cells(iTmpColIndex, .ActiveColumnIndex).Value)) = 1, "0" & .Cells(iTmpColIndex, .ActiveColumnIndex).Value, .Cells(iTmpColIndex, .ActiveColumnIndex).Value)
+                    sSelDate = Format(.Cells(iTmpColIndex + 1, .ActiveColumnIndex).Tag, "yyyyMMdd")
                     sSelName = Temp(0)
                     ' If no doctor matches, the code is Nothing and SqlText turns it into an empty
                     ' string.

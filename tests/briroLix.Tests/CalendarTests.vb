@@ -193,6 +193,20 @@ Public Class CalendarTests
     End Sub
 
     <Fact>
+    Public Sub DeletingAGreyDayOfTheNextMonthLeavesTheShownMonth()
+        Dim f = OpenCalendar(), s = f.sprCalendar.Sheets(0)
+        ToWeek5OfNextMonth(f)
+        Dim d = CDate(s.Cells(26, 6).Tag), ymd = Format(d, "yyyyMMdd"), shown = Format(d.AddMonths(-1), "yyyyMMdd")
+        Closure(ymd) : Closure(shown)
+        Mark(f, "오전")
+        Raise(f.sprCalendar, "CellDoubleClick", 26, 6)
+        s.SetActiveCell(25, 6)
+        f.삭제ToolStripMenuItem.PerformClick()
+        Assert.Equal("0|1", Value($"SELECT CONCAT(SUM(jc_ymd = '{ymd}'), '|', SUM(jc_ymd = '{shown}')) FROM jinryoclose WHERE jc_code = '88'"))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub HolidayResetFetchesTheYearAgain()
         Dim f = OpenCalendar()
         Exec($"DELETE FROM kholidays WHERE khd_ymd LIKE '{Today.Year}%'")
