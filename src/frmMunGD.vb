@@ -137,6 +137,7 @@ Partial Public Class frm묶음등록
                                 strSQL = strSQL & " AND dp_code = '00'"
 
                                 DT1 = My_SELECT(myCon, strSQL, WSREC.DBDir)
+                                s = ""
 
                                 If DT1.Rows.Count > 0 Then
                                     s = Trim(DT1.Rows(0).Item("dp_gubun")) & " " & Trim(DT1.Rows(0).Item("dp_myung"))
@@ -154,6 +155,7 @@ Partial Public Class frm묶음등록
                                 strSQL = strSQL & " AND dp_code = '" & Replace(code2, "'", "''") & "'"
 
                                 DT2 = My_SELECT(myCon, strSQL, WSREC.DBDir)
+                                s = ""
 
                                 If DT2.Rows.Count > 0 Then
                                     s = Trim(DT2.Rows(0).Item("dp_code")) & " " & Trim(DT2.Rows(0).Item("dp_myung"))
@@ -216,8 +218,8 @@ Partial Public Class frm묶음등록
 
                                         Dim JKDT As DataTable
 
-                                        ' Non-covered items ("2") take the newest jk_ildanga by
-                                        ' jk_ymd, whatever the order date. All other items take
+                                        ' Non-covered items ("2") take the newest jk_ildanga on
+                                        ' or before the order date. All other items take
                                         ' jk_bodanga from yj.
                                         If Trim(dr.Item("mce_gupyeo")) <> "2" Then
                                             .Cells(lastrow, 4).Value = Trim(YSDT.Rows(0).Item("jk_bodanga") & "")
@@ -225,6 +227,7 @@ Partial Public Class frm묶음등록
                                             '비급여
                                             strSQL = " SELECT jk_ildanga FROM jk "
                                             strSQL = strSQL & " WHERE jk_code = '" & Replace(mce.ysCode, "'", "''") & "' "
+                                            strSQL = strSQL & " AND jk_ymd <= '" & s_ymd & "' "
                                             strSQL = strSQL & " ORDER BY jk_ymd DESC "
 
                                             JKDT = My_SELECT(myCon, strSQL, WSREC.DBDir)
@@ -241,6 +244,8 @@ Partial Public Class frm묶음등록
                                         strSQL = strSQL & " WHERE ys_code = '" & Replace(mce.ysCode, "'", "''") & "' "
 
                                         YSDT1 = My_SELECT(myCon, strSQL, WSREC.DBDir)
+                                        YS.Yakgu = ""
+                                        YS.Etc4 = ""
 
                                         If YSDT1.Rows.Count > 0 Then
                                             YS.Yakgu = Trim(YSDT1.Rows(0).Item("ys_yakgu") & "")

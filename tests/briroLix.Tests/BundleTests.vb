@@ -411,4 +411,32 @@ Public Class BundleTests
         Assert.True(Dark(b, New Drawing.Rectangle(3, 3, b.Width - 6, b.Height - 6)) > 20)
         f.Close()
     End Sub
+    ''' <summary>Bundle I3C1: I3D1 (converted, form I3), I3D2 (no ys row, price 700, unknown form I9), I3D3 (non-covered, 500 now and 900 from 2999, stopped today).</summary>
+    Private Shared Sub SeedC1(Optional h As String = "")
+        TableCreate(myCon, "", WSREC.DBDir, "dp")
+        Exec($"DELETE FROM {h}ys WHERE ys_code IN ('I3D2', 'I3D3')")
+        Exec("REPLACE INTO dp (dp_gubun, dp_code, dp_myung) VALUES ('I3', '00', '정제')")
+        Exec($"REPLACE INTO {h}yj (ys_code, jk_kormyung, jk_ymd, jk_bogu, jk_bodanga) VALUES ('I3D2', '삼이약', '20000101', '0', '700'), ('I3D3', '삼삼약', '29991231', '3', '900')")
+        Exec($"REPLACE INTO {h}jk (jk_code, jk_ymd, jk_kormyung, jk_bodanga, jk_ildanga, jk_bogu) VALUES ('I3D2', '20000101', '삼이약', '700', '', '0'), ('I3D3', '20000101', '삼삼약', '0', '500', '3'), ('I3D3', '29991231', '삼삼약', '0', '900', '3')")
+        Exec($"INSERT INTO {h}ys (ys_code, ys_yakgu, ys_jungji) VALUES ('I3D3', '0', '{Today:yyyyMMdd}')")
+        Exec($"INSERT INTO {h}mc (mc_code, mc_jinchal, mc_myung, mc_hmcode) VALUES ('I3C1', '00', '삼묶음', '93')")
+        Exec($"INSERT INTO {h}mce (mce_code, mce_index, mce_dup, mce_yscode, mce_gupyeo, mce_ilto, mce_chongto, mce_etc2) VALUES ('I3C1', 'A', 1, 'I3D1', '0', '1', '1', 'I3'), ('I3C1', 'A', 2, 'I3D2', '0', '1', '1', 'I9'), ('I3C1', 'A', 3, 'I3D3', '2', '1', '1', '')")
+    End Sub
+
+    <Fact>
+    Public Sub OpenedBundleRowsTakeTheirOwnFormClassAndDatedPriceAndShowTheStop()
+        Seed() : SeedC1()
+        Dim f As Object = OpenFromMenu("OpenBundleRegistration", "frm묶음등록"), jk As FpSpread = Ctl(f, "BundleItemSheet")
+        f.Ohno("I3C1", "")
+        Assert.Equal({"I3 정제", "", "700", "500"}, {Cell(jk, 0, 10), Cell(jk, 1, 10), CDbl(Cell(jk, 1, 4)).ToString(), CDbl(Cell(jk, 2, 4)).ToString()})
+        Assert.Equal(Drawing.Color.Red, jk.ActiveSheet.Rows(2).ForeColor)
+        Ctl(f, "txtCode").Text = "I3C2" : Ctl(f, "stab1").SelectedPageIndex = 1
+        Ctl(f, "txtYmyung").Text = "삼삼"
+        Run(f, "txtYmyung_KeyDown", Ctl(f, "txtYmyung"), New KeyEventArgs(Keys.Enter))
+        Ctl(f, "CandidateSheet").ActiveSheet.SetActiveCell(0, 0)
+        Run(f, "sprYr_CellDoubleClick", Ctl(f, "CandidateSheet"), New CellClickEventArgs(0, 0, 0, 0, MouseButtons.Left, False, False))
+        Assert.Equal("I3D3 500", Cell(jk, 3, 0) & " " & CDbl(Cell(jk, 3, 4)))
+        f.Close()
+    End Sub
+
 End Class
