@@ -269,6 +269,10 @@ Public Class frmSangByeongSearch
                                         & " AND ( sk_etc1 = '' OR sk_etc1 > '" & Ymd & "' ) ORDER BY sk_code ASC, sk_ymd DESC ")
 
 
+                If rsTmp.code = "" Then
+                    dto.Code = ""
+                    Exit Sub
+                End If
                 SkMyung = rsTmp.kormyung
                 SkMyung2 = rsTmp.engmyung
             End If
