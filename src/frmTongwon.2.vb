@@ -395,8 +395,8 @@ Partial Public Class frmTongwon
     ''' before any date check or SQL that uses Tr.StartYmd or Tr.EndYmd.
     ''' </summary>
     Private Sub TrYmdset()
-        Tr.StartYmd = Format(dt_sYmd.DateTime, "yyyyMMdd")
-        Tr.EndYmd = Format(dt_eYmd.DateTime, "yyyyMMdd")
+        Tr.StartYmd = If(dt_sYmd.EditValue Is Nothing, "", Format(dt_sYmd.DateTime, "yyyyMMdd"))
+        Tr.EndYmd = If(dt_eYmd.EditValue Is Nothing, "", Format(dt_eYmd.DateTime, "yyyyMMdd"))
     End Sub
 
     ''' <summary>
@@ -426,7 +426,7 @@ Partial Public Class frmTongwon
 
         Tr.Saup = Strings.Left(CmbSaup.Text, 2)
         If OptSanJae.Checked = True Then Tr.Yuhyung = "08"
-        Tr.Chart = TxtChart.Text
+        Tr.Chart = NumFormat(TxtChart.Text)
 
         Call TrYmdset()
 
