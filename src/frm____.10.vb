@@ -278,6 +278,7 @@ Partial Public Class frm묶음출력
                                 Exit For
                             Next
 
+                            YSYAKGU = "" : YSORDER = ""
                             Dim ys = YsData.GetList("ys_yakgu, ys_etc4", " AND ys_code = '" & SqlText(rowMce.yscode & "") & "'", False)
                             If ys.Count > 0 Then
                                 For Each rowYs In ys

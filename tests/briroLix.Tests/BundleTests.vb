@@ -439,4 +439,17 @@ Public Class BundleTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub PrintScreensPriceAnItemWithoutDrugClassUnconverted()
+        For Each k In {({"", "McPrint", "frm묶음출력", "sprMc"}), ({"h", "hMcPrint", "frm묶음출력한방", "_sprMc"})}
+            Seed(k(0)) : SeedC1(k(0))
+            Dim f As Form = OpenFromMenu(k(1), k(2)), s As FpSpread = Ctl(f, k(3))
+            Ctl(f, "txtStart").Text = "I3C1" : Ctl(f, "txtEnd").Text = "I3C1"
+            Ctl(f, "cmdShow").PerformClick()
+            Dim r = Enumerable.Range(0, 9).First(Function(i) Cell(s, i, s.ActiveSheet.Columns("코드").Index) = "I3D2")
+            Assert.Equal("700", Cell(s, r, s.ActiveSheet.Columns("단가").Index))
+            f.Close()
+        Next
+    End Sub
+
 End Class
