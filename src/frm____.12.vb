@@ -398,12 +398,14 @@ Partial Public Class frm병실등록
                              BsR.Etc2, BsR.Etc3, BsR.Type
         )
 
-        ' An execution error is only logged, and historyUpdate, Init and the list reload below
-        ' still run.
+        ' An execution error is logged and reported and the save stops there, so historyUpdate,
+        ' Init and the list reload below do not run and the input stays on the form.
         Try
             Call My_EXECUTE(myCon, sSql, WSREC.DBDir)
         Catch ex As Exception
             Call ErrLog2(ex.Message, True)
+            Call Msg("저장하지 못했습니다.", MessageBoxButtons.OK, 1, "")
+            Exit Sub
         End Try
 
         Call historyUpdate(BsR.Dong, BsR.Sil, BsR.Symd)
