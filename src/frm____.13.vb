@@ -121,6 +121,7 @@ Partial Public Class frm병실등록
         Dim vBackcolor As Color = Color.LightCyan
 
         Try
+            sprList.ActiveSheet.RowCount = 0
             sSql = " SELECT * FROM bs "
             ' Inclusive on both ends: a room is listed on its start day and on its end day.
             sSql = sSql & " WHERE bs_symd <= '" & sDate & "' "

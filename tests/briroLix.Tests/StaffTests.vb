@@ -299,6 +299,15 @@ Public Class StaffTests
     End Sub
 
     <Fact>
+    Public Sub WardListOfADateWithoutRoomsIsEmpty()
+        Dim f = Ward("'20200101', '99991231', '2', '2', ''"), s As FpSpread = G(f, "sprList")
+        Row(s, "991")
+        G(f, "YmdDate").EditValue = #1990-01-01#
+        Assert.Equal(0, s.ActiveSheet.RowCount)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub WardDeleteRemovesThePeriod()
         Dim f = Ward("'20200101', '99991231', '2', '2', ''")
         SetValue(G(f, "cmbWard"), "991")
