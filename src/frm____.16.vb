@@ -220,7 +220,7 @@ Partial Public Class frm증상등록
                     .Columns("간호활동").Visible = False
                     LabelControl9.Text = "간호문제"
                 Else
-                    If 병동간호묶음세트사용 Then
+                    If Not 병동간호묶음세트사용 Then
                         .Columns("간호활동").Visible = False
                     End If
                     .ColumnHeader.Cells(0, 3).Text = "증상내용"
@@ -449,6 +449,7 @@ ORDER BY kt_code ASC", False)
     Private Sub GbSec()
         Dim ccR As New ccRecord
         ccR.GbSection = Strings.Left(cmbGbSection.GetValue, 2)
+        cmbJinchal.Enabled = True
         Select Case Trim$(ccR.GbSection)
             Case "05"
                 lblJinchal.Text = "지 원 실"
