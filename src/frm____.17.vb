@@ -455,11 +455,13 @@ Partial Public Class frm증상등록
             '----------------------------DB Update
             Try
                 ' REPLACE deletes a row with the same unique key before inserting, so cc_etc4 and
-                ' cc_etc5 are always blanked. A failure is only logged, and the form is reset
-                ' afterwards either way.
+                ' cc_etc5 are always blanked. A failure is logged and reported, and the form keeps
+                ' the entered data.
                 My_EXECUTE(myCon, strSQL, WSREC.DBDir)
             Catch ex As Exception
                 ErrLog2(ex.Message, True)
+                Msg("저장하지 못했습니다.", MessageBoxButtons.OK, 1, "")
+                Exit Sub
             End Try
             '------------------------------------------------------------------------------------
 
