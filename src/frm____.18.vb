@@ -175,6 +175,7 @@ Partial Public Class frm증상등록
     End Function
 
     Private Sub RightDel()
+        If modCommon.AuthChk(CurrentUser, "증상등록", "d", True) = False Then Exit Sub
         Dim ccrList = GetSelectedRecords()
 
         Delete(ccrList)
@@ -267,7 +268,7 @@ Partial Public Class frm증상등록
 
                 ' A new room resets the lower group keys and names. The same large group code
                 ' under the next room then still gets its own header.
-                If Trim(JGubun) <> Trim(ccr.Jinchal) Then
+                If i = 0 OrElse Trim(JGubun) <> Trim(ccr.Jinchal) Then
                     ' Val of "00" or a blank room is 0, so these group under "전체".
                     If Val(ccr.Jinchal) = 0 Then
                         ccr.JinchalName = "전체"
@@ -294,7 +295,7 @@ Partial Public Class frm증상등록
                     i = i + 1
                 End If
 
-                If Trim(LGubun) <> Trim(ccr.Lgroup) Then
+                If i = m1 + 1 OrElse Trim(LGubun) <> Trim(ccr.Lgroup) Then
                     If Trim(ccr.Lgroup) = "" Then
                         ccr.LgroupName = "미등록"
                     Else

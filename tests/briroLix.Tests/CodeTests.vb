@@ -101,6 +101,18 @@ Public Class CodeTests
     End Sub
 
     <Fact>
+    Public Sub JungGroupedViewHeadsUngroupedPhrases()
+        Dim f = Jung()
+        Exec("INSERT INTO cc (cc_gubun, cc_code, cc_myung, cc_jinchal, cc_bunryu) VALUES ('01','I10D','i10 요통','','')")
+        f.sTabCC.SelectedTabPageIndex = 1
+        Dim s = f.DetailSpread.ActiveSheet, c = Col(f.DetailSpread, 11).IndexOf("I10B")
+        Dim cap = Function(r As Integer, k As Integer) TryCast(s.Cells(r, k).CellType, CellType.CheckBoxCellType)?.Caption
+        Assert.Equal("전체|미등록", cap(0, 0) & "|" & s.Cells(c, s.Columns("대분류2").Index).Value)
+        Assert.Contains(Enumerable.Range(0, c), Function(r) cap(r, 1) = "미등록")
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub JungPrintsAndExportsTheList()
         Dim f = Jung()
         Assert.True(Printed(f.cmdPrint, "증상분류 자료"))
