@@ -46,6 +46,7 @@ Partial Public Class frm묶음등록
 
                 Case ConsultDoctorCombo.Name
 
+                    Dim Consult As String = ""
                     ConsultDoctorCombo.Properties.Items.Clear()
                     ConsultDoctorCombo.Properties.Items.Add("00 전   체")
                     strSql = " SELECT doctor_code, doctor_myung FROM doctor "
@@ -55,7 +56,10 @@ Partial Public Class frm묶음등록
                     dt = My_SELECT(myCon, strSql, WSREC.DBDir)
                     If dt.Rows.Count > 0 Then
                         For Each DtRow As DataRow In dt.Rows
-                            ConsultDoctorCombo.Properties.Items.Add(Trim(DtRow(0)) & " " & Trim(DtRow(1)))
+                            If Trim(Consult) <> Trim(DtRow(0)) Then
+                                ConsultDoctorCombo.Properties.Items.Add(Trim(DtRow(0)) & " " & Trim(DtRow(1)))
+                                Consult = Trim(DtRow(0))
+                            End If
                         Next
                     End If
                     dt = Nothing
@@ -213,7 +217,7 @@ Partial Public Class frm묶음등록
                 strSql &= " WHERE ( mc_jinchal = '' OR mc_jinchal = '00' ) "
             End If
             If SearchButton1.SearchGubun = SearchKind.사용 Then
-                strSql &= String.Format(" AND mc_jungji = '' AND mc_jungji <= '{0}'", TodayYmd)
+                strSql &= String.Format(" AND (mc_jungji = '' OR mc_jungji > '{0}')", TodayYmd)
             ElseIf SearchButton1.SearchGubun = SearchKind.중지 Then
                 strSql &= String.Format(" AND mc_jungji <> '' AND mc_jungji <= '{0}'", TodayYmd)
             End If
@@ -340,7 +344,7 @@ Partial Public Class frm묶음등록
         End If
 
         If SearchButton1.SearchGubun = SearchKind.사용 Then
-            strSql &= $" AND mc_jungji = '' AND mc_jungji <= '{TodayYmd}'"
+            strSql &= $" AND (mc_jungji = '' OR mc_jungji > '{TodayYmd}')"
         ElseIf SearchButton1.SearchGubun = SearchKind.중지 Then
             strSql &= $" AND mc_jungji <> '' AND mc_jungji <= '{TodayYmd}'"
         End If
