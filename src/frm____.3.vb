@@ -279,7 +279,7 @@ Partial Public Class frm묶음등록
     End Sub
 
     Private Sub SetJungjiForeColor(sv As FarPoint.Win.Spread.SheetView, row As Integer, ysCode As String)
-        Dim toDay As String = Me.dtiymd.DateTime
+        Dim toDay As String = Format(Me.dtiymd.DateTime, "yyyyMMdd")
         If YsRepository.IsJungjiCode(ysCode, toDay) Then
             sv.Rows(row).ForeColor = Color.Red
         End If
