@@ -92,7 +92,8 @@ Partial Public Class frm묶음등록
 
                                 sqlstr = " SELECT jk_bogu, jk_ildanga FROM jk "
                                 sqlstr += " WHERE jk_code = '" & MySqlHelper.EscapeString(Code & "") & "'"
-                                ' The newest jk_ymd row wins, whatever the order date is.
+                                sqlstr += " AND jk_ymd <= '" & YmdS & "' "
+                                ' The newest jk_ymd row on or before the order date wins.
                                 sqlstr += " ORDER BY jk_ymd DESC "
                                 Dim dt1 As DataTable
                                 dt1 = My_SELECT(myCon, sqlstr, WSREC.DBDir)
