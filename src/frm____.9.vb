@@ -116,7 +116,7 @@ Partial Public Class frm묶음출력
                 Call cmbJinchal.AddItem("00", "00    전    체")
                 cmbJinchal.SelectedIndex = 0
 
-                Dim mYmd As String = Format(dtiYmd.Text, "yyyyMMdd")
+                Dim mYmd As String = Format(dtiYmd.DateTime, "yyyyMMdd")
 
                 SQl = " SELECT doctor_code, doctor_myung " &
                       " FROM doctor "
@@ -128,15 +128,16 @@ Partial Public Class frm묶음출력
                       " WHERE (( doctor_jungji = '' AND doctor_ymd <= '" & mYmd & "' ) "
                 SQl = SQl &
                       " OR ( doctor_jungji <> '' AND doctor_ymd <= '" & mYmd & "' AND doctor_jungji >= '" & mYmd & "' )) "
-                ' A code with several matching rows is added once per row, newest start date
-                ' first.
+                ' A code with several matching rows is added once, from its newest start date.
                 SQl = SQl + " ORDER BY doctor_code ASC, doctor_ymd DESC "
 
                 RecordSet = My_SELECT(myCon, SQl, WSREC.DBDir)
                 If RecordSet.Rows.Count > 0 Then
+                    Dim Jinchal As String = ""
                     With cmbJinchal
                         For Each dr As DataRow In RecordSet.Rows
-                            Call .AddItem(dr(0), dr(0) & "   " & dr(1))
+                            If Trim(Jinchal) <> Trim(dr(0)) Then Call .AddItem(dr(0), dr(0) & "   " & dr(1))
+                            Jinchal = Trim(dr(0))
                         Next dr
                         ' The outside-the-consulting-room entry is added only when at least one
                         ' doctor was found.
