@@ -124,12 +124,12 @@ Partial Public Class frm묶음등록
     End Sub
     Private Sub frm묶음등록_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        pelnodexModCommon.OrderLink.OrderLinkLib.Instance.AddListener(Me)
         ' Without the rights, the form is disposed and none of the setup below runs.
         If AuthChk(cUsrR, "묶음등록", "s", True) = False Then
             Me.Dispose()
             Exit Sub
         End If
+        pelnodexModCommon.OrderLink.OrderLinkLib.Instance.AddListener(Me)
         Me.Text = ModKt.SetFormText("묶음등록", cUsrR.ID)
 
         SpreadSetCursor(Me)        'Cursor 설정
