@@ -57,7 +57,7 @@ Partial Public Class frm약수가출력
         strExec += " WHERE (( doctor_jungji = '' AND doctor_ymd <= '" + strNow + "' ) "
         strExec += " OR ( doctor_jungji <> '' AND doctor_ymd <= '" + strNow + "' AND doctor_jungji >= '" + strNow + "' )) "
         '정지가 있는것은 정지일 전까지, 정지가 없는거는 무조건!
-        strExec = strExec + " ORDER BY doctor_code ASC, doctor_ymd DESC "
+        strExec = strExec + " ORDER BY doctor_code ASC "
         dTmp = modCommon.My_SELECT(modCommon.myCon, strExec, modCommon.WSREC.DBDir)
 
         cmbGubun.Enabled = True
@@ -257,6 +257,7 @@ Partial Public Class frm약수가출력
                     SetcmbStart_cmbEnd_AddItem()
                 End If
             Case "위탁검사기준"
+                cmbWi.Properties.Items.Clear()
                 cmbWi.AddItem("전        체", "전        체")
                 strSql = "SELECT dp_code,dp_myung from dp WHERE dp_gubun = '01' AND dp_code <> '00' ORDER BY dp_code ASC"
                 dTmp = My_SELECT(myCon, strSql, WSREC.DBDir)
