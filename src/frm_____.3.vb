@@ -48,8 +48,6 @@ Partial Public Class frm약수가출력
         If Not (업체 = "00" OrElse ysCodes.Length <> 0) Then
             Return
         End If
-        ' Turned back on when no rows come back and at 조회종료.
-        sprYs.AllowCellOverflow = False
         Dim 기준일자 = Format(dtiYmd.DateTime, "yyyyMMdd")   '해당약수가에 해당하는 자료를 조회
 
         Call GubunQuery(조회순서)
@@ -100,6 +98,8 @@ Partial Public Class frm약수가출력
             BesuGo(약가구분, 업체, 정지구분, 위탁명칭, 기준일자, 시작일자, 마지막일자)
             Return
         End If
+        ' Turned back on when no rows come back and at 조회종료.
+        sprYs.AllowCellOverflow = False
 
         시작일자 = MySqlHelper.EscapeString(시작일자 & "")
         마지막일자 = MySqlHelper.EscapeString(마지막일자 & "")
@@ -108,7 +108,7 @@ Partial Public Class frm약수가출력
 SELECT ys.ys_code, ys.ys_sutakgu, ys.ys_yakgu, ys.ys_hmcode,
        ys.ys_bunryu, ys.ys_yewe, ys.ys_gmcode, ys.ys_sungbun,
        yj.ys_hcode,  yj.ys_mcode,yj.ys_etc1, ys.ys_Jungji,       
-       IFNULL((SELECT sl_site FROM sitelist WHERE sl_gubun = '0' AND sl_code = ys_gmcode), '') gmmyung
+       IFNULL((SELECT sl_site FROM sitelist WHERE sl_gubun = '0' AND sl_code = ys_gmcode), '') gmmyung, yj.jk_ymd
 FROM yj
 INNER JOIN ys
 ON yj.ys_code = ys.ys_code"
@@ -210,6 +210,7 @@ ON yj.ys_code = ys.ys_code"
                 selectSql &= $" {vbCrLf}AND yj.ys_etc1  IN ({Join(향정_구분.ToArray, ",")}) "
             Else
                 MSG("항목을 선택해 주세요.!!", MessageBoxButtons.OK, 1, "")
+                sprYs.AllowCellOverflow = True
                 Exit Sub
             End If
         End If
@@ -284,6 +285,7 @@ ON yj.ys_code = ys.ys_code"
             sRecord.Sungbun = Trim(dr!ys_sungbun & "")
             sRecord.Etc2 = Trim(dr!ys_etc1 & "")
             sRecord.Jungji = Trim(dr!ys_Jungji & "")
+            sRecord.jkYmd = Trim(dr!jk_ymd & "")
             ysList.Add(sRecord)
         End While
         dr.Close()
@@ -351,7 +353,7 @@ WHERE jk_ymd <= '{기준일자}'"
                     GoTo 조회종료
                 End If
                 조회구분 = ""
-                If 조회순서 = "항코드기준" Or 조회순서 = "분류코드기준" Or 조회순서 = "제약회사기준" Or 조회순서 = "성분코드기준" Or 조회순서 = "약가구분기준" Or 조회순서 = "위탁검사기준" Or 조회순서 = "약품구분" Then
+                If 조회순서 = "항코드기준" Or 조회순서 = "분류코드기준" Or 조회순서 = "제약회사기준" Or 조회순서 = "성분코드기준" Or 조회순서 = "약가구분기준" Or 조회순서 = "위탁검사기준" Or 조회순서 = "약품구분" Or 조회순서 = "적용일자기준" Then
                     If 조회순서 = "분류코드기준" Then
                         ' The last key is remembered even when br has no name, so a group with no
                         ' registered name gets no heading row.

@@ -119,6 +119,17 @@ Public Class PriceTests
         Assert.Empty(bad)
     End Sub
 
+    ''' <summary>The date order heads each date's group (issue 30).</summary>
+    <Fact>
+    Public Sub DateOrderHeadsTheDateGroup()
+        Seed("")
+        Dim f As frm약수가출력 = OpenFromMenu("YsPrint", "frm약수가출력")
+        Search(f, f.sprYs, {"optChYmd"})
+        Dim head = Has(f.sprYs, "#  2020-01-01 #")
+        f.Close()
+        Assert.True(head)
+    End Sub
+
     <Fact>
     Public Sub ListsGoToExcelOpenTheDrugOnDoubleClickAndCancel()
         For Each h In {"", "h"}
