@@ -86,7 +86,10 @@ Partial Public Class frm약수가출력
                             Select s.ysSungbun).Distinct.ToList
         ' Loads data for all distinct non-empty ingredients before the loop; if that fails nothing
         ' is written.
-        If repos.SetDataTable_TbjbdData(CodeDistinct) = False Then Return
+        If repos.SetDataTable_TbjbdData(CodeDistinct) = False Then
+            sv.RowCount = 0
+            Return
+        End If
 
         For Each ys In JkList
             If SearchCancel Then
@@ -158,8 +161,9 @@ Partial Public Class frm약수가출력
 
                 Display(bar, Data, String.Format("{0}%", Data))
 
-            Catch
+            Catch ex As Exception
                 ' Any error ends the scan; rows written so far stay and are trimmed below.
+                Msg(ex.Message, MessageBoxButtons.OK, 1, "")
                 Exit For
             End Try
 
@@ -226,10 +230,10 @@ Partial Public Class frm약수가출력
             "    AND jk_age <> '' AND jk_age <> '0' "
         If sSage <> "" And sEage <> "" And optPart.Checked = True Then
 
-            ' The bound is compared as text, age digits followed by the unit code, so "123" (12
-            ' years) sorts before "53" (5 years).
-            SQL = SQL & String.Format(" AND CONCAT(jk_age , jk_agedanwi )  >= '{0}'   ", SqlText(sSage))
-            SQL = SQL & String.Format(" AND CONCAT(jk_age , jk_agedanwi ) <='{0}'   ", SqlText(sEage))
+            ' The bound is compared by unit code first, then by the numeric age within the same
+            ' unit.
+            SQL = SQL & String.Format(" AND (jk_agedanwi > '{0}' OR (jk_agedanwi = '{0}' AND CAST(jk_age AS UNSIGNED) >= {1}))   ", SqlText(sSage.Substring(sSage.Length - 1)), CLng(Val(sSage.Substring(0, sSage.Length - 1))))
+            SQL = SQL & String.Format(" AND (jk_agedanwi < '{0}' OR (jk_agedanwi = '{0}' AND CAST(jk_age AS UNSIGNED) <= {1}))   ", SqlText(sEage.Substring(sEage.Length - 1)), CLng(Val(sEage.Substring(0, sEage.Length - 1))))
         End If
         SQL &= " AND ys_sungbun <> '' "
         ' Newest jk_ymd comes first within each code.
@@ -252,6 +256,7 @@ Partial Public Class frm약수가출력
                 Try
                     Dim r As Integer
                     ysRec.Sungbun = DtRow("ys_sungbun") & ""
+                    ysRec.Bunryu = DtRow("ys_bunryu") & ""
                     SQL = " SELECT * FROM tbjbd44 "
                     SQL = SQL & " WHERE gnl_nm_cd = '" & SqlText(ysRec.Sungbun) & "' "
                     SQL = SQL & " AND '" & sYmd & "' BETWEEN  adpt_fr_dt AND adpt_to_dt  "
@@ -322,7 +327,8 @@ Partial Public Class frm약수가출력
                     Data = j * 100 \ hangcount
 
                     Display(bar, Data, String.Format("{0}%", Data))
-                Catch
+                Catch ex As Exception
+                    Msg(ex.Message, MessageBoxButtons.OK, 1, "")
                     Exit For
                 End Try
             Next
@@ -351,6 +357,7 @@ Partial Public Class frm약수가출력
         Dim sYMD As String = Replace(dtime.ToShortDateString(), "-", "")
 
         Dim i As Integer = 0
+        Dim recNo As Integer = 0
 
         BarShow(True)
 
@@ -432,13 +439,15 @@ Partial Public Class frm약수가출력
                 CellX(rsv, i, "중지일자").Value = sFormat(tgR.YsJungji, "0000-00-00")
                 i = i + 1
 
-                Num = Int(i / hangCount * 100)
+                recNo += 1
+                Num = Int(recNo / hangCount * 100)
                 ' Redraws the bar only when the percentage changes.
                 If Num <> bar.Position Then
                     Display(bar, Num, Num & "%")
                 End If
 
             Catch ex As Exception
+                Msg(ex.Message, MessageBoxButtons.OK, 1, "")
                 Exit For
             End Try
         Next

@@ -103,6 +103,20 @@ Public Class PriceTests
         Assert.Empty(bad)
     End Sub
 
+    ''' <summary>An age range of 5 to 15 years lists the 12-year drug, with its class (issue 30).</summary>
+    <Fact>
+    Public Sub AgeRangeListsTheDrugWithItsClass()
+        Seed("")
+        Dim f As frm약수가출력 = OpenFromMenu("YsPrint", "frm약수가출력"), spr = C(f, "sprAge")
+        C(f, "optAge").Checked = True
+        C(f, "txtSage").Text = "5" : C(f, "txtEage").Text = "15"
+        ComboBoxEditExtensions.SetValue(C(f, "cmbSage"), "년") : ComboBoxEditExtensions.SetValue(C(f, "cmbEage"), "년")
+        C(f, "cmdOk").PerformClick()
+        Dim r = RowOf(spr, "I4A01"), cls = If(r < 0, "", spr.ActiveSheet.Cells(r, 14).Value & "")
+        f.Close()
+        Assert.Equal("I41", cls)
+    End Sub
+
     <Fact>
     Public Sub StartAndEndPickersPutThePickedCodeInTheBox()
         Dim bad As New List(Of String)
