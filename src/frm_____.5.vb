@@ -50,7 +50,10 @@ Partial Public Class frm약수가출력
             ' relies on to write the group label once per group.
             q += " ORDER BY adpt_stat_type  ASC, low_iqty_medc_cd ASC "
             Dim Mytable As DataTable = My_SELECT(myCon, q, WSREC.DBDir)
-            If Mytable.Rows.Count <= 0 Then Exit Sub
+            If Mytable.Rows.Count <= 0 Then
+                .RowCount = 0
+                Exit Sub
+            End If
 
             With sprBe.ActiveSheet
                 Dim MaxRecCnt As Integer
@@ -152,7 +155,8 @@ Partial Public Class frm약수가출력
                         Dim iProgVal As Integer = (cnt * 100) \ MaxRecCnt
                         Display(bar, iProgVal, $"{iProgVal}%")
 
-                    Catch
+                    Catch ex As Exception
+                        Msg(ex.Message, MessageBoxButtons.OK, 1, "")
                         Exit For
                     End Try
 
@@ -325,9 +329,9 @@ Partial Public Class frm약수가출력
             SubTitle = Space(10) & "코드 : " & txtStart.Text & " ~ " & txtEnd.Text
         End If
 
-        ' The subtitle is dropped whenever either text box is empty, even for the options that
-        ' take their range from combos, dates or ages.
-        If Trim(txtStart.Text) = "" OrElse Trim(txtEnd.Text) = "" Then SubTitle = ""
+        ' For the options that take their range from the text boxes, the subtitle is dropped
+        ' whenever either text box is empty.
+        If Not (optHcode.Checked Or optYakga.Checked Or optChYmd.Checked Or optAge.Checked) AndAlso (Trim(txtStart.Text) = "" OrElse Trim(txtEnd.Text) = "") Then SubTitle = ""
 
         ' spWidth needs at least as many entries as the sheet has columns.
         For Each col In FpSpread().ActiveSheet.Columns
@@ -404,8 +408,9 @@ Partial Public Class frm약수가출력
 
                 If ti1 = "사용자코드" OrElse ti2 = "사용자코드" Then
                     Call SearchTextInSpread(CType(sender, FarPoint.Win.Spread.FpSpread), e) '활성시트,6월 기존
+                Else
+                    Call SearchTextInSpread(CType(sender, FarPoint.Win.Spread.FpSpread), e) '활성시트,7월이후
                 End If
-                Call SearchTextInSpread(CType(sender, FarPoint.Win.Spread.FpSpread), e) '활성시트,7월이후
             End If
         End If
     End Sub
