@@ -35,7 +35,7 @@ Partial Public Class frm약수가출력
 
         Function GetYsJkList() As List(Of YsJkModel)
             GetYsJkList = New List(Of YsJkModel)
-            Dim sql As String = " " & vbCrLf & "SELECT DISTINCT jk.jk_code, jk.jk_kormyung, ys.ys_sungbun, jk.jk_dur, ys.ys_jungji " & vbCrLf & "FROM jk " & vbCrLf & "INNER JOIN ys ON ys.ys_code = jk.jk_code " & vbCrLf & "WHERE ys.ys_sungbun <> '' AND jk.jk_dur = 'Y'"
+            Dim sql As String = " " & vbCrLf & "SELECT DISTINCT jk.jk_code, jk.jk_kormyung, ys.ys_sungbun, jk.jk_dur, ys.ys_jungji, jk.jk_ymd " & vbCrLf & "FROM jk " & vbCrLf & "INNER JOIN ys ON ys.ys_code = jk.jk_code " & vbCrLf & "WHERE ys.ys_sungbun <> '' AND jk.jk_dur = 'Y'"
 
             ' The range applies only when both ends are filled in. It compares codes as strings,
             ' not numbers.
