@@ -51,7 +51,9 @@ Partial Public Class frm의사등록
 
                 Dim memStream As New System.IO.MemoryStream(ImageByteArray, True)
                 memStream.Write(ImageByteArray, 0, ImageByteArray.Length)
-                tImage = New Drawing.Bitmap(memStream)
+                Using tmpImage As New Drawing.Bitmap(memStream)
+                    tImage = New Drawing.Bitmap(tmpImage)
+                End Using
                 memStream.Close()
             End If
         Catch ex As Exception
