@@ -109,17 +109,18 @@ Partial Public Class frm묶음출력한방
 
             SQL = " SELECT doctor_code, doctor_myung  FROM doctor "
             SQL = SQL & " WHERE (( doctor_jungji = '' AND doctor_ymd <= '" & myYMD & "' ) "
-            SQL = SQL & " AND doctor_kwamok >= '80'"
             SQL = SQL & " OR ( doctor_jungji <> '' AND doctor_ymd <= '" & myYMD & "' AND doctor_jungji >= '" & myYMD & "' )) "
-            ' A doctor code with several rows adds one item per row, with the newest doctor_ymd
-            ' first.
+            SQL = SQL & " AND doctor_kwamok >= '80'"
+            ' A doctor code with several rows adds one item, from its newest doctor_ymd.
             SQL = SQL & " ORDER BY doctor_code ASC, doctor_ymd DESC "
             DT = My_SELECT(myCon, SQL, WSREC.DBDir)
 
             If DT.Rows.Count > 0 Then
+                Dim Jinchal As String = ""
                 With cmbJinchal
                     For Each MyRow In DT.Rows
-                        .AddItem(MyRow.Item(0), MyRow.Item(0) & "   " & MyRow.Item(1))
+                        If Trim(Jinchal) <> Trim(MyRow.Item(0)) Then .AddItem(MyRow.Item(0), MyRow.Item(0) & "   " & MyRow.Item(1))
+                        Jinchal = Trim(MyRow.Item(0))
                     Next
 
 

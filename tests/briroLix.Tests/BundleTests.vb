@@ -452,4 +452,17 @@ Public Class BundleTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub PrintScreensListEachDoctorOnceAndHerbalOnlyHerbalDoctors()
+        Seed()
+        Exec("DELETE FROM doctor WHERE doctor_code IN ('96', '97', '98')")
+        Exec("INSERT INTO doctor (doctor_code, doctor_ymd, doctor_kwamok, doctor_jungji) VALUES ('97', '20000101', '01', ''), ('97', '20000201', '01', ''), ('98', '20000101', '01', '29991231'), ('96', '20000101', '80', ''), ('96', '20000201', '80', '')")
+        For Each k In {({"McPrint", "frm묶음출력", "96,97,98"}), ({"hMcPrint", "frm묶음출력한방", "96"})}
+            Dim f As Form = OpenFromMenu(k(0), k(1))
+            Dim c = CType(Ctl(f, "cmbJinchal").Properties.Items, IEnumerable).Cast(Of Object).Select(Function(x) Left(x.ToString(), 2))
+            Assert.Equal(k(2), String.Join(",", c.Where(Function(x) {"96", "97", "98"}.Contains(x))))
+            f.Close()
+        Next
+        Exec("DELETE FROM doctor WHERE doctor_code IN ('96', '97', '98')")
+    End Sub
 End Class
