@@ -231,6 +231,8 @@ Partial Public Class frm묶음출력한방
                                                             "ORDER BY jk_ymd DESC", True)
                                 If (SuSeek.Count > 0) Then
                                     For Each s In SuSeek
+                                        yakgu = ""
+                                        notjumsu = ""
                                         Dim YakCode = YsData.GetList("ys_yakgu, ys_notjumsu", " AND ys_code = '" & i.yscode & "'", True)
                                         If (YakCode.Count > 0) Then
                                             For Each y In YakCode
@@ -376,6 +378,7 @@ Partial Public Class frm묶음출력한방
 
         Catch ex As Exception
             ProgressBar.Visible = False
+            modCommon.Msg(ex.Message, MessageBoxButtons.OK, 1, "")
         End Try
 
     End Sub
