@@ -172,6 +172,10 @@ Partial Public Class frm분류코드등록
                             .LClass = "00",
                             .LClassName = "약품성분별"})
 
+                    Call init(True)
+                    Call CodeQuery("")
+                    Exit Sub
+
                 Case "10"       '진료과목
                     brR.Kwamok = Strings.Left(cmbKwamok.Text, 2)
                     If Len(brR.Kwamok) < 2 Then
@@ -356,6 +360,8 @@ Partial Public Class frm분류코드등록
             Case "01"
                 If BranchTable = "hbr" Then Exit Select
 
+                If AuthChk(CurrentUser, ProgNm, "d", True) = False Then Exit Sub
+
                 brR.Code = Trim(txtCode.Text)
                 SugaClassBaseRepository.Delete(brR.Code)
 
@@ -390,6 +396,15 @@ Partial Public Class frm분류코드등록
         brR.Code = Trim(sprX.Cells(sprX.ActiveRowIndex, 0).Value)
 
         sprX = Nothing
+
+        If Trim(BrGubun) = "01" AndAlso BranchTable <> "hbr" Then
+            If AuthChk(CurrentUser, ProgNm, "d", True) = False Then Exit Sub
+            SugaClassBaseRepository.Delete(brR.Code)
+            init(True)
+            Call CodeQuery("")
+            Exit Sub
+        End If
+
         BrDelete(brR.Code)
     End Sub
 

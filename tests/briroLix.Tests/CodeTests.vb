@@ -173,14 +173,20 @@ Public Class CodeTests
     <Fact>
     Public Sub ClassCode01KeepsSugaClasses()
         Dim f = Br("01")
-        Exec("DELETE FROM sugaclassbases WHERE scb_sclass='I1X'")
+        Exec("DELETE FROM sugaclassbases WHERE scb_sclass IN ('I1X', 'I1Y'); DELETE FROM br WHERE br_code = ''")
         f.txtCode.Text = "I1X" : f.txtMyung.Text = "i10 성분"
         f.cmdSave.PerformClick()
         Assert.Equal("i10 성분", Value("SELECT scb_sclassname FROM sugaclassbases WHERE scb_gubun='2' AND scb_lclass='00' AND scb_sclass='I1X'"))
+        Assert.Null(Value("SELECT br_code FROM br WHERE br_code = ''"))
         Assert.Contains("I1X", Col(f.BranchSpread, 0))
         f.txtCode.Text = "I1X"
         f.cmdDelete.PerformClick()
         Assert.Null(Value("SELECT scb_sclass FROM sugaclassbases WHERE scb_sclass='I1X'"))
+        f.txtCode.Text = "I1Y" : f.txtMyung.Text = "i10 성분2"
+        f.cmdSave.PerformClick()
+        f.BranchSpread.ActiveSheet.SetActiveCell(Col(f.BranchSpread, 0).IndexOf("I1Y"), 0)
+        Run(f, "cmdRightDelete_ItemClick", f, EventArgs.Empty)
+        Assert.Null(Value("SELECT scb_sclass FROM sugaclassbases WHERE scb_sclass='I1Y'"))
         f.Close()
     End Sub
 
