@@ -26,18 +26,18 @@ Partial Public Class frm의뢰기관등록
 
         Dp.Code = Trim(txtCode.Text)
 
-        ' Code "00" is never saved, listed or deleted from this screen.
-        If Dp.Code = "00" Or Dp.Code = "" Then
-            Msg("코드를 확인해주세요", MessageBoxButtons.OK, 1, "")
-            txtCode.Focus()
-            Exit Sub
-        End If
-
         ' Numeric codes under 100 are padded to two digits ("7" becomes "07") so they match the
         ' stored key. Codes like "123" and non-numeric codes are kept as typed. Lookup and
         ' right-click delete pad the same way.
         If IsNumeric(Dp.Code) = True AndAlso Val(Dp.Code) < 100 Then
             Dp.Code = Format(Val(Dp.Code), "00")
+        End If
+
+        ' Code "00" is never saved, listed or deleted from this screen.
+        If Dp.Code = "00" Or Dp.Code = "" Then
+            Msg("코드를 확인해주세요", MessageBoxButtons.OK, 1, "")
+            txtCode.Focus()
+            Exit Sub
         End If
 
         Dp.Kiho = Trim(RegistrationNumberTextBox.Text)

@@ -397,7 +397,10 @@ Public Class StaffTests
     <Fact>
     Public Sub ReferralSaveListsTheInstitution()
         Dim f = Referral()
-        SetT(f, "txtCode", "I9A", "RegistrationNumberTextBox", "99999901", "txtMyung", "아이구검사", "txtChamgo", "7")
+        SetT(f, "txtCode", "0", "RegistrationNumberTextBox", "99999901", "txtMyung", "아이구검사", "txtChamgo", "7")
+        Click(f, "cmdSave")
+        Assert.Equal("위탁검사기관", Value("SELECT dp_myung FROM dp WHERE dp_gubun = '01' AND dp_code = '00'"))
+        SetT(f, "txtCode", "I9A")
         Click(f, "cmdSave")
         Assert.Equal("아이구검사|07", Value("SELECT CONCAT_WS('|', dp_myung, dp_chamgo) FROM dp WHERE dp_gubun = '01' AND dp_code = 'I9A'"))
         Row(G(f, "DpSpread"), "I9A")
