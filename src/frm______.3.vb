@@ -106,6 +106,7 @@ Partial Public Class frm묶음등록한방
             ' is set.
             stab1_SelectedTabChanged(Nothing, Nothing)
         Else
+            OrderLinkLib.Instance.RemoveListener(Me)
             Me.Dispose()
         End If
     End Sub
@@ -151,10 +152,10 @@ Partial Public Class frm묶음등록한방
 
         '0:사용 1:중지 2:콤보
         If SearchButton1.SearchGubun = SearchKind.사용 Then
-            ' 사용 keeps bundles with no stop date and 중지 keeps bundles whose stop date is set and
-            ' not after the chosen date, so the tree depends on DateInput; any other search kind
-            ' adds no stop-date filter.
-            sGroup = sGroup & String.Format(" AND mc_jungji = '' AND mc_jungji <= '{0}'", Ymd)
+            ' 사용 keeps bundles with no stop date or a stop date after the chosen date and 중지 keeps
+            ' bundles whose stop date is set and not after the chosen date, so the tree depends on
+            ' DateInput; any other search kind adds no stop-date filter.
+            sGroup = sGroup & String.Format(" AND (mc_jungji = '' OR mc_jungji > '{0}')", Ymd)
         ElseIf SearchButton1.SearchGubun = SearchKind.중지 Then
             sGroup = sGroup & String.Format(" AND mc_jungji <> '' AND mc_jungji <= '{0}'", Ymd)
         End If
