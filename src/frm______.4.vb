@@ -31,7 +31,7 @@ Partial Public Class frm묶음등록한방
         If SearchButton1.SearchGubun = SearchKind.사용 Then
             ' mc_jungji and Ymd are compared as strings, so both must use the same fixed-width
             ' date format for the order to hold.
-            sql &= $" AND mc_jungji = '' AND mc_jungji <= '{Ymd}'"
+            sql &= $" AND (mc_jungji = '' OR mc_jungji > '{Ymd}')"
         ElseIf SearchButton1.SearchGubun = SearchKind.중지 Then
             sql &= $" AND mc_jungji <> '' AND mc_jungji <= '{Ymd}'"
         End If
@@ -223,6 +223,7 @@ Partial Public Class frm묶음등록한방
                 Exit Sub
             ElseIf CmbName = YearTreatmentCombo.Name Then
                 YearTreatmentCombo.Items.Clear()
+                BackCode = ""
                 YearTreatmentCombo.Items.Add("00 전   체")
 
                 sql = " SELECT doctor_code, doctor_myung FROM doctor "
@@ -235,9 +236,12 @@ Partial Public Class frm묶음등록한방
 
                 If dt.Rows.Count > 0 Then
                     For Each dr As DataRow In dt.Rows
-                        ' This list has no duplicate check, so a doctor with several doctor rows
-                        ' appears once for each row.
-                        YearTreatmentCombo.Items.Add(Trim(dr(0)) & " " & Trim(dr(1)))
+                        ' Rows come sorted by doctor_code and then doctor_ymd descending, so only
+                        ' the newest row for each doctor is added.
+                        If Trim(BackCode) <> Trim(dr(0)) Then
+                            YearTreatmentCombo.Items.Add(Trim(dr(0)) & " " & Trim(dr(1)))
+                            BackCode = Trim(dr(0))
+                        End If
                     Next
                 End If
 
@@ -341,6 +345,7 @@ Partial Public Class frm묶음등록한방
         Dim newRecord As New skRecord
         Dim CodeTempturaly As String
         Dim WokingZZone As Integer
+        Dim shownCodes As New System.Collections.Generic.HashSet(Of String)
 
         ' With optSjin checked, only diagnoses linked to the current JinChal through hskquery are
         ' listed.
@@ -392,13 +397,13 @@ Partial Public Class frm묶음등록한방
                     newRecord.Code = Microsoft.VisualBasic.Left(newRecord.Code, 3) & "." & Mid(newRecord.Code, 4)
                 End If
 
-                ' Only a code equal to the previous row's code is skipped. Because rows are sorted
-                ' by sk_ymd first, the same code on a different date can still appear again.
-                If Trim(CodeTempturaly) <> Trim(newRecord.Code) Then
+                ' Only the first row for each code is used. Because rows are sorted by sk_ymd
+                ' first, a code already seen on any earlier row is skipped.
+                If shownCodes.Add(Trim(newRecord.Code)) Then
                     CodeTempturaly = Trim(newRecord.Code)
 
-                    ' A row whose sk_imperfect is "1" is hidden, and because CodeTempturaly was
-                    ' already updated, any following rows with that same code are hidden too.
+                    ' A row whose sk_imperfect is "1" is hidden, and because the code was already
+                    ' recorded, any following rows with that same code are hidden too.
                     newRecord.Imperfect = Trim(dr("sk_imperfect") & "")
 
                     If Trim(newRecord.Imperfect) <> "1" Then

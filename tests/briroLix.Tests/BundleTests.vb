@@ -385,6 +385,31 @@ Public Class BundleTests
     End Sub
 
     <Fact>
+    Public Sub HerbalBundleStoppingLaterIsListedUnderInUse()
+        Seed("h")
+        Exec("UPDATE hmc SET mc_jungji = '29991231' WHERE mc_code = 'I3B1'")
+        Dim f As Object = OpenFromMenu("OpenHanbangBundleRegistration", "frm묶음등록한방"), mu As FpSpread = Ctl(f, "MuSheet")
+        Ctl(Ctl(f, "SearchButton1"), "btnUse").PerformClick()
+        Assert.Contains("I3과", CType(Ctl(f, "Tv"), TreeView).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+        Assert.Contains("I3B1", Enumerable.Range(0, mu.ActiveSheet.RowCount).Select(Function(i) Cell(mu, i, 0)))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HerbalTabsListEachDoctorAndDiagnosisOnce()
+        Seed("h")
+        Exec("REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_kwamok, doctor_myung) VALUES ('3I', '20000101', '80', 'I3의사'), ('3I', '20100101', '80', 'I3의사')")
+        Exec("REPLACE INTO hsk (sk_code, sk_ymd, sk_kormyung) VALUES ('I3S1', '20100101', '아이삼병'), ('I3S2', '20050101', '아이삼이병')")
+        Dim f As Object = OpenFromMenu("OpenHanbangBundleRegistration", "frm묶음등록한방"), sr As FpSpread = Ctl(f, "SearchSpread")
+        Ctl(f, "stab1").SelectedTabIndex = 1
+        Assert.Single(CType(Ctl(f, "YearTreatmentCombo").Items, IEnumerable).Cast(Of Object).Where(Function(x) x.ToString() = "3I I3의사"))
+        Ctl(f, "stab1").SelectedTabIndex = 2
+        Assert.Single(Enumerable.Range(0, sr.ActiveSheet.RowCount).Where(Function(i) Cell(sr, i, 0) = "I3S.1"))
+        f.Close()
+        Exec("DELETE FROM doctor WHERE doctor_code = '3I'") : Exec("DELETE FROM hsk WHERE sk_code IN ('I3S1', 'I3S2') AND sk_ymd > '20000101'")
+    End Sub
+
+    <Fact>
     Public Sub TodayPickedOnTheEmptyStopDateIsShownAndSaved()
         Seed("h")
         Dim f As Object = OpenFromMenu("OpenHanbangBundleRegistration", "frm묶음등록한방"), d As DateTimePicker = Ctl(f, "dtiJungji")
