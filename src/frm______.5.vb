@@ -92,7 +92,7 @@ Partial Public Class frm묶음등록한방
             ' held.
             If RecSet.Rows.Count > 0 Then
                 ' Class "3" takes jk_ildanga. Every other class takes jk_bodanga.
-                If RecSet.Rows(0)("jk_bogu") <> "3" Then       '비급여
+                If (RecSet.Rows(0)("jk_bogu") & "") <> "3" Then       '비급여
                     .Cells(.ActiveRowIndex, 14).Value = RecSet.Rows(0)("jk_bodanga")
                 Else
                     .Cells(.ActiveRowIndex, 14).Value = RecSet.Rows(0)("jk_ildanga")
