@@ -140,6 +140,8 @@ Partial Public Class frm묶음등록한방
                     intCount += 1
                 Next
             Catch ex As Exception
+                ErrLog2("yj_List - " & ex.Message, True)
+                yj_List = False
                 DtTable = Nothing
                 Exit Function
             End Try
