@@ -268,10 +268,10 @@ Partial Public Class frm묶음등록한방
                                             If Trim(.Cells(Row, 17).Value) <> "" Then
                                                 rdeIsu = Trim(.Cells(Row, 17).Value)
                                                 If rdeIsu = "03" Then
-                                                    Call BasisSet(JkSpread, Row, 2)
+                                                    Call BasisSet(sp, Row, 2)
                                                 ElseIf Trim(rdeIsu) = "04" Then
-                                                    Call ChimsulSet(JkSpread, Row, 5)
-                                                    Call HyulSet(JkSpread, YsCode, Row)
+                                                    Call ChimsulSet(sp, Row, 5)
+                                                    Call HyulSet(sp, YsCode, Row)
                                                 End If
                                             End If
                                             Dim dt2 As DataTable
@@ -279,7 +279,7 @@ Partial Public Class frm묶음등록한방
                                             ' the hjk row with the latest jk_ymd, whatever the
                                             ' entry date; every other coverage takes jk_bodanga
                                             ' from hyj.
-                                            If Trim(dr("mce_gupyeo")) <> "2" Then
+                                            If Jmce.Gupyeo <> "2" Then
                                                 .Cells(Row, 14).Value = Trim(dt.Rows(0)("jk_bodanga") & "")
                                             Else
                                                 Query = " SELECT jk_ildanga FROM hjk "
@@ -298,6 +298,9 @@ Partial Public Class frm묶음등록한방
                                             If dt2.Rows.Count > 0 Then
                                                 Ys.Yakgu = Trim(dt2.Rows(0)("ys_yakgu") & "")
                                                 Ys.Notjumsu = Trim(dt2.Rows(0)("ys_notjumsu") & "")
+                                            Else
+                                                Ys.Yakgu = ""
+                                                Ys.Notjumsu = ""
                                             End If
                                             dt2 = Nothing
 
