@@ -29,12 +29,12 @@ Partial Public Class frm묶음등록한방
         Dim jinchal As String = Strings.Left(cmbJinchal.Text, 2)
         If Trim(jinchal) = "" Then jinchal = "00"   '진찰없는경우 00으로 셋팅
 
-        ' HmCode is read before the "99" default is put into the combo, so a blank combo gives a
-        ' blank HmCode here.
-        mcR.HmCode = Strings.Left(BuComboBox.Text, 2)
+        ' The "99" default is put into the combo before HmCode is read, so a blank combo gives
+        ' "99" here.
         If Trim(BuComboBox.Text) = "" Then
             BuComboBox.Text = "99"
         End If
+        mcR.HmCode = Strings.Left(BuComboBox.Text, 2)
 
         mcCode = Trim(txtCode.Text)
         mcR.Myung = Trim(txtMyung.Text)
@@ -484,7 +484,7 @@ Partial Public Class frm묶음등록한방
     Private Sub CCSave()
         Dim sql As String
         '조제용 추가
-        Dim mcCode As String = txtCode.Text
+        Dim mcCode As String = Trim(txtCode.Text)
 
         sql = " DELETE FROM hmcc "
         sql = sql & " WHERE cc_mccode = '" & SqlText(mcCode) & "'   "

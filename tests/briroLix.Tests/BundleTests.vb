@@ -396,6 +396,18 @@ Public Class BundleTests
     End Sub
 
     <Fact>
+    Public Sub HerbalBundleWithBlankDepartmentAndSpacedCodeIsStoredUnder99AndTheTrimmedCode()
+        Seed("h")
+        Dim f As Object = OpenFromMenu("OpenHanbangBundleRegistration", "frm묶음등록한방")
+        Ctl(f, "txtCode").Text = " I3B8" : Ctl(f, "txtMyung").Text = "새한방" : Ctl(f, "BuComboBox").Text = ""
+        Ctl(f, "JkSpread").ActiveSheet.Cells(0, 1).Value = "I3메모"
+        Ctl(f, "cmdSave").PerformClick()
+        Assert.Equal("99", Value("SELECT mc_hmcode FROM hmc WHERE mc_code = 'I3B8'"))
+        Assert.Equal("1", Value("SELECT COUNT(*) FROM hmcc WHERE cc_mccode = 'I3B8' AND cc_myung = 'I3메모'"))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub HerbalTabsListEachDoctorAndDiagnosisOnce()
         Seed("h")
         Exec("REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_kwamok, doctor_myung) VALUES ('3I', '20000101', '80', 'I3의사'), ('3I', '20100101', '80', 'I3의사')")
