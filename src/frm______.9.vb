@@ -93,9 +93,10 @@ Partial Public Class frm묶음등록한방
             Case spr.Columns("혈1").Index,
                  spr.Columns("혈2").Index,
                  spr.Columns("혈3").Index
-                ' The cell text is a name padded to 10 characters followed by the point code, so
-                ' reading from the 11th character drops the name part.
-                hCode = Mid(CType(spr.Cells(e.Row, e.Column).Value, String), 11)
+                ' The cell text is a name padded to 10 characters followed by the point code (Dagaju
+                ' puts a space between them), so reading from the 11th character and trimming
+                ' drops the name part.
+                hCode = Trim(Mid(CType(spr.Cells(e.Row, e.Column).Value, String), 11))
                 hyskBuf = hySkSeek(hCode)
                 If Trim(hyskBuf) <> "" Then
                     ' The lookup result starts with a tab, so element 0 is always empty and UBound
@@ -116,7 +117,7 @@ Partial Public Class frm묶음등록한방
                         hyCode = hyulNameSeek(hyskBuf1(cnt))
 
                         CType(spr.Cells(e.Row, jj).CellType, ComboBoxCellType).Editable = True
-                        spr.Cells(e.Row, jj).Value = LSet(hyCode, 10) & " " & hyskBuf1(cnt)
+                        spr.Cells(e.Row, jj).Value = LSet(hyCode, 10) & hyskBuf1(cnt)
 
                     Next
                 End If

@@ -408,6 +408,23 @@ Public Class BundleTests
     End Sub
 
     <Fact>
+    Public Sub HerbalBundleOpensEachRowWithItsOwnPriceBasisAndRelatedPoints()
+        Seed("h")
+        For Each t In {"hhy", "hysk", "hyh"} : TableCreate(myCon, "", WSREC.DBDir, t) : Next
+        Exec("REPLACE INTO hyj (ys_code, jk_ycode, jk_kormyung, ys_hcode, jk_bodanga) VALUES ('I3D2', 'I3Y2', 'I3탕', '03', '500')")
+        Exec("REPLACE INTO hhy (hy_code, hy_myung) VALUES ('I3H1', '아이혈'), ('I3H2', '이삼혈')")
+        Exec("REPLACE INTO hysk (hy_code, hy_index, hy_seq, hy_skcode) VALUES ('I3H1', '1', 1, 'I3H2')")
+        Exec("INSERT INTO hmce (mce_code, mce_index, mce_dup, mce_yscode, mce_hyul1) VALUES ('I3B1', 'A', 2, 'I3D2', 'I3H1'), ('I3B1', 'C', 1, 'I3D2', '')")
+        Dim f As Object = OpenFromMenu("OpenHanbangBundleRegistration", "frm묶음등록한방"), jk As FpSpread = Ctl(f, "JkSpread")
+        f.Ohno("I3B1", "")
+        Assert.Equal("500", Cell(jk, 1, 14))
+        Assert.Contains("B 기준처방", CType(Ctl(f, "Jk1Spread").ActiveSheet.Cells(0, 2).CellType, CellType.ComboBoxCellType).Items)
+        Run(f, "sprJk_ComboCloseUp", jk, New EditorNotifyEventArgs(1, 6, Nothing))
+        Assert.EndsWith("I3H2", Cell(jk, 1, 6))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub HerbalTabsListEachDoctorAndDiagnosisOnce()
         Seed("h")
         Exec("REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_kwamok, doctor_myung) VALUES ('3I', '20000101', '80', 'I3의사'), ('3I', '20100101', '80', 'I3의사')")
