@@ -55,6 +55,7 @@ Partial Public Class frm약수가업데이트
                     ' Rows go out in REPLACE statements of up to 50000 value tuples each. The loop
                     ' ends after the first batch that is shorter than 50000.
                     bd = ListTake(bdr, 50000)
+                    If bd.Count = 0 Then Exit Do
                     Sql = "
                       REPLACE INTO jaeryo( 
                       ij_code, ij_ymd, ij_myung, ij_size, ij_danwi, ij_danga, ij_site, 
@@ -297,6 +298,7 @@ ZZZ:
         frmY.StartPosition = FormStartPosition.Manual
         frmY.Location = New Point(0, 0)
         frmY.ShowDialog()
+        frmY.Dispose()
     End Sub
     Private Sub cmdDrugHistory_Click(sender As Object, e As EventArgs) Handles cmdDrugHistory.Click
         If FormActing("frm약수가변환내역") Then Exit Sub
@@ -307,6 +309,7 @@ ZZZ:
         frm.StartPosition = FormStartPosition.Manual
         frm.Location = New Point(0, 0)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub Print(Optional Preview As Boolean = False, Optional ShowPrtDialog As Boolean = False)
         Dim Head As String = "", Foot As String
