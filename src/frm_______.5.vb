@@ -35,9 +35,9 @@ Partial Public Class frm약수가업데이트
                     ' The first value gets no leading comma. Each later value is prefixed with ",
                     ' ".
                     If Trim(sValues) = "" Then
-                        sValues = " " & dR(col.ColumnName) & " "
+                        sValues = " " & If(dR.IsNull(col), "NULL", dR(col.ColumnName).ToString()) & " "
                     Else
-                        sValues = sValues & ", " & dR(col.ColumnName) & " "
+                        sValues = sValues & ", " & If(dR.IsNull(col), "NULL", dR(col.ColumnName).ToString()) & " "
                     End If
                 Case Else
                     If Trim(sValues) = "" Then
