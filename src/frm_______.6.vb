@@ -93,7 +93,7 @@ Partial Public Class frm약수가출력한방
         Sql = Sql & " WHERE (( doctor_jungji = '' AND doctor_ymd <= '" & ymd & "' ) "
         Sql = Sql & " AND doctor_kwamok >= '80' "
         Sql = Sql & " OR ( doctor_jungji <> '' AND doctor_ymd <= '" & ymd & "' AND doctor_jungji >= '" & ymd & "' )) "
-        Sql = Sql & " ORDER BY doctor_code ASC, doctor_ymd DESC "
+        Sql = Sql & " ORDER BY doctor_code ASC "
 
         Dim myDt = My_SELECT(myCon, Sql, WSREC.DBDir)
         cmbGubun.Enabled = True
