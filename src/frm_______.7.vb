@@ -295,6 +295,7 @@ Partial Public Class frm약수가출력한방
                 ' SearchCancel is checked once per row, before any query for that row runs.
                 If SearchCancel = True Then
                     cmdCancel_Click(Nothing, Nothing)
+                    sprYs.AllowCellOverflow = True
                     Exit Sub
                 End If
                 Try
@@ -406,18 +407,12 @@ Partial Public Class frm약수가출력한방
                         If ReadOkYN = True Then
                             With Dt1.Rows(0)
 
-                                If IsDBNull(.Item("jk_kormyung")) = False Then
-                                    JkRdb2.KorMyung = Trim(.Item("jk_kormyung"))
-                                End If
-                                If IsDBNull(.Item("jk_ycode")) = False Then
-                                    JkRdb2.yCode = .Item("jk_ycode")
-                                End If
+                                JkRdb2.KorMyung = Trim(IV.Invoke(.Item("jk_kormyung")))
+                                JkRdb2.yCode = IV.Invoke(.Item("jk_ycode"))
                                 YsRdb.Sutakgu = IV.Invoke(.Item("ys_sutakgu"))
                                 YsRdb.Yakgu = IV.Invoke(.Item("ys_yakgu"))
                                 YsRdb.Bunryu = IV.Invoke(.Item("ys_bunryu"))
-                                If IsDBNull(.Item("ys_hmcode")) = False Then
-                                    YsRdb.hmCode = .Item("ys_hmcode")
-                                End If
+                                YsRdb.hmCode = IV.Invoke(.Item("ys_hmcode"))
 
                                 YsRdb.Yewe = IV.Invoke(.Item("ys_yewe"))
                                 YsRdb.gmCode = IV.Invoke(.Item("ys_gmcode"))
@@ -454,6 +449,7 @@ Partial Public Class frm약수가출력한방
                             .Cells(idx, 16).Value = YsRdb.Bunryu
 
                             If Trim(YsRdb.gmCode) <> "" Then
+                                Gmy = ""
                                 GmQuery(YsRdb.gmCode, Gmy)
                                 .Cells(idx, 17).Value = Gmy
                             End If
@@ -471,6 +467,7 @@ Partial Public Class frm약수가출력한방
 
                     ' Any exception ends the loop. Rows already written stay on the sheet and are
                     ' trimmed at 436.
+                    modCommon.Msg(ex.Message, MessageBoxButtons.OK, 1, "")
                     Exit For
                 End Try
             Next
