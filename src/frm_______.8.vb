@@ -133,7 +133,7 @@ Partial Public Class frm약수가출력한방
                 PrintTitle = Space(10) & "코드 : " & txtStart.Text & " ~ " & txtEnd.Text
             End If
 
-            If Trim(txtStart.Text) = "" OrElse Trim(txtEnd.Text) = "" Then PrintTitle = ""
+            If Not (optHcode.Checked Or optYakga.Checked Or optChYmd.Checked) AndAlso (Trim(txtStart.Text) = "" OrElse Trim(txtEnd.Text) = "") Then PrintTitle = ""
 
             For Each ColC In .Columns
                 ColC.Width = ColWid(i)
