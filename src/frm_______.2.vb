@@ -121,7 +121,7 @@ Partial Public Class frm약수가업데이트
                 Dim boBun As String = Mid(y.Etc3, 16, 1)
                 If jkReadFromCode(j, y.Code, Eym) Then
                     Dim YD As New YsRepository(CurrentUser.ID, "C")
-                    If jaeryoReadFromCode(r, j.yCode, j.Ymd) Then
+                    If jaeryoReadFromCode(r, j.yCode, j.Ymd, Eym) Then
                         YD.UpdateDanwi(y.Code, r.Danwi)
                         If Trim(r.Gupyeo) = "3" Then
                             ' Spaces become zeros and Etc3 is cut to 8 characters plus "1". For

@@ -35,7 +35,7 @@ Partial Public Class frm약수가업데이트
         Return value.ToString().Replace("\", "\\").Replace("'", "''")
     End Function
 
-    Private Function jaeryoReadFromCode(ByRef jaR As JaeryoRecord, ByVal yCode As String, ByVal Ymd As String) As Boolean
+    Private Function jaeryoReadFromCode(ByRef jaR As JaeryoRecord, ByVal yCode As String, ByVal Ymd As String, ByVal Ym As String) As Boolean
         Dim SqlStr As String
         Dim reader As DataTable
 
@@ -44,6 +44,7 @@ Partial Public Class frm약수가업데이트
         SqlStr = " SELECT * FROM jaeryo "
         SqlStr = SqlStr + " WHERE ij_code = '" + SqlText(yCode) + "' "
         SqlStr = SqlStr + " AND ij_ymd >= '" + SqlText(Ymd) + "' "
+        SqlStr = SqlStr + " AND LEFT(ij_ymd, 6) <= '" + SqlText(Ym) + "' "
         SqlStr = SqlStr + " ORDER by ij_ymd DESC "
 
         reader = My_SELECT(myCon, SqlStr, WSREC.DBDir)
@@ -53,8 +54,8 @@ Partial Public Class frm약수가업데이트
         End If
 
         With reader.Rows(0)
-            ' Rows are sorted by ij_ymd descending, so this is the newest entry dated on or after
-            ' Ymd.
+            ' Rows are sorted by ij_ymd descending, so this is the newest entry dated from Ymd
+            ' through the month Ym.
             jaR = JaeryoRead(reader.Rows(0))
 
             ' The first three characters of WSREC.JaboPer are read as a percentage, so "070" with
@@ -127,7 +128,7 @@ Partial Public Class frm약수가업데이트
                                    vbCrLf +
                                    "구입내역에 등록한 가중 평균가와 달라질수 있습니다.!!" + vbCrLf +
                                    vbCrLf +
-                                   " 그래도, 계속하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then Exit Sub
+                                   " 그래도, 계속하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then Exit Select
                 End If
 
                 ' Answering No here leaves the whole Select, so the drug price update does not run

@@ -239,7 +239,7 @@ Public Class PriceTests
                     "INSERT INTO hjk (jk_code, jk_ymd, jk_ycode, jk_kormyung, jk_bodanga, jk_jbdanga, jk_ildanga) VALUES ('I4H01', '20200101', 'I4YH1', '아이한약', '1000', '1000', '1000')",
                     "INSERT INTO hyj (ys_code, jk_ycode, jk_ymd, jk_bodanga) VALUES ('I4H01', 'I4YH1', '20200101', '1000')",
                     $"INSERT INTO {p(1)}.yakga (ya_code, ya_ymd, ya_danga, ya_myung, ya_bigub, ya_site) VALUES ('I4YU1', '{ymd}', {p(2)}, '아이약', '급여', '아이제약')",
-                    $"INSERT INTO {p(1)}.jaeryo (ij_code, ij_ymd, ij_danga, ij_myung) VALUES ('I4YJ1', '{ymd}', {p(2)}, '아이재료')",
+                    $"INSERT INTO {p(1)}.jaeryo (ij_code, ij_ymd, ij_danga, ij_myung) VALUES ('I4YJ1', '{ymd}', {p(2)}, '아이재료'), ('I4YJ1', '20991201', 900, '아이재료')",
                     $"INSERT INTO {p(1)}.hyakga (ya_code, ya_ymd, ya_danga, ya_myung) VALUES ('I4YH1', '{ymd}', {p(2)}, '아이한약')"}
                 Exec(q)
             Next
@@ -260,6 +260,18 @@ Public Class PriceTests
         Exec("DELETE FROM yakga")
         OpenFromMenu("drugAutoUpdate", "")
         Assert.Equal("800", Value("SELECT ya_danga FROM yakga WHERE ya_code = 'I4YU1'"))
+    End Sub
+
+    ''' <summary>Answering No to the hospital-price question stops the drug update with the buttons usable again.</summary>
+    <Fact>
+    Public Sub AnsweringNoToTheHospitalPriceQuestionLeavesTheButtonsOn()
+        Start()
+        Dim f As frm약수가업데이트 = OpenFromMenu("drugAdd", "frm약수가업데이트")
+        f.chkAdd.Checked = True
+        MsgHook = Function(t, b) If(b = MessageBoxButtons.YesNo, DialogResult.No, DialogResult.OK)
+        f.cmdStart.PerformClick()
+        Assert.True(f.cmdStart.Enabled)
+        f.Close()
     End Sub
 
     ''' <summary>A drug and a material update keep the names: the new jk row, yj and the screen's 명칭 column (issue 18).</summary>
