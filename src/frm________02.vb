@@ -406,7 +406,7 @@ REPLACE INTO cpm.yakgaupdate(
   '', '{5}', '{6}', '{7}', DATE_FORMAT(now(),'%Y%m%d%H%i%s'), 
   '{8}' 
 ) ",
-    WKSREC(1).Yoyangno, WKSREC(1).SangHo,
+    SqlText(WKSREC(1).Yoyangno), SqlText(WKSREC(1).SangHo),
     cymd, Sym, Eym, tServer, convGubun,
     ysAddValue, bohun)
 
@@ -426,8 +426,8 @@ REPLACE INTO cpm.yakgaupdate(
 
         wSql = " REPLACE INTO cpm.yakgaupdatenew VALUES ( "
         wSql = wSql & " '" & convGubun & "', "
-        wSql = wSql & " '" & WKSREC(1).Yoyangno & "', "
-        wSql = wSql & " '" & WKSREC(1).SangHo & "', "
+        wSql = wSql & " '" & SqlText(WKSREC(1).Yoyangno) & "', "
+        wSql = wSql & " '" & SqlText(WKSREC(1).SangHo) & "', "
         wSql = wSql & " '" & cymd & "' , "
         wSql = wSql & " '" & Sym & "', "
         wSql = wSql & " '" & Eym & "', "

@@ -229,6 +229,7 @@ Public Class PriceTests
         Dim bad As New List(Of String)
         For Each o In {"1|suga|800", "2|suga|800", "0|test|700", "1|test|700", "2|test|700"}
             Dim p = o.Split("|"c), k = CInt(p(0)), ymd = Server()
+            WKSREC(1).SangHo = "브리로's의원"
             For Each t In {"hys", "hjk", "hyj", "test.jaeryo", "test.hyakga"}
                 TableCreate(myCon, "", If(t.Contains("."), "test", WSREC.DBDir), t.Split("."c).Last())
             Next
