@@ -190,7 +190,7 @@ Module modGradeCalculate
         Dim tstr As String
 
         tstr = $"
-                SELECT MIN(ch_startymd) AS startymd, MAX(ch_endymd) AS endymd FROM ich
+                SELECT MIN(ch_startymd) AS startymd, MAX(CASE WHEN ch_endymd = '' THEN '{sEymd}' ELSE ch_endymd END) AS endymd FROM ich
                 WHERE ch_saup = '{Saup}'
                 AND ch_jabo < '1' 
                 AND ch_yuhyung IN ( '04', '05' ) 

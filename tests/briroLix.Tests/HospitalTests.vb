@@ -252,6 +252,24 @@ Public Class HospitalTests
     End Sub
 
     <Fact>
+    Public Sub GradeKeepsTheVisitsOfAnOpenStay()
+        Start()
+        TableCreate(myCon, "", WSREC.DBDir, "doctor") : TableCreate(myCon, "", WSREC.DBDir, "ich") : TableCreate(myCon, "", "jinryo1", "jr201104")
+        Exec("INSERT IGNORE INTO doctor (doctor_code, doctor_ymd, doctor_saup) VALUES ('i11', '20000101', '1')")
+        Exec("DELETE FROM ich WHERE ch_saup = '1'") : Exec("DELETE FROM jinryo1.jr201104 WHERE jr_chart LIKE 'i11%'")
+        Exec("INSERT INTO ich (ch_saup, ch_yuhyung, ch_kwamok, ch_jabo, ch_startymd, ch_endymd) VALUES ('1', '04', '03', '0', '20110301', '20110401'), ('1', '05', '03', '0', '20110410', '')")
+        Exec("INSERT INTO jinryo1.jr201104 (jr_saup, jr_weibgu, jr_chart, jr_yuhyung, jr_jinchal, jr_ymd, jr_kwamok) VALUES ('1', '1', 'i11b', '05', '01', '20110420', '03')")
+        Dim g As Form = OpenFromMenu("gradeCalculateLoad", "frmGradeCalculate")
+        g.Controls.Find("cmbSaup", True)(0).Text = "1"
+        CType(g.Controls.Find("numYear", True)(0), NumericUpDown).Value = 2011
+        g.Controls.Find("cmbQuarter", True)(0).Text = "2"
+        CType(g.Controls.Find("cmdCalc", True)(0), Button).PerformClick()
+        Assert.Equal("1", CType(g.Controls.Find("grdResult", True)(0), DataGridView).Rows(1).Cells(2).Value & "")
+        g.Close()
+        Exec("DELETE FROM ich WHERE ch_saup = '1'")
+    End Sub
+
+    <Fact>
     Public Sub Region()
         Open("J")
         C("cmbRegion").Text = "1 의료취약지역" : C("chkObgy").Checked = True
