@@ -35,16 +35,20 @@ Partial Module modMainUpdate
 
 
         ' The kt reference row is added only when at least one item was moved.
-        If ysHmChangeBase(" 'IA027' ", "0146", False) = True Then
+        Dim ktMoved As Boolean = False
+        ktMoved = ysHmChangeBase(" 'IA027' ", "0146", False)
+        If ktMoved = True Then
             ktTableInsert("kt", "0146", "진료의뢰료(환자요청)", "", "")
         End If
         If WSREC.HanbangYn = True Then
-            If ysHmChangeBase(" '90027' ", "0146", True) Then
+            Dim hktMoved As Boolean = ysHmChangeBase(" '90027' ", "0146", True)
+            If hktMoved = True Then
                 ktTableInsert("hkt", "0146", "진료의뢰료(환자요청)", "", "")
             End If
         End If
 
-        If ysHmChangeBase(" 'AP505', 'AP505001', 'AP605', 'AP605001', 'AP705', 'AP705001', 'AP805', 'AP805001' ", "0181") Then
+        Dim apMoved As Boolean = ysHmChangeBase(" 'AP505', 'AP505001', 'AP605', 'AP605001', 'AP705', 'AP705001', 'AP805', 'AP805001' ", "0181")
+        If apMoved = True Then
             ktTableInsert("kt", "0181", "정신과 격리보호료", "", "")
         End If
 
