@@ -77,7 +77,7 @@ Module modMainUpdate
         SQL = " SELECT DISTINCT ys_code, jk_ycode FROM ys, jk "
         SQL += " WHERE ys_code = jk_code "
         SQL += " AND jk_ycode = 'A3000' "
-        SQL += " AND ys_hmcode <> '0410' "
+        SQL += " AND ys_hmcode <> '1410' "
         SQL += " ORDER BY ys_code ASC "
         Dim dt = My_SELECT(myCon, SQL, "")
         If dt.Rows.Count < 0 Then
