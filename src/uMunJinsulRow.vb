@@ -48,7 +48,7 @@ Partial Public Class frm병실등록
             cBed.Eymd = Replace(CStr(.Cells(.ActiveRowIndex, ColumnIndexOf("종료일자")).Value), "-", "")
             '성별
             cBed.Sex = Strings.Left(CStr(.Cells(.ActiveRowIndex, ColumnIndexOf("성별")).Value), 1)
-            If 1 <= Val(cBed.Sex) > 2 Then
+            If Val(cBed.Sex) > 2 Then
                 cBed.Sex = 0
             End If
 
@@ -81,7 +81,7 @@ Partial Public Class frm병실등록
             cBed.Etc3 = If(CBool(.Cells(.ActiveRowIndex, ColumnIndexOf("적용유예")).Value), "1", "0")
 
             cBed.Yewe = Strings.Left(CStr(.Cells(.ActiveRowIndex, ColumnIndexOf("예외구분")).Value), 1)
-            If 1 <= Val(cBed.Yewe) > 5 Then
+            If Val(cBed.Yewe) > 6 Then
                 cBed.Yewe = 0
             End If
 

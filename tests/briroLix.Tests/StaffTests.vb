@@ -308,6 +308,17 @@ Public Class StaffTests
     End Sub
 
     <Fact>
+    Public Sub WardHistoryKeepsAClosedWard()
+        Dim f = Ward("'20200101', '99991231', '2', '2', ''")
+        Exec("UPDATE bs SET bs_yewe = '6' WHERE bs_dong = '991'")
+        Dim s = WardRow(f), h As FpSpread = G(f, "sprHistory")
+        Fire(s, "CellDoubleClick", s.ActiveSheet.ActiveRowIndex)
+        Fire(h, "CellDoubleClick", 0)
+        Assert.Equal("6", GetValue(G(f, "cmbYewe")))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub WardDeleteRemovesThePeriod()
         Dim f = Ward("'20200101', '99991231', '2', '2', ''")
         SetValue(G(f, "cmbWard"), "991")
