@@ -29,7 +29,7 @@ Public Class user약사등록
     End Sub
 
     Private Sub chkNotSanJae_CheckedChanged(sender As Object, e As EventArgs) Handles chkNotSanJae.CheckedChanged
-        If chkNotSanJae.Checked = True Then chkYaksa.Checked = False
+        ' This box is only usable while full-time is checked, so it leaves the other boxes as they are.
     End Sub
 
     Public Sub SetView(view As I병원관련등록) Implements IFoodStaff.SetView
@@ -110,9 +110,9 @@ Public Class user약사등록
         If UCase$(pelnodexModCommon.modCommon.WKSREC(model.saup).kSetup4) = "Y" And Trim(model.ymd) >= "20100401" Then
             If chkIncentive.Checked = True Then model.etc2 = "1"
         End If
-        ' When full-time, etc1 and etc3 are always saved as "0", whatever the boxes show.
+        ' When full-time, etc3 is always saved as "0", whatever the box shows.
         If model.yes = "1" Then
-            model.etc1 = "0"
+            model.etc1 = If(chkNotSanJae.Checked, "1", "0")
             model.etc3 = "0"
         Else
             model.etc3 = If(chkNotJoje.Checked, "1", "0")

@@ -290,6 +290,16 @@ Public Class HospitalTests
     End Sub
 
     <Fact>
+    Public Sub PharmacistWorkInjuryBoxStaysChecked()
+        Open("K", k4:="Y")
+        C("chkYaksa").Checked = True : C("chkNotSanJae").Checked = True
+        Assert.Equal("1|1", Save("20240301", "fs_yes, fs_etc1"))
+        History("20240301")
+        Assert.True(C("chkNotSanJae").Checked)
+        Delete()
+    End Sub
+
+    <Fact>
     Public Sub PalliativeCare()
         Open("L")
         WSREC.Setup238 = "Y" : WSREC.Setup239 = "20150101"
