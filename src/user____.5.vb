@@ -96,10 +96,9 @@ Public Class user의사등급
             End If
         End If
 
-        ' After 2021-01-01 the yes flag was just set to "0", but this check can set it back to "1"
-        ' whenever the box is still checked. The grade-1 rule below then rejects the save for
-        ' grades 2–4.
-        If UCase(WKSREC(item.saup).kSetup4) = "Y" And Trim(item.ymd) >= "20100401" AndAlso chkDoctorPer.Checked Then
+        ' After 2021-01-01 the yes flag was just set to "0", and this check applies only to earlier
+        ' dates, so a box that is still checked does not set it back to "1".
+        If UCase(WKSREC(item.saup).kSetup4) = "Y" And Trim(item.ymd) >= "20100401" AndAlso Trim(item.ymd) < "20210101" AndAlso chkDoctorPer.Checked Then
             item.yes = "1"
         End If
 

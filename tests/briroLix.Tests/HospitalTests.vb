@@ -186,7 +186,7 @@ Public Class HospitalTests
     Public Sub DoctorGrade()
         Open("G", k4:="Y")
         C("txtDoctorGrade").Text = "1" : C("chkDoctorPer").Checked = True
-        Assert.Equal("1|1", Save("20240301", "fs_grade, fs_yes"))
+        Assert.Equal("1|0", Save("20240301", "fs_grade, fs_yes"))
         History("20240301")
         Assert.Equal("1", C("txtDoctorGrade").Text)
         Delete()
@@ -196,7 +196,9 @@ Public Class HospitalTests
     Public Sub SpecialistShareOnlyWithDoctorGrade1()
         Open("G", k4:="Y")
         C("txtDoctorGrade").Text = "2" : C("chkDoctorPer").Checked = True
-        Refused("20240301", "1등급인 경우만")
+        Assert.Equal("2|0", Save("20240301", "fs_grade, fs_yes"))
+        C("txtDoctorGrade").Text = "2" : C("chkDoctorPer").Checked = True
+        Refused("20200301", "1등급인 경우만")
     End Sub
 
     <Fact>
