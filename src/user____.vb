@@ -199,9 +199,9 @@ Public Class user병원정보
         AndAlso WSREC.HanLocalYn = False Then
         pnlSafe.Visible = True
       Else
-        ' If chkSafe is checked but these conditions fail, this returns before pnlInfect, the
-        ' quality band, the policy-fee column and their captions are updated.
-        Return
+        ' If chkSafe is checked but these conditions fail, pnlSafe stays hidden and pnlInfect, the
+        ' quality band, the policy-fee column and their captions are still updated below.
+        pnlSafe.Visible = False
       End If
     End If
 
