@@ -340,7 +340,8 @@ Partial Public Class frm묶음등록
                         ' backslash as an escape inside a quoted literal.
                         SqlCmd = SqlCmd & " WHERE jk_code = '" & Replace(Replace(YsCode, "\", "\\"), "'", "''") & "' "
                         ' Only Rows(0) is used, so with jk_ymd descending the most recent jk
-                        ' record supplies the name and price.
+                        ' record on or before the order date supplies the name and price.
+                        SqlCmd = SqlCmd & " AND jk_ymd <= '" & yymmdd & "' "
                         SqlCmd = SqlCmd & " ORDER BY jk_ymd DESC "
                         Jk_Df = My_SELECT(myCon, SqlCmd, WSREC.DBDir)
                         If Jk_Df.Rows.Count > 0 Then
