@@ -2,6 +2,7 @@
 Partial Class frm약수가등록
     Private Sub PanelsSetting()
         UserMedicInfo1.cUsrR = cUsrR : UserMedicInfo1.THanbang = Han : UserMedicInfo1.comboSet()
+        UserMedicInfo1.UserMedicSangbyeong1._currentUser = cUsrR
         User비급여보고1.Yangbang = Not Han : User비급여보고1.BusrR = cUsrR : User비급여보고1.SelectedTabOfKind()
     End Sub
 
