@@ -401,6 +401,8 @@ Partial Public Class frm묶음등록
           Next
           .RowCount = i
         Catch ex As Exception
+          ErrLog2("yj_List - " & ex.Message, True)
+          yj_List = False
         End Try
       Else
         yj_List = False
