@@ -376,6 +376,8 @@ Partial Public Class frm의사등록
             img.point2 = e.Location
         End If
 
+        pen.Dispose()
+
     End Sub
 
     Private Sub cmdimgReset_Click(sender As Object, e As EventArgs) Handles cmdimgReset.Click
