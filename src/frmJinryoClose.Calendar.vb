@@ -26,14 +26,14 @@ Partial Public Class frmJinryoClose
         ' 공휴일 아니면 Black
         Dim HolidayString1() As String
         Dim HolidayString2() As String
-        Dim bbb As String
+        Dim holidayYear As String
         Dim Iloop As Integer
         Dim j As Integer
         Dim DiKey As String
         Dim holidays As New List(Of String)()
         Dim holidays2 As New Dictionary(Of String, String)()
-        bbb = Format(baseDate, "yyyy")
-        jSql = String.Format(" SELECT * FROM kholidays WHERE khd_gubun = 'Y' AND left(khd_ymd, 4) = '{0}'", bbb)
+        holidayYear = Format(baseDate, "yyyy")
+        jSql = String.Format(" SELECT * FROM kholidays WHERE khd_gubun = 'Y' AND left(khd_ymd, 4) = '{0}'", holidayYear)
         dt = modCommon.My_SELECT(modCommon.myCon, jSql, modCommon.WSREC.DBDir)
 
         If dt.Rows.Count <> 0 Then
@@ -47,7 +47,7 @@ Partial Public Class frmJinryoClose
         Else
             ' A year two ahead of today gets a different message from any other year with no
             ' holidays.
-            If Val(bbb) = Val(Today.Year) + 2 Then
+            If Val(holidayYear) = Val(Today.Year) + 2 Then
                 modCommon.Msg("공휴일 설정은 이번년도와 다음년도까지만 설정되어 있습니다.", MessageBoxButtons.OK, 1, "")
             Else
                 modCommon.Msg("공휴일 설정이 되어있지 않습니다. 공휴일갱신을 누른 후 다시 실행해 주세요!! ", MessageBoxButtons.OK, 1, "")

@@ -28,18 +28,18 @@ Partial Public Class frm묶음등록
     ''' each grid's lines are inserted again.
     ''' </summary>
     Private Sub CCSave()
-        Dim xxx As String
+        Dim sql As String
         Dim j As Integer
-        Dim xxxx As String
+        Dim ccMyung As String
         Dim MCC_CODE As String = MySqlHelper.EscapeString(If(txtCode.Text, ""))
         Dim MCC_C As String() = {"A", "C"}
 
 
 
-        xxx = " DELETE FROM mcc "
-        xxx = xxx + " WHERE cc_mccode = '" & MCC_CODE & "'   "
+        sql = " DELETE FROM mcc "
+        sql = sql + " WHERE cc_mccode = '" & MCC_CODE & "'   "
         ' The delete runs first, so lines removed from the grids do not survive the save.
-        My_EXECUTE(myCon, xxx, WSREC.DBDir)  '선택된 약속 삭제
+        My_EXECUTE(myCon, sql, WSREC.DBDir)  '선택된 약속 삭제
 
         ' The grid order must match MCC_C: the first grid is saved as "A", the second as "C".
         Dim sprZz As FarPoint.Win.Spread.FpSpread() = {BundleItemSheet, ItemSpreadC}
@@ -52,17 +52,17 @@ Partial Public Class frm묶음등록
                     ' are not written to mcc.
                     If Trim(.Cells(i, 0).Value) = "" Then
 
-                        xxxx = MySqlHelper.EscapeString(Trim(.Cells(i, 1).Value))
+                        ccMyung = MySqlHelper.EscapeString(Trim(.Cells(i, 1).Value))
                         j = j + 1
 
-                        xxx = " REPLACE INTO mcc "
-                        xxx = xxx + " ( cc_mccode, cc_gubun, cc_dup, cc_myung ) "
-                        xxx = xxx + " VALUES (  "
-                        xxx = xxx + " '" & MCC_CODE & "','" & MCC_C(idx) & "', " & j & ", '" & xxxx & "' ) "
+                        sql = " REPLACE INTO mcc "
+                        sql = sql + " ( cc_mccode, cc_gubun, cc_dup, cc_myung ) "
+                        sql = sql + " VALUES (  "
+                        sql = sql + " '" & MCC_CODE & "','" & MCC_C(idx) & "', " & j & ", '" & ccMyung & "' ) "
                         ' A failed insert is logged, and the loop continues with the remaining
                         ' lines.
                         Try
-                            My_EXECUTE(myCon, xxx, WSREC.DBDir)
+                            My_EXECUTE(myCon, sql, WSREC.DBDir)
                         Catch ex As Exception
                             ErrLog2("mcc 저장 관련 - " & ex.Message, True)
                         End Try

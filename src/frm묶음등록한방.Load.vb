@@ -344,7 +344,7 @@ Partial Public Class frm묶음등록한방
         ' pass.
         Dim newRecord As New skRecord
         Dim CodeTempturaly As String
-        Dim WokingZZone As Integer
+        Dim WorkingRow As Integer
         Dim shownCodes As New System.Collections.Generic.HashSet(Of String)
 
         ' With optSjin checked, only diagnoses linked to the current JinChal through hskquery are
@@ -386,7 +386,7 @@ Partial Public Class frm묶음등록한방
 
         With SearchSpread.ActiveSheet
             CodeTempturaly = ""
-            WokingZZone = 0
+            WorkingRow = 0
 
             For Each dr As DataRow In dt.Rows
                 ' Dots are removed and then one dot is put back after the third character, so
@@ -418,20 +418,20 @@ Partial Public Class frm묶음등록한방
                             newRecord.engMyung = Trim(dr("sk_kormyung") & "")
                         End If
 
-                        .Cells(WokingZZone, 0).Value = newRecord.Code
-                        .Cells(WokingZZone, 1).Value = Trim(newRecord.korMyung)
-                        .Cells(WokingZZone, 2).Value = Trim(dr("sk_kwamok") & "")
-                        .Cells(WokingZZone, 3).Value = Trim(newRecord.engMyung)
-                        .Cells(WokingZZone, 4).Value = Trim(dr("sk_chcode") & "")
-                        .Cells(WokingZZone, 5).Value = Trim(dr("sk_username") & "")
-                        WokingZZone += 1
+                        .Cells(WorkingRow, 0).Value = newRecord.Code
+                        .Cells(WorkingRow, 1).Value = Trim(newRecord.korMyung)
+                        .Cells(WorkingRow, 2).Value = Trim(dr("sk_kwamok") & "")
+                        .Cells(WorkingRow, 3).Value = Trim(newRecord.engMyung)
+                        .Cells(WorkingRow, 4).Value = Trim(dr("sk_chcode") & "")
+                        .Cells(WorkingRow, 5).Value = Trim(dr("sk_username") & "")
+                        WorkingRow += 1
                     End If
                 End If
             Next
 
             ' The grid was sized to every fetched row, so it is trimmed here to the rows actually
             ' written after skips.
-            .RowCount = WokingZZone
+            .RowCount = WorkingRow
         End With
         dt = Nothing
 

@@ -211,7 +211,7 @@ Partial Public Class frm약수가출력
         Dim strSql As String
         Dim dTmp As DataTable = Nothing
         Dim tt As String = ""
-        Dim ttt As String
+        Dim itemText As String
 
         GubunQuery(tt)
 
@@ -244,9 +244,9 @@ Partial Public Class frm약수가출력
                         ' This remembers the prefix of the first row, so both combos start on the
                         ' first item.
                         If svTmp = "" Then svTmp = Strings.Left(R1.Item("kt_code"), 2)
-                        ttt = Strings.Left(R1.Item("kt_code"), 2) + "  " + Trim(R1.Item("kt_myung"))
-                        cmbStart.AddItem(Strings.Left(R1.Item("kt_code"), 2), ttt)
-                        cmbEnd.AddItem(Strings.Left(R1.Item("kt_code"), 2), ttt)
+                        itemText = Strings.Left(R1.Item("kt_code"), 2) + "  " + Trim(R1.Item("kt_myung"))
+                        cmbStart.AddItem(Strings.Left(R1.Item("kt_code"), 2), itemText)
+                        cmbEnd.AddItem(Strings.Left(R1.Item("kt_code"), 2), itemText)
                     Next
                     dTmp = Nothing
                     cmbStart.SetValue(svTmp)
@@ -268,8 +268,8 @@ Partial Public Class frm약수가출력
                 End If
 
                 For Each R1 As DataRow In dTmp.Rows
-                    ttt = Strings.Left(R1.Item("dp_code"), 2) + "  " + Trim(R1.Item("dp_myung"))
-                    cmbWi.AddItem(Strings.Left(R1.Item("dp_code"), 2), ttt)
+                    itemText = Strings.Left(R1.Item("dp_code"), 2) + "  " + Trim(R1.Item("dp_myung"))
+                    cmbWi.AddItem(Strings.Left(R1.Item("dp_code"), 2), itemText)
                 Next
                 ' Index 0 is the "전        체" entry added before the query.
                 cmbWi.SelectedIndex = 0
