@@ -343,7 +343,6 @@ Partial Public Class frm묶음등록한방
         ' A single record object is reused for every row, so each field is overwritten on each
         ' pass.
         Dim newRecord As New skRecord
-        Dim CodeTempturaly As String
         Dim WorkingRow As Integer
         Dim shownCodes As New System.Collections.Generic.HashSet(Of String)
 
@@ -385,7 +384,6 @@ Partial Public Class frm묶음등록한방
         End If
 
         With SearchSpread.ActiveSheet
-            CodeTempturaly = ""
             WorkingRow = 0
 
             For Each dr As DataRow In dt.Rows
@@ -400,8 +398,6 @@ Partial Public Class frm묶음등록한방
                 ' Only the first row for each code is used. Because rows are sorted by sk_ymd
                 ' first, a code already seen on any earlier row is skipped.
                 If shownCodes.Add(Trim(newRecord.Code)) Then
-                    CodeTempturaly = Trim(newRecord.Code)
-
                     ' A row whose sk_imperfect is "1" is hidden, and because the code was already
                     ' recorded, any following rows with that same code are hidden too.
                     newRecord.Imperfect = Trim(dr("sk_imperfect") & "")
