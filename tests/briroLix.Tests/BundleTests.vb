@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports FarPoint.Win.Spread
 
-''' <summary>Order bundle screens (issue 3): codes I3*, department 93.</summary>
+''' <summary>Order bundle screens: codes I3*, department 93.</summary>
 <Collection("db")>
 Public Class BundleTests
     Private Shared Function Cell(s As FpSpread, r As Integer, c As Integer) As String

@@ -3,7 +3,7 @@ Imports System.Drawing
 Imports FarPoint.Win.Spread
 Imports DevExpressLib.ComboBoxEditL.Extensions
 
-''' <summary>Closure calendar, holidays and outpatient periods (issue 8): doctor room 88, charts 8800000*, holiday 2099-05-05.</summary>
+''' <summary>Closure calendar, holidays and outpatient periods: doctor room 88, charts 8800000*, holiday 2099-05-05.</summary>
 <Collection("db")>
 Public Class CalendarTests
     Private Const BF = BindingFlags.NonPublic Or BindingFlags.Instance

@@ -198,7 +198,7 @@ Public Class DrugMasterTests
         f.Close()
     End Sub
 
-    ''' <summary>Codes typed in the panel: J03.9 and J06.9 are two diagnoses, J06 after J06.9 the same one at another level (issue 23).</summary>
+    ''' <summary>Codes typed in the panel: J03.9 and J06.9 are two diagnoses, J06 after J06.9 the same one at another level.</summary>
     <Fact>
     Public Sub DiagnosisPanelRefusesOnlyTheSameDiagnosisAtAnotherLevel()
         Dim f = Open("")
@@ -215,7 +215,7 @@ Public Class DrugMasterTests
         f.Close()
     End Sub
 
-    ''' <summary>A code saved here fills its whole yj row: 묶음등록's candidate list shows its 약구분, 외용, 진료실 and 특장 (issue 18).</summary>
+    ''' <summary>A code saved here fills its whole yj row: 묶음등록's candidate list shows its 약구분, 외용, 진료실 and 특장.</summary>
     <Fact>
     Public Sub SavedCodeShowsItsKindsInTheBundleCandidateList()
         Dim f = Open("")

@@ -1,7 +1,7 @@
 Imports FarPoint.Win.Spread
 Imports DevExpressLib.ComboBoxEditL.Extensions
 
-''' <summary>Grids of the screens as a user meets them (issues 16, 22): drug I16D*, supplier 11616, bundle I16B, DRG I16*, closure room 88, class codes 96I22*.</summary>
+''' <summary>Grids of the screens as a user meets them: drug I16D*, supplier 11616, bundle I16B, DRG I16*, closure room 88, class codes 96I22*.</summary>
 <Collection("db")>
 Public Class GridTests
     Private Shared Sub Pump()

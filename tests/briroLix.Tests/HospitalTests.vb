@@ -1,6 +1,6 @@
 Imports FarPoint.Win.Spread
 
-''' <summary>Hospital settings (issue 11): Frm병원관련등록 on business units 1 and 2 (doctor codes i11*), table foodstaff.</summary>
+''' <summary>Hospital settings: Frm병원관련등록 on business units 1 and 2 (doctor codes i11*), table foodstaff.</summary>
 <Collection("db")>
 Public Class HospitalTests
     Private f As Frm병원관련등록

@@ -103,7 +103,7 @@ Public Class PriceTests
         Assert.Empty(bad)
     End Sub
 
-    ''' <summary>An age range of 5 to 15 years lists the 12-year drug, with its class (issue 30).</summary>
+    ''' <summary>An age range of 5 to 15 years lists the 12-year drug, with its class.</summary>
     <Fact>
     Public Sub AgeRangeListsTheDrugWithItsClass()
         Seed("")
@@ -133,7 +133,7 @@ Public Class PriceTests
         Assert.Empty(bad)
     End Sub
 
-    ''' <summary>The date order heads each date's group (issue 30).</summary>
+    ''' <summary>The date order heads each date's group.</summary>
     <Fact>
     Public Sub DateOrderHeadsTheDateGroup()
         Seed("")
@@ -275,7 +275,7 @@ Public Class PriceTests
         f.Close()
     End Sub
 
-    ''' <summary>A drug and a material update keep the names: the new jk row, yj and the screen's 명칭 column (issue 18).</summary>
+    ''' <summary>A drug and a material update keep the names: the new jk row, yj and the screen's 명칭 column.</summary>
     <Fact>
     Public Sub DrugAndMaterialUpdatesKeepTheNames()
         Dim got As New List(Of String)

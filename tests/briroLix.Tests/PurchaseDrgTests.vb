@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports FarPoint.Win.Spread
 Imports DevExpressLib.ComboBoxEditL.Extensions
 
-''' <summary>Drug purchases (issue 6: saup 96, drug I6D1, suppliers 9606/9607) and DRG codes (issue 7: codes I7*).</summary>
+''' <summary>Drug purchases (saup 96, drug I6D1, suppliers 9606/9607) and DRG codes (codes I7*).</summary>
 <Collection("db")>
 Public Class PurchaseDrgTests
     Private Shared Function Click(r As Integer, Optional b As MouseButtons = MouseButtons.Left) As CellClickEventArgs

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports FarPoint.Win.Spread
 Imports DevExpressLib.ComboBoxEditL.Extensions
 
-''' <summary>Doctors, staff, wards, referral institutions (issue 9): doctor room 99, department 99, ward 991, codes I9*.</summary>
+''' <summary>Doctors, staff, wards, referral institutions: doctor room 99, department 99, ward 991, codes I9*.</summary>
 <Collection("db")>
 Public Class StaffTests
     Private Const BF = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
