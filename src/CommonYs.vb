@@ -63,10 +63,7 @@ Public Class CommonYs
         btnNormal.Tag = Tag
         btnNormal.ItemInMenuAppearance.Normal.ForeColor = ForeColor
 
-        Dim btnBold As BarButtonItem = btnNormal
-        btnBold.Tag = Tag
-
-        Return btnBold
+        Return btnNormal
     End Function
 
     Public Shared Function ShowDialogFromYCodeList(yCode As String, hanbang As Boolean) As String
