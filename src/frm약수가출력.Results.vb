@@ -401,16 +401,9 @@ Partial Public Class frm약수가출력
     Private Sub sprBe_CellClick(ByVal sender As System.Object, ByVal e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprBe.CellClick
         If e.ColumnHeader Then
             Dim Ti = Me.sprBe.ActiveSheet.ColumnHeader.Cells(e.Row, e.Column).Tag
-            Dim ti1 = Me.sprBe.ActiveSheet.ColumnHeader.Cells(1, 2).Tag
-            Dim ti2 = Me.sprBe.ActiveSheet.ColumnHeader.Cells(1, 3).Tag
             ' The two summary header tags never open the search.
             If Ti <> "저함량의약품현황" AndAlso Ti <> "고함량의약품현황" Then
-
-                If ti1 = "사용자코드" OrElse ti2 = "사용자코드" Then
-                    Call SearchTextInSpread(CType(sender, FarPoint.Win.Spread.FpSpread), e) '활성시트,6월 기존
-                Else
-                    Call SearchTextInSpread(CType(sender, FarPoint.Win.Spread.FpSpread), e) '활성시트,7월이후
-                End If
+                Call SearchTextInSpread(CType(sender, FarPoint.Win.Spread.FpSpread), e) '활성시트
             End If
         End If
     End Sub
