@@ -311,18 +311,9 @@ Partial Public Class frmJinryoClose
             If e.Row >= 1 And e.Row <= 6 Then
 
                 ' The first row of each block (1, 7, 13, 19, 25, 31) is always used as the day
-                ' cell, whichever row in the block was clicked.
-                arySp = Split(.Cells(1, e.Column).Value, "/")
-                If Len(Trim(arySp(0))) = 1 Then
-                    strDay = "0" & arySp(0)
-                Else
-                    strDay = arySp(0)
-                End If
-                If Len(Trim(arySp(0))) = 2 Then
-                    hDay(0) = DateSerial(CInt(Strings.Left(Me.CalendarLabel.Text, 4)), CInt(strMonth) - 1, CInt(Trim(arySp(0)))).ToString("yyyyMMdd")
-                Else
-                    hDay(0) = Strings.Left(Me.CalendarLabel.Text, 4) + strMonth + strDay
-                End If
+                ' cell, whichever row in the block was clicked. The rows under it keep the day's
+                ' date as their Tag, so a grey day of the month before or after gets its own date.
+                hDay(0) = Format(.Cells(2, e.Column).Tag, "yyyyMMdd")
 
                 For j = 2 To 6
                     arySp1 = Split(.Cells(j, e.Column).Value, "/")
@@ -415,18 +406,7 @@ Partial Public Class frmJinryoClose
                 DetailShow(.Cells(19, e.Column).Tag, 20, e.Column, hDay(3))
 
             ElseIf e.Row >= 25 And e.Row <= 30 Then
-                arySp = Split(.Cells(25, e.Column).Value, "/")
-                If Len(Trim(arySp(0))) = 1 Then
-                    strDay = "0" & arySp(0)
-                Else
-                    strDay = arySp(0)
-                End If
-                ' Week 5 starts on day 23 or later, so a day below 15 there is of the next month.
-                If Val(arySp(0)) < 15 Then
-                    hDay(4) = DateSerial(CInt(Strings.Left(Me.CalendarLabel.Text, 4)), CInt(strMonth) + 1, CInt(Trim(arySp(0)))).ToString("yyyyMMdd")
-                Else
-                    hDay(4) = Strings.Left(Me.CalendarLabel.Text, 4) + strMonth + strDay
-                End If
+                hDay(4) = Format(.Cells(26, e.Column).Tag, "yyyyMMdd")
 
                 For j = 26 To 30
                     arySp1 = Split(.Cells(j, e.Column).Value, "/")
@@ -444,19 +424,7 @@ Partial Public Class frmJinryoClose
 
 
             ElseIf e.Row >= 31 And e.Row <= 36 Then
-                arySp = Split(.Cells(31, e.Column).Value, "/")
-                If Len(Trim(arySp(0))) = 1 Then
-                    strDay = "0" & arySp(0)
-                Else
-                    strDay = arySp(0)
-                End If
-                ' Week 6 starts on day 30 or later; a 28-day February starting on a Sunday shows 8 to
-                ' 14 of March there, so any day below 15 is of the next month.
-                If Val(arySp(0)) < 15 Then
-                    hDay(5) = DateSerial(CInt(Strings.Left(Me.CalendarLabel.Text, 4)), CInt(strMonth) + 1, CInt(Trim(arySp(0)))).ToString("yyyyMMdd")
-                Else
-                    hDay(5) = Strings.Left(Me.CalendarLabel.Text, 4) + strMonth + strDay
-                End If
+                hDay(5) = Format(.Cells(32, e.Column).Tag, "yyyyMMdd")
 
 
                 For j = 32 To 36
