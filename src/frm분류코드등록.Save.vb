@@ -360,14 +360,7 @@ Partial Public Class frm분류코드등록
             Case "01"
                 If BranchTable = "hbr" Then Exit Select
 
-                If AuthChk(CurrentUser, ProgNm, "d", True) = False Then Exit Sub
-
-                brR.Code = Trim(txtCode.Text)
-                SugaClassBaseRepository.Delete(brR.Code)
-
-                init(True)
-                Call CodeQuery("")
-
+                SugaClassBaseDelete(Trim(txtCode.Text))
                 Exit Sub
             Case "10"
                 If BranchTable <> "hbr" Then
@@ -398,14 +391,23 @@ Partial Public Class frm분류코드등록
         sprX = Nothing
 
         If Trim(BrGubun) = "01" AndAlso BranchTable <> "hbr" Then
-            If AuthChk(CurrentUser, ProgNm, "d", True) = False Then Exit Sub
-            SugaClassBaseRepository.Delete(brR.Code)
-            init(True)
-            Call CodeQuery("")
+            SugaClassBaseDelete(brR.Code)
             Exit Sub
         End If
 
         BrDelete(brR.Code)
+    End Sub
+
+    ''' <summary>
+    ''' Category 01 outside hbr lives in the class repository, not the branch table.
+    ''' </summary>
+    Private Sub SugaClassBaseDelete(code As String)
+        If AuthChk(CurrentUser, ProgNm, "d", True) = False Then Exit Sub
+
+        SugaClassBaseRepository.Delete(code)
+
+        init(True)
+        Call CodeQuery("")
     End Sub
 
 
