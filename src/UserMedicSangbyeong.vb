@@ -409,14 +409,18 @@ Public Class UserMedicSangbyeong
         ' Rows are removed from the bottom up so that each removal does not shift the indices
         ' still waiting to be removed.
         For Each v In sList.OrderByDescending(Of Integer)(Function(x) x)
-            Dim kcd = CType(CellX(Sv, v, "AUTO").Tag, KcdModel)
-            ' Only rows loaded with a positive Auto are queued for deletion. New or untagged rows
-            ' are simply dropped.
-            If kcd?.Auto > 0 Then
-                _kcdManager.AddDelAuto(kcd.Auto)
-            End If
-            Sv.RemoveRows(v, 1)
+            KcdRowRemove(v)
         Next
+    End Sub
+
+    Private Sub KcdRowRemove(Row As Integer)
+        Dim kcd = CType(CellX(Sv, Row, "AUTO").Tag, KcdModel)
+        ' Only rows loaded with a positive Auto are queued for deletion. New or untagged rows
+        ' are simply dropped.
+        If kcd?.Auto > 0 Then
+            _kcdManager.AddDelAuto(kcd.Auto)
+        End If
+        Sv.RemoveRows(Row, 1)
     End Sub
 
     Private Sub SkRemoveRow(Row As Integer)
@@ -821,11 +825,7 @@ Public Class UserMedicSangbyeong
 
     Private Sub 전체지우기ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 전체지우기ToolStripMenuItem.Click
         For i = Sv.GetLastNonEmptyRow(NonEmptyItemFlag.Data) To 0 Step -1
-            Dim kcd = CType(CellX(Sv, i, "AUTO").Tag, KcdModel)
-            If kcd?.Auto > 0 Then
-                _kcdManager.AddDelAuto(kcd.Auto)
-            End If
-            Sv.RemoveRows(i, 1)
+            KcdRowRemove(i)
         Next
     End Sub
 End Class
