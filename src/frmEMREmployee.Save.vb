@@ -242,7 +242,6 @@ Partial Public Class frmEMREmployee
             Return False
         End If
 
-        Dim Ymd As String = Me.Ymd
         If Not employeeExist(bCode, Code, Ymd) Then
             Return False
         End If

@@ -34,9 +34,10 @@ Partial Module modMainUpdate
         jyreduceChange()
 
 
-        ' The kt reference row is added only when at least one item was moved.
-        Dim ktMoved As Boolean = False
-        ktMoved = ysHmChangeBase(" 'IA027' ", "0146", False)
+        ' The kt reference row is added only when at least one item was moved. Each result is
+        ' stored before the If, because under On Error Resume Next an error raised in the If's
+        ' condition resumes inside its Then block.
+        Dim ktMoved As Boolean = ysHmChangeBase(" 'IA027' ", "0146", False)
         If ktMoved = True Then
             ktTableInsert("kt", "0146", "진료의뢰료(환자요청)", "", "")
         End If
