@@ -43,7 +43,7 @@ Public Class HkcdRepository
     kcd_etc1, kcd_etc2, kcd_etc3
 )
 VALUES ({hkcd.Auto}, '{MySqlHelper.EscapeString(code & "")}','{MySqlHelper.EscapeString(hkcd.SkCode & "")}', '{MySqlHelper.EscapeString(hkcd.Kormyung & "")}', '{MySqlHelper.EscapeString(hkcd.Engmyung & "")}', {hkcd.Seq}, 
-        '{MySqlHelper.EscapeString(hkcd.Etc1 & "")}', '{MySqlHelper.EscapeString(hkcd.Etc2 & "")}', '{MySqlHelper.EscapeString(hkcd.Etc2 & "")}'
+        '{MySqlHelper.EscapeString(hkcd.Etc1 & "")}', '{MySqlHelper.EscapeString(hkcd.Etc2 & "")}', '{MySqlHelper.EscapeString(hkcd.Etc3 & "")}'
 )"
 
             My_EXECUTE(myCon, strSql, WSREC.DBDir)

@@ -46,7 +46,7 @@ Public Class KcdRepository
     kcd_etc1, kcd_etc2, kcd_etc3
 )
 VALUES ({kcd.Auto}, '{MySqlHelper.EscapeString(code & "")}','{MySqlHelper.EscapeString(kcd.SkCode & "")}', '{MySqlHelper.EscapeString(kcd.Kormyung & "")}', '{MySqlHelper.EscapeString(kcd.Engmyung & "")}', {kcd.Seq}, 
-        '{MySqlHelper.EscapeString(kcd.Etc1 & "")}', '{MySqlHelper.EscapeString(kcd.Etc2 & "")}', '{MySqlHelper.EscapeString(kcd.Etc2 & "")}'
+        '{MySqlHelper.EscapeString(kcd.Etc1 & "")}', '{MySqlHelper.EscapeString(kcd.Etc2 & "")}', '{MySqlHelper.EscapeString(kcd.Etc3 & "")}'
 )"
 
             My_EXECUTE(myCon, strSql, WSREC.DBDir)

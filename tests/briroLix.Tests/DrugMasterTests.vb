@@ -177,6 +177,24 @@ Public Class DrugMasterTests
         f.Close()
     End Sub
 
+    ''' <summary>Saving a code writes its diagnosis link back with the link's own third extra field, on kcd and on the herbal hkcd.</summary>
+    <Fact>
+    Public Sub SavingACodeKeepsItsDiagnosisLinksThirdExtraField()
+        For Each h In {"", "h"}
+            Dim f = Open(h)
+            Exec($"INSERT INTO {h}ys (ys_code) VALUES ('I5A06')")
+            Exec($"INSERT INTO {h}jk (jk_code, jk_ymd, jk_kormyung, jk_bogu) VALUES ('I5A06', '20200101', '아이오약', '1')")
+            Exec($"INSERT INTO {h}kcd (kcd_code, kcd_skcode, kcd_kormyung, kcd_seq, kcd_etc2, kcd_etc3) VALUES ('I5A06', 'I5K1', '아이병', 1, 'X', 'Y')")
+            f.txtSearch.Text = "I5A06" : f.cmdSearch.PerformClick()
+            Run(f.grdList, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+            f.cmdSave.PerformClick()
+            Dim etc3 = Value($"SELECT kcd_etc3 FROM {h}kcd WHERE kcd_code = 'I5A06'")
+            For Each q In {"ys WHERE ys_code", "yj WHERE ys_code", "yslog WHERE ys_code", "jk WHERE jk_code", "jklog WHERE jk_code", "kcd WHERE kcd_code"} : Exec($"DELETE FROM {h}{q} = 'I5A06'") : Next
+            f.Close()
+            Assert.Equal("Y", etc3)
+        Next
+    End Sub
+
     ''' <summary>Scrolling the search list of the diagnosis dialog to its last row loads the next page of 300.</summary>
     <Fact>
     Public Sub DiagnosisSearchListLoadsTheNextPageAtItsEnd()
