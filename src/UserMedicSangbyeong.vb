@@ -795,9 +795,8 @@ Public Class UserMedicSangbyeong
     End Function
 
     Sub SendKcdData(kcds As List(Of KcdModel))
-        ' A null or empty list leaves the grid as it is.
+        ' A null list leaves the grid as it is. An empty list clears it.
         If kcds Is Nothing Then Return
-        If kcds.Count = 0 Then Return
         With Me
             ListLoadByKcds(kcds, True)
         End With

@@ -309,8 +309,9 @@ Public Class frmSangByeongSearch
 
         GetListData()
 
-        ' With an empty grid the callback is not called and the dialog stays open.
-        If _skList.Count = 0 Then Exit Sub
+        ' With an empty grid and no deleted rows the callback is not called and the dialog stays
+        ' open.
+        If _skList.Count = 0 AndAlso _delAutos.Count = 0 Then Exit Sub
 
         ' The list follows the grid order after any up/down moves.
         _callback(_skList, _delAutos)

@@ -195,6 +195,33 @@ Public Class DrugMasterTests
         Next
     End Sub
 
+    ''' <summary>Every diagnosis deleted in the search dialog and sent: the dialog closes and saving deletes the links.</summary>
+    <Fact>
+    Public Sub DiagnosisSearchDialogSendsTheDeletionOfEveryRow()
+        Dim f = Open("")
+        Seed("I5A07")
+        Exec("INSERT INTO kcd (kcd_code, kcd_skcode, kcd_kormyung, kcd_seq) VALUES ('I5A07', 'I5K2', '아이병이', 2)")
+        f.txtSearch.Text = "I5A07" : f.cmdSearch.PerformClick()
+        Run(f.grdList, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+        Dim closed = False
+        WhenShown("frmSangByeongSearch", Sub(d)
+                                             Dim s = CType(d, frmSangByeongSearch)
+                                             For r = s.ActiveSheet.RowCount - 1 To 0 Step -1
+                                                 s.ActiveSheet.SetActiveCell(r, 0)
+                                                 Run(s, "sprCBSk_KeyDown", s.sprCBSk, New KeyEventArgs(Keys.Delete))
+                                             Next
+                                             s.cmdSend.PerformClick()
+                                             closed = Not s.Visible
+                                         End Sub)
+        Run(f.UserMedicInfo1.UserMedicSangbyeong1, "lbGubun_MouseClick", Nothing, Nothing)
+        f.cmdSave.PerformClick()
+        Dim n = Value("SELECT COUNT(*) FROM kcd WHERE kcd_code = 'I5A07'")
+        For Each q In {"ys WHERE ys_code", "yj WHERE ys_code", "yslog WHERE ys_code", "jk WHERE jk_code", "jklog WHERE jk_code", "medinfo WHERE m_code", "kcd WHERE kcd_code"} : Exec($"DELETE FROM {q} = 'I5A07'") : Next
+        f.Close()
+        Assert.True(closed)
+        Assert.Equal("0", n)
+    End Sub
+
     ''' <summary>Scrolling the search list of the diagnosis dialog to its last row loads the next page of 300.</summary>
     <Fact>
     Public Sub DiagnosisSearchListLoadsTheNextPageAtItsEnd()
