@@ -70,6 +70,16 @@ Partial Public Class frm묶음등록
             End If
         End If
 
+        ' Every item row with a code needs its 일투; checked here, before anything is written or deleted.
+        For Each sp In {BundleItemSheet.ActiveSheet, ItemSpreadC.ActiveSheet}
+            For i = 0 To sp.GetLastNonEmptyRow(NonEmptyItemFlag.Data)
+                If Trim(sp.Cells(i, 0).Value & "") <> "" And Trim(pelnodexModCommon.modCommon.GetStr(Trim(sp.Cells(i, 1).Value & ""), 0)) <> "" And sp.Cells(i, 5).Text = "" Then
+                    pelnodexModCommon.modCommon.Msg(Trim(sp.Cells(i, 0).Value & "") & " 의 일투를 입력하세요.!!!", MessageBoxButtons.OK, 1, "")
+                    Exit Sub
+                End If
+            Next i
+        Next
+
         Sqlstring = " SELECT mc_code FROM mc "
         Sqlstring = Sqlstring & " WHERE mc_code = '" & EscapeSqlText(Code) & "'"
 

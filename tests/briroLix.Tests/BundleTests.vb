@@ -233,6 +233,18 @@ Public Class BundleTests
     End Sub
 
     <Fact>
+    Public Sub SavingAnItemWithoutItsDailyDoseKeepsTheStoredItems()
+        Seed()
+        Dim f As Object = OpenFromMenu("OpenBundleRegistration", "frm묶음등록")
+        f.Ohno("I3B1", "")
+        Ctl(f, "BundleItemSheet").ActiveSheet.Cells(0, 5).Value = ""
+        Ctl(f, "cmdSave").PerformClick()
+        Assert.Contains("I3D1 의 일투를 입력하세요.!!!", Said)
+        Assert.Equal("A:I3D1:2", Value("SELECT GROUP_CONCAT(mce_index, ':', mce_yscode, ':', mce_ilto) FROM mce WHERE mce_code = 'I3B1' AND mce_index = 'A'"))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub PrintScreensExportTheListToExcelAndPreviewIt()
         For Each k In {({"", "McPrint", "frm묶음출력"}), ({"h", "hMcPrint", "frm묶음출력한방"})}
             Seed(k(0))
