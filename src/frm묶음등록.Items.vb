@@ -83,9 +83,11 @@ Partial Public Class frm묶음등록
                     Call clsSeek.BrSearch(WSREC, myCon, "Y", YsPart, YakUnits)
                     clsSeek = Nothing
                     ' BrSearch fills YsPart by reference, and only its second comma-separated
-                    ' field is written to the cell. A result with no comma makes index 1 throw.
-                    YsPart = Split(YsPart, ",")(1)
-                    .Cells(.ActiveRowIndex, .ActiveColumnIndex).Value = YsPart
+                    ' field is written to the cell. A cancelled search (no comma) leaves the cell as it was.
+                    If InStr(YsPart, ",") > 0 Then
+                        YsPart = Split(YsPart, ",")(1)
+                        .Cells(.ActiveRowIndex, .ActiveColumnIndex).Value = YsPart
+                    End If
                     YsPart = "" : YakUnits = ""
                 End If
 

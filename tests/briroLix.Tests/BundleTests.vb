@@ -245,6 +245,18 @@ Public Class BundleTests
     End Sub
 
     <Fact>
+    Public Sub CancellingTheClassSearchOfARightClickLeavesTheCell()
+        Seed()
+        Dim f As Object = OpenFromMenu("OpenBundleRegistration", "frm묶음등록"), jk As FpSpread = Ctl(f, "BundleItemSheet")
+        f.Ohno("I3B1", "")
+        jk.ActiveSheet.Cells(0, 3).Value = "I3Y"
+        WhenShown("SeekDialog", Sub(d) d.Close())
+        RightClick(f, "sprJk_CellClick", jk, 0, 3)
+        Assert.Equal("I3Y", Cell(jk, 0, 3))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub PrintScreensExportTheListToExcelAndPreviewIt()
         For Each k In {({"", "McPrint", "frm묶음출력"}), ({"h", "hMcPrint", "frm묶음출력한방"})}
             Seed(k(0))
