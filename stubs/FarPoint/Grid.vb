@@ -120,6 +120,8 @@ Namespace FarPoint.Win.Spread
 
         Private Sub PutActive()
             Dim s = Me.Sh
+            ' A sheet with no active cell shows none (the view picks (0, 0) itself when rows are added).
+            If s IsNot Nothing AndAlso CurrentCell IsNot Nothing AndAlso (s.ActiveRowIndex < 0 OrElse s.ActiveColumnIndex < 0) Then CurrentCell = Nothing
             If s Is Nothing OrElse s.ActiveRowIndex < 0 OrElse s.ActiveColumnIndex < 0 OrElse s.ActiveRowIndex >= RowCount OrElse s.ActiveColumnIndex >= ColumnCount Then Return
             Try
                 If CurrentCell Is Nothing OrElse CurrentCell.RowIndex <> s.ActiveRowIndex OrElse CurrentCell.ColumnIndex <> s.ActiveColumnIndex Then

@@ -222,6 +222,27 @@ Public Class DrugMasterTests
         Assert.Equal("0", n)
     End Sub
 
+    ''' <summary>The first diagnosis clicked right after the search dialog opens and deleted with the Delete key: the second stays.</summary>
+    <Fact>
+    Public Sub DiagnosisSearchDialogDeletesTheFirstRowClickedOnOpening()
+        Dim f = Open("")
+        Seed("I5A08")
+        Exec("INSERT INTO kcd (kcd_code, kcd_skcode, kcd_kormyung, kcd_seq) VALUES ('I5A08', 'I5K2', '아이병이', 2)")
+        f.txtSearch.Text = "I5A08" : f.cmdSearch.PerformClick()
+        Run(f.grdList, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+        Dim rest = ""
+        WhenShown("frmSangByeongSearch", Sub(d)
+                                             Dim s = CType(d, frmSangByeongSearch), g = s.sprCBSk.Controls.OfType(Of DataGridView).First()
+                                             MouseOn(g, 0, 0, &H201, &H202)
+                                             Press(g, Keys.Delete)
+                                             rest = String.Join(",", Enumerable.Range(0, s.ActiveSheet.RowCount).Select(Function(r) s.ActiveSheet.Cells(r, 0).Text))
+                                         End Sub)
+        Run(f.UserMedicInfo1.UserMedicSangbyeong1, "lbGubun_MouseClick", Nothing, Nothing)
+        For Each q In {"ys WHERE ys_code", "yj WHERE ys_code", "jk WHERE jk_code", "medinfo WHERE m_code", "kcd WHERE kcd_code"} : Exec($"DELETE FROM {q} = 'I5A08'") : Next
+        f.Close()
+        Assert.Equal("I5K.2", rest)
+    End Sub
+
     ''' <summary>Scrolling the search list of the diagnosis dialog to its last row loads the next page of 300.</summary>
     <Fact>
     Public Sub DiagnosisSearchListLoadsTheNextPageAtItsEnd()
