@@ -424,10 +424,9 @@ Partial Public Class frm의사등록
             ElseIf Pb.Name = _pbSeal.Name Then
                 .Title = "불러올 직인을 선택하세요."
             End If
-            ' The dialog result is not checked. On Cancel, FileName keeps its earlier value, so a
-            ' blank name or an unreadable file throws into the empty Catch and the box is left
-            ' unchanged.
-            .ShowDialog()
+            ' On Cancel nothing is loaded; FileName would still hold the earlier choice. A blank
+            ' name or an unreadable file throws into the empty Catch and the box is left unchanged.
+            If .ShowDialog() <> DialogResult.OK Then Exit Sub
         End With
 
         Try

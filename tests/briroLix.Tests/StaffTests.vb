@@ -83,6 +83,30 @@ Public Class StaffTests
         Click(f, "btnSignPad")
     End Sub
 
+    ' A picture file of one colour.
+    Private Shared Function Png(c As Drawing.Color) As String
+        Dim p = IO.Path.GetTempFileName()
+        Using b As New Drawing.Bitmap(60, 40), g = Drawing.Graphics.FromImage(b)
+            g.Clear(c)
+            b.Save(p, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Return p
+    End Function
+
+    ' Answers the next file dialog of that title with the file (its name box, then Open). The
+    ' dialog first gets a second to list its folder: Mono deadlocks on Open while it still makes
+    ' the pictures' thumbnails there.
+    Private Shared Sub Choose(title As String, file As String)
+        WhenShown(title, Sub(d)
+            Dim listed = Now.AddSeconds(1)
+            Do While Now < listed
+                Application.DoEvents()
+            Loop
+            d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+            d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+        End Sub)
+    End Sub
+
     Private Shared Function Open(entry As String, name As String, ParamArray tables() As String) As Form
         Start()
         For Each tb In tables
@@ -113,11 +137,22 @@ Public Class StaffTests
         G(f, "cmbCode").EditValue = "99"
         SetT(f, "txtMyung", "아이구실", "txtName", "아이구")
         Draw(f, "pbSign")
-        G(f, "ofdSignSearch").FileName = png
-        WhenShown("불러올", Sub(d) d.Close())
+        Choose("불러올", png)
         Click(f, "cmdJikCall")
         Click(f, "cmdSave")
         Assert.Equal("아이구|의사|1|1", Value("SELECT CONCAT_WS('|', doctor_name, doctor_jong, doctor_sign IS NOT NULL, doctor_jik IS NOT NULL) FROM doctor WHERE doctor_code = '99' AND doctor_ymd = '20200101'"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DoctorSealDialogCancelledAfterASignatureFileLeavesTheSealEmpty()
+        Dim f = Doctor()
+        Choose("불러올", Png(Drawing.Color.Blue))
+        Click(f, "cmdSignCall")
+        WhenShown("불러올", Sub(d) d.Close())
+        Click(f, "cmdJikCall")
+        Assert.Null(CType(G(f, "_pbSeal"), PictureBox).Image)
+        Assert.False(G(f, "JikExist"))
         f.Close()
     End Sub
 
