@@ -431,8 +431,10 @@ Partial Public Class frm의사등록
 
         Try
             Pb.Image = Drawing.Image.FromFile(ofdSignSearch.FileName)    '선택한 이미지를 불러옵니다
-            img.bit = Pb.Image
             If Pb.Name = pbSign.Name Then
+                ' Only a signature becomes the drawing canvas (a 32-bit copy, so any file format).
+                img.bit = New Bitmap(Pb.Image)
+                img.Canvas = Graphics.FromImage(img.bit)
                 SignExist = True
             ElseIf Pb.Name = _pbSeal.Name Then
                 JikExist = True

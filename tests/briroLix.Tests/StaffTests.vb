@@ -107,6 +107,12 @@ Public Class StaffTests
         End Sub)
     End Sub
 
+    ' The box's picture: its file colour at a corner and the drawn stroke dark.
+    Private Shared Function Signed(pb As PictureBox, c As Drawing.Color) As Boolean
+        Dim b As Drawing.Bitmap = pb.Image
+        Return b.GetPixel(55, 3).ToArgb() = c.ToArgb() AndAlso b.GetPixel(40, 30).GetBrightness() < 0.3
+    End Function
+
     Private Shared Function Open(entry As String, name As String, ParamArray tables() As String) As Form
         Start()
         For Each tb In tables
@@ -153,6 +159,19 @@ Public Class StaffTests
         Click(f, "cmdJikCall")
         Assert.Null(CType(G(f, "_pbSeal"), PictureBox).Image)
         Assert.False(G(f, "JikExist"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DoctorStrokesAfterLoadingASignatureAndASealLandOnTheSignature()
+        Dim f = Doctor()
+        Draw(f, "pbSign") ' the first stroke after the form's resize rebuilds the canvas
+        Choose("불러올", Png(Drawing.Color.Blue))
+        Click(f, "cmdSignCall")
+        Choose("불러올", Png(Drawing.Color.Red))
+        Click(f, "cmdJikCall")
+        Draw(f, "pbSign")
+        Assert.True(Signed(G(f, "pbSign"), Drawing.Color.Blue))
         f.Close()
     End Sub
 
