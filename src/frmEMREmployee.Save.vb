@@ -359,6 +359,10 @@ Partial Public Class frmEMREmployee
                     Dim oldImage As System.Drawing.Image = imgSign.Image
                     imgSign.Image = New Bitmap(fileImg)
                     If oldImage IsNot Nothing AndAlso oldImage IsNot img.bit Then oldImage.Dispose()
+                    ' The loaded signature becomes the drawing canvas, so strokes land on it.
+                    If img.Canvas IsNot Nothing Then img.Canvas.Dispose()
+                    If img.bit IsNot Nothing Then img.bit.Dispose()
+                    img.bit = imgSign.Image : img.Canvas = Graphics.FromImage(img.bit)
                 End Using
                 imgSign.SizeMode = PictureBoxSizeMode.StretchImage
                 imgSign.Refresh()

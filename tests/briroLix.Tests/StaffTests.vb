@@ -268,6 +268,18 @@ Public Class StaffTests
     End Sub
 
     <Fact>
+    Public Sub EmployeeStrokesAfterLoadingASignatureLandOnIt()
+        Dim landed = False
+        Employee(Sub(d)
+            Choose("사인 등록", Png(Drawing.Color.Blue))
+            Click(d, "cmdSign")
+            Draw(d, "imgSign")
+            landed = Signed(G(d, "imgSign"), Drawing.Color.Blue)
+        End Sub)
+        Assert.True(landed)
+    End Sub
+
+    <Fact>
     Public Sub EmployeeDepartmentListsItsStaffAndSignPadSigns()
         Dim seen = ""
         Employee(Sub(d)
