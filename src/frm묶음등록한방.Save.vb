@@ -53,6 +53,16 @@ Partial Public Class frm묶음등록한방
             End If
         End If
 
+        ' Every item row with a code needs its 일투; checked here, before anything is written or deleted.
+        For Each sp In {JkSpread.ActiveSheet, Jk1Spread.ActiveSheet}
+            For k As Integer = 0 To sp.GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data)
+                If Trim(sp.Cells.Item(k, 0).Value) <> "" And Trim(GetStr(Trim(sp.Cells.Item(k, 1).Value), 0)) <> "" And sp.Cells.Item(k, 9).Text = "" Then
+                    Msg(Trim(sp.Cells.Item(k, 0).Value) & " 의 일투를 입력하세요.!!!", MessageBoxButtons.OK, 1, "")
+                    Exit Sub
+                End If
+            Next
+        Next
+
         ' Answering Yes marks the save as an update. That decides whether the list row is patched
         ' in place or the whole list is reloaded at the end.
         sql = " SELECT mc_code FROM hmc "
@@ -235,9 +245,8 @@ Partial Public Class frm묶음등록한방
                             End If
 
                             mceR.Yewe = "*"
-                            ' The daily dose is required only for coded rows. Leaving here skips
-                            ' the B rows, hmcc, the reload and the list refresh. A/C rows deleted
-                            ' or written before this point stay as they are.
+                            ' The daily dose is required only for coded rows; Save's input checks
+                            ' refuse a coded row without it before anything is written.
                             If .Cells.Item(k, 9).Text = "" And Trim(mceR.ysCode) <> "" Then
                                 Msg(mceR.ysCode & " 의 일투를 입력하세요.!!!", MessageBoxButtons.OK, 1, "")
                                 Exit Sub

@@ -234,14 +234,16 @@ Public Class BundleTests
 
     <Fact>
     Public Sub SavingAnItemWithoutItsDailyDoseKeepsTheStoredItems()
-        Seed()
-        Dim f As Object = OpenFromMenu("OpenBundleRegistration", "frm묶음등록")
-        f.Ohno("I3B1", "")
-        Ctl(f, "BundleItemSheet").ActiveSheet.Cells(0, 5).Value = ""
-        Ctl(f, "cmdSave").PerformClick()
-        Assert.Contains("I3D1 의 일투를 입력하세요.!!!", Said)
-        Assert.Equal("A:I3D1:2", Value("SELECT GROUP_CONCAT(mce_index, ':', mce_yscode, ':', mce_ilto) FROM mce WHERE mce_code = 'I3B1' AND mce_index = 'A'"))
-        f.Close()
+        For Each k In {({"", "OpenBundleRegistration", "frm묶음등록", "BundleItemSheet", "5"}), ({"h", "OpenHanbangBundleRegistration", "frm묶음등록한방", "JkSpread", "9"})}
+            Seed(k(0))
+            Dim f As Object = OpenFromMenu(k(1), k(2))
+            f.Ohno("I3B1", "")
+            Ctl(f, k(3)).ActiveSheet.Cells(0, CInt(k(4))).Value = ""
+            Ctl(f, "cmdSave").PerformClick()
+            Assert.Contains("I3D1 의 일투를 입력하세요.!!!", Said)
+            Assert.Equal("A:I3D1:2", Value($"SELECT GROUP_CONCAT(mce_index, ':', mce_yscode, ':', mce_ilto) FROM {k(0)}mce WHERE mce_code = 'I3B1' AND mce_index = 'A'"))
+            f.Close()
+        Next
     End Sub
 
     <Fact>
