@@ -73,7 +73,7 @@ Partial Public Class frm묶음등록
         ' Every item row with a code needs its 일투; checked here, before anything is written or deleted.
         For Each sp In {BundleItemSheet.ActiveSheet, ItemSpreadC.ActiveSheet}
             For i = 0 To sp.GetLastNonEmptyRow(NonEmptyItemFlag.Data)
-                If Trim(sp.Cells(i, 0).Value & "") <> "" And Trim(pelnodexModCommon.modCommon.GetStr(Trim(sp.Cells(i, 1).Value & ""), 0)) <> "" And sp.Cells(i, 5).Text = "" Then
+                If Trim(sp.Cells(i, 0).Value & "") <> "" And Trim(pelnodexModCommon.modCommon.GetStr(Trim(sp.Cells(i, 1).Value & ""), 0)) <> "" And sp.Cells(i, 5).Text = "" Then ' 참고사항만 저장되는 재료일수 있으니 묶음코드만 기입할때는 참고사항만 등록가능이다
                     pelnodexModCommon.modCommon.Msg(Trim(sp.Cells(i, 0).Value & "") & " 의 일투를 입력하세요.!!!", MessageBoxButtons.OK, 1, "")
                     Exit Sub
                 End If
@@ -281,11 +281,6 @@ Partial Public Class frm묶음등록
                                 mce.Yewe = .Cells(i, 3).Value
                             End If
 
-                            If .Cells(i, 5).Text = "" And mce.ysCode <> "" Then ' 참고사항만 저장되는 재료일수 있으니 묶음코드만 기입할때는 참고사항만 등록가능이다
-                                pelnodexModCommon.modCommon.Msg(mce.ysCode & " 의 일투를 입력하세요.!!!", MessageBoxButtons.OK, 1, "")
-                                Exit Sub
-                            End If
-
                             mce.ilto = .Cells(i, 5).Value
                             If .Cells(i, 6).Text = "" Then
                                 mce.Haesu = " "
@@ -399,11 +394,6 @@ Partial Public Class frm묶음등록
                                 mce.Yewe = " "
                             Else
                                 mce.Yewe = .Cells(i, 3).Value
-                            End If
-
-                            If .Cells(i, 5).Text = "" And mce.ysCode <> "" Then ' 참고사항만 저장되는 재료일수 있으니 묶음코드만 기입할때는 참고사항만 등록가능이다
-                                pelnodexModCommon.modCommon.Msg(mce.ysCode & " 의 일투를 입력하세요.!!!", MessageBoxButtons.OK, 1, "")
-                                Exit Sub
                             End If
 
                             mce.ilto = .Cells(i, 5).Value

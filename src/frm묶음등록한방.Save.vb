@@ -53,7 +53,8 @@ Partial Public Class frm묶음등록한방
             End If
         End If
 
-        ' Every item row with a code needs its 일투; checked here, before anything is written or deleted.
+        ' Every item row with a code needs its 일투 (a free-text row does not); checked here, before
+        ' anything is written or deleted.
         For Each sp In {JkSpread.ActiveSheet, Jk1Spread.ActiveSheet}
             For k As Integer = 0 To sp.GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data)
                 If Trim(sp.Cells.Item(k, 0).Value) <> "" And Trim(GetStr(Trim(sp.Cells.Item(k, 1).Value), 0)) <> "" And sp.Cells.Item(k, 9).Text = "" Then
@@ -245,14 +246,7 @@ Partial Public Class frm묶음등록한방
                             End If
 
                             mceR.Yewe = "*"
-                            ' The daily dose is required only for coded rows; Save's input checks
-                            ' refuse a coded row without it before anything is written.
-                            If .Cells.Item(k, 9).Text = "" And Trim(mceR.ysCode) <> "" Then
-                                Msg(mceR.ysCode & " 의 일투를 입력하세요.!!!", MessageBoxButtons.OK, 1, "")
-                                Exit Sub
-                            Else
-                                mceR.ilto = .Cells.Item(k, 9).Value
-                            End If
+                            mceR.ilto = .Cells.Item(k, 9).Value
 
                             If .Cells.Item(k, 10).Text = "" Then
                                 mceR.Haesu = " "
