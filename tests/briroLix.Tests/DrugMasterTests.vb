@@ -5,13 +5,27 @@ Public Class DrugMasterTests
         For Each t In {"ys", "jk", "yj", "yslog", "jklog", "medinfo", "kcd", "sk", "sknames"}
             TableCreate(myCon, "", WSREC.DBDir, h & t)
         Next
-        For Each t In {"ys", "yj"} : Exec($"DELETE FROM {h}{t} WHERE ys_code LIKE 'I5%'") : Next
-        Exec($"DELETE FROM {h}jk WHERE jk_code LIKE 'I5%'")
-        Exec($"DELETE FROM {h}yslog WHERE ys_code LIKE 'I5%'")
-        Exec($"DELETE FROM {h}jklog WHERE jk_code LIKE 'I5%'")
-        Exec($"DELETE FROM {h}medinfo WHERE m_code LIKE 'I5%'")
-        Exec($"DELETE FROM {h}kcd WHERE kcd_code LIKE 'I5%'")
+        Clear(h, "LIKE 'I5%'")
         Return OpenFromMenu(If(h = "", "OpenYakSugaRegistration", "OpenHanbangYakSugaRegistration"), If(h = "", "frm약수가등록", "frm약수가등록한방"))
+    End Function
+
+    ''' <summary>Deletes the rows of the codes that match (e.g. "= 'I5A06'") from every table the screen writes.</summary>
+    Private Shared Sub Clear(h As String, match As String)
+        For Each q In {"ys WHERE ys_code", "yj WHERE ys_code", "jk WHERE jk_code", "yslog WHERE ys_code", "jklog WHERE jk_code", "medinfo WHERE m_code", "kcd WHERE kcd_code"}
+            Exec($"DELETE FROM {h}{q} {match}")
+        Next
+    End Sub
+
+    ''' <summary>Opens the seeded code with a second link I5K2 and, from the panel's label, the diagnosis search dialog, which answer handles.</summary>
+    Private Shared Function OpenSearchDialog(code As String, answer As Action(Of frmSangByeongSearch)) As frm약수가등록
+        Dim f = Open("")
+        Seed(code)
+        Exec($"INSERT INTO kcd (kcd_code, kcd_skcode, kcd_kormyung, kcd_seq) VALUES ('{code}', 'I5K2', '아이병이', 2)")
+        f.txtSearch.Text = code : f.cmdSearch.PerformClick()
+        Run(f.grdList, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+        WhenShown("frmSangByeongSearch", Sub(d) answer(CType(d, frmSangByeongSearch)))
+        Run(f.UserMedicInfo1.UserMedicSangbyeong1, "lbGubun_MouseClick", Nothing, Nothing)
+        Return f
     End Function
 
     Private Shared Sub Seed(code As String)
@@ -189,7 +203,7 @@ Public Class DrugMasterTests
             Run(f.grdList, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
             f.cmdSave.PerformClick()
             Dim etc3 = Value($"SELECT kcd_etc3 FROM {h}kcd WHERE kcd_code = 'I5A06'")
-            For Each q In {"ys WHERE ys_code", "yj WHERE ys_code", "yslog WHERE ys_code", "jk WHERE jk_code", "jklog WHERE jk_code", "kcd WHERE kcd_code"} : Exec($"DELETE FROM {h}{q} = 'I5A06'") : Next
+            Clear(h, "= 'I5A06'")
             f.Close()
             Assert.Equal("Y", etc3)
         Next
@@ -198,25 +212,18 @@ Public Class DrugMasterTests
     ''' <summary>Every diagnosis deleted in the search dialog and sent: the dialog closes and saving deletes the links.</summary>
     <Fact>
     Public Sub DiagnosisSearchDialogSendsTheDeletionOfEveryRow()
-        Dim f = Open("")
-        Seed("I5A07")
-        Exec("INSERT INTO kcd (kcd_code, kcd_skcode, kcd_kormyung, kcd_seq) VALUES ('I5A07', 'I5K2', '아이병이', 2)")
-        f.txtSearch.Text = "I5A07" : f.cmdSearch.PerformClick()
-        Run(f.grdList, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
         Dim closed = False
-        WhenShown("frmSangByeongSearch", Sub(d)
-                                             Dim s = CType(d, frmSangByeongSearch)
-                                             For r = s.ActiveSheet.RowCount - 1 To 0 Step -1
-                                                 s.ActiveSheet.SetActiveCell(r, 0)
-                                                 Run(s, "sprCBSk_KeyDown", s.sprCBSk, New KeyEventArgs(Keys.Delete))
-                                             Next
-                                             s.cmdSend.PerformClick()
-                                             closed = Not s.Visible
-                                         End Sub)
-        Run(f.UserMedicInfo1.UserMedicSangbyeong1, "lbGubun_MouseClick", Nothing, Nothing)
+        Dim f = OpenSearchDialog("I5A07", Sub(s)
+                                              For r = s.ActiveSheet.RowCount - 1 To 0 Step -1
+                                                  s.ActiveSheet.SetActiveCell(r, 0)
+                                                  Run(s, "sprCBSk_KeyDown", s.sprCBSk, New KeyEventArgs(Keys.Delete))
+                                              Next
+                                              s.cmdSend.PerformClick()
+                                              closed = Not s.Visible
+                                          End Sub)
         f.cmdSave.PerformClick()
         Dim n = Value("SELECT COUNT(*) FROM kcd WHERE kcd_code = 'I5A07'")
-        For Each q In {"ys WHERE ys_code", "yj WHERE ys_code", "yslog WHERE ys_code", "jk WHERE jk_code", "jklog WHERE jk_code", "medinfo WHERE m_code", "kcd WHERE kcd_code"} : Exec($"DELETE FROM {q} = 'I5A07'") : Next
+        Clear("", "= 'I5A07'")
         f.Close()
         Assert.True(closed)
         Assert.Equal("0", n)
@@ -225,20 +232,14 @@ Public Class DrugMasterTests
     ''' <summary>The first diagnosis clicked right after the search dialog opens and deleted with the Delete key: the second stays.</summary>
     <Fact>
     Public Sub DiagnosisSearchDialogDeletesTheFirstRowClickedOnOpening()
-        Dim f = Open("")
-        Seed("I5A08")
-        Exec("INSERT INTO kcd (kcd_code, kcd_skcode, kcd_kormyung, kcd_seq) VALUES ('I5A08', 'I5K2', '아이병이', 2)")
-        f.txtSearch.Text = "I5A08" : f.cmdSearch.PerformClick()
-        Run(f.grdList, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
         Dim rest = ""
-        WhenShown("frmSangByeongSearch", Sub(d)
-                                             Dim s = CType(d, frmSangByeongSearch), g = s.sprCBSk.Controls.OfType(Of DataGridView).First()
-                                             MouseOn(g, 0, 0, &H201, &H202)
-                                             Press(g, Keys.Delete)
-                                             rest = String.Join(",", Enumerable.Range(0, s.ActiveSheet.RowCount).Select(Function(r) s.ActiveSheet.Cells(r, 0).Text))
-                                         End Sub)
-        Run(f.UserMedicInfo1.UserMedicSangbyeong1, "lbGubun_MouseClick", Nothing, Nothing)
-        For Each q In {"ys WHERE ys_code", "yj WHERE ys_code", "jk WHERE jk_code", "medinfo WHERE m_code", "kcd WHERE kcd_code"} : Exec($"DELETE FROM {q} = 'I5A08'") : Next
+        Dim f = OpenSearchDialog("I5A08", Sub(s)
+                                              Dim g = s.sprCBSk.Controls.OfType(Of DataGridView).First()
+                                              MouseOn(g, 0, 0, &H201, &H202)
+                                              Press(g, Keys.Delete)
+                                              rest = String.Join(",", Enumerable.Range(0, s.ActiveSheet.RowCount).Select(Function(r) s.ActiveSheet.Cells(r, 0).Text))
+                                          End Sub)
+        Clear("", "= 'I5A08'")
         f.Close()
         Assert.Equal("I5K.2", rest)
     End Sub

@@ -136,14 +136,13 @@ Public Class StaffTests
 
     <Fact>
     Public Sub DoctorSaveStoresTheRoomWithDrawnSignatureAndSealFromAFile()
-        Dim f = Doctor(), png = IO.Path.GetTempFileName()
-        Call New Drawing.Bitmap(20, 20).Save(png, Drawing.Imaging.ImageFormat.Png)
+        Dim f = Doctor(), seal = Png(Drawing.Color.White)
         G(f, "cmbSaup").EditValue = "1 사업자"
         G(f, "dtiYmd").EditValue = #2020-01-01#
         G(f, "cmbCode").EditValue = "99"
         SetT(f, "txtMyung", "아이구실", "txtName", "아이구")
         Draw(f, "pbSign")
-        Choose("불러올", png)
+        Choose("불러올", seal)
         Click(f, "cmdJikCall")
         Click(f, "cmdSave")
         Assert.Equal("아이구|의사|1|1", Value("SELECT CONCAT_WS('|', doctor_name, doctor_jong, doctor_sign IS NOT NULL, doctor_jik IS NOT NULL) FROM doctor WHERE doctor_code = '99' AND doctor_ymd = '20200101'"))
