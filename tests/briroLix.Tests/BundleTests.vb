@@ -28,6 +28,8 @@ Public Class BundleTests
         Exec($"DELETE FROM {h}mce WHERE mce_code LIKE 'I3%'")
         Exec($"DELETE FROM {h}mcc WHERE cc_mccode LIKE 'I3%'")
         Exec($"DELETE FROM groupbase WHERE gb_group LIKE 'I3%'")
+        Exec($"DELETE FROM {h}yj WHERE ys_code IN ('I3D2', 'I3D3')")
+        Exec($"DELETE FROM {h}jk WHERE jk_code IN ('I3D2', 'I3D3')")
         Exec($"DELETE FROM {h}kt WHERE kt_code = '1994'")
         Exec($"REPLACE INTO {h}kt (kt_code, kt_myung) VALUES ('1993', 'I3과')")
         Exec($"REPLACE INTO {h}yj (ys_code, jk_ycode, jk_kormyung, jk_ymd, jk_bogu, jk_bodanga, ys_yakgu) VALUES ('I3D1', 'I3Y1', '아이삼정', '20000101', '0', '1000', '1')")
